@@ -1,0 +1,333 @@
+Option Explicit On
+Imports Microsoft.Office.Interop
+Module Blocks
+''Functions to open content blocks
+
+	Public Function AdjustCellsWidths(ByRef rng As Word.Range, ByVal BlockName As String, ByVal docLayout As String, ByVal docBlock As String, ByVal val As Integer) As Boolean
+	''Adjusts table cells widths according to Layout of Document Block
+		Dim cell3Extra As Decimal = 0
+
+		' Widths change only when the range is inside a table and spans more than one cell.
+		' Otherwise nothing is changed and True is still returned.
+		If rng(Word.WdInformation.wdWithInTable) = True Then
+			If rng.Cells.Count > 1 Then
+				' docLayout holds a number as text and is compared numerically, so "3" selects
+				' layout 3. Any other number falls to the default layout.
+				Select Case docLayout
+					Case 1	''Content Block Tables
+						rng.Rows(1).Cells(1).Width = Common.wApp.InchesToPoints(Start.Cell1Width)
+						rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(Start.Cell2Width)
+
+					Case 3	''Document Block 1, and 2 Content Blocks in 2 Column Layout
+						Select Case BlockName
+							' These blocks get a narrow icon column and one wide content cell: 0.5
+							' + 9.3 = 9.8 in.
+							Case "zLGPIconPicHolder", "zLGPIconCapturePage", "Block,Case Text", "Block,Handout Text", "Block,2-Column Table", "Block,3-Column Table", "Block,4-Column Table"
+								rng.Rows(1).Cells(1).Width = Common.wApp.InchesToPoints(0.5)
+								rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(9.3)
+							Case Else
+								rng.Rows(1).Cells(1).Width = Common.wApp.InchesToPoints(Start.Cell1Width)
+								rng.Rows(1).Cells(3).Width = Common.wApp.InchesToPoints(Start.Cell3Width)
+								If rng.Rows(1).Cells.Count = 3 Then
+									' When the row has three cells, cell 2 is set to
+									' Start.Cell2Width plus Start.Cell3Width after cell 3 has been
+									' sized.
+									rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(Start.Cell2Width + Start.Cell3Width)
+								End If
+								If Start.Cell3Separator = True Then
+									With rng.Rows(1).Cells(3).Borders(Word.WdBorderType.wdBorderLeft)
+										.LineStyle = Word.WdLineStyle.wdLineStyleSingle
+										.LineWidth = Word.WdLineWidth.wdLineWidth025pt
+										.ColorIndex = Word.WdColorIndex.wdGray50
+									End With
+								End If
+						End Select
+
+					Case 4	''Document Block 1, and 2 Content Blocks in 1 Column Layout
+						rng.Rows(1).Cells(1).Width = Common.wApp.InchesToPoints(0.5)
+						Select Case BlockName
+							Case "zLGPIconPicHolder", "zLGPIconCapturePage", "Block,Case Text", "Block,Handout Text", "Block,2-Column Table", "Block,3-Column Table", "Block,4-Column Table"
+								' These blocks fill the row with one content cell: 0.5 + 10 = 10.5
+								' in, the same total as the three-cell split below.
+								rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(10)
+							Case Else
+								' 0.5 + 6 + 4 = 10.5 in, which matches the single-cell width
+								' above.
+								rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(6)
+								rng.Rows(1).Cells(3).Width = Common.wApp.InchesToPoints(4)
+						End Select
+
+					Case Else	''Default Layout for Document Block 1, and 2 Content Blocks in 2 Column Layout
+						Select Case BlockName
+							Case "zLGPIconPicHolder", "zLGPIconCapturePage", "Block,Case Text", "Block,Handout Text", "Block,2-Column Table", "Block,3-Column Table", "Block,4-Column Table"
+								rng.Rows(1).Cells(1).Width = Common.wApp.InchesToPoints(0.5)
+								rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(6.8)
+								Select Case BlockName
+									Case "Block,2-Column Table"
+										rng.Rows(1).Cells(1).Width = Common.wApp.InchesToPoints(0.5)
+										' This sets every column of the nested table, so the
+										' columns total 6.6 in (2 x 3.3, 3 x 2.2, 4 x 1.65). That
+										' fits inside the 6.8 in cell.
+										rng.Rows(1).Cells(2).Tables(1).Columns.Width = Common.wApp.InchesToPoints(3.3)
+									Case "Block,3-Column Table"
+										rng.Rows(1).Cells(1).Width = Common.wApp.InchesToPoints(0.5)
+										rng.Rows(1).Cells(2).Tables(1).Columns.Width = Common.wApp.InchesToPoints(2.2)
+									Case "Block,4-Column Table"
+										rng.Rows(1).Cells(1).Width = Common.wApp.InchesToPoints(0.5)
+										rng.Rows(1).Cells(2).Tables(1).Columns.Width = Common.wApp.InchesToPoints(1.65)
+								End Select
+							Case "zLGPIconNbr0", "zLGPIconNbr1", "zLGPIconNbr2", "zLGPIconNbr3", "zLGPIconNbr4", "zLGPIconNbr5", "zLGPIconNbr6", "zLGPIconNbr7", "zLGPIconNbr8", "zLGPIconNbr9", "zLGPIconNbr10"
+								' A val of 81 leaves the row untouched. A val of 71 uses a fixed
+								' 0.5 in icon column. Any other val uses the Start widths.
+								If val = 81 Then
+								ElseIf val = 71 Then
+									rng.Rows(1).Cells(1).Width = Common.wApp.InchesToPoints(0.5)
+									If docBlock = "3" Then
+										If rng.Rows(1).Cells.Count = 2 Then
+											rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(6.8)
+										Else
+											' Cells 2 and 3 together span 6.8 in. With a
+											' Cell3Width of 2 in, cell 2 becomes 4.8 in (345.6
+											' pt).
+											rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(6.8) - Common.wApp.InchesToPoints(Start.Cell3Width)
+											rng.Rows(1).Cells(3).Width = Common.wApp.InchesToPoints(Start.Cell3Width)
+											If Start.Cell3Separator = True Then
+												With rng.Rows(1).Cells(3).Borders(Word.WdBorderType.wdBorderLeft)
+													.LineStyle = Word.WdLineStyle.wdLineStyleSingle
+													.LineWidth = Word.WdLineWidth.wdLineWidth025pt
+													.ColorIndex = Word.WdColorIndex.wdGray50
+												End With
+											End If
+										End If
+									Else
+										rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(6.8)
+									End If
+								Else
+									rng.Rows(1).Cells(1).Width = Common.wApp.InchesToPoints(Start.Cell1Width)
+									If docBlock = "3" Then
+										If rng.Rows(1).Cells.Count = 2 Then
+											' A two-cell row lets cell 2 take the third column's
+											' width so the row keeps its full span. Widths of 4 in
+											' and 2 in give 6 in (432 pt).
+											cell3Extra = Start.Cell2Width + Start.Cell3Width
+											rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(cell3Extra)
+										Else
+											rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(Start.Cell2Width)
+											rng.Rows(1).Cells(3).Width = Common.wApp.InchesToPoints(Start.Cell3Width)
+											If Start.Cell3Separator = True Then
+												With rng.Rows(1).Cells(3).Borders(Word.WdBorderType.wdBorderLeft)
+													.LineStyle = Word.WdLineStyle.wdLineStyleSingle
+													.LineWidth = Word.WdLineWidth.wdLineWidth025pt
+													.ColorIndex = Word.WdColorIndex.wdGray50
+												End With
+											End If
+										End If
+									Else
+										rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(Start.Cell2Width)
+									End If
+								End If
+							Case Else
+								rng.Rows(1).Cells(1).Width = Common.wApp.InchesToPoints(Start.Cell1Width)
+								If docBlock = "3" Then
+									If rng.Rows(1).Cells.Count = 2 Then
+										cell3Extra = Start.Cell2Width + Start.Cell3Width
+										rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(cell3Extra)
+									Else
+										rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(Start.Cell2Width)
+										rng.Rows(1).Cells(3).Width = Common.wApp.InchesToPoints(Start.Cell3Width)
+										If Start.Cell3Separator = True Then
+											With rng.Rows(1).Cells(3).Borders(Word.WdBorderType.wdBorderLeft)
+												.LineStyle = Word.WdLineStyle.wdLineStyleSingle
+												.LineWidth = Word.WdLineWidth.wdLineWidth025pt
+												.ColorIndex = Word.WdColorIndex.wdGray50
+											End With
+										End If
+									End If
+								Else
+									rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(Start.Cell2Width)
+								End If
+						End Select
+				End Select
+			End If
+		End If
+
+		Return True
+	End Function
+
+	Public Function TableTwoColumn() As Boolean
+		''Insert NEW 2 Column Table Block
+		Dim Success As Boolean = True
+
+		InsertBlock("2-Column Table", 99)
+
+		' The Title and HeadingFormat writes below act on Selection.Tables(1), so the selection
+		' must be inside the new table after moving up four lines.
+		Common.wApp.Selection.MoveUp(Unit:=Word.WdUnits.wdLine, Count:=4)
+
+		If Common.wApp.Version >= "14.0" Then
+			Common.wApp.Selection.Tables(1).Title = My.Resources.rLbl_pDoc_Clk2Column
+			' The heading row repeats at the top of each page the table runs onto.
+			Common.wApp.Selection.Tables(1).Rows(1).HeadingFormat = True
+		End If
+		Return Success
+
+	End Function
+
+	Public Function TableThreeColumn() As Boolean
+		''Insert NEW 3-Column Table Block
+
+		Dim Success As Boolean = True
+
+		InsertBlock("3-Column Table", 99)
+
+		Common.wApp.Selection.MoveUp(Unit:=Word.WdUnits.wdLine, Count:=4)
+
+		If Common.wApp.Version >= "14.0" Then
+			Common.wApp.Selection.Tables(1).Title = My.Resources.rLbl_pDoc_Clk3Column
+			Common.wApp.Selection.Tables(1).Rows(1).HeadingFormat = True
+		End If
+
+		Return Success
+
+	End Function
+
+
+	Public Function TableFourColumn() As Boolean
+		''Insert NEW 4-Column Table Block
+		Dim Success As Boolean = True
+
+		InsertBlock("4-Column Table", 99)
+
+		Common.wApp.Selection.MoveUp(Unit:=Word.WdUnits.wdLine, Count:=4)
+
+		If Common.wApp.Version >= "14.0" Then
+			Common.wApp.Selection.Tables(1).Title = My.Resources.rLbl_pDoc_Clk4Column
+			Common.wApp.Selection.Tables(1).Rows(1).HeadingFormat = True
+		End If
+
+		Return Success
+
+	End Function
+
+	Public Function InsertTblRow() As Boolean
+	''Add Row Below to End of Table
+
+		If Common.wApp.Selection(Word.WdInformation.wdWithInTable) = False Then
+			Beep()
+			MsgBox(My.Resources.mod_Blocks_NotInTable, MsgBoxStyle.Exclamation, ThisAddIn.LGPVersion)
+			Return False
+		Else
+			' The first cell of the current row is copied into the new row's first cell, so the
+			' added row repeats that cell's content. This overwrites the clipboard.
+			Common.wApp.Selection.Rows(1).Range.Cells(1).Range.Copy()
+			Common.wApp.Selection.InsertRowsBelow()
+			Common.wApp.Selection.Rows(1).Range.Cells(1).Range.Paste()
+			Return True
+		End If
+	End Function
+
+	Public Function DeleteTblRow() As Boolean
+		''Delete current or selected rows from table
+
+		Dim rng As Word.Range
+
+		If Common.wApp.Selection(Word.WdInformation.wdWithInTable) = False Then
+			Beep()
+			MsgBox(My.Resources.mod_Blocks_NotInTable, MsgBoxStyle.Exclamation, ThisAddIn.LGPVersion)
+			Return False
+		Else
+			If Common.wApp.Selection.Rows.Count > 1 Then
+				rng = Common.wApp.Selection.Range
+				' Rows are deleted from last to first so the indexes of rows still to be deleted
+				' do not shift.
+				For rws As Integer = rng.Rows.Count To 1 Step -1
+					rng.Rows(rws).Delete()
+				Next
+			Else
+				rng = Common.wApp.Selection.Rows(1).Range
+				rng.Select()
+				Common.wApp.Selection.Rows(1).Delete()
+			End If
+
+			Return True
+		End If
+	End Function
+
+	Private Function UpdateGraphicCues(ByRef BlockName As Object) As Boolean
+		''Replace Graphic in Cell with selected Content Block Graphic
+		Dim CBlockGraphic As String = Nothing
+		Dim FileName As String = Nothing
+
+		Dim doc As Word.Document = Common.wApp.ActiveDocument
+		' Exactly one inline picture must be selected. Any other count shows a message and changes
+		' nothing.
+		If Common.wApp.Selection.InlineShapes.Count <> 1 Then
+			MsgBox(My.Resources.cMsg_InvalidSelection, MsgBoxStyle.Exclamation, ThisAddIn.LGPVersion)
+			Return False
+		Else
+			CBlockGraphic = Common.GetBlockIconFile(BlockName, FileName)
+			Common.wApp.Selection.InlineShapes.AddPicture(CBlockGraphic)
+			' A non-empty FileName names a file in the user temp folder, which is deleted after
+			' the picture is inserted.
+			If FileName <> "" Then
+				Kill((ThisAddIn.LGPUserTempDir & FileName))
+			End If
+			Return True
+		End If
+	End Function
+
+	Public Function InsertCBlkBundle(ByRef Str As String) As Boolean
+		Dim CBBClik As String = Nothing
+		Dim CBBFile As String = Nothing
+		Dim CBBDesc As String = Nothing
+		Dim CBBStyle As String = Nothing
+
+		Dim myCLIKstringarray() As String = Nothing
+		Dim myFILEstringarray() As String = Nothing
+		Dim myDESCstringarray() As String = Nothing
+		Dim myStylestringarray() As String = Nothing
+
+		Dim XMLPath As String = ThisAddIn.LGPUserInterface & ThisAddIn.LGPContentBlocks
+		Dim section As String = "Bundles"	''Bundles XML Node
+
+		Dim k As Integer
+		Dim BlockArray() As String
+
+		' The keys take Str as a suffix, so Str "2" reads BundleClik2, BundleFile2, BundleDesc2
+		' and BundleStyle2.
+		CBBClik = Common.wApp.System.PrivateProfileString(XMLPath, section, ("BundleClik" & Str))
+		CBBFile = Common.wApp.System.PrivateProfileString(XMLPath, section, ("BundleFile" & Str))
+		CBBDesc = Common.wApp.System.PrivateProfileString(XMLPath, section, ("BundleDesc" & Str))
+		CBBStyle = Common.wApp.System.PrivateProfileString(XMLPath, section, ("BundleStyle" & Str))
+
+		' A missing or empty key compares equal to Nothing. The bundle is then refused and no
+		' block is inserted.
+		If CBBClik = Nothing Then
+			Return False
+		End If
+		If CBBFile = Nothing Then
+			Return False
+		End If
+		If CBBDesc = Nothing Then
+			Return False
+		End If
+		If CBBStyle = Nothing Then
+			Return False
+		End If
+
+		myCLIKstringarray = Split(CBBClik, "|")
+		myFILEstringarray = Split(CBBFile, "|")
+		myDESCstringarray = Split(CBBDesc, "|")
+		myStylestringarray = Split(CBBStyle, "|")
+
+		BlockArray = myStylestringarray
+		' Blocks are inserted in list order. "A|B" inserts A, then B.
+		For k = 0 To BlockArray.Count - 1
+			Call InsertBlock(BlockArray(k), 7)
+		Next
+
+		Return True
+
+	End Function
+
+End Module

@@ -1,0 +1,261 @@
+Imports Word = Microsoft.Office.Interop.Word
+
+Partial Module TextTableFormatting
+
+    ''' <summary>
+    ''' Asks whether to restart at 1 or continue the list at the selection, then offers to rescan
+    ''' all numbered lists with RestartNumbers.
+    ''' </summary>
+    Public Sub LGPRestartNbrs()
+
+        ' Treat it as a whole list, not segment.
+        If MsgBox("Click ""Yes"" to restart the numbering at 1 or ""No"" to continue the numbering from previous list.", MsgBoxStyle.YesNo, ThisAddIn.LGPVersion) = MsgBoxResult.No Then
+            With wApp.Selection.Range.ListFormat
+                ' Passing the list's own template with ContinuePreviousList True keeps the list
+                ' format and carries its numbering on from the previous list.
+                .ApplyListTemplate(.ListTemplate, True, Word.WdListApplyTo.wdListApplyToWholeList)
+            End With
+        Else
+            ' Restart the numbering at 1
+            LGP_NumberList()
+        End If
+
+        ' Any answer but No runs the scan. A False result from RestartNumbers is only reported,
+        ' and nothing is undone.
+        If MsgBox(My.Resources.cMsg_ScanNumberedLists, MsgBoxStyle.YesNo, ThisAddIn.LGPVersion) <> MsgBoxResult.No Then
+            If RestartNumbers() Then
+                MsgBox(My.Resources.cMsg_ActionSuccessful, MsgBoxStyle.Information, ThisAddIn.LGPVersion)
+            Else
+                MsgBox(My.Resources.cMsg_ActionFailed & vbCr & vbCr & My.Resources.err_ManualCheck, MsgBoxStyle.Exclamation, ThisAddIn.LGPVersion)
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Lets every row of the table holding the cursor break across pages. Change tracking is paused
+    ''' so the format change is not recorded as a revision.
+    ''' </summary>
+    Public Sub FlowTable()
+
+        Dim isChangeTracking As Boolean = False
+
+        If wApp.ActiveDocument.TrackRevisions = True Then
+            isChangeTracking = True
+            wApp.ActiveDocument.TrackRevisions = False
+        End If
+
+        If wApp.Selection(Word.WdInformation.wdWithInTable) = True Then
+            ' -1 is the COM value of True.
+            wApp.Selection.Tables(1).Rows.AllowBreakAcrossPages = -1
+        Else
+            MsgBox(My.Resources.mod_Style_CursorNotInTable, MsgBoxStyle.Exclamation, My.Resources.mod_Style_BreakAcrossError)
+        End If
+
+        ' Tracking is turned back on only if it was on before this call.
+        If isChangeTracking = True Then
+            wApp.ActiveDocument.TrackRevisions = True
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Maps SGP template styles to their LGP names, points STYLEREF fields at the new names, then
+    ''' refreshes all fields.
+    ''' </summary>
+    Public Sub PerformElementsConversion(ByRef doc As Word.Document)
+
+        ' Any failing step is skipped and the rest still run, so a document lacking some source
+        ' styles is still converted as far as it can be.
+        On Error Resume Next
+
+        ' Conversion of "textual" styles only, NOT paragraph numbers please.
+
+        Dim ranMain As Word.Range
+        Dim fldMain As Word.Field
+
+        ranMain = doc.Content
+
+        ChangeStyleGlobal(doc, "SGP Text", "LGP Text")
+        ChangeStyleGlobal(doc, "SGP Title", "LGP Title")
+        ChangeStyleGlobal(doc, "SGP Topic Name", "LGP Module Name")
+        ChangeStyleGlobal(doc, "SGP Sub Topic Name", "LGP Lesson Name")
+        ChangeStyleGlobal(doc, "SGP Presentation Name", "LGP Program Name")
+        ChangeStyleGlobal(doc, "SGP Topic Name Continued", "LGP Module Continued")
+        ChangeStyleGlobal(doc, "SGP Sub Topic Name Continued", "LGP Lesson Name Continued")
+        ChangeStyleGlobal(doc, "SGP Copyright", "LGP Copyright")
+        ChangeStyleGlobal(doc, "SGP Revision Date", "LGP Revision Date")
+        ChangeStyleGlobal(doc, "zSGP Header", "zLGP Header")
+        ChangeStyleGlobal(doc, "zSGP Footer", "zLGP Footer")
+
+        ' Both the unnumbered and the level-1 bullet styles map to LGP Bullet 1.
+        ChangeStyleGlobal(doc, "SGP Bullet", "LGP Bullet 1")
+        ChangeStyleGlobal(doc, "SGP Bullet 1", "LGP Bullet 1")
+        ChangeStyleGlobal(doc, "SGP Bullet 2", "LGP Bullet 2")
+        ChangeStyleGlobal(doc, "SGP Bullet 3", "LGP Bullet 3")
+        ChangeStyleGlobal(doc, "SGP Bullet 4", "LGP Bullet 4")
+        ChangeStyleGlobal(doc, "SGP Bullet 5", "LGP Bullet 5")
+        ChangeStyleGlobal(doc, "SGP Bullet 6", "LGP Bullet 6")
+        ChangeStyleGlobal(doc, "SGP Bullet 7", "LGP Bullet 7")
+        ChangeStyleGlobal(doc, "SGP Bullet 8", "LGP Bullet 8")
+        ChangeStyleGlobal(doc, "SGP Bullet 9", "LGP Bullet 9")
+
+        ChangeStyleGlobal(doc, "SGP Number 1", "LGP Number 1")
+        ChangeStyleGlobal(doc, "SGP Number 2", "LGP Number 2")
+        ChangeStyleGlobal(doc, "SGP Number 3", "LGP Number 3")
+        ChangeStyleGlobal(doc, "SGP Number 4", "LGP Number 4")
+        ChangeStyleGlobal(doc, "SGP Number 5", "LGP Number 5")
+        ChangeStyleGlobal(doc, "SGP Number 6", "LGP Number 6")
+        ChangeStyleGlobal(doc, "SGP Number 7", "LGP Number 7")
+        ChangeStyleGlobal(doc, "SGP Number 8", "LGP Number 8")
+        ChangeStyleGlobal(doc, "SGP Number 9", "LGP Number 9")
+
+        With ranMain
+            ' doc.Content covers the main text story only, so fields in headers, footers and text
+            ' boxes are not visited here.
+            For Each fldMain In .Fields
+                If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
+
+                    ' The quotes are part of the match, so a longer name sharing the prefix does
+                    ' not match. The whole code is replaced, which drops any switches the field
+                    ' had.
+                    If fldMain.Code.Text.Contains("""SGP Presentation Name""") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
+                    ElseIf fldMain.Code.Text.Contains("""SGP Copyright""") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Copyright"""
+                    ElseIf fldMain.Code.Text.Contains("""SGP Revision Date""") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Revision Date"""
+                    End If
+
+                End If
+            Next
+        End With
+
+        ' Runs after the style renames and code rewrites so that field results show the LGP text.
+        Update_AllFields()
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as PerformElementsConversion, for PGP template styles.
+    ''' </summary>
+    Public Sub PerformPGPStyleConversion(ByRef doc As Word.Document)
+
+        On Error Resume Next
+        ' Conversion of "textual" styles only, NOT paragraph numbers please.
+
+        Dim ranMain As Word.Range
+        Dim fldMain As Word.Field
+
+        ranMain = doc.Content
+
+        ChangeStyleGlobal(doc, "PGP Text", "LGP Text")
+        ChangeStyleGlobal(doc, "PGP Title", "LGP Title")
+        ChangeStyleGlobal(doc, "PGP Module Name", "LGP Module Name")
+        ChangeStyleGlobal(doc, "PGP Module Continued", "LGP Module Continued")
+        ChangeStyleGlobal(doc, "PGP Lesson Name", "LGP Lesson Name")
+        ChangeStyleGlobal(doc, "PGP Lesson Name Continued", "LGP Lesson Name Continued")
+        ChangeStyleGlobal(doc, "PGP Program Name", "LGP Program Name")
+        ChangeStyleGlobal(doc, "PGP Copyright", "LGP Copyright")
+        ChangeStyleGlobal(doc, "PGP Revision Date", "LGP Revision Date")
+        ChangeStyleGlobal(doc, "zPGP Header", "zLGP Header")
+        ChangeStyleGlobal(doc, "zPGP Footer", "zLGP Footer")
+
+        ChangeStyleGlobal(doc, "PGP Bullet", "LGP Bullet 1")
+        ChangeStyleGlobal(doc, "PGP Bullet 1", "LGP Bullet 1")
+        ChangeStyleGlobal(doc, "PGP Bullet 2", "LGP Bullet 2")
+        ChangeStyleGlobal(doc, "PGP Bullet 3", "LGP Bullet 3")
+        ChangeStyleGlobal(doc, "PGP Bullet 4", "LGP Bullet 4")
+        ChangeStyleGlobal(doc, "PGP Bullet 5", "LGP Bullet 5")
+        ChangeStyleGlobal(doc, "PGP Bullet 6", "LGP Bullet 6")
+        ChangeStyleGlobal(doc, "PGP Bullet 7", "LGP Bullet 7")
+        ChangeStyleGlobal(doc, "PGP Bullet 8", "LGP Bullet 8")
+        ChangeStyleGlobal(doc, "PGP Bullet 9", "LGP Bullet 9")
+
+        ChangeStyleGlobal(doc, "PGP Number 1", "LGP Number 1")
+        ChangeStyleGlobal(doc, "PGP Number 2", "LGP Number 2")
+        ChangeStyleGlobal(doc, "PGP Number 3", "LGP Number 3")
+        ChangeStyleGlobal(doc, "PGP Number 4", "LGP Number 4")
+        ChangeStyleGlobal(doc, "PGP Number 5", "LGP Number 5")
+        ChangeStyleGlobal(doc, "PGP Number 6", "LGP Number 6")
+        ChangeStyleGlobal(doc, "PGP Number 7", "LGP Number 7")
+        ChangeStyleGlobal(doc, "PGP Number 8", "LGP Number 8")
+        ChangeStyleGlobal(doc, "PGP Number 9", "LGP Number 9")
+
+        ' Update "StyleRef" fields
+        With ranMain
+            For Each fldMain In .Fields
+                If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
+
+                    If fldMain.Code.Text.Contains("""PGP Program Name""") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
+                    ElseIf fldMain.Code.Text.Contains("""PGP Copyright""") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Copyright"""
+                    ElseIf fldMain.Code.Text.Contains("""PGP Revision Date""") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Revision Date"""
+                    End If
+
+                End If
+            Next
+        End With
+
+        Update_AllFields()
+
+    End Sub
+
+    Public Sub PerformLGPStyleConversion(ByRef doc As Word.Document)
+
+        On Error Resume Next
+        ' Conversion of "textual" styles only, NOT paragraph numbers please.
+
+        Dim ranMain As Word.Range
+        Dim fldMain As Word.Field
+
+        ranMain = doc.Content
+
+        ' The aliased and plain heading names map to the same target.
+        ChangeStyleGlobal(doc, "Heading 1,Module Title", "LGP Module Name")
+        ChangeStyleGlobal(doc, "Heading 1", "LGP Module Name")
+        ChangeStyleGlobal(doc, "Heading 2,Lesson Title", "LGP Lesson Name")
+        ChangeStyleGlobal(doc, "Heading 2", "LGP Lesson Name")
+        ChangeStyleGlobal(doc, "Lesson Title Continued", "LGP Lesson Name Continued")
+
+        ChangeStyleGlobal(doc, "Program Name", "LGP Program Name")
+
+        ChangeStyleGlobal(doc, "LGP Bullet List 2", "LGP Bullet 2")
+        ChangeStyleGlobal(doc, "LGP Bullet List 3", "LGP Bullet 3")
+
+        ' Update "StyleRef" fields
+        With ranMain
+            For Each fldMain In .Fields
+                If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
+
+                    ' These are separate Ifs, not ElseIf. No rewritten code contains a later
+                    ' search string, so at most one rewrite applies.
+                    If fldMain.Code.Text.Contains("""Program Name""") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
+                    End If
+
+                    If fldMain.Code.Text.Contains("Heading 1,Module Title") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Module Name"""
+                    End If
+
+                    If fldMain.Code.Text.Contains("Heading 2,Lesson Title") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Lesson Name"""
+                    End If
+
+                    ' No quotes here, so this also catches "Lesson Title Continued", which becomes
+                    ' LGP Lesson Name as well.
+                    If fldMain.Code.Text.Contains("Lesson Title") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Lesson Name"""
+                    End If
+
+                End If
+            Next
+        End With
+
+        Update_AllFields()
+
+    End Sub
+
+End Module

@@ -1,0 +1,153 @@
+Imports Microsoft.Office.Interop.Word
+Imports w = Microsoft.Office.Interop.Word
+Imports c = DrateVel.Common
+Public Class frmConvert
+    Private doc As Document
+    Private rng As Range
+    Private Sub Button_Run_Click(sender As Object, e As EventArgs) Handles Button_Run.Click
+        MsgText.Text = My.Resources.cMsg_ForHelp
+        MsgText.ForeColor = Color.Blue
+
+        doc = wApp.ActiveDocument
+        ' The flag is written to the document before any change, so it is present even if a later
+        ' step fails.
+        setDocVar("LGPconversion", True, doc)
+
+        If CheckBox_Cover.Checked Then RemoveCover()
+
+        RemoveHF()
+
+        RemoveBreaks()
+
+        ConvertTextBoxes()
+
+        RemoveTOC()
+
+        RemoveColumns()
+
+        ConvertShapes()
+
+        ConvertTables()
+
+        ConvertStyles()
+
+        Beep()
+
+        MsgText.Text = My.Resources.cMsg_ActionSuccessful
+        ' The form is TopMost, so it is hidden first to keep it from covering the reattached
+        ' add-in and the closing message box.
+        Me.Hide()
+
+        'This may be run while LGP is up or while it is currently installed but not slowed
+        Call Start.AttachLGPro(True)
+
+        Utils.GoHome()
+
+        MsgBox(My.Resources.cMsg_ActionSuccessful, vbOKCancel, ThisAddIn.LGPVersion)
+
+        Me.Close()
+    End Sub
+    Private Sub RemoveTOC()
+        MsgText.Text = Label_TOC.Text
+        Me.Refresh()
+        System.Windows.Forms.Application.DoEvents()
+
+
+        ' Any failure while deleting a contents table is ignored and the remaining steps still
+        ' run.
+        On Error Resume Next
+
+        If doc.TablesOfContents.Count > 0 Then
+            For Each toc As TableOfContents In doc.TablesOfContents
+                toc.Range.Delete()
+            Next
+        End If
+
+    End Sub
+    Private Sub RemoveHF()
+        MsgText.Text = Label_HF.Text
+        Me.Refresh()
+        System.Windows.Forms.Application.DoEvents()
+
+        For Each section As Section In doc.Sections
+            ' Every section carries its own first-page, primary and even-page headers and footers,
+            ' so each one is cleared separately.
+            For Each head As HeaderFooter In section.Headers
+                head.Range.Delete()
+            Next
+            For Each foot As HeaderFooter In section.Footers
+                foot.Range.Delete()
+            Next
+        Next
+
+    End Sub
+    Private Sub RemoveBreaks()
+        MsgText.Text = Label_Breaks.Text
+        Me.Refresh()
+        System.Windows.Forms.Application.DoEvents()
+
+        wApp.Selection.Find.ClearFormatting()
+        wApp.Selection.Find.Replacement.ClearFormatting()
+
+        Dim MvArray() As String
+        ' Word find codes: ^b section break, ^m manual page break, ^n column break.
+        MvArray = Split("^b,^m,^n", ",")
+        ' A Byte counter caps this list at 256 entries.
+        For j As Byte = LBound(MvArray) To UBound(MvArray)
+            With wApp.Selection.Find
+                .Text = MvArray(j)
+                .Replacement.Text = ""
+            End With
+            wApp.Selection.Find.Execute(Replace:=WdReplace.wdReplaceAll)
+        Next
+
+    End Sub
+    Private Sub RemoveColumns()
+        MsgText.Text = Label_Columns.Text
+        Me.Refresh()
+        System.Windows.Forms.Application.DoEvents()
+
+        'Close special panes including Footnote.
+        If wApp.ActiveWindow.View.SplitSpecial <> WdSpecialPane.wdPaneNone Then
+            ' Pane 2 is taken to be the open special pane.
+            wApp.ActiveWindow.Panes(2).Close()
+        End If
+        'If not in Print Layout view then set view to Print Layout view.
+        If wApp.ActiveWindow.ActivePane.View.Type <> WdViewType.wdPrintView Then
+            wApp.ActiveWindow.ActivePane.View.Type = WdViewType.wdPrintView
+        End If
+
+        ' Selecting all content applies the one-column setting to every section at once.
+        doc.Content.Select()
+        With wApp.Selection.PageSetup.TextColumns
+            .SetCount(1)
+            'the following commands are variables that are set to deliberately remove column settings that may have otherwise been set
+            .EvenlySpaced = True
+            .LineBetween = False
+        End With
+        wApp.Selection.Collapse(WdCollapseDirection.wdCollapseStart)
+    End Sub
+    Private Sub ConvertTables()
+        MsgText.Text = Label_Tables.Text
+        Me.Refresh()
+        System.Windows.Forms.Application.DoEvents()
+
+        rng = doc.Content
+        On Error Resume Next
+
+        ' A table that fails to convert is skipped without a message.
+        For Each cTable As Table In rng.Tables
+            cTable.ConvertToText(WdTableFieldSeparator.wdSeparateByParagraphs)
+        Next
+    End Sub
+
+    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
+        Dim n As New frmHelp
+        n.Text = My.Resources.Help_WithConversion
+        n.RichTextBox1.Text = My.Resources.frmConvert_Help
+        n.Show()
+
+    End Sub
+
+
+End Class

@@ -1,0 +1,60 @@
+Public Class frmRemoveAnswers
+
+    Dim doc As Microsoft.Office.Interop.Word.Document
+    Dim sty As Microsoft.Office.Interop.Word.Style
+    Dim rng As Microsoft.Office.Interop.Word.Range
+    Dim StyName As String
+
+    Public Sub New()
+        InitializeComponent()
+        AddHandler OK_Button.Click, AddressOf OK_Button_Click
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+
+    Private Sub frmRemoveAnswers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        MsgText.Text = My.Resources.cMsg_ForHelp
+
+        doc = Common.wApp.ActiveDocument
+
+        Style1_Name.Text = "Select"
+        Style2_Name.Text = "Select"
+        Style3_Name.Text = "Select"
+
+        ' Only paragraph styles in use are listed, excluding names starting with zLGP; all three
+        ' boxes get the same list.
+        For Each sty In doc.Styles
+            If sty.InUse And Not sty.NameLocal.StartsWith("zLGP") Then
+                Select Case sty.Type
+                    Case Microsoft.Office.Interop.Word.WdStyleType.wdStyleTypeParagraph
+                        Style1_Name.Items.Add(sty.NameLocal)
+                        Style2_Name.Items.Add(sty.NameLocal)
+                        Style3_Name.Items.Add(sty.NameLocal)
+                End Select
+            End If
+        Next
+
+        ' This preselection only takes effect if that style is in the list; otherwise the box
+        ' keeps Select.
+        Style1_Name.SelectedItem = "LGP Number 3"
+        Style1_Checked.Focus()
+    End Sub
+
+    Private Sub WrittenHelpLogo_Click(sender As Object, e As EventArgs) Handles WrittenHelpLogo.Click
+        Dim HelpForm As New frmHelp
+
+        HelpForm.Text = My.Resources.rLbl_pDoc_Group8 & " ... " & My.Resources.frmRemoveAnswers_Image
+        HelpForm.RichTextBox1.Text = My.Resources.frmRemoveAnswers_Help
+
+        ' Show is modeless, so each click opens another help window.
+        HelpForm.Show()
+
+    End Sub
+
+
+End Class
