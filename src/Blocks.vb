@@ -9,7 +9,7 @@ Module Blocks
 
 		' Widths change only when the range is inside a table and spans more than one cell.
 		' Otherwise nothing is changed and True is still returned.
-		If rng(Word.WdInformation.wdWithInTable) = True Then
+		If rng.Information(Word.WdInformation.wdWithInTable) = True Then
 			If rng.Cells.Count > 1 Then
 				' docLayout holds a number as text and is compared numerically, so "3" selects
 				' layout 3. Any other number falls to the default layout.
@@ -212,7 +212,7 @@ Module Blocks
 	Public Function InsertTblRow() As Boolean
 	''Add Row Below to End of Table
 
-		If Common.wApp.Selection(Word.WdInformation.wdWithInTable) = False Then
+		If Common.wApp.Selection.Information(Word.WdInformation.wdWithInTable) = False Then
 			Beep()
 			MsgBox(My.Resources.mod_Blocks_NotInTable, MsgBoxStyle.Exclamation, ThisAddIn.LGPVersion)
 			Return False
@@ -231,7 +231,7 @@ Module Blocks
 
 		Dim rng As Word.Range
 
-		If Common.wApp.Selection(Word.WdInformation.wdWithInTable) = False Then
+		If Common.wApp.Selection.Information(Word.WdInformation.wdWithInTable) = False Then
 			Beep()
 			MsgBox(My.Resources.mod_Blocks_NotInTable, MsgBoxStyle.Exclamation, ThisAddIn.LGPVersion)
 			Return False

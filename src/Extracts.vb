@@ -178,7 +178,7 @@ Module Extracts
     '--------------------------------
     ' Supporting functions
 
-    Private Sub CleanupDocument(ByRef doc As Word.Document)
+    Public Sub CleanupDocument(ByRef doc As Word.Document)
         ' Contains, not StartsWith, so any bookmark with LGProExtract anywhere in its name is
         ' removed.
         For Each bm As Word.Bookmark In doc.Bookmarks

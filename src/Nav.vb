@@ -19,7 +19,7 @@ Module Nav
     Public Sub GoToTAG()
 
         ' Either document setting blocks the jump.
-        If Globals.ThisAddIn.GetDocVariable("NoTag") = "True" Then
+        If Globals.ThisAddIn.GetDocVar2(Globals.ThisAddIn.Application.ActiveDocument, "NoTag") = "True" Then
             MsgBox(My.Resources.mod_GoTo_NoTAG, vbExclamation, ThisAddIn.LGPVersion)
             Exit Sub
         End If

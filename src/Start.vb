@@ -235,7 +235,7 @@ Module Start
             Next
             docHF.Close(SaveChanges:=Word.WdSaveOptions.wdDoNotSaveChanges)
             docHF = Nothing
-            Application.DoEvents()
+            System.Windows.Forms.Application.DoEvents()
             ReplaceHeadersAndFooters = True
         Catch ex As Exception
             Err.Clear()

@@ -45,7 +45,7 @@ Partial Module TextTableFormatting
             wApp.ActiveDocument.TrackRevisions = False
         End If
 
-        If wApp.Selection(Word.WdInformation.wdWithInTable) = True Then
+        If wApp.Selection.Information(Word.WdInformation.wdWithInTable) = True Then
             ' -1 is the COM value of True.
             wApp.Selection.Tables(1).Rows.AllowBreakAcrossPages = -1
         Else

@@ -16,7 +16,7 @@ Public Class frmInsertBreak
         MsgText.Text = My.Resources.cMsg_ForHelp
         ' Documents flagged as PGPro are refused before anything is changed, so track changes and
         ' the browser state are still untouched at this exit.
-        If Globals.ThisAddIn.GetDocVariable("PGProDoc") = "1" Then
+        If Globals.ThisAddIn.GetDocVar2(Globals.ThisAddIn.Application.ActiveDocument, "PGProDoc") = "1" Then
             MsgBox(My.Resources.mod_ModuleLesson_BreakNotForPGPro, vbExclamation, ThisAddIn.LGPVersion)
             Exit Sub
         End If

@@ -280,10 +280,10 @@ Public Class frmLibrarianMasterRecords
                 OK_Button.Text = My.Resources.frmLibrarianMaster_Remove
             End If
 
-            If Globals.ThisAddIn.GetDocVariable("PGProDoc") = 1 Then           '20210629 bug2
+            If Globals.ThisAddIn.GetDocVar2(Globals.ThisAddIn.Application.ActiveDocument, "PGProDoc") = 1 Then           '20210629 bug2
                 Icon = My.Resources.PROTurquoise1
                 PictureBox1.Image = My.Resources.LGP_PGPTurquoise
-            ElseIf Globals.ThisAddIn.GetDocVariable("EGProDoc") = 1 Then
+            ElseIf Globals.ThisAddIn.GetDocVar2(Globals.ThisAddIn.Application.ActiveDocument, "EGProDoc") = 1 Then
                 Icon = My.Resources.PROBlue1
                 PictureBox1.Image = My.Resources.LGP_LGPBlue
             Else

@@ -101,11 +101,11 @@ Public Class frmLibrarianRegistryArchive
             If (masterOnly Or bothLibs) AndAlso masterReg Is Nothing Then masterReg = xApp.Workbooks.Open(ThisAddIn.LGProLibMstz & ThisAddIn.MasterRegistry)
 
 
-            If Globals.ThisAddIn.GetDocVariable("PGProDoc") = 1 Then
+            If Globals.ThisAddIn.GetDocVar2(Globals.ThisAddIn.Application.ActiveDocument, "PGProDoc") = 1 Then
                 Me.Icon = My.Resources.PROTurquoise1
                 PictureBox1.Image = My.Resources.LGP_PGPTurquoise
 
-            ElseIf Globals.ThisAddIn.GetDocVariable("EGProDoc") = 1 Then
+            ElseIf Globals.ThisAddIn.GetDocVar2(Globals.ThisAddIn.Application.ActiveDocument, "EGProDoc") = 1 Then
                 Me.Icon = My.Resources.PROBlue1
                 PictureBox1.Image = My.Resources.LGP_LGPBlue
             Else

@@ -244,19 +244,19 @@ Public Class frmLibrarianRegistrySelection
 
             ' The first variable equal to "1" wins. If none match, docType stays Nothing and the
             ' designer icon and image remain.
-            If Globals.ThisAddIn.GetDocVariable("EGProDoc") = "1" Then
+            If Globals.ThisAddIn.GetDocVar2(Globals.ThisAddIn.Application.ActiveDocument, "EGProDoc") = "1" Then
 
                 docType = "EGP"
                 Me.Icon = My.Resources.PROBlue1
                 PictureBox1.Image = My.Resources.LGP_LGPBlue
 
-            ElseIf Globals.ThisAddIn.GetDocVariable("LGProDoc") = "1" Then
+            ElseIf Globals.ThisAddIn.GetDocVar2(Globals.ThisAddIn.Application.ActiveDocument, "LGProDoc") = "1" Then
 
                 docType = "LGP"
                 Me.Icon = My.Resources.PRORed1
                 PictureBox1.Image = My.Resources.LGP_Plus_Small1
 
-            ElseIf Globals.ThisAddIn.GetDocVariable("PGProDoc") = "1" Then
+            ElseIf Globals.ThisAddIn.GetDocVar2(Globals.ThisAddIn.Application.ActiveDocument, "PGProDoc") = "1" Then
 
                 docType = "PGP"
                 Me.Icon = My.Resources.PROTurquoise1
