@@ -959,6 +959,24 @@ Public NotInheritable Class ThisAddIn
 
     End Sub
 
+    ''' <summary>
+    ''' Adds one Word AutoCorrect entry per filled column of ITSArray: typing the shortcut code
+    ''' (row 1) puts in its text (row 2). An entry with the same code is replaced.
+    ''' </summary>
+    Private Sub AddInstructionalTermShortcuts()
+        Try
+            FillITSArray()
+            For i As Integer = 1 To NOfITSEntries
+                If ITSArray(1, i) = Nothing Then
+                    Exit For
+                End If
+                wApp.AutoCorrect.Entries.Add(ITSArray(1, i), ITSArray(2, i))
+            Next
+        Catch ex As Exception
+            MsgBox(My.Resources.thisaddin_ITSerror & vbCr & ex.Message, MsgBoxStyle.Exclamation, LGPVersion)
+        End Try
+    End Sub
+
     Private Sub ThisAddIn_Shutdown(sender As Object, e As System.EventArgs) Handles Me.Shutdown
     End Sub
 
@@ -982,7 +1000,7 @@ Public NotInheritable Class ThisAddIn
     ''' are removed and added again, so the document ends up with one set, and it is saved over its
     ''' own path before printing goes on. Cancel is never set, so the print still happens.
     ''' </summary>
-    Private Sub Application_DocumentBeforePrint(ByVal Doc As Microsoft.Office.Interop.Word.Document, ByRef Cancel As Boolean)
+    Private Sub Application_DocumentBeforePrint(ByVal Doc As Microsoft.Office.Interop.Word.Document, ByRef Cancel As Boolean) Handles Application.DocumentBeforePrint
         ' Under On Error Resume Next a failed macro run does not stop the save that follows.
         On Error Resume Next
         If ProductIsLicensed Then
@@ -1416,7 +1434,7 @@ Public NotInheritable Class ThisAddIn
     ''' With ProductName "SyvaTec Pro", only documents marked LGProDoc or PGProDoc change the
     ''' working folders. Any other document returns before On Error Resume Next is in effect.
     ''' </summary>
-    Private Sub Application_WindowActivate(Doc As Microsoft.Office.Interop.Word.Document, Wn As Microsoft.Office.Interop.Word.Window)
+    Private Sub Application_WindowActivate(Doc As Microsoft.Office.Interop.Word.Document, Wn As Microsoft.Office.Interop.Word.Window) Handles Application.WindowActivate
         If ProductName = "SyvaTec Pro" Then
             If getDocVar("LGProDoc", Doc) = "1" Then
                 'an LG document- continue

@@ -166,8 +166,11 @@ Namespace Microsoft.Office.Tools.Word
         Public Sub New(application As Microsoft.Office.Interop.Word.Application)
             HostApplication = application
         End Sub
+        ' The host docks the panes of the collection it hands the add-in.
+        Public ReadOnly Property CustomTaskPanes As Microsoft.Office.Tools.CustomTaskPaneCollection
         Public Function CreateCustomTaskPaneCollection(a As Object, b As Object, c As String, d As String, owner As Object) As Microsoft.Office.Tools.CustomTaskPaneCollection
-            Return New Microsoft.Office.Tools.CustomTaskPaneCollection()
+            _CustomTaskPanes = New Microsoft.Office.Tools.CustomTaskPaneCollection()
+            Return _CustomTaskPanes
         End Function
         Public Function CreateSmartTagCollection(a As Object, b As Object, c As String, d As String, owner As Object) As Microsoft.Office.Tools.SmartTagCollection
             Return New Microsoft.Office.Tools.SmartTagCollection()

@@ -1,0 +1,88 @@
+' Stand-in for the product's installer, its part kept small: lays the product data of src/Setup
+' where the add-in looks for it and writes the registry values the installer writes. The start
+' program and the tests run it before the add-in loads. It writes no licence value: the copy
+' stays unlicensed.
+'
+' src/Setup/ProgramFiles -> <Program Files (x86)>\CyvoZa\SyvaTec Pro\16.0\ (zPfMstr is its MASTER\),
+'                           replaced at every install.
+' src/Setup/MasterPath   -> <UserProfile>\Documents\CyvoZa\SyvaTec Pro\16.0\ (DORLETOR_MasterPath:
+'                           LGPMasters is its MASTER\, LGPSupport its Support\), copied only where
+'                           a file is absent, so the user's own changes stay.
+Imports Microsoft.Win32
+Imports DrateVel
+
+Public Module Setup
+
+    Public ReadOnly Property ProgramFilesFolder As String
+        Get
+            Return Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86) & "\" & ThisAddIn.Publisher & "\" & ThisAddIn.ProductName & "\" & ThisAddIn.ProductVersion & "\"
+        End Get
+    End Property
+
+    Public ReadOnly Property MasterPath As String
+        Get
+            Return Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & "\Documents\" & ThisAddIn.Publisher & "\" & ThisAddIn.ProductName & "\" & ThisAddIn.ProductVersion & "\"
+        End Get
+    End Property
+
+    Public ReadOnly Property UserTemplatesFolder As String
+        Get
+            Return Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Microsoft\Templates\"
+        End Get
+    End Property
+
+    Public ReadOnly Property GroupContentFolder As String
+        Get
+            Return MasterPath & "Group Content Library\"
+        End Get
+    End Property
+
+    ''' <summary>The src\Setup folder of the checkout this program was built in.</summary>
+    Public Function FindSetupFolder() As String
+        Dim dir As New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Do While dir IsNot Nothing
+            Dim candidate As String = IO.Path.Combine(dir.FullName, "src", "Setup")
+            If IO.Directory.Exists(candidate) Then Return candidate
+            dir = dir.Parent
+        Loop
+        Throw New IO.DirectoryNotFoundException("src/Setup not found above " & AppDomain.CurrentDomain.BaseDirectory)
+    End Function
+
+    Public Sub Install(setupFolder As String)
+        CopyTree(IO.Path.Combine(setupFolder, "ProgramFiles"), ProgramFilesFolder, True)
+        CopyTree(IO.Path.Combine(setupFolder, "MasterPath"), MasterPath, False)
+        IO.Directory.CreateDirectory(Native(UserTemplatesFolder))
+        IO.Directory.CreateDirectory(Native(GroupContentFolder))
+
+        ' The default logo sits in Program Files, whose place only the installer knows.
+        Dim prefFile As String = Native(MasterPath & "MASTER\" & ThisAddIn.LGPDefault & ThisAddIn.gPrefFile)
+        If IO.File.Exists(prefFile) Then
+            Dim lines As String() = IO.File.ReadAllLines(prefFile)
+            For i As Integer = 0 To lines.Length - 1
+                If lines(i) = "LogoFile=" Then lines(i) = "LogoFile=" & ProgramFilesFolder & "MASTER\DORLETOR_Logo.png"
+            Next
+            IO.File.WriteAllLines(prefFile, lines)
+        End If
+
+        Registry.SetValue(ThisAddIn.HKEY_CU, "zUserTemplates", UserTemplatesFolder)
+        Registry.SetValue(ThisAddIn.HKEY_CU_Path, "DORLETOR_MasterPath", MasterPath)
+        Registry.SetValue(ThisAddIn.HKEY_CU_Path, "GCL_OnlinePath", ProgramFilesFolder)
+        Registry.SetValue(ThisAddIn.HKEY_CU_Path, "GCL_MasterPath", GroupContentFolder)
+    End Sub
+
+    Private Sub CopyTree(source As String, target As String, overwrite As Boolean)
+        If Not IO.Directory.Exists(source) Then Exit Sub
+        For Each file As String In IO.Directory.GetFiles(source, "*", IO.SearchOption.AllDirectories)
+            Dim dest As String = Native(target) & file.Substring(source.Length + 1)
+            If overwrite OrElse Not IO.File.Exists(dest) Then
+                IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(dest))
+                IO.File.Copy(file, dest, True)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>The add-in's backslash paths as this system's paths.</summary>
+    Public Function Native(path As String) As String
+        Return path.Replace("\"c, IO.Path.DirectorySeparatorChar)
+    End Function
+End Module
