@@ -21,7 +21,7 @@ Friend Class HostWindow
         Text = "Word (stand-in)"
         Size = New Size(1200, 800)
         For Each command As String() In {({"New", "FileNew"}), ({"Open", "FileOpen"}), ({"Save", "FileSave"}), ({"Print", "FilePrint"}), ({"Close", "FileClose"}),
-                                         ({"Header", "HeaderInsertGallery"}), ({"Replace", "ReplaceDialog"}), ({"Templates", "DocumentTemplate"})}
+                                         ({"Header", "HeaderFooterInsert"}), ({"Replace", "ReplaceDialog"}), ({"Templates", "DocumentTemplate"})}
             Dim idMso As String = command(1)
             commandBar.Items.Add(command(0), Nothing, Sub() Run(Sub() host.Command(idMso)))
         Next
