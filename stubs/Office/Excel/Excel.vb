@@ -125,7 +125,7 @@ Namespace Microsoft.Office.Interop.Excel
         ' By position (1-based) or by workbook name.
         Default Public ReadOnly Property Item(Index As Object) As Workbook
             Get
-                Dim wb As Workbook
+                Dim wb As Workbook = Nothing
                 If TypeOf Index Is String Then
                     wb = Books.Find(Function(b) String.Equals(b.Name, CStr(Index), StringComparison.OrdinalIgnoreCase))
                 ElseIf CInt(Index) >= 1 AndAlso CInt(Index) <= Books.Count Then
@@ -278,7 +278,7 @@ Namespace Microsoft.Office.Interop.Excel
         ' By position (1-based) or by sheet name (any case).
         Default Public ReadOnly Property Item(Index As Object) As Worksheet
             Get
-                Dim ws As Worksheet
+                Dim ws As Worksheet = Nothing
                 If TypeOf Index Is String Then
                     ws = book.SheetList.Find(Function(s) String.Equals(s.Name, CStr(Index), StringComparison.OrdinalIgnoreCase))
                 ElseIf CInt(Index) >= 1 AndAlso CInt(Index) <= book.SheetList.Count Then
