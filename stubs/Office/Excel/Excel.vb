@@ -10,7 +10,7 @@
 ' left out are empty; r is the row number, c the column number (or its letters: c="E"); t marks a
 ' value that is not text: t="n" number, t="d" date (ISO), t="b" true/false.
 '   <workbook>
-'     <sheet name="Classroom Based">
+'     <sheet name="Classroom-Based">
 '       <row r="1"><c c="1">Flag</c><c c="5">Name</c></row>
 '       <row r="3"><c c="1">1</c><c c="5">Safety basics</c><c c="13" t="n">90</c><c c="16" t="d">2024-03-17</c></row>
 '     </sheet>
@@ -456,7 +456,6 @@ Namespace Microsoft.Office.Interop.Excel
     ' A rectangle of cells on one sheet, from row R1, column C1 to row R2, column C2. Whether
     ' Item counts cells, rows or columns depends on how the range was reached (Cells, Rows, Columns).
     Partial Public Class Range
-        Implements IEnumerable
         Public ReadOnly Property Worksheet As Worksheet
         Friend ReadOnly R1, C1, R2, C2 As Integer
         Private ReadOnly kind As RangeKind
@@ -528,14 +527,9 @@ Namespace Microsoft.Office.Interop.Excel
         End Function
 
         Private Sub Write(v As Object)
-            Dim arr = TryCast(v, Array)
             For r = R1 To R2
                 For c = C1 To C2
-                    If arr IsNot Nothing AndAlso arr.Rank = 2 Then
-                        Worksheet.SetValue(r, c, arr.GetValue(r - R1 + arr.GetLowerBound(0), c - C1 + arr.GetLowerBound(1)))
-                    Else
-                        Worksheet.SetValue(r, c, v)
-                    End If
+                    Worksheet.SetValue(r, c, v)
                 Next
             Next
         End Sub
@@ -685,11 +679,5 @@ Namespace Microsoft.Office.Interop.Excel
         Public Sub Activate()
             Worksheet.Activate()
         End Sub
-
-        ' Each cell of the range, row by row.
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return (From r In Enumerable.Range(R1, R2 - R1 + 1) From c In Enumerable.Range(C1, C2 - C1 + 1)
-                    Select New Range(Worksheet, r, c, r, c, RangeKind.Cells)).GetEnumerator()
-        End Function
     End Class
 End Namespace
