@@ -1,14 +1,6 @@
 ' Stand-in for the shared Office library (Microsoft.Office.Core): types and members the add-in names.
 Namespace Microsoft.Office.Core
     Partial Public Class FileDialog
-        Public Property AllowMultiSelect As Object
-        Public Property Filters As Object
-        Public Property InitialFileName As Object
-        Public Property SelectedItems As Object
-        Public Function Show(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property Title As Object
     End Class
     Public Enum MsoAppLanguageID
         msoLanguageIDInstall = 1

@@ -1,227 +1,52 @@
 ' Stand-in for Word's object model (Microsoft.Office.Interop.Word): types and members the add-in names.
 Namespace Microsoft.Office.Interop.Word
     Partial Public Class Application
-        Public Property ActiveDocument As Object
-        Public Property ActiveWindow As Object
-        Public Property Application As Object
-        Public Property AutoCorrect As Object
-        Public Property Browser As Object
-        Public Property CentimetersToPoints As Object
-        Public Property Documents As Object
-        Public Property FileDialog As Object
-        Public Property InchesToPoints As Object
-        Public Property LanguageSettings As Object
-        Public Property Options As Object
-        Public Property PathSeparator As Object
-        Public Property PixelsToPoints As Object
-        Public Property PointsToInches As Object
-        Public Property PointsToPixels As Object
-        Public Function Quit(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Function Run(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property ScreenUpdating As Object
-        Public Property Selection As Object
-        Public Property StatusBar As Object
-        Public Property System As Object
-        Public Property UserName As Object
-        Public Property Version As Object
     End Class
     Partial Public Class Bookmark
-        Public Function [Delete](Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property [Name] As Object
-        Public Property Range As Object
     End Class
     Partial Public Class Characters
-        Public Property First As Object
-        Public Property Last As Object
     End Class
     Partial Public Class ContentControl
-        Public Property Range As Object
-        Public Property Tag As Object
     End Class
     Partial Public Class Document
-        Public Function Activate(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property ActiveWindow As Object
-        Public Property AttachedTemplate As Object
-        Public Property Bookmarks As Object
-        Public Property BuiltInDocumentProperties As Object
-        Public Function [Close](Optional SaveChanges As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property Content As Object
-        Public Function Convert(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property FullName As Object
-        Public Property [Name] As Object
-        Public Property PageSetup As Object
-        Public Property Password As Object
-        Public Property Path As Object
-        Public Function Save(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Function SaveAs(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Function SaveAs2(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property Saved As Object
-        Public Property Sections As Object
-        Public Property Styles As Object
-        Public Property Tables As Object
-        Public Property TablesOfContents As Object
-        Public Property TrackRevisions As Object
-        Public Property Variables As Object
     End Class
     Partial Public Class Field
-        Public Property Code As Object
-        Public Property [Type] As Object
     End Class
     Partial Public Class Find
-        Public Function ClearFormatting(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Function Execute(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property Format As Object
-        Public Property Forward As Object
-        Public Property Found As Object
-        Public Property Replacement As Object
-        Public Property [Text] As Object
-        Public Property Wrap As Object
     End Class
     Partial Public Class HeaderFooter
-        Public Property Range As Object
     End Class
     Partial Public Class InlineShape
-        Public Property AlternativeText As Object
-        Public Property Range As Object
-        Public Function [Select](Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property Title As Object
-        Public Property [Type] As Object
     End Class
     Partial Public Class InlineShapes
-        Inherits StubCollection
     End Class
     Partial Public Class Paragraph
-        Public Property Range As Object
     End Class
     Partial Public Class Range
-        Public Property Bookmarks As Object
-        Public Property Borders As Object
-        Public Property Cells As Object
-        Public Property Characters As Object
-        Public Function Collapse(Optional Direction As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property Columns As Object
-        Public Property ContentControls As Object
-        Public Function Cut(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Function [Delete](Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property Fields As Object
-        Public Property Find As Object
-        Public Property Font As Object
-        Public Property FormattedText As Object
-        Public Property InRange As Object
-        Public Property Information As Object
-        Public Property InlineShapes As Object
-        Public Function InsertBreak(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Function InsertParagraphAfter(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Function [Move](Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Function MoveEnd(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Function MoveStart(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property Paragraphs As Object
         Public Property Row As Object
-        Public Property Rows As Object
-        Public Function [Select](Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Function SetRange(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property Shading As Object
-        Public Property ShapeRange As Object
         Public Property Sort As Object
-        Public Property Start As Object
-        Public Property Style As Object
-        Public Property Tables As Object
-        Public Property [Text] As Object
         Public Property Value As Object
         Public Property Value2 As Object
     End Class
     Partial Public Class Row
-        Public Property Cells As Object
-        Public Function ConvertToText(Optional Separator As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
     End Class
     Partial Public Class Section
-        Public Property Footers As Object
-        Public Property Headers As Object
     End Class
     Partial Public Class Shape
-        Public Property Height As Object
-        Public Property LockAspectRatio As Object
-        Public Property Width As Object
     End Class
     Partial Public Class Simple3Des
         Public Property DecryptData As Object
         Public Property EncryptData As Object
     End Class
     Partial Public Class Style
-        Public Property InUse As Object
-        Public Property NameLocal As Object
-        Public Property ParagraphFormat As Object
-        Public Property Priority As Object
-        Public Property QuickStyle As Object
-        Public Property [Type] As Object
     End Class
     Partial Public Class Styles
-        Inherits StubCollection
     End Class
     Partial Public Class Table
-        Public Function AutoFitBehavior(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property Borders As Object
-        Public Property Columns As Object
-        Public Function ConvertToText(Optional Separator As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property PreferredWidth As Object
-        Public Property Rows As Object
     End Class
     Partial Public Class TableOfContents
-        Public Property Range As Object
     End Class
     Partial Public Class Variable
-        Public Property [Name] As Object
-        Public Property Value As Object
     End Class
     Public Enum WdAutoFitBehavior
         wdAutoFitFixed = 0
