@@ -32,6 +32,14 @@ Public Class Ribbon1
         Return 4
     End Function
 
+    ''' <summary>
+    ''' Every item of the eL gallery shows the eLearning icon; the item index picks the AutoText
+    ''' entry in InsertIcon.
+    ''' </summary>
+    Public Function GetItemImage(control As IRibbonControl, index As Integer) As System.Drawing.Bitmap
+        Return GetItemIcon("LGPro_eLearning")
+    End Function
+
     Private Shared Function GetResourceText(ByVal resourceName As String) As String
         Dim asm As Assembly = Assembly.GetExecutingAssembly()
         Dim resourceNames() As String = asm.GetManifestResourceNames()
@@ -351,6 +359,7 @@ Public Class Ribbon1
     Private WithEvents taskPaneValue As Microsoft.Office.Tools.CustomTaskPane
 
     Public Sub ClkSave(control As IRibbonControl, ByRef cancelDefault As Boolean)
+        CkFirstClick()
         If ThisAddIn.ProductIsLicensed = False Then
             ThisAddIn.ClkedSave = True
             MsgBox("Clicked SAVE")
@@ -362,6 +371,7 @@ Public Class Ribbon1
     End Sub
 
     Public Sub InsertIcon(ByVal control As IRibbonControl, ByVal selectedId As String, ByVal index As Integer)
+        CkFirstClick()
         'Get Access to Application
         Dim wordApp As Word.Application = Globals.ThisAddIn.Application
         ' Gallery indexes start at 0, so with four items the AutoText entries are eL0 to eL3 in
@@ -371,6 +381,7 @@ Public Class Ribbon1
     End Sub
 
     Public Sub ClkHeader(ByVal control As IRibbonControl, ByRef cancelDefault As Boolean)
+        CkFirstClick()
         ' In demo mode this returns before cancelDefault is set.
         If DemoMode Then
             MsgBox("Not Allowed")
@@ -383,6 +394,7 @@ Public Class Ribbon1
     End Sub
 
     Public Sub ClkReplaceDialog(ByVal control As IRibbonControl, ByRef cancelDefault As Boolean)
+        CkFirstClick()
         If DemoMode Then
             MsgBox("Not Allowed")
             Exit Sub
@@ -392,6 +404,7 @@ Public Class Ribbon1
     End Sub
 
     Public Sub ClkDocTemplate(ByVal control As IRibbonControl, ByRef cancelDefault As Boolean)
+        CkFirstClick()
         ' Licensed installs skip this check. Otherwise a document flagged LGPDemo or PGPDemo as
         ' "1" blocks the command.
         If ThisAddIn.ProductIsLicensed = False Then
@@ -403,6 +416,471 @@ Public Class Ribbon1
         MyRibbon.Invalidate()
         cancelDefault = False
     End Sub
+
+#Region "Ribbon Commands"
+
+    ''' <summary>
+    ''' The first ribbon click after start-up runs the licence check once. ProductInit sets
+    ''' ProductIsLicensed, DemoMode and addinRegisteredOk from the registry and the wizard.
+    ''' </summary>
+    Private Sub CkFirstClick()
+        If FirstTimeRibbonClick Then
+            FirstTimeRibbonClick = False
+            ProductInit()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Deact_Button uses this too: the wizard both registers and deactivates.
+    ''' </summary>
+    Public Sub Register_Button(control As IRibbonControl)
+        CkFirstClick()
+        LaunchLicenseWizard()
+        MyRibbon.Invalidate()
+    End Sub
+
+    Public Sub About(control As IRibbonControl)
+        CkFirstClick()
+        Globals.ThisAddIn.About()
+    End Sub
+
+    Public Sub ClkRefresh(control As IRibbonControl)
+        CkFirstClick()
+        Ribbon_Reload()
+    End Sub
+
+    Public Sub ClkPreferences(control As IRibbonControl)
+        CkFirstClick()
+        SetPreferences()
+    End Sub
+
+    Public Sub ClkLGPLocations(control As IRibbonControl)
+        CkFirstClick()
+        ChangeFileLocations()
+    End Sub
+
+    Public Sub ClkSepHelpLocal(control As IRibbonControl)
+        CkFirstClick()
+        UseLocalHelpVideos()
+    End Sub
+
+    ''' <summary>
+    ''' The block buttons: the collection's LGPro_CB.ini names, in one of its groups, the slot whose
+    ''' Clik is this control's id, and that slot's Style is the block inserted.
+    ''' </summary>
+    Public Sub ClkBlock(control As IRibbonControl)
+        CkFirstClick()
+        InsertRibbonBlock(control.Id)
+    End Sub
+
+    ''' <summary>
+    ''' The resequenced ClkCB and ClkvILT buttons stand for the block button that
+    ''' LGPro_RI_Reseq_Img.ini names for them.
+    ''' </summary>
+    Public Sub ClkCB(control As IRibbonControl)
+        CkFirstClick()
+        InsertRibbonBlock(wApp.System(ThisAddIn.LGPUserInterface & ThisAddIn.LGPRibbonIconResq, "Content Blocks", control.Id))
+    End Sub
+
+    Private Sub InsertRibbonBlock(ByVal sClik As String)
+        Dim sColl As String = ThisAddIn.LGPUserInterface & ThisAddIn.LGPContentBlocks
+        Dim x As String
+        ' Slots are read from Pic01 on until a group has no more Clik keys.
+        For Each sGroup As String In {"ILT Blocks", "VILT Blocks", "Custom Blocks", "Other Blocks", "Numbered Blocks", "Data Table Blocks", "Module Page Blocks"}
+            Dim i As Integer = 1
+            x = Format(i, "00")
+            Do While wApp.System(sColl, sGroup, "Pic" & x & "Clik") <> ""
+                If wApp.System(sColl, sGroup, "Pic" & x & "Clik") = sClik Then
+                    If wApp.System(sColl, sGroup, "Pic" & x & "Style") <> "Nothing" Then
+                        InsertBlock(wApp.System(sColl, sGroup, "Pic" & x & "Style"), 1)
+                    End If
+                    Exit Sub
+                End If
+                i += 1
+                x = Format(i, "00")
+            Loop
+        Next
+    End Sub
+
+    Public Sub ClkGoToILTBlocks(control As IRibbonControl)
+        CkFirstClick()
+        If ThisAddIn.ILTBlocksOpen Then
+            Globals.ThisAddIn.RemoveContentBlockTaskPane()
+        Else
+            Globals.ThisAddIn.ShowContentBlockTaskPane()
+            ThisAddIn.ILTBlocksOpen = True
+        End If
+    End Sub
+
+    Public Sub ClkGoToVILTBlock(control As IRibbonControl)
+        CkFirstClick()
+        If ThisAddIn.VILTBlocksOpen Then
+            Globals.ThisAddIn.RemoveContentVILTTaskPane()
+        Else
+            Globals.ThisAddIn.ShowContentVILTTaskPane()
+            ThisAddIn.VILTBlocksOpen = True
+        End If
+    End Sub
+
+    Public Sub ClkGoToCustom(control As IRibbonControl)
+        CkFirstClick()
+        If ThisAddIn.CustBlocksOpen Then
+            Globals.ThisAddIn.RemoveCustomTaskPane()
+        Else
+            Globals.ThisAddIn.ShowCustomTaskPane()
+            ThisAddIn.CustBlocksOpen = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The instructional cues pane is the script pane, so ClkSpecialTaskPane toggles it too.
+    ''' </summary>
+    Public Sub ClkICuesDialog(control As IRibbonControl)
+        CkFirstClick()
+        If ThisAddIn.ScriptPaneOpen Then
+            Globals.ThisAddIn.RemoveICuePane()
+        Else
+            Globals.ThisAddIn.ShowICuePane()
+            ThisAddIn.ScriptPaneOpen = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The navigation pane has no open flag of its own, so it is looked up by its title.
+    ''' </summary>
+    Public Sub ClkNavPane(control As IRibbonControl)
+        CkFirstClick()
+        For Each ctp As Microsoft.Office.Tools.CustomTaskPane In Globals.ThisAddIn.CustomTaskPanes
+            If ctp.Title = My.Resources.thisaddin_Navigation Then
+                Globals.ThisAddIn.RemoveNavPane()
+                Exit Sub
+            End If
+        Next
+        Globals.ThisAddIn.ShowNavPane()
+    End Sub
+
+    Public Sub Clk2Column(control As IRibbonControl)
+        CkFirstClick()
+        TableTwoColumn()
+    End Sub
+
+    Public Sub Clk3Column(control As IRibbonControl)
+        CkFirstClick()
+        TableThreeColumn()
+    End Sub
+
+    Public Sub Clk4Column(control As IRibbonControl)
+        CkFirstClick()
+        TableFourColumn()
+    End Sub
+
+    Public Sub ClkInsertTblRow(control As IRibbonControl)
+        CkFirstClick()
+        InsertTblRow()
+    End Sub
+
+    Public Sub ClkDeleteRow(control As IRibbonControl)
+        CkFirstClick()
+        DeleteTblRow()
+    End Sub
+
+    ''' <summary>
+    ''' ClkBundle1 to ClkBundle6 carry the bundle number that InsertCBlkBundle reads its keys by.
+    ''' </summary>
+    Public Sub ClkBundle(control As IRibbonControl)
+        CkFirstClick()
+        InsertCBlkBundle(control.Id.Replace("ClkBundle", ""))
+    End Sub
+
+    Public Sub ClkPicBlock(control As IRibbonControl)
+        CkFirstClick()
+        InsertPics()
+    End Sub
+
+    Public Sub ClkPicWide(control As IRibbonControl)
+        CkFirstClick()
+        InsertPicsInContainer()
+    End Sub
+
+    ''' <summary>
+    ''' Each ClkNext control jumps to the style that LGPro_RI_GoTo_Style.ini names for its id.
+    ''' </summary>
+    Public Sub ClkNext(control As IRibbonControl)
+        CkFirstClick()
+        GoToNext(wApp.System(ThisAddIn.LGPUserInterface & ThisAddIn.LGPGOTOStyle, "Content Blocks", control.Id))
+    End Sub
+
+    Public Sub ClkNextModule(control As IRibbonControl)
+        CkFirstClick()
+        GoToNextModule()
+    End Sub
+
+    Public Sub ClkNextTAG(control As IRibbonControl)
+        CkFirstClick()
+        GoToTAG()
+    End Sub
+
+    Public Sub ClkNextTOC(control As IRibbonControl)
+        CkFirstClick()
+        GoToTOC()
+    End Sub
+
+    Public Sub ClkNextRepeat(control As IRibbonControl)
+        CkFirstClick()
+        RepeatGoToNext()
+    End Sub
+
+    ''' <summary>
+    ''' MyUserS1 to MyUserS12 apply the style their label names.
+    ''' </summary>
+    Public Sub MyUserS(control As IRibbonControl)
+        CkFirstClick()
+        wApp.Selection.Style = GetUserStyleLabel(control)
+    End Sub
+
+    Public Sub ClkUStyles(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmUStyles
+        frm.ShowDialog()
+        MyRibbon.Invalidate()
+    End Sub
+
+    Public Sub ClkCustParts(control As IRibbonControl)
+        CkFirstClick()
+        Globals.ThisAddIn.CustomPartsTaskPane(wApp.ActiveDocument)
+    End Sub
+
+    Public Sub ClkNewDoc(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmStartNewBook
+        frm.ShowDialog()
+    End Sub
+
+    Public Sub ClkAttachDoc(control As IRibbonControl)
+        CkFirstClick()
+        AttachLGPro(False)
+    End Sub
+
+    Public Sub ClkNewModule(control As IRibbonControl)
+        CkFirstClick()
+        NewModule()
+    End Sub
+
+    Public Sub ClkNewLesson(control As IRibbonControl)
+        CkFirstClick()
+        NewLesson()
+    End Sub
+
+    Public Sub ClkNewBreak(control As IRibbonControl)
+        CkFirstClick()
+        NewBreak()
+    End Sub
+
+    Public Sub ClkBreakTable(control As IRibbonControl)
+        CkFirstClick()
+        BreakTable()
+    End Sub
+
+    Public Sub ClkPGPHideIcons(control As IRibbonControl)
+        CkFirstClick()
+        HideIcons()
+    End Sub
+
+    Public Sub ClkPGPShowIcons(control As IRibbonControl)
+        CkFirstClick()
+        ShowIcons()
+    End Sub
+
+    Public Sub ClkUnlink(control As IRibbonControl)
+        CkFirstClick()
+        Compress()
+    End Sub
+
+    Public Sub ClkInstTerm(control As IRibbonControl)
+        CkFirstClick()
+        ToggleAutoCorrect()
+    End Sub
+
+    Public Sub ClkPastSpecial(control As IRibbonControl)
+        CkFirstClick()
+        InsertUnformatted()
+    End Sub
+
+    Public Sub ClkDocVariables(control As IRibbonControl)
+        CkFirstClick()
+        BuildDocVariableINI()
+    End Sub
+
+    Public Sub ClkFlowTable(control As IRibbonControl)
+        CkFirstClick()
+        FlowTable()
+    End Sub
+
+    Public Sub ClkRestartNbrs(control As IRibbonControl)
+        CkFirstClick()
+        LGPRestartNbrs()
+    End Sub
+
+    Public Sub ClkLGPCustConv(control As IRibbonControl)
+        CkFirstClick()
+        PerformLGPStyleConversion(wApp.ActiveDocument)
+    End Sub
+
+    Public Sub ClkLGPCustConvPG(control As IRibbonControl)
+        CkFirstClick()
+        PerformPGPStyleConversion(wApp.ActiveDocument)
+    End Sub
+
+    Public Sub ClkSepConversion(control As IRibbonControl)
+        CkFirstClick()
+        PerformElementsConversion(wApp.ActiveDocument)
+    End Sub
+
+    Public Sub ClkUpdateAllFields(control As IRibbonControl)
+        CkFirstClick()
+        Update_AllFields()
+    End Sub
+
+    Public Sub ClkAgendaTiming(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmTiming
+        frm.ShowDialog()
+    End Sub
+
+    Public Sub ClkRemove(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmRemoveAnswers
+        frm.ShowDialog()
+    End Sub
+
+    Public Sub ClkSync(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmSync
+        frm.ShowDialog()
+    End Sub
+
+    Public Sub ClkConversion(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmConvert
+        frm.ShowDialog()
+    End Sub
+
+    Public Sub ClkSwap(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmConvertSwap
+        frm.ShowDialog()
+    End Sub
+
+    Public Sub ClkArticulate(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmArticulate
+        frm.ShowDialog()
+    End Sub
+
+    Public Sub ClkMarkBlocks(control As IRibbonControl)
+        CkFirstClick()
+        MarkBlocks()
+    End Sub
+
+    Public Sub ClkMarkBrackets(control As IRibbonControl)
+        CkFirstClick()
+        MarkBrackets()
+    End Sub
+
+    Public Sub ClkUnmarkBlocks(control As IRibbonControl)
+        CkFirstClick()
+        CleanupDocument(wApp.ActiveDocument)
+    End Sub
+
+    Public Sub ClkCasesHandouts(control As IRibbonControl)
+        CkFirstClick()
+        ExtractCasesHandouts()
+    End Sub
+
+    ''' <summary>
+    ''' The ExtractMenu items carry the direction of the extract in the Common flags.
+    ''' </summary>
+    Public Sub ClkExtractGuide(control As IRibbonControl)
+        CkFirstClick()
+        LGtoLGextract = (control.Id = "ClkExtractLGtoLG")
+        LGtoPGextract = (control.Id = "ClkExtractLGtoPG")
+        PGtoLGextract = (control.Id = "ClkExtractPGtoLG")
+        PGtoPGextract = (control.Id = "ClkExtractPGtoPG")
+        Dim frm As New frmExtract
+        frm.ShowDialog()
+    End Sub
+
+    Public Sub ClkImportSlides(control As IRibbonControl)
+        CkFirstClick()
+        AddSlides()
+    End Sub
+
+    Public Sub ClkReplaceSlides(control As IRibbonControl)
+        CkFirstClick()
+        ReplaceSlides()
+    End Sub
+
+    Public Sub ClkImportPics(control As IRibbonControl)
+        CkFirstClick()
+        InsertPic(slideLocation)
+    End Sub
+
+    Public Sub ClkInsertPics(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmInsertImages
+        frm.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' ClkUnmarkImages opens the same dialog, whose Remove button takes the image marks off.
+    ''' </summary>
+    Public Sub ClkResizeSlides(control As IRibbonControl)
+        CkFirstClick()
+        ResizePics()
+    End Sub
+
+    Public Sub ClkMarkImages(control As IRibbonControl)
+        CkFirstClick()
+        MarkImages()
+    End Sub
+
+    Public Sub ClkDesign(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmDesignGuide
+        frm.ShowDialog()
+    End Sub
+
+    Public Sub ClkArchiveML(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmLibrarianArchive
+        frm.ShowDialog()
+    End Sub
+
+    Public Sub ClkReorder(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmLibrarianReorder
+        frm.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The registry selection dialog takes its mode from its title: the labels of ClkCreateMaster,
+    ''' ClkUpdateMaster and ClkRemoveMaster say Add, Update or Remove, and ClkAssocDoc's says none,
+    ''' which means associate.
+    ''' </summary>
+    Public Sub ClkCreateMaster(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmLibrarianRegistrySelection
+        frm.Text = My.Resources.ResourceManager.GetString("rLbl_pDoc_" & control.Id)
+        frm.ShowDialog()
+    End Sub
+
+    Public Sub ClkLibrMetaTags(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmMetaTags
+        frm.ShowDialog()
+    End Sub
+
+#End Region
 
 #Region "IRibbonExtensibility Members"
 
