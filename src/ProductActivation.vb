@@ -176,6 +176,20 @@ Module ProductActivation
     End Function
 
     ''' <summary>
+    ''' Lays this version's product template from the Program Files templates folder into the
+    ''' user's templates folder, over the template a previous version left there. False when the
+    ''' copy fails, so ProductInit keeps zConvert set and tries again on the next check.
+    ''' </summary>
+    Private Function ConvertTemplate() As Boolean
+        Try
+            File.Copy(ThisAddIn.pfTemplates & ThisAddIn.ProductTemplate, ThisAddIn.UserTemplates & ThisAddIn.ProductTemplate, True)
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
     ''' Decrypts "Q2" to get the key used to encrypt and decrypt "Q3" in ProductInit.
     ''' </summary>
     Private Function GetPword() As String

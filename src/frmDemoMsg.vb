@@ -5,7 +5,7 @@ Public Class frmDemoMsg
     ''' </summary>
     Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs) Handles OK_Button.Click
         If CheckBox1.Checked = False Then
-            MsgBox(My.Resources.frmDemoMsg_InvalidResponse, , ThisAddIn.GCL)
+            MsgBox(My.Resources.frmDemoMsg_InvalidResponse, , ThisAddIn.LGPVersion)
         Else
             ThisAddIn.RejectedTerms = False
             Me.DialogResult = DialogResult.OK
@@ -19,7 +19,7 @@ Public Class frmDemoMsg
     ''' </summary>
     Private Sub Cancel_Button_Click(sender As System.Object, e As System.EventArgs) Handles Cancel_Button.Click
         If CheckBox1.Checked = True Then
-            MsgBox(My.Resources.frmDemoMsg_InvalidResponse2, , ThisAddIn.GCL)
+            MsgBox(My.Resources.frmDemoMsg_InvalidResponse2, , ThisAddIn.LGPVersion)
         Else
             ThisAddIn.RejectedTerms = True
             Me.DialogResult = DialogResult.Cancel
