@@ -407,6 +407,41 @@ Module Start
         doc.Variables.Add("Cell3Separator", Cell3Separator)
         Return True
     End Function
+
+    ''' <summary>
+    ''' Reads back into the Cell fields what SetVarCustomCellData stored in the active document.
+    ''' docLayout and docBlock must be loaded first: a missing or unreadable width takes the
+    ''' default of that layout, as the librarian uses them.
+    ''' </summary>
+    Public Sub LoadCellWidthVariables()
+        Dim doc As Word.Document = wApp.ActiveDocument
+        Dim defaults() As Decimal
+        Dim widths(2) As Decimal
+
+        Select Case docLayout
+            Case "1"
+                defaults = {1.2D, 5.13D, 0D}
+            Case "3"
+                defaults = {1.2D, 5.9D, 2.7D}
+            Case "4"
+                defaults = {1.2D, 5.9D, 3.4D}
+            Case Else
+                If docBlock = "2" Then
+                    defaults = {1.2D, 6.1D, 0D}
+                Else
+                    defaults = {1.2D, 4D, 2.1D}
+                End If
+        End Select
+        For i As Integer = 0 To 2
+            If Not Decimal.TryParse(getDocVar("Cell" & (i + 1) & "Width", doc), widths(i)) Then
+                widths(i) = defaults(i)
+            End If
+        Next
+        Cell1Width = widths(0)
+        Cell2Width = widths(1)
+        Cell3Width = widths(2)
+        Cell3Separator = (getDocVar("Cell3Separator", doc) = "True")
+    End Sub
 #End Region
 
 #Region "Set Border Properties"
