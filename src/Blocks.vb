@@ -154,6 +154,99 @@ Module Blocks
 		Return True
 	End Function
 
+	Public Sub InsertBlock(ByVal name As String, ByVal val As Integer)
+		''Insert the content block "name" from the attached template at the selection
+		' val 99 marks the table blocks, which are sized under their "Block," name and leave the
+		' insertion point below the block, as do the bundles (7). Any other val leaves it at the
+		' end of the block's content cell.
+		Dim doc As Word.Document = Common.wApp.ActiveDocument
+		Dim UI As String = ThisAddIn.LGPUserInterface
+		Dim tbl As Word.Table
+		Dim iRng As Word.Range
+		Dim BlockStyle As String
+		Dim IconFile As String
+		Dim IconVar As String = Nothing
+		Dim Setting As String
+
+		Try
+			Start.docLayout = getDocVar("docLayout", doc)
+			Start.docBlock = getDocVar("docBlock", doc)
+			Start.LoadCellWidthVariables()
+
+			tbl = doc.AttachedTemplate.AutoTextEntries(name).Insert(Where:=Common.wApp.Selection.Range, RichText:=True).Tables(1)
+
+			' Only documents with 3-cell blocks keep the third cell.
+			If Start.docBlock <> "3" And tbl.Rows(1).Cells.Count = 3 Then
+				tbl.Rows(1).Cells(3).Delete()
+			End If
+
+			If val = 99 Then
+				AdjustCellsWidths(tbl.Rows(1).Range, "Block," & name, Start.docLayout, Start.docBlock, val)
+			Else
+				AdjustCellsWidths(tbl.Rows(1).Range, name, Start.docLayout, Start.docBlock, val)
+			End If
+
+			' The icon, headlines and column-3 settings are keyed by the style of cell 1.
+			BlockStyle = CType(tbl.Rows(1).Cells(1).Range.Paragraphs(1).Style, Word.Style).NameLocal
+			IconFile = GetBlockIconFile(BlockStyle, IconVar)
+			If IconFile <> "" Then
+				iRng = tbl.Rows(1).Cells(1).Range
+				If iRng.InlineShapes.Count > 0 Then
+					iRng = iRng.InlineShapes(1).Range
+					iRng.Delete()
+				Else
+					iRng.Collapse(Word.WdCollapseDirection.wdCollapseStart)
+				End If
+				iRng.InlineShapes.AddPicture(IconFile)
+				If IconVar <> "" Then Kill(ThisAddIn.LGPUserTempDir & IconVar)
+				tbl.Rows(1).Cells(1).Range.InlineShapes(1).AlternativeText = My.Resources.acc_Description1 & " " & My.Resources.ResourceManager.GetString(BlockStyle)
+			End If
+
+			Setting = Common.wApp.System(UI & ThisAddIn.LGPCBHeadlines, "Cell 2 Headline", BlockStyle)
+			If Setting <> "" Then
+				iRng = tbl.Rows(1).Cells(2).Range.Paragraphs(1).Range
+				iRng.MoveEnd(Word.WdUnits.wdCharacter, -1)
+				iRng.Text = Setting
+			End If
+
+			If tbl.Rows(1).Cells.Count = 3 Then
+				' "Nothing" leaves column 3 unshaded; a colour is an OLE value.
+				Setting = Common.wApp.System(UI & ThisAddIn.LGPBlockColumn3Shading, "Content Blocks", BlockStyle)
+				If Setting <> "" And Setting <> "Nothing" Then
+					tbl.Rows(1).Cells(3).Shading.BackgroundPatternColor = CInt(Setting)
+				End If
+				' The first paragraph of column 3 is its title, the rest its text.
+				Setting = Common.wApp.System(UI & ThisAddIn.LGPBlockColumn3TitleStyle, "Content Blocks", BlockStyle)
+				If Setting <> "" Then
+					tbl.Rows(1).Cells(3).Range.Paragraphs(1).Style = Setting
+				End If
+				Setting = Common.wApp.System(UI & ThisAddIn.LGPBlockColumn3TextStyle, "Content Blocks", BlockStyle)
+				If Setting <> "" Then
+					For p As Integer = 2 To tbl.Rows(1).Cells(3).Range.Paragraphs.Count
+						tbl.Rows(1).Cells(3).Range.Paragraphs(p).Style = Setting
+					Next
+				End If
+				Setting = Common.wApp.System(UI & ThisAddIn.LGPCBHeadlines, "Cell 3 Headline", BlockStyle)
+				If Setting <> "" Then
+					iRng = tbl.Rows(1).Cells(3).Range.Paragraphs(1).Range
+					iRng.MoveEnd(Word.WdUnits.wdCharacter, -1)
+					iRng.Text = Setting
+				End If
+			End If
+
+			If val = 99 Or val = 7 Then
+				iRng = tbl.Range
+			Else
+				iRng = tbl.Rows(1).Cells(2).Range
+				iRng.MoveEnd(Word.WdUnits.wdCharacter, -1)
+			End If
+			iRng.Collapse(Word.WdCollapseDirection.wdCollapseEnd)
+			iRng.Select()
+		Catch ex As Exception
+			MsgBox(My.Resources.mod_Blocks_InsertError & vbCr & ex.Message, vbExclamation + vbOKOnly, ThisAddIn.LGPVersion)
+		End Try
+	End Sub
+
 	Public Function TableTwoColumn() As Boolean
 		''Insert NEW 2 Column Table Block
 		Dim Success As Boolean = True
