@@ -214,6 +214,7 @@ Namespace Microsoft.Office.Interop.Word
             Return Nothing
         End Function
         Public Property PreferredWidth As Object
+        Public Property Range As Object
         Public Property Rows As Object
     End Class
     Partial Public Class TableOfContents
