@@ -464,6 +464,89 @@ Partial Public Class ICues
         AddFixedScriptElement(MyText, MyPic)
     End Sub
 
+    ''' <summary>
+    ''' A cue of the fixed pictures or of a bundle goes in as a personal cue does.
+    ''' </summary>
+    Private Sub AddFixedScriptElement(ByVal ElementText As String, ByVal Element As String)
+        AddScriptElement(ElementText, Element)
+    End Sub
+
+    ''' <summary>
+    ''' At the selection: the cue's picture when Include is ticked, scaled to the preferred
+    ''' script-icon height, then the cue's text. Focus then goes back to the document.
+    ''' </summary>
+    Private Sub AddScriptElement(ByVal ElementText As String, ByVal Element As String)
+        Dim iShp As Word.InlineShape
+        Dim iRng As Word.Range
+        Dim img As Drawing.Image
+        Dim IconFile As String = ""
+        Dim TempFile As String = ""
+
+        If Check_CueIcons.Checked Then
+            ' A .png or .tif value is a file of the user's icon folder. Any other value names an
+            ' embedded bitmap, which is saved to the temp folder for the insert and then deleted.
+            If Element.EndsWith(".png") Or Element.EndsWith(".tif") Then
+                IconFile = ThisAddIn.LGPUserMYIcons & Element
+            Else
+                img = My.Resources.ResourceManager.GetObject(Element)
+                If img IsNot Nothing Then
+                    TempFile = ThisAddIn.LGPUserTempDir & Element & ".tif"
+                    img.Save(TempFile)
+                    IconFile = TempFile
+                End If
+            End If
+            If IconFile <> "" Then
+                iShp = wApp.Selection.InlineShapes.AddPicture(IconFile)
+                If TempFile <> "" Then Kill(TempFile)
+                ' The preferred height is in inches, or in centimetres when Word measures in them.
+                iShp.LockAspectRatio = Microsoft.Office.Core.MsoTriState.msoTrue
+                If wApp.Options.MeasurementUnit = Word.WdMeasurementUnits.wdInches Then
+                    iShp.Height = wApp.InchesToPoints(ThisAddIn.uPrefScriptIconHeight)
+                Else
+                    iShp.Height = wApp.CentimetersToPoints(ThisAddIn.uPrefScriptIconHeight)
+                End If
+                iRng = iShp.Range
+                iRng.Collapse(Word.WdCollapseDirection.wdCollapseEnd)
+                iRng.Select()
+            End If
+        End If
+        wApp.Selection.TypeText(ElementText)
+        wApp.ActiveDocument.Activate()
+    End Sub
+
+    ''' <summary>
+    ''' Writes "Time: minutes" into cell 1 of the slide block at the selection: over an earlier
+    ''' time line there, or as a new last paragraph of the cell.
+    ''' </summary>
+    Private Sub TagSlideTime(ByVal displayText As String)
+        Dim tRng As Word.Range
+        If wApp.Selection.Information(Word.WdInformation.wdWithInTable) = False Then
+            Beep()
+            MsgBox(My.Resources.mod_Blocks_NotInTable, MsgBoxStyle.Exclamation, ThisAddIn.LGPVersion)
+            Exit Sub
+        End If
+
+        tRng = wApp.Selection.Rows(1).Cells(1).Range
+        With tRng.Find
+            .ClearFormatting()
+            .Text = displayText
+            .Forward = True
+            .Wrap = Word.WdFindWrap.wdFindStop
+            .Format = False
+            .Execute()
+        End With
+        If tRng.Find.Found Then
+            tRng.MoveEnd(Word.WdUnits.wdParagraph, 1)
+            tRng.MoveEnd(Word.WdUnits.wdCharacter, -1)
+            tRng.Text = displayText & " " & TextBox_Minutes.Text
+        Else
+            tRng = wApp.Selection.Rows(1).Cells(1).Range
+            tRng.MoveEnd(Word.WdUnits.wdCharacter, -1)
+            tRng.InsertAfter(vbCr & displayText & " " & TextBox_Minutes.Text)
+        End If
+        wApp.ActiveDocument.Activate()
+    End Sub
+
     Private Sub ListView1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListView1.SelectedIndexChanged
         ' Clearing the selection further down raises this event again with nothing selected. That
         ' pass takes this branch and gives focus back to the document.
@@ -544,6 +627,23 @@ Partial Public Class ICues
         ICueBundle_Description.Text = wApp.System(CurrentCollection, FG, "ComboDesc" & "6")
         BundleNbr = 6
         Button_Insert.Enabled = True
+    End Sub
+    ''' <summary>
+    ''' Inserts the cues of the selected bundle in their order. The nth entries of ComboFile and
+    ''' ComboText are one cue; an empty bundle inserts nothing.
+    ''' </summary>
+    Private Sub Button_Insert_Click(sender As Object, e As EventArgs) Handles Button_Insert.Click
+        Dim BundleFile As String = wApp.System(CurrentCollection, FG, "ComboFile" & BundleNbr)
+        Dim BundleText As String = wApp.System(CurrentCollection, FG, "ComboText" & BundleNbr)
+        Dim Files() As String
+        Dim Texts() As String
+
+        If BundleFile = Nothing Or BundleText = Nothing Then Exit Sub
+        Files = Split(BundleFile, "|")
+        Texts = Split(BundleText, "|")
+        For k As Integer = 0 To Files.Count - 1
+            AddFixedScriptElement(Texts(k), Files(k))
+        Next
     End Sub
     Private Sub HelpBox_Click(sender As Object, e As EventArgs) Handles HelpBox.Click
         ' A new help form is created on every click, so several can be open at once.

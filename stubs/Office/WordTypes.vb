@@ -104,6 +104,8 @@ Namespace Microsoft.Office.Interop.Word
     End Class
     Partial Public Class InlineShape
         Public Property AlternativeText As Object
+        Public Property Height As Object
+        Public Property LockAspectRatio As Object
         Public Property Range As Object
         Public Function [Select](Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing
@@ -141,6 +143,9 @@ Namespace Microsoft.Office.Interop.Word
         Public Property Information As Object
         Public Property InlineShapes As Object
         Public Function InsertBreak(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
+            Return Nothing
+        End Function
+        Public Function InsertAfter(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing
         End Function
         Public Function InsertParagraphAfter(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
