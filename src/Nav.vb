@@ -13,6 +13,34 @@ Module Nav
         GoToNext(CurGoToNextStyle)
     End Sub
 
+    ''' <summary>
+    ''' Selects the next text of the style after the selection and remembers the style for
+    ''' RepeatGoToNext. With none left, the selection stays and the user is told.
+    ''' </summary>
+    Public Sub GoToNext(ByVal style As String)
+        Dim rng As Word.Range
+        CurGoToNextStyle = style
+
+        If style <> "" Then
+            rng = wApp.Selection.Range
+            rng.Collapse(Word.WdCollapseDirection.wdCollapseEnd)
+            With rng.Find
+                .ClearFormatting()
+                .Text = ""
+                .Style = style
+                .Format = True
+                .Forward = True
+                .Wrap = Word.WdFindWrap.wdFindStop
+                .Execute()
+            End With
+            If rng.Find.Found Then
+                rng.Select()
+                Exit Sub
+            End If
+        End If
+        MsgBox(My.Resources.mod_GoTo_NoBlocks, vbExclamation, ThisAddIn.LGPVersion)
+    End Sub
+
     Sub GoToNextModule()
         GoToNext("LGP Module Name")
     End Sub
