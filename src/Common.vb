@@ -548,6 +548,79 @@ Module Common
     Dim modernName As String = My.Resources.pane_Collection_Modern
     Dim newName(33) As String
 
+    Public Function LoadStyleArray(ByRef doc As Word.Document,
+                                    ByRef CollName As String,
+                                    ByRef GrpName As String,
+                                    Optional ByRef Count As Integer = 0)
+        'loads the Extracts.StyleArray from a predefined style group Collection that is passed from the calling routine
+        'individual entries are added to the Extracts.StyleArray from this collection. 
+        'The format is (PicName, StyleName, FilePath, and Click Flag)
+        Dim c As Integer
+        Dim StyleName As String
+        Dim PicName As String
+        Dim Entry As String
+        Dim FilePath As String
+        Dim Clik As String
+        Dim StyleLoaded As Boolean
+
+        On Error GoTo Err_Section
+
+        c = 1
+        'for C = 1 to the size of Section Jumper Citation Collection
+        ' retrieve the Name, Style, and Path 
+        c = wApp.System(CollName, GrpName, "Count")
+        Entry = ""
+        ' The upper bound is read once when the loop starts, so reusing c as the counter is
+        ' harmless. A Count of 0 or less adds nothing.
+        For c = 1 To c
+            ' Keys are two-digit padded: entry 3 reads "Pic03Style", "Pic03Name", "Pic03File" and
+            ' "Pic03Clik".
+            Entry = Microsoft.VisualBasic.Format(c, "00")
+            StyleName = wApp.System(CollName, GrpName, "Pic" & Entry & "Style")
+            ' graphics cannot be added twice if they are already loaded
+            ' each graphic is a reference to another style -- we only need to load the style once and then ignore any others that reference it.
+            ' Streamlines Ext_HideifEmpty fix
+            If (StyleName = "zLGPIconInfo") Then
+                StyleName = "zLGPIconTrainerNote"
+            End If
+            PicName = wApp.System(CollName, GrpName, "Pic" & Entry & "Name")
+            FilePath = wApp.System(CollName, GrpName, "Pic" & Entry & "File")
+            Clik = wApp.System(CollName, GrpName, "Pic" & Entry & "Clik")
+
+            ' Styles not starting with zLGPIconNbr are always added, even if an equal entry is
+            ' already present.
+            If Not StyleName.StartsWith("zLGPIconNbr") Then
+                Extracts.StyleArray.Add(PicName & "," & StyleName & "," & FilePath & "," & Clik)
+                Count += 1
+            Else
+                StyleLoaded = False
+                ' dont load the style if it was already loaded
+                For Each StyleEntry As String In Extracts.StyleArray
+                    ' This is a substring test over the whole comma-joined entry, not an exact
+                    ' compare of the style name.
+                    If StyleEntry.Contains(StyleName) Then
+                        StyleLoaded = True
+                        Exit For
+                    End If
+                Next
+                If Not StyleLoaded Then
+                    ' dont load the style if it was already loaded
+                    Extracts.StyleArray.Add(PicName & "," & StyleName & "," & FilePath & "," & Clik)
+                    Count += 1
+                End If
+            End If
+        Next
+
+' The loop falls through to this label too, so Err.Number is 0 unless a read or Add failed. A
+' failure stops the remaining entries, and the function still returns True.
+Err_Section:
+        If Err.Number Then
+            MsgBox(Err.Description)
+        End If
+        Return True
+
+    End Function
+
     Private Function LoadStyleArray(ByRef CollName As String, ByRef GrpName As String) As Boolean
         ' Any runtime error jumps to label 16 at the end, shows its description and still returns
         ' True, so a caller cannot tell a partial load from a full one.
