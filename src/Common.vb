@@ -333,6 +333,21 @@ Module Common
         Return result
     End Function
 
+    ''' <summary>
+    ''' The counterpart of getDocVar: sets the variable vName of doc to vValue, adding it when the
+    ''' document does not hold it yet (Word raises an error when Add meets an existing name).
+    ''' </summary>
+    Public Sub setDocVar(ByRef vName As String, ByVal vValue As String, ByRef doc As Word.Document)
+        Dim myVar As Word.Variable
+        For Each myVar In doc.Variables
+            If myVar.Name = vName Then
+                myVar.Value = vValue
+                Exit Sub
+            End If
+        Next
+        doc.Variables.Add(vName, vValue)
+    End Sub
+
     Public Sub BuildDocVariableINI()
         Dim doc As Word.Document = wApp.ActiveDocument
         Dim myVar As Word.Variable

@@ -33,6 +33,53 @@ Partial Module TextTableFormatting
     End Sub
 
     ''' <summary>
+    ''' Restarts the list holding the selection at 1, keeping its list format.
+    ''' </summary>
+    Public Sub LGP_NumberList()
+
+        With wApp.Selection.Range.ListFormat
+            ' The same call as the continue branch of LGPRestartNbrs, with ContinuePreviousList
+            ' False, so the whole list starts again at 1.
+            .ApplyListTemplate(.ListTemplate, False, Word.WdListApplyTo.wdListApplyToWholeList)
+        End With
+
+    End Sub
+
+    ''' <summary>
+    ''' Scans every numbered paragraph of the active document: a numbered list that starts after any
+    ''' other paragraph (text, a title, another cell) starts again at 1, and the paragraphs that
+    ''' follow it continue from it. Returns False when the scan fails part way.
+    ''' </summary>
+    Public Function RestartNumbers() As Boolean
+
+        Dim doc As Word.Document = wApp.ActiveDocument
+        Dim para As Word.Paragraph
+        Dim prevNumbered As Boolean = False
+
+        Try
+            For Each para In doc.Paragraphs
+                Select Case para.Range.ListFormat.ListType
+                    Case Word.WdListType.wdListNoNumbering, Word.WdListType.wdListBullet, Word.WdListType.wdListPictureBullet
+                        prevNumbered = False
+                    Case Else
+                        ' Only the first item of a run restarts; the items after it continue.
+                        If Not prevNumbered Then
+                            With para.Range.ListFormat
+                                .ApplyListTemplate(.ListTemplate, False, Word.WdListApplyTo.wdListApplyToThisPointForward)
+                            End With
+                        End If
+                        prevNumbered = True
+                End Select
+            Next
+            Return True
+        Catch ex As Exception
+            Err.Clear()
+            Return False
+        End Try
+
+    End Function
+
+    ''' <summary>
     ''' Lets every row of the table holding the cursor break across pages. Change tracking is paused
     ''' so the format change is not recorded as a revision.
     ''' </summary>
@@ -255,6 +302,78 @@ Partial Module TextTableFormatting
         End With
 
         Update_AllFields()
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Gives every paragraph and run that uses oldStyle the style newStyle, in every story of doc
+    ''' (main text, headers, footers, text boxes). A document that holds no style of either name
+    ''' is left as it is.
+    ''' </summary>
+    Public Sub ChangeStyleGlobal(ByRef doc As Word.Document, ByVal oldStyle As String, ByVal newStyle As String)
+
+        Dim oldSty As Word.Style
+        Dim newSty As Word.Style
+        Dim rng As Word.Range
+
+        Try
+            oldSty = doc.Styles(oldStyle)
+            newSty = doc.Styles(newStyle)
+        Catch ex As Exception
+            ' Word raises an error for a style name the document does not hold: there is nothing
+            ' to change, or nothing to change it to.
+            Err.Clear()
+            Exit Sub
+        End Try
+
+        For Each rng In doc.StoryRanges
+            ' Later stories of the same type (the headers of later sections) follow through
+            ' NextStoryRange.
+            Do Until rng Is Nothing
+                With rng.Find
+                    .ClearFormatting()
+                    .Replacement.ClearFormatting()
+                    .Text = ""
+                    .Replacement.Text = ""
+                    .Style = oldSty
+                    .Replacement.Style = newSty
+                    .Format = True
+                    .Forward = True
+                    .Wrap = Word.WdFindWrap.wdFindStop
+                    .Execute(Replace:=Word.WdReplace.wdReplaceAll)
+                End With
+                rng = rng.NextStoryRange
+            Loop
+        Next
+
+    End Sub
+
+    ''' <summary>
+    ''' Updates the fields of every story of the active document, then its tables of contents.
+    ''' </summary>
+    Public Sub Update_AllFields()
+        Update_AllFields(wApp.ActiveDocument)
+    End Sub
+
+    ''' <summary>
+    ''' Updates the fields of every story of doc (main text, headers, footers, text boxes), then its
+    ''' tables of contents, so that their page numbers follow the updated text.
+    ''' </summary>
+    Public Sub Update_AllFields(ByRef doc As Word.Document)
+
+        Dim rng As Word.Range
+        Dim toc As Word.TableOfContents
+
+        For Each rng In doc.StoryRanges
+            Do Until rng Is Nothing
+                rng.Fields.Update()
+                rng = rng.NextStoryRange
+            Loop
+        Next
+        For Each toc In doc.TablesOfContents
+            toc.Update()
+        Next
 
     End Sub
 

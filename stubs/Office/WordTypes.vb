@@ -62,6 +62,7 @@ Namespace Microsoft.Office.Interop.Word
         Public Property FullName As Object
         Public Property [Name] As Object
         Public Property PageSetup As Object
+        Public Property Paragraphs As Object
         Public Property Password As Object
         Public Property Path As Object
         Public Function Save(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
@@ -75,6 +76,7 @@ Namespace Microsoft.Office.Interop.Word
         End Function
         Public Property Saved As Object
         Public Property Sections As Object
+        Public Property StoryRanges As Object
         Public Property Styles As Object
         Public Property Tables As Object
         Public Property TablesOfContents As Object
@@ -155,6 +157,7 @@ Namespace Microsoft.Office.Interop.Word
         Public Function MoveStart(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing
         End Function
+        Public Property NextStoryRange As Object
         Public Property Paragraphs As Object
         Public Property Row As Object
         Public Property Rows As Object
@@ -218,6 +221,9 @@ Namespace Microsoft.Office.Interop.Word
     End Class
     Partial Public Class TableOfContents
         Public Property Range As Object
+        Public Function Update(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
+            Return Nothing
+        End Function
     End Class
     Partial Public Class Variable
         Public Property [Name] As Object
@@ -317,6 +323,7 @@ Namespace Microsoft.Office.Interop.Word
     End Enum
     Public Enum WdListApplyTo
         wdListApplyToWholeList = 0
+        wdListApplyToThisPointForward = 1
     End Enum
     Public Enum WdMeasurementUnits
         wdInches = 0
@@ -410,6 +417,11 @@ Namespace Microsoft.Office.Interop.Word
             Return Nothing
         End Function
     End Class
+    Public Enum WdListType
+        wdListBullet = 0
+        wdListNoNumbering = 1
+        wdListPictureBullet = 2
+    End Enum
     Public Class StubCollection
         Implements IEnumerable
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
