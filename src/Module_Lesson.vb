@@ -188,6 +188,231 @@ Module Module_Lesson
         frm.ShowDialog()
     End Sub
 
+    Public Sub NewModule()
+        '*************************************************************
+        '
+        '   NewModule()
+        '
+        '   Purpose:    Inserts a module page at the cursor, with the
+        '               lessons entered in frmNewModule after it
+        '
+        '*************************************************************
+        Dim doc As Word.Document = wApp.ActiveDocument
+        Dim frm As New frmNewModule
+        Dim mName As String
+        Dim xRng As Word.Range
+        Dim i As Integer
+
+        frm.ShowDialog()
+        If frm.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+
+        mName = frm.Module_Name.Text
+        ' The "{New Module Name}" prompt left in the box is no name; FormatModulePage then uses
+        ' "New Module".
+        If mName.Contains("Name}") Then mName = vbNullString
+
+        docLayout = getDocVar("docLayout", doc)
+        docBlock = getDocVar("docBlock", doc)
+        ' The module table is formatted for leader guides, as the document says, and with its
+        ' own widths.
+        TypeLeader = (getDocVar("LGProDoc", doc) = "1")
+        LoadCellWidthVariables()
+
+        TrkChgOff(doc)
+        SaveBrowser()
+        wApp.Selection.InsertBreak(Word.WdBreakType.wdPageBreak)
+        xRng = doc.AttachedTemplate.AutoTextEntries(LayoutEntry("zLGP Module")).Insert(Where:=wApp.Selection.Range, RichText:=True)
+        FormatModulePage(doc, mName, vbNullString)
+
+        ' The lessons follow the module page, in the order they were entered.
+        xRng.Collapse(Word.WdCollapseDirection.wdCollapseEnd)
+        xRng.Select()
+        For i = 0 To frm.lCnt
+            InsertLessonPage(doc, frm.LsArray(i, 0), frm.LsArray(i, 1), frm.LsArray(i, 2), frm.LsArray(i, 3))
+        Next
+        RecordModuleLessonTimes(doc)
+        RestoreBrowser()
+        TrkChgReset(doc)
+    End Sub
+
+    Public Sub NewLesson()
+        '*************************************************************
+        '
+        '   NewLesson()
+        '
+        '   Purpose:    Inserts the lesson pages entered in frmNewLesson
+        '               at the cursor
+        '
+        '*************************************************************
+        Dim doc As Word.Document = wApp.ActiveDocument
+        Dim frm As New frmNewLesson
+        Dim i As Integer
+
+        frm.ShowDialog()
+        If frm.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+
+        docLayout = getDocVar("docLayout", doc)
+        docBlock = getDocVar("docBlock", doc)
+
+        TrkChgOff(doc)
+        SaveBrowser()
+        For i = 0 To frm.lCnt
+            InsertLessonPage(doc, frm.LsArray(i, 0), frm.LsArray(i, 1), frm.LsArray(i, 2), frm.LsArray(i, 3))
+        Next
+        RecordModuleLessonTimes(doc)
+        RestoreBrowser()
+        TrkChgReset(doc)
+    End Sub
+
+    ''' <summary>
+    ''' Inserts one lesson page at the selection: a page break, the lesson AutoText entry for the
+    ''' document's layout with its name in place of the "New Lesson" placeholder, the objective and
+    ''' the time in the entry's "Lesson Objective" and "Lesson Time" content controls. The selection
+    ''' ends after the page, where the next lesson goes.
+    ''' </summary>
+    Private Sub InsertLessonPage(ByRef doc As Word.Document, ByVal lName As String, ByVal lObjective As String,
+                                 ByVal lHours As String, ByVal lMinutes As String)
+        Dim xRng As Word.Range
+        Dim lTime As String = LessonTimeText(lHours, lMinutes)
+
+        wApp.Selection.InsertBreak(Word.WdBreakType.wdPageBreak)
+        xRng = doc.AttachedTemplate.AutoTextEntries(LayoutEntry("zLGP Lesson")).Insert(Where:=wApp.Selection.Range, RichText:=True)
+
+        ' The placeholder is searched backward from the end of the entry just inserted.
+        With wApp.Selection.Find
+            .ClearFormatting()
+            .Text = My.Resources.mod_ModuleLesson_NewLesson
+            .Forward = False
+            .Wrap = Word.WdFindWrap.wdFindStop
+            .Format = False
+            .Execute()
+        End With
+        wApp.Selection.TypeText(lName)
+
+        For Each cc As Word.ContentControl In xRng.ContentControls
+            Select Case cc.Tag
+                Case "Lesson Objective"
+                    If lObjective <> "" Then cc.Range.Text = lObjective
+                Case "Lesson Time"
+                    If lTime <> "" Then cc.Range.Text = lTime
+            End Select
+        Next cc
+        If xRng.Tables.Count > 0 AndAlso wApp.Version >= "14.0" Then xRng.Tables(1).Title = lName
+
+        xRng.Collapse(Word.WdCollapseDirection.wdCollapseEnd)
+        xRng.Select()
+    End Sub
+
+    ''' <summary>
+    ''' The AutoText entry of the document's layout: "Portrait" for layout 1 and any layout not
+    ''' named, "PT Wide" for 2, "LS" for 3 (as for the lesson break entries).
+    ''' </summary>
+    Private Function LayoutEntry(ByVal entryName As String) As String
+        Select Case docLayout
+            Case "2"
+                Return entryName & " PT Wide"
+            Case "3"
+                Return entryName & " LS"
+            Case Else
+                Return entryName & " Portrait"
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' The time text of a lesson, for example "1 hour 30 minutes"; empty when neither part is a
+    ''' number above 0.
+    ''' </summary>
+    Private Function LessonTimeText(ByVal lHours As String, ByVal lMinutes As String) As String
+        Dim result As String = ""
+        If IsNumeric(lHours) AndAlso CInt(lHours) > 0 Then
+            result = CInt(lHours) & " " & If(CInt(lHours) = 1, My.Resources.cMsg_hour, My.Resources.cMsg_hours)
+        End If
+        If IsNumeric(lMinutes) AndAlso CInt(lMinutes) > 0 Then
+            If result <> "" Then result &= " "
+            result &= CInt(lMinutes) & " " & If(CInt(lMinutes) = 1, My.Resources.cMsg_minute, My.Resources.cMsg_minutes)
+        End If
+        Return result
+    End Function
+
+    ''' <summary>
+    ''' The minutes a "Lesson Time" text stands for: each number followed by an hour word counts
+    ''' 60 minutes, any other number counts as minutes ("1 hour 30 minutes" is 90, "15" is 15).
+    ''' </summary>
+    Public Function LessonMinutes(ByVal timeText As String) As Integer
+        Dim result As Integer = 0
+        For Each m As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(timeText, "(\d+)\s*(\w*)")
+            If m.Groups(2).Value <> "" AndAlso m.Groups(2).Value.StartsWith(My.Resources.cMsg_hour, StringComparison.CurrentCultureIgnoreCase) Then
+                result += CInt(m.Groups(1).Value) * 60
+            Else
+                result += CInt(m.Groups(1).Value)
+            End If
+        Next
+        Return result
+    End Function
+
+    ''' <summary>
+    ''' Reads the modules ("LGP Module Name" paragraphs), their lessons ("LGP Lesson Name") and the
+    ''' lesson times ("Lesson Time" content controls) of the module section of doc, in document
+    ''' order, into Common.ModLessonTimeArray: (m, 0, 1) is the name of module m, (m, l, 1) the name
+    ''' and (m, l, 0) the minutes of its lesson l, and (0, 0, 0) the minutes of the whole course.
+    ''' A time met before a module's first lesson (a module break) counts as a lesson named after
+    ''' the module. The counts are kept in the document variables ModuleCount and
+    ''' Module(n)NumberOfLessons, which the timing job reads. Returns the number of modules.
+    ''' </summary>
+    Public Function RecordModuleLessonTimes(ByRef doc As Word.Document) As Integer
+        Dim rng As Word.Range
+        Dim modCount As Integer = 0
+        Dim lesCount As Integer = 0
+        Dim minutes As Integer
+        Dim total As Integer = 0
+
+        Array.Clear(ModLessonTimeArray, 0, ModLessonTimeArray.Length)
+        If doc.Bookmarks.Exists("ModuleSection") And doc.Bookmarks.Exists("zLGPEndOfStory") Then
+            rng = doc.Range(doc.Bookmarks("ModuleSection").Range.Start, doc.Bookmarks("zLGPEndOfStory").Range.End)
+        Else
+            rng = doc.Content
+        End If
+
+        For Each para As Word.Paragraph In rng.Paragraphs
+            Select Case CType(para.Style, Word.Style).NameLocal
+                Case "LGP Module Name"
+                    If modCount > 0 Then setDocVar("Module" & modCount & "NumberOfLessons", CStr(lesCount), doc)
+                    modCount += 1
+                    lesCount = 0
+                    ModLessonTimeArray(modCount, 0, 1) = NameText(para.Range)
+                Case "LGP Lesson Name"
+                    If modCount > 0 Then
+                        lesCount += 1
+                        ModLessonTimeArray(modCount, lesCount, 1) = NameText(para.Range)
+                        ModLessonTimeArray(modCount, lesCount, 0) = "0"
+                    End If
+            End Select
+            For Each cc As Word.ContentControl In para.Range.ContentControls
+                If cc.Tag = "Lesson Time" And modCount > 0 Then
+                    If lesCount = 0 Then
+                        lesCount = 1
+                        ModLessonTimeArray(modCount, 1, 1) = ModLessonTimeArray(modCount, 0, 1)
+                        ModLessonTimeArray(modCount, 1, 0) = "0"
+                    End If
+                    minutes = LessonMinutes(cc.Range.Text)
+                    ModLessonTimeArray(modCount, lesCount, 0) = CStr(CInt(ModLessonTimeArray(modCount, lesCount, 0)) + minutes)
+                    total += minutes
+                End If
+            Next cc
+        Next para
+        If modCount > 0 Then setDocVar("Module" & modCount & "NumberOfLessons", CStr(lesCount), doc)
+        setDocVar("ModuleCount", CStr(modCount), doc)
+        ModLessonTimeArray(0, 0, 0) = CStr(total)
+        Return modCount
+    End Function
+
+    ''' <summary>
+    ''' The text of a name paragraph without its paragraph or cell mark.
+    ''' </summary>
+    Private Function NameText(ByVal rng As Word.Range) As String
+        Return CStr(rng.Text).TrimEnd(ChrW(13), ChrW(7), " "c)
+    End Function
+
     Public bMrkKey() As String
     Public bMrkVal() As String
     Public bMrkMLN() As String

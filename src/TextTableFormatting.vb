@@ -107,6 +107,25 @@ Partial Module TextTableFormatting
     End Sub
 
     ''' <summary>
+    ''' Splits the table holding the cursor before the cursor's row, so that a break page fits
+    ''' between the halves; the cursor ends in the empty paragraph between them.
+    ''' </summary>
+    Public Sub BreakTable()
+
+        If MsgBox(My.Resources.mod_Common_BreakTable, MsgBoxStyle.YesNo + MsgBoxStyle.Question, ThisAddIn.LGPVersion) = MsgBoxResult.No Then
+            Exit Sub
+        End If
+        Try
+            wApp.Selection.SplitTable()
+        Catch ex As Exception
+            ' Word refuses outside a table and in a row it cannot split.
+            Err.Clear()
+            MsgBox(My.Resources.mod_Style_BreakTableError, MsgBoxStyle.Exclamation, ThisAddIn.LGPVersion)
+        End Try
+
+    End Sub
+
+    ''' <summary>
     ''' Maps SGP template styles to their LGP names, points STYLEREF fields at the new names, then
     ''' refreshes all fields.
     ''' </summary>
