@@ -18,6 +18,222 @@ Public Class frmAttachFormat
         AddHandler OK_Button.Click, AddressOf OK_Button_Click
     End Sub
 
+    Private Sub frmAttachFormat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim vDir As String
+        Dim counter As Integer
+
+        MsgText.Text = My.Resources.cMsg_ForHelp
+        doc = wApp.ActiveDocument
+
+        ' The collections are listed as in frmStartNewBook: the top-level folders of the masters,
+        ' without the default collection, which has its own button.
+        For Each vDir In My.Computer.FileSystem.GetDirectories(LGPMasters, FileIO.SearchOption.SearchTopLevelOnly)
+            counter = InStrRev(vDir, "\", , CompareMethod.Binary)
+            Dim dirPart As String = Mid(vDir, counter + 1)
+            If dirPart <> uPrefCollectionFile Then
+                ComboBox_CollName.Items.Add(dirPart)
+            End If
+        Next
+        Button_Collection_Default.Text = uPrefCollectionFile
+
+        ' A document formatted before offers its own settings.
+        LGuide = (getDocVar("LGProDoc", doc) = "1")
+        PGuide = (getDocVar("PGProDoc", doc) = "1")
+        leGuide = (getDocVar("EGProDoc", doc) = "1")
+        If PGuide Then
+            Button_Type_Participant.Checked = True
+        Else
+            Button_Type_Facilitator.Checked = True
+        End If
+        If getDocVar("docBlock", doc) = "2" Then
+            Button_Column_Two.Checked = True
+        Else
+            Button_Column_Three.Checked = True
+        End If
+        Select Case getDocVar("docLayout", doc)
+            Case "3", "4"
+                Button_Orient_Landscape.Checked = True
+        End Select
+        If ComboBox_CollName.Items.Contains(getDocVar("CustomTemplate", doc)) Then
+            Button_Collection_Custom.Checked = True
+            ComboBox_CollName.SelectedItem = getDocVar("CustomTemplate", doc)
+        End If
+    End Sub
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim strUI As String
+        Dim RefData As String
+        Dim wasGuide As Boolean = LGuide Or PGuide
+        Dim iShape As Word.InlineShape
+        Dim styName As String
+        Dim fName As String = Nothing
+        Dim i As Integer
+
+        MsgText.ForeColor = Color.Blue
+        If Button_Collection_Custom.Checked = True And ComboBox_CollName.Text = Nothing Then
+            MsgText.Text = My.Resources.frmAttachFormat_CustomSetting
+            MsgText.ForeColor = Color.Red
+            Beep()
+            Return
+        End If
+
+        LGuide = Button_Type_Facilitator.Checked
+        PGuide = Button_Type_Participant.Checked
+        TypeLeader = LGuide
+        If Button_Column_Two.Checked = True Then
+            docBlock = "2"
+        Else
+            docBlock = "3"
+        End If
+        If Button_Orient_Landscape.Checked = True Then
+            docLayout = "3"
+        Else
+            docLayout = "2"
+        End If
+        VClassroom = CheckBox_Virtual.Checked
+
+        If Button_Collection_Custom.Checked = True Then
+            CustomColName = ComboBox_CollName.Text
+            CustomExisting = True
+            strPathName = LGPMasters & CustomColName
+        Else
+            CustomColName = ""
+            CustomExisting = False
+            strPathName = LGPMasters & uPrefCollectionFile
+        End If
+        If Not strPathName.EndsWith("\") Then
+            strPathName = strPathName & "\"
+        End If
+        LGPUserInterface = strPathName & "UI\"
+        LGPUserMYIcons = LGPUserInterface & "MY\"
+        LGPUserTempDir = LGPUserInterface & "Temp\"
+
+        ' The widths come from the collection's table format, with the fallbacks of
+        ' frmStartNewBook.
+        If VClassroom = True Then
+            strUI = LGPUserInterface & LGPTableFormat_VC
+        Else
+            strUI = LGPUserInterface & LGPTableFormat
+        End If
+        If Decimal.TryParse(wApp.System.PrivateProfileString(strUI, "Column 1", "Width"), Cell1Width) = False Then
+            Cell1Width = 1.2
+        End If
+        If docLayout = "3" Then
+            If Decimal.TryParse(wApp.System.PrivateProfileString(strUI, "Column 2", "3ColL"), Cell2Width) = False Then
+                Cell2Width = 5.9
+            End If
+            If Decimal.TryParse(wApp.System.PrivateProfileString(strUI, "Column 3", "3ColL"), Cell3Width) = False Then
+                Cell3Width = 2.7
+            End If
+        ElseIf docBlock = "2" Then
+            If Decimal.TryParse(wApp.System.PrivateProfileString(strUI, "Column 2", "2ColP"), Cell2Width) = False Then
+                Cell2Width = 6.1
+            End If
+            Cell3Width = 0
+        Else
+            If Decimal.TryParse(wApp.System.PrivateProfileString(strUI, "Column 2", "3ColP"), Cell2Width) = False Then
+                Cell2Width = 4
+            End If
+            If Decimal.TryParse(wApp.System.PrivateProfileString(strUI, "Column 3", "3ColP"), Cell3Width) = False Then
+                Cell3Width = 2.1
+            End If
+        End If
+        Boolean.TryParse(wApp.System.PrivateProfileString(strUI, "Column 3", "Border"), Cell3Separator)
+
+        MsgText.Text = My.Resources.frmAttachFormat_VerifyFormat
+        Refresh()
+        If ThisAddIn.ProductIsLicensed = False Then
+            MsgText.Text = My.Resources.frmAttachFormat_DemoMode
+            Refresh()
+            If PGuide Then
+                setDocVar("PGPDemo", "1", doc)
+            Else
+                setDocVar("LGPDemo", "1", doc)
+            End If
+        End If
+        If LGuide Then
+            setDocVar("LGProDoc", "1", doc)
+            setDocVar("PGProDoc", "0", doc)
+        Else
+            setDocVar("LGProDoc", "0", doc)
+            setDocVar("PGProDoc", "1", doc)
+        End If
+        setDocVar("docLayout", docLayout, doc)
+        setDocVar("docBlock", docBlock, doc)
+        If CustomExisting Then
+            setDocVar("CustomTemplate", CustomColName, doc)
+        Else
+            For Each oldvar As Word.Variable In doc.Variables
+                If oldvar.Name = "CustomTemplate" Then
+                    oldvar.Delete()
+                    Exit For
+                End If
+            Next
+        End If
+        SetVarCustomCellData(doc)
+
+        ' A document that was a guide already keeps its styles and headers unless the user wants
+        ' them updated.
+        If Not wasGuide OrElse MsgBox(My.Resources.frmAttachFormat_UpdateStyleMessage, MsgBoxStyle.YesNo + MsgBoxStyle.Question, ThisAddIn.LGPVersion) = MsgBoxResult.Yes Then
+            MsgText.Text = My.Resources.frmAttachFormat_UpdateStyles
+            Refresh()
+            doc.AttachedTemplate = UserTemplates & ProductTemplate
+            doc.UpdateStyles()
+            SetQuickStyles(doc)
+        End If
+        If Not wasGuide OrElse MsgBox(My.Resources.frmAttachFormat_UpdateHFMessage & vbCr & vbCr & My.Resources.frmAttachFormat_UpdateHFWarning, MsgBoxStyle.YesNo + MsgBoxStyle.Question, ThisAddIn.LGPVersion) = MsgBoxResult.Yes Then
+            MsgText.Text = My.Resources.frmAttachFormat_UpdateHF
+            Refresh()
+            rng = doc.Content
+            ' A document with fewer sections than the masters gets the headers and footers of the
+            ' sections it has.
+            ReplaceHeadersAndFooters(doc, rng, LGuide)
+        End If
+
+        ' The icons of the block styles are replaced by the collection's icons.
+        MsgText.Text = My.Resources.frmAttachFormat_ReplaceIcons
+        Refresh()
+        RefData = LGPUserInterface & LGPContentBlocks
+        Extracts.StyleArray = New List(Of String)
+        LoadStyleArray(doc, RefData, "ILT Blocks")
+        LoadStyleArray(doc, RefData, "VILT Blocks")
+        LoadStyleArray(doc, RefData, "Custom Blocks")
+        LoadStyleArray(doc, RefData, "Data Table Blocks")
+        LoadStyleArray(doc, RefData, "Numbered Blocks")
+        LoadStyleArray(doc, RefData, "Other Blocks")
+        For i = 1 To doc.InlineShapes.Count
+            iShape = doc.InlineShapes(i)
+            styName = CType(iShape.Range.Style, Word.Style).NameLocal
+            For Each StyleEntry As String In Extracts.StyleArray
+                If Split(StyleEntry, ",")(1) = styName Then
+                    ' The new picture takes the old one's place, so the index stays on it.
+                    rng = iShape.Range
+                    iShape.Delete()
+                    rng.InlineShapes.AddPicture(GetBlockIconFile(styName, fName))
+                    If fName <> "" Then Kill(LGPUserTempDir & fName)
+                    doc.InlineShapes(i).AlternativeText = My.Resources.acc_Description1 & " " & My.Resources.ResourceManager.GetString(styName)
+                    Exit For
+                End If
+            Next
+        Next
+        Extracts.StyleArray = Nothing
+
+        ' The block tables take the widths of the new layout.
+        MsgText.Text = My.Resources.frmAttachFormat_WiderTables
+        Refresh()
+        For Each tbl As Word.Table In doc.Tables
+            styName = CType(tbl.Rows(1).Cells(1).Range.Style, Word.Style).NameLocal
+            If VerifyLGPIcon(styName) Then
+                For Each tRow As Word.Row In tbl.Rows
+                    AdjustCellsWidths(tRow.Range, styName, docLayout, docBlock, 0)
+                Next
+            End If
+        Next
+
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         ' LoadStyleArray only calls Add on this list. A new list must be assigned before the next
         ' load, or every Add fails into its error message.

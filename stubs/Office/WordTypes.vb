@@ -60,6 +60,7 @@ Namespace Microsoft.Office.Interop.Word
             Return Nothing
         End Function
         Public Property FullName As Object
+        Public Property InlineShapes As Object
         Public Property [Name] As Object
         Public Property PageSetup As Object
         Public Property Paragraphs As Object
@@ -84,6 +85,9 @@ Namespace Microsoft.Office.Interop.Word
         Public Property Tables As Object
         Public Property TablesOfContents As Object
         Public Property TrackRevisions As Object
+        Public Function UpdateStyles(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
+            Return Nothing
+        End Function
         Public Property Variables As Object
     End Class
     Partial Public Class Field
@@ -109,6 +113,9 @@ Namespace Microsoft.Office.Interop.Word
     End Class
     Partial Public Class InlineShape
         Public Property AlternativeText As Object
+        Public Function [Delete](Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
+            Return Nothing
+        End Function
         Public Property Range As Object
         Public Function [Select](Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing
@@ -186,6 +193,7 @@ Namespace Microsoft.Office.Interop.Word
         Public Function ConvertToText(Optional Separator As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing
         End Function
+        Public Property Range As Object
     End Class
     Partial Public Class Section
         Public Property Footers As Object
@@ -230,6 +238,9 @@ Namespace Microsoft.Office.Interop.Word
         End Function
     End Class
     Partial Public Class Variable
+        Public Function [Delete](Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
+            Return Nothing
+        End Function
         Public Property [Name] As Object
         Public Property Value As Object
     End Class
