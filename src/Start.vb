@@ -401,10 +401,10 @@ Module Start
     ''' before this is called.
     ''' </summary>
     Public Function SetVarCustomCellData(ByRef doc As Word.Document) As Boolean
-        doc.Variables.Add("Cell1Width", Cell1Width)
-        doc.Variables.Add("Cell2Width", Cell2Width)
-        doc.Variables.Add("Cell3Width", Cell3Width)
-        doc.Variables.Add("Cell3Separator", Cell3Separator)
+        setDocVar("Cell1Width", Cell1Width, doc)
+        setDocVar("Cell2Width", Cell2Width, doc)
+        setDocVar("Cell3Width", Cell3Width, doc)
+        setDocVar("Cell3Separator", Cell3Separator, doc)
         Return True
     End Function
 #End Region
