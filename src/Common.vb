@@ -130,7 +130,7 @@ Module Common
             If Not doc.Bookmarks.Exists("zLGPEndOfStory") AndAlso Not RepairEOS(doc) Then
                 hasError = True
             End If
-            If Not doc.Bookmarks.Exists("ModuleSection") AndAlso RepairEOS(doc) Then
+            If Not doc.Bookmarks.Exists("ModuleSection") AndAlso Not RepairEOS(doc) Then
                 hasError = True
             End If
         End If
@@ -139,6 +139,62 @@ Module Common
         Else
             Return True
         End If
+    End Function
+
+    ''' <summary>
+    ''' Restores the TrainingAtAGlance bookmark on the table of the introduction (the section that
+    ''' holds IntroductionSection, else section 2). A guide without such a table gets NoTag, which
+    ''' turns the Training at a Glance off for it, and is told so. False when the repair fails.
+    ''' </summary>
+    Public Function RepairTAG(ByRef doc As Word.Document) As Boolean
+        Dim secRng As Word.Range = Nothing
+        Try
+            If doc.Bookmarks.Exists("IntroductionSection") Then
+                secRng = doc.Bookmarks("IntroductionSection").Range.Sections(1).Range
+            ElseIf doc.Sections.Count >= 2 Then
+                secRng = doc.Sections(2).Range
+            End If
+            If secRng IsNot Nothing AndAlso secRng.Tables.Count > 0 Then
+                doc.Bookmarks.Add("TrainingAtAGlance", secRng.Tables(1).Range)
+            Else
+                setDocVar("NoTag", "True", doc)
+                MsgBox(My.Resources.frmDocSectionRepairTAG_DisableTAG, MsgBoxStyle.Information, ThisAddIn.LGPVersion)
+            End If
+            Return True
+        Catch ex As Exception
+            Err.Clear()
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Restores the bookmarks that bound the module section: ModuleSection at its start and
+    ''' zLGPEndOfStory at its end, before its section break. The module section is the one that
+    ''' holds ModuleSection, else section 3 (the last section of a shorter document). A bookmark
+    ''' that exists is kept. False when the repair fails.
+    ''' </summary>
+    Public Function RepairEOS(ByRef doc As Word.Document) As Boolean
+        Dim secRng As Word.Range
+        Dim bRng As Word.Range
+        Try
+            If doc.Bookmarks.Exists("ModuleSection") Then
+                secRng = doc.Bookmarks("ModuleSection").Range.Sections(1).Range
+            Else
+                secRng = doc.Sections(Math.Min(3, doc.Sections.Count)).Range
+                bRng = secRng.Duplicate
+                bRng.Collapse(Word.WdCollapseDirection.wdCollapseStart)
+                doc.Bookmarks.Add("ModuleSection", bRng)
+            End If
+            If Not doc.Bookmarks.Exists("zLGPEndOfStory") Then
+                ' The section's last character is its break (or the final paragraph mark).
+                bRng = doc.Range(secRng.End - 1, secRng.End - 1)
+                doc.Bookmarks.Add("zLGPEndOfStory", bRng)
+            End If
+            Return True
+        Catch ex As Exception
+            Err.Clear()
+            Return False
+        End Try
     End Function
 
     Private Function RepairSections(ByRef doc As Word.Document) As Boolean

@@ -82,6 +82,13 @@ Partial Public Class frmDocSectionRepair
             TextBox1.Text = doc.Sections.Count.ToString
 
             MarkNamesOnly(doc)
+            ' The marked names are offered in document order; bMrkArray holds their bookmarks at
+            ' the same index.
+            ReDim bMrkArray(0, UBound(bMrkKey))
+            For idx As Integer = 0 To UBound(bMrkKey)
+                bMrkArray(0, idx) = bMrkKey(idx)
+                ListBox1.Items.Add(bMrkVal(idx))
+            Next
 
             ' A cover page fixes slot 1, so its button is disabled and the slot is never assigned
             ' from the list.
@@ -117,7 +124,7 @@ Partial Public Class frmDocSectionRepair
             Me.TextBox_Section1.Text = ListBox1.SelectedItem
             ' The section buttons read bMrkArray at the ListBox1 index, so the list and the array
             ' must stay in the same order.
-            sec1BkMark = bMrkArray(Me.ListBox1.SelectedIndex, 0)
+            sec1BkMark = bMrkArray(0, Me.ListBox1.SelectedIndex)
 
             ' With one section requested, filling slot 1 is enough to allow OK.
             If Me.TextBox_Sections.Text = "1" Then
@@ -309,6 +316,73 @@ Partial Public Class frmDocSectionRepair
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         MsgText.Text = ""
     End Sub
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim secCount As Integer = doc.Sections.Count
+        Dim reqCount As Integer
+        Dim secBkMark() As String = {"", sec1BkMark, sec2BkMark, sec3BkMark, sec4BkMark}
+        Dim slot As Integer
+        Dim bRng As Word.Range
+
+        If Not Integer.TryParse(TextBox_Sections.Text, reqCount) OrElse reqCount < 1 OrElse reqCount > 4 Then
+            MsgText.Text = My.Resources.frmDocSectionRepair_InvalidNumber
+            Beep()
+            Exit Sub
+        End If
+        ' Every part added after the existing sections needs the name it starts with.
+        For slot = secCount + 1 To reqCount
+            If secBkMark(slot) = "" Then
+                Select Case slot
+                    Case 1
+                        MsgText.Text = My.Resources.frmDocSections_Error1
+                    Case 2
+                        MsgText.Text = My.Resources.frmDocSections_Error2
+                    Case 3
+                        MsgText.Text = My.Resources.frmDocSections_Error3
+                    Case Else
+                        MsgText.Text = My.Resources.frmDocSections_Error4
+                End Select
+                Beep()
+                Exit Sub
+            End If
+        Next
+
+        ' The last part is split off first, so the marks of the earlier parts stay where they are.
+        For slot = reqCount To secCount + 1 Step -1
+            InsertSectionBreak(doc, doc.Bookmarks(secBkMark(slot)).Range)
+        Next
+        setDocVar("docSections", CStr(reqCount), doc)
+
+        ' The introduction and the modules start their sections.
+        If reqCount >= 3 Then
+            If LGuide And Not doc.Bookmarks.Exists("IntroductionSection") Then
+                bRng = doc.Sections(2).Range
+                bRng.Collapse(WdCollapseDirection.wdCollapseStart)
+                doc.Bookmarks.Add("IntroductionSection", bRng)
+            End If
+            If Not doc.Bookmarks.Exists("ModuleSection") Then
+                bRng = doc.Sections(3).Range
+                bRng.Collapse(WdCollapseDirection.wdCollapseStart)
+                doc.Bookmarks.Add("ModuleSection", bRng)
+            End If
+            MsgText.Text = My.Resources.frmDocSection2_BookmarkSet
+        End If
+
+        CleanupDocument(doc)
+        success = True
+        Me.DialogResult = Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Section 1 is a cover page when it holds the guide's program name (styName).
+    ''' </summary>
+    Private Function FoundCoverPage(ByRef doc As Word.Document) As Boolean
+        For Each para As Word.Paragraph In doc.Sections(1).Range.Paragraphs
+            If CType(para.Style, Word.Style).NameLocal = styName Then Return True
+        Next
+        Return False
+    End Function
 
     Private Sub InsertSectionBreak(ByRef doc As Word.Document, ByVal rng As Word.Range)
         ' Both values are taken before the collapse. A paragraph mark holding more bookmarks than

@@ -146,6 +146,8 @@ Namespace Microsoft.Office.Interop.Word
         Public Function [Delete](Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing
         End Function
+        Public Property Duplicate As Object
+        Public Property [End] As Object
         Public Property Fields As Object
         Public Property Find As Object
         Public Property Font As Object
