@@ -200,7 +200,6 @@ Module Module_Lesson
         Dim doc As Word.Document = wApp.ActiveDocument
         Dim frm As New frmNewModule
         Dim mName As String
-        Dim xRng As Word.Range
         Dim i As Integer
 
         frm.ShowDialog()
@@ -221,13 +220,10 @@ Module Module_Lesson
         TrkChgOff(doc)
         SaveBrowser()
         wApp.Selection.InsertBreak(Word.WdBreakType.wdPageBreak)
-        xRng = doc.AttachedTemplate.AutoTextEntries(LayoutEntry("zLGP Module")).Insert(Where:=wApp.Selection.Range, RichText:=True)
-        FormatModulePage(doc, mName, vbNullString)
-
+        InsertModulePage(doc, mName)
         ' The lessons follow the module page, in the order they were entered.
-        xRng.Collapse(Word.WdCollapseDirection.wdCollapseEnd)
-        xRng.Select()
         For i = 0 To frm.lCnt
+            wApp.Selection.InsertBreak(Word.WdBreakType.wdPageBreak)
             InsertLessonPage(doc, frm.LsArray(i, 0), frm.LsArray(i, 1), frm.LsArray(i, 2), frm.LsArray(i, 3))
         Next
         RecordModuleLessonTimes(doc)
@@ -257,6 +253,7 @@ Module Module_Lesson
         TrkChgOff(doc)
         SaveBrowser()
         For i = 0 To frm.lCnt
+            wApp.Selection.InsertBreak(Word.WdBreakType.wdPageBreak)
             InsertLessonPage(doc, frm.LsArray(i, 0), frm.LsArray(i, 1), frm.LsArray(i, 2), frm.LsArray(i, 3))
         Next
         RecordModuleLessonTimes(doc)
@@ -265,17 +262,28 @@ Module Module_Lesson
     End Sub
 
     ''' <summary>
-    ''' Inserts one lesson page at the selection: a page break, the lesson AutoText entry for the
-    ''' document's layout with its name in place of the "New Lesson" placeholder, the objective and
-    ''' the time in the entry's "Lesson Objective" and "Lesson Time" content controls. The selection
+    ''' Inserts a module page at the selection: the module AutoText entry for the layout
+    ''' (docLayout), named and formatted by FormatModulePage. The selection ends after the page.
+    ''' </summary>
+    Public Sub InsertModulePage(ByRef doc As Word.Document, ByVal mName As String)
+        Dim xRng As Word.Range
+        xRng = doc.AttachedTemplate.AutoTextEntries(LayoutEntry("zLGP Module")).Insert(Where:=wApp.Selection.Range, RichText:=True)
+        FormatModulePage(doc, mName, vbNullString)
+        xRng.Collapse(Word.WdCollapseDirection.wdCollapseEnd)
+        xRng.Select()
+    End Sub
+
+    ''' <summary>
+    ''' Inserts one lesson page at the selection: the lesson AutoText entry for the layout
+    ''' (docLayout) with its name in place of the "New Lesson" placeholder, the objective and the
+    ''' time in the entry's "Lesson Objective" and "Lesson Time" content controls. The selection
     ''' ends after the page, where the next lesson goes.
     ''' </summary>
-    Private Sub InsertLessonPage(ByRef doc As Word.Document, ByVal lName As String, ByVal lObjective As String,
+    Public Sub InsertLessonPage(ByRef doc As Word.Document, ByVal lName As String, ByVal lObjective As String,
                                  ByVal lHours As String, ByVal lMinutes As String)
         Dim xRng As Word.Range
         Dim lTime As String = LessonTimeText(lHours, lMinutes)
 
-        wApp.Selection.InsertBreak(Word.WdBreakType.wdPageBreak)
         xRng = doc.AttachedTemplate.AutoTextEntries(LayoutEntry("zLGP Lesson")).Insert(Where:=wApp.Selection.Range, RichText:=True)
 
         ' The placeholder is searched backward from the end of the entry just inserted.

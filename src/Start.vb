@@ -147,8 +147,7 @@ Module Start
         ReplaceHeadersAndFooters = False
         'Open a temp doc to get the H&F elements:
         Try
-            ' The headers are written through wApp.Selection, which belongs to the active
-            ' document, so mDoc has to be active first.
+            ' mDoc is made active first, so it is the document shown once the headers are in.
             mDoc.Activate()
             If LGuide = True Then
                 ' Layouts 1 and 2 use the portrait template and layouts 3 and 4 use the landscape
@@ -191,9 +190,8 @@ Module Start
                 End Select
             End If
             Dim ii As Integer
-            ' Index ii addresses the same section in both the template and the selection. An index
-            ' that is missing on either side raises an error, which is caught below and gives
-            ' False.
+            ' Index ii addresses the same section in both the template and mDoc. An index that is
+            ' missing on either side raises an error, which is caught below and gives False.
             For ii = 1 To 4
                 ' Only primary and even-page headers and footers are copied, and first-page ones
                 ' are left as they are.
@@ -202,35 +200,35 @@ Module Start
                     ' afterwards, Word would replace the copied text with the previous section's
                     ' header.
                     If docHF.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).LinkToPrevious = True Then
-                        wApp.Selection.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).LinkToPrevious = True
+                        mDoc.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).LinkToPrevious = True
                     Else
-                        wApp.Selection.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).LinkToPrevious = False
+                        mDoc.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).LinkToPrevious = False
                     End If
-                    wApp.Selection.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).Range.FormattedText = docHF.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).Range.FormattedText
+                    mDoc.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).Range.FormattedText = docHF.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).Range.FormattedText
                 End If
                 If docHF.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).Exists Then
                     If docHF.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).LinkToPrevious = True Then
-                        wApp.Selection.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).LinkToPrevious = True
+                        mDoc.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).LinkToPrevious = True
                     Else
-                        wApp.Selection.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).LinkToPrevious = False
+                        mDoc.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).LinkToPrevious = False
                     End If
-                    wApp.Selection.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).Range.FormattedText = docHF.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).Range.FormattedText
+                    mDoc.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).Range.FormattedText = docHF.Sections(ii).Headers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).Range.FormattedText
                 End If
                 If docHF.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).Exists Then
                     If docHF.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).LinkToPrevious = True Then
-                        wApp.Selection.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).LinkToPrevious = True
+                        mDoc.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).LinkToPrevious = True
                     Else
-                        wApp.Selection.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).LinkToPrevious = False
+                        mDoc.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).LinkToPrevious = False
                     End If
-                    wApp.Selection.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).Range.FormattedText = docHF.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).Range.FormattedText
+                    mDoc.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).Range.FormattedText = docHF.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterPrimary).Range.FormattedText
                 End If
                 If docHF.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).Exists Then
                     If docHF.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).LinkToPrevious = True Then
-                        wApp.Selection.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).LinkToPrevious = True
+                        mDoc.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).LinkToPrevious = True
                     Else
-                        wApp.Selection.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).LinkToPrevious = False
+                        mDoc.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).LinkToPrevious = False
                     End If
-                    wApp.Selection.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).Range.FormattedText = docHF.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).Range.FormattedText
+                    mDoc.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).Range.FormattedText = docHF.Sections(ii).Footers(Word.WdHeaderFooterIndex.wdHeaderFooterEvenPages).Range.FormattedText
                 End If
             Next
             docHF.Close(SaveChanges:=Word.WdSaveOptions.wdDoNotSaveChanges)
@@ -288,6 +286,284 @@ Module Start
         ' When the add-in is attached while a document opens, the success message is not shown.
         If FromOpen = False Then
             MsgBox(My.Resources.cMsg_ActionSuccessful, MsgBoxStyle.Information, ThisAddIn.LGPVersion)
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Builds a new guide from the choices made in frmStartNewBook: a document on the product
+    ''' template with the collection's part masters in four sections (1 cover; 2 credits and, for a
+    ''' leader guide, the introduction; 3 the modules; 4 the closing section), the headers and
+    ''' footers of the layout, the bookmarks and variables the other jobs read, and a save into the
+    ''' local library. A facilitator book is a leader guide (LG), a reference book an Elements
+    ''' guide (EG), any other a participant guide (PG).
+    ''' </summary>
+    Public Function NewGuidebook() As Boolean
+        Dim frm As New frmStartNewBook
+        Dim mDoc As Word.Document = Nothing
+        Dim mRng As Word.Range = Nothing
+        Dim LGuide As Boolean
+        Dim parts() As String
+        Dim libFolder As String
+        Dim fName As String
+
+        frm.ShowDialog()
+        If frm.DialogResult <> DialogResult.OK Then
+            MsgBox(My.Resources.mod_Start_UserCancelled, MsgBoxStyle.Information, ThisAddIn.LGPVersion)
+            Return False
+        End If
+        LGuide = TypeLeader
+        InitPublicVars()
+        Utils.ScreenOff()
+
+        ' The parts of each section for the layout: Regular (1), Wide (2), Landscape (3) or
+        ' Landscape A4 (4).
+        If LGuide Then
+            Select Case docLayout
+                Case "1"
+                    parts = {ThisAddIn.LGCover, ThisAddIn.LGAckReg, ThisAddIn.LGGSReg, ThisAddIn.LGGCueWide, ThisAddIn.LGPIPReg, ThisAddIn.LGPrepReg, ThisAddIn.LGPSec4Reg}
+                Case "3"
+                    parts = {ThisAddIn.LGCoverLandscape, ThisAddIn.LGAckLandscape, ThisAddIn.LGGSLandscape, ThisAddIn.LGGCueLandscape, ThisAddIn.LGPIPLandscape, ThisAddIn.LGPrepLandscape, ThisAddIn.LGPSec4Landscape}
+                Case "4"
+                    parts = {ThisAddIn.LGCoverLandscapeA4, ThisAddIn.LGAckLandscape, ThisAddIn.LGGSLandscapeA4, ThisAddIn.LGGCueLandscape, ThisAddIn.LGPIPLandscapeA4, ThisAddIn.LGPrepLandscapeA4, ThisAddIn.LGPSec4LandscapeA4}
+                Case Else
+                    parts = {ThisAddIn.LGCover, ThisAddIn.LGAckReg, ThisAddIn.LGGSWide, ThisAddIn.LGGCueWide, ThisAddIn.LGPIPWide, ThisAddIn.LGPrepWide, ThisAddIn.LGPSec4Wide}
+            End Select
+        Else
+            Select Case docLayout
+                Case "1"
+                    parts = {ThisAddIn.PGCover, ThisAddIn.PGAckReg, ThisAddIn.PGPSec4Reg}
+                Case "3"
+                    parts = {ThisAddIn.PGCoverLandscape, ThisAddIn.PGAckLandscape, ThisAddIn.PGPSec4Landscape}
+                Case "4"
+                    parts = {ThisAddIn.PGCoverLandscapeA4, ThisAddIn.PGAckLandscape, ThisAddIn.PGPSec4LandscapeA4}
+                Case Else
+                    parts = {ThisAddIn.PGCover, ThisAddIn.PGAckReg, ThisAddIn.PGPSec4Wide}
+            End Select
+        End If
+
+        Try
+            SB(My.Resources.frmStartNewBook_CreateNewFile, False)
+            mDoc = wApp.Documents.Add(Template:=ThisAddIn.UserTemplates & ThisAddIn.ProductTemplate)
+            mRng = mDoc.Content
+
+            ' Section 1: the cover. Section 2: the credits, then the introduction of a leader guide.
+            If Not InsertPart(mDoc, parts(0), 1, True) Then Throw New FileNotFoundException(parts(0))
+            EndRange(mDoc).InsertBreak(Word.WdBreakType.wdSectionBreakNextPage)
+            If Not InsertPart(mDoc, parts(1), 2, True) Then Throw New FileNotFoundException(parts(1))
+            If LGuide Then
+                For ii As Integer = 2 To 5
+                    If Not InsertPart(mDoc, parts(ii), 2, False, mRng) Then Throw New FileNotFoundException(parts(ii))
+                    If ii = 2 Then
+                        ' The introduction starts with the first paragraph of its master.
+                        mRng.Collapse(Word.WdCollapseDirection.wdCollapseStart)
+                        mDoc.Bookmarks.Add("IntroductionSection", mRng)
+                    End If
+                Next
+            End If
+
+            ' Section 3: the modules, with a first module and lesson when the content part was asked.
+            EndRange(mDoc).InsertBreak(Word.WdBreakType.wdSectionBreakNextPage)
+            If StartPart Then
+                EndRange(mDoc).Select()
+                InsertModulePage(mDoc, My.Resources.cMsg_FirstModule)
+                wApp.Selection.InsertBreak(Word.WdBreakType.wdPageBreak)
+                InsertLessonPage(mDoc, My.Resources.cMsg_FirstLesson, "", "", "")
+            End If
+
+            ' Section 4: the closing part.
+            EndRange(mDoc).InsertBreak(Word.WdBreakType.wdSectionBreakNextPage)
+            If Not InsertPart(mDoc, parts(parts.Length - 1), 4, True) Then Throw New FileNotFoundException(parts(parts.Length - 1))
+
+            SB(My.Resources.frmStartNewBook_SetEnviron, False)
+            If Not ReplaceHeadersAndFooters(mDoc, mRng, LGuide) Then Throw New FileNotFoundException(ThisAddIn.LGP_Portrait_HF)
+            SetCoverText(mDoc)
+
+            ' The variables the other jobs read.
+            If LGuide Then
+                setDocVar("LGProDoc", "1", mDoc)
+                If Col2Label <> "" Then setDocVar("Col2Label", Col2Label, mDoc)
+                If Col3Label <> "" Then setDocVar("Col3Label", Col3Label, mDoc)
+            ElseIf eLearning Then
+                setDocVar("EGProDoc", "1", mDoc)
+            Else
+                setDocVar("PGProDoc", "1", mDoc)
+            End If
+            setDocVar("docLayout", docLayout, mDoc)
+            setDocVar("docBlock", docBlock, mDoc)
+            setDocVar("docSections", CStr(mDoc.Sections.Count), mDoc)
+            setDocVar("NoTag", CStr(NoTag), mDoc)
+            If CustomExisting Then setDocVar("CustomTemplate", CustomColName, mDoc)
+            If CourseID <> "" Then setDocVar("LGPCourseID", CourseID, mDoc)
+            SetVarCustomCellData(mDoc)
+
+            ' The other bookmarks of the structure check: the Training at a Glance table of a leader
+            ' guide that has one, and the bounds of the module section.
+            If LGuide And Not NoTag Then RepairTAG(mDoc)
+            RepairEOS(mDoc)
+            RecordModuleLessonTimes(mDoc)
+            Update_AllFields(mDoc)
+
+            SetQuickStyles(mDoc)
+            SetLGPEnvironment()
+
+            If ThisAddIn.ProductIsLicensed = False Then
+                SB(My.Resources.frmStartNewBook_DemoMarks, False)
+                If LGuide Then
+                    setDocVar("LGPDemo", "1", mDoc)
+                Else
+                    setDocVar("PGPDemo", "1", mDoc)
+                End If
+                mDoc.Password = GetLGPword()
+                wApp.Run("RemoveWatermarks")
+                wApp.Run("AddWatermarks")
+                MsgBox(My.Resources.frmStartNewBook_DemoMode, MsgBoxStyle.Information, ThisAddIn.LGPVersion)
+            End If
+
+            If Not CkIfSectionsOk(mDoc, LGuide) Then
+                MsgBox(My.Resources.mod_Common_ErrorFormatting, MsgBoxStyle.Exclamation, ThisAddIn.LGPVersion)
+            End If
+
+            ' The guide is saved under its program name in the library folder of its kind and
+            ' columns; a name taken already gets "Copy of " in front.
+            SB(My.Resources.frmStartNewBook_Saving, False)
+            If LGuide Then
+                libFolder = ThisAddIn.LGProLibLcl & My.Resources.folder_FacilitatorGuides & "\"
+            Else
+                libFolder = ThisAddIn.LGProLibLcl & My.Resources.folder_ParticipantGuides & "\"
+            End If
+            If docBlock = "2" Then
+                libFolder = libFolder & My.Resources.folder_2_Column_Wide & "\"
+            Else
+                libFolder = libFolder & My.Resources.folder_3_Column & "\"
+            End If
+            fName = strProgName & ".docx"
+            Do While File.Exists(libFolder & fName)
+                fName = My.Resources.mod_Start_CopyOf & fName
+            Loop
+            mDoc.SaveAs(libFolder & fName)
+
+            If wApp.Version <> "12.0" Then
+                Ribbon1.MyRibbon.ActivateTab("LGPTab")
+            End If
+            SB("", False)
+            Utils.ScreenOn()
+            Return True
+        Catch ex As Exception
+            ' A missing master has been reported already; the unfinished guide is closed and its
+            ' file removed.
+            If Not TypeOf ex Is FileNotFoundException Then
+                MsgBox("Err: NewGuidebook" & vbCr & ex.Message, MsgBoxStyle.Exclamation, ThisAddIn.LGPVersion)
+            End If
+            Err.Clear()
+            SB("", False)
+            If mDoc IsNot Nothing Then CleanUp(mDoc, mRng)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Copies the whole text of the part master partName of the collection (strPathName) to the
+    ''' end of mDoc; partRng covers the copy. The first part of a section gives the section its page
+    ''' border; a later part starts on a new page. A missing master is reported and gives False.
+    ''' </summary>
+    Private Function InsertPart(ByRef mDoc As Word.Document, ByVal partName As String, ByVal secNbr As Integer, ByVal firstOfSection As Boolean,
+                                Optional ByRef partRng As Word.Range = Nothing) As Boolean
+        Dim iDoc As Word.Document
+        If Not File.Exists(Common.strPathName & partName) Then
+            MsgBox(My.Resources.mod_Start_FileMissing & vbCr & Common.strPathName & partName, MsgBoxStyle.Exclamation, My.Resources.cMsg_MissingFile)
+            Return False
+        End If
+        iDoc = wApp.Documents.Open(Common.strPathName & partName, AddToRecentFiles:=False, Visible:=False)
+        If Not firstOfSection Then EndRange(mDoc).InsertBreak(Word.WdBreakType.wdPageBreak)
+        partRng = EndRange(mDoc)
+        partRng.FormattedText = iDoc.Content.FormattedText
+        If firstOfSection Then AddPageBorder(iDoc, mDoc, secNbr)
+        iDoc.Close(SaveChanges:=Word.WdSaveOptions.wdDoNotSaveChanges)
+        mDoc.Activate()
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' The insertion point before the final paragraph mark of mDoc.
+    ''' </summary>
+    Private Function EndRange(ByRef mDoc As Word.Document) As Word.Range
+        Return mDoc.Range(mDoc.Content.End - 1, mDoc.Content.End - 1)
+    End Function
+
+    ''' <summary>
+    ''' Writes the program name, the copyright and the revision date of frmStartNewBook into their
+    ''' paragraphs on the cover; a cover line the user does not want (Nothing) is removed.
+    ''' </summary>
+    Private Sub SetCoverText(ByRef mDoc As Word.Document)
+        Dim pRng As Word.Range
+        Dim pText As String
+        For Each para As Word.Paragraph In mDoc.Sections(1).Range.Paragraphs
+            Select Case CType(para.Style, Word.Style).NameLocal
+                Case "LGP Program Name"
+                    pText = strProgName
+                Case "LGP Copyright"
+                    pText = strCopyrightInfo
+                Case "LGP Revision Date"
+                    pText = strRevDate
+                Case Else
+                    Continue For
+            End Select
+            pRng = para.Range
+            If pText Is Nothing Then
+                pRng.Delete()
+            Else
+                pRng.MoveEnd(Word.WdUnits.wdCharacter, -1)
+                pRng.Text = pText
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Opens a guide that the user picks in the local library (the guides folder of its kind for
+    ''' guideType "LG" or "PG", the library itself otherwise) and checks its structure, offering the
+    ''' repairs CheckForProperFormatting holds.
+    ''' </summary>
+    Public Function OpenGuidebook(ByVal guideType As String) As Boolean
+        Dim objFileDialog As Object
+        Dim fName As String
+        Dim doc As Word.Document
+
+        objFileDialog = wApp.FileDialog(Microsoft.Office.Core.MsoFileDialogType.msoFileDialogFilePicker)
+        Select Case guideType
+            Case "LG"
+                objFileDialog.Title = My.Resources.mod_Start_OpenTitleLG
+                objFileDialog.InitialFileName = ThisAddIn.LGProLibLcl & My.Resources.folder_FacilitatorGuides & "\"
+            Case "PG"
+                objFileDialog.Title = My.Resources.mod_Start_OpenTitlePG
+                objFileDialog.InitialFileName = ThisAddIn.LGProLibLcl & My.Resources.folder_ParticipantGuides & "\"
+            Case "EG"
+                objFileDialog.Title = My.Resources.mod_Start_OpenTitleEG
+                objFileDialog.InitialFileName = ThisAddIn.LGProLibLcl
+            Case Else
+                objFileDialog.Title = My.Resources.rLbl_pDoc_ClkOpenDoc
+                objFileDialog.InitialFileName = ThisAddIn.LGProLibLcl
+        End Select
+        objFileDialog.AllowMultiSelect = False
+        objFileDialog.Filters.Clear()
+        objFileDialog.Filters.Add(My.Resources.cMsg_AllWordFiles, "*.docx; *.docm; *.doc", 1)
+        ' Show returns 0 when the picker is cancelled.
+        If objFileDialog.Show = 0 Then
+            objFileDialog.Filters.Clear()
+            Return False
+        End If
+        fName = objFileDialog.SelectedItems.Item(1)
+        objFileDialog.Filters.Clear()
+
+        doc = wApp.Documents.Open(fName)
+        doc.Activate()
+        If getDocVar("LGProDoc", doc) <> "1" And getDocVar("PGProDoc", doc) <> "1" And getDocVar("EGProDoc", doc) <> "1" Then
+            MsgBox(My.Resources.cMsg_NotAnLGProDocument, MsgBoxStyle.Information, ThisAddIn.LGPVersion)
+            Return True
+        End If
+        SetLGPEnvironment()
+        If Not CheckForProperFormatting(doc) Then
+            MsgBox(My.Resources.mod_Common_ErrorFormatting, MsgBoxStyle.Exclamation, ThisAddIn.LGPVersion)
         End If
         Return True
     End Function
