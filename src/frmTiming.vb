@@ -37,6 +37,106 @@ Public Class frmTiming
         AddHandler Button_Agenda.Click, AddressOf Button_Agenda_Click
     End Sub
 
+    Private Sub frmTiming_Load(sender As Object, e As EventArgs)
+        Dim modNode As Windows.Forms.TreeNode
+        Dim lesCount As Integer
+
+        MsgText.Text = My.Resources.cMsg_ForHelp
+        doc = wApp.ActiveDocument
+
+        ' The course is named by the program name on the cover, and the course ID is the one the
+        ' new guide stored.
+        TextBox_CourseName.Text = doc.Name
+        For Each para As Word.Paragraph In doc.Sections(1).Range.Paragraphs
+            If CType(para.Style, Word.Style).NameLocal = "LGP Program Name" Then
+                TextBox_CourseName.Text = CStr(para.Range.Text).TrimEnd(ChrW(13), ChrW(7), " "c)
+                Exit For
+            End If
+        Next
+        TextBox_CourseID.Text = getDocVar("LGPCourseID", doc)
+
+        ' Modules, lessons and their minutes as the document holds them now.
+        ModNumber = RecordModuleLessonTimes(doc)
+        TotalMinutes = CLng(ModLessonTimeArray(0, 0, 0))
+        TreeView2.Nodes.Clear()
+        TreeView2.Nodes.Add(TextBox_CourseName.Text)
+        For A As Integer = 1 To ModNumber
+            modNode = TreeView2.Nodes(0).Nodes.Add(ModLessonTimeArray(A, 0, 1))
+            lesCount = CInt(getDocVar("Module" & A & "NumberOfLessons", doc))
+            For B As Integer = 1 To lesCount
+                modNode.Nodes.Add(ModLessonTimeArray(A, B, 1) & " (" & ModLessonTimeArray(A, B, 0) & " " & My.Resources.cMsg_minutes & ")")
+            Next B
+        Next A
+        TreeView2.ExpandAll()
+
+        ' The first refresh colours the days without its success message.
+        UponLoad = True
+        Button_Refresh_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' Writes the agenda: the start and end time of every lesson, by module, into the Training at
+    ''' a Glance table once the user agrees. Opened for audit (bAudit), it writes the audit data
+    ''' instead: the day settings and every lesson's minutes, start and end, as AUDIT document
+    ''' variables.
+    ''' </summary>
+    Private Sub Button_Agenda_Click(sender As Object, e As EventArgs)
+        Dim tbl As Word.Table
+        Dim tRow As Word.Row
+        Dim lesCount As Integer
+
+        ' The times follow the day settings on screen.
+        Button_Refresh_Click(sender, e)
+        If MinPerDay <= 0 Then Exit Sub
+
+        If bAudit Then
+            bAudit = False
+            setDocVar("AUDIT_Date", CStr(Now), doc)
+            setDocVar("AUDIT_DayStart", DateTimePicker1.Value.ToShortTimeString, doc)
+            setDocVar("AUDIT_DayEnd", DateTimePicker2.Value.ToShortTimeString, doc)
+            setDocVar("AUDIT_Days", TextBox_Days.Text, doc)
+            setDocVar("AUDIT_Minutes", CStr(TotalMinutes), doc)
+            If TextBox_CourseID.Text <> "" Then setDocVar("LDTCourseID", TextBox_CourseID.Text, doc)
+            For A As Integer = 1 To ModNumber
+                lesCount = CInt(getDocVar("Module" & A & "NumberOfLessons", doc))
+                For B As Integer = 1 To lesCount
+                    setDocVar("AUDIT_M" & A & "L" & B, ModLessonTimeArray(A, B, 1) & ";" & local_MLTimeArray(A, B, 0, 0, 0) & ";" &
+                              local_MLTimeArray(A, B, 0, 1, 0) & ";" & local_MLTimeArray(A, B, 0, 1, 1), doc)
+                Next B
+            Next A
+            MsgText.Text = My.Resources.cMsg_ActionSuccessful
+            Exit Sub
+        End If
+
+        If Not doc.Bookmarks.Exists("TrainingAtAGlance") Then
+            MsgBox(My.Resources.mod_GoTo_NoTAG, MsgBoxStyle.Exclamation, My.Resources.cMsg_ProgramTiming)
+            Exit Sub
+        End If
+        If MsgBox(My.Resources.frmTiming_TAG_Message, MsgBoxStyle.YesNo + MsgBoxStyle.Question, My.Resources.cMsg_ProgramTiming) = MsgBoxResult.No Then
+            Exit Sub
+        End If
+
+        ' The heading row stays; a row per module and a row per lesson with its times follow it.
+        tbl = doc.Bookmarks("TrainingAtAGlance").Range.Tables(1)
+        Do While tbl.Rows.Count > 1
+            tbl.Rows(tbl.Rows.Count).Delete()
+        Loop
+        For A As Integer = 1 To ModNumber
+            tRow = tbl.Rows.Add()
+            tRow.Cells(1).Range.Text = ModLessonTimeArray(A, 0, 1)
+            tRow.Cells(2).Range.Text = ""
+            lesCount = CInt(getDocVar("Module" & A & "NumberOfLessons", doc))
+            For B As Integer = 1 To lesCount
+                tRow = tbl.Rows.Add()
+                tRow.Cells(1).Range.Text = ModLessonTimeArray(A, B, 1)
+                tRow.Cells(2).Range.Text = CDate(local_MLTimeArray(A, B, 0, 1, 0)).ToShortTimeString & " - " &
+                                           CDate(local_MLTimeArray(A, B, 0, 1, 1)).ToShortTimeString
+            Next B
+        Next A
+        MsgText.Text = My.Resources.TAG_Msg
+        MsgText.ForeColor = System.Drawing.Color.Blue
+    End Sub
+
     Private Function StoreTimingDataLocally() As Boolean
 
         Dim A As Integer
@@ -221,11 +321,11 @@ L4:
 
             'Get daily hours available
             DaySpan = DateTimePicker2.Value.TimeOfDay - DateTimePicker1.Value.TimeOfDay
-            ' Example: 08:30 to 17:00 gives 8 h 30 min = 510 minutes. An end time before the start
-            ' gives a negative value and stops here.
+            ' Example: 08:30 to 17:00 gives 8 h 30 min = 510 minutes. An end time before or at the
+            ' start leaves no minutes in a day and stops here.
             MinPerDay = (DaySpan.Hours * 60) + DaySpan.Minutes
             sDate = DateTimePicker1.Value
-            If MinPerDay < 0 Then
+            If MinPerDay <= 0 Then
                 MsgText.Text = My.Resources.cMsg_InvalidSelection
                 Beep()
                 MsgText.ForeColor = System.Drawing.Color.Red
