@@ -45,6 +45,43 @@ Public Class frmRemoveAnswers
         Style1_Checked.Focus()
     End Sub
 
+    ''' <summary>
+    ''' Hides, removes or shows every paragraph in the ticked answer styles, as the action buttons
+    ''' say. Paragraphs are visited from the end, so a removed one does not shift those still to
+    ''' come.
+    ''' </summary>
+    Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim styNames As New List(Of String)
+
+        If Style1_Checked.Checked And Style1_Name.Text <> "Select" Then styNames.Add(Style1_Name.Text)
+        If Style2_Checked.Checked And Style2_Name.Text <> "Select" Then styNames.Add(Style2_Name.Text)
+        If Style3_Checked.Checked And Style3_Name.Text <> "Select" Then styNames.Add(Style3_Name.Text)
+        If styNames.Count = 0 Then
+            MsgText.Text = My.Resources.cMsg_InvalidSelection
+            Beep()
+            Exit Sub
+        End If
+
+        TrkChgOff(doc)
+        For i As Integer = doc.Paragraphs.Count To 1 Step -1
+            rng = doc.Paragraphs(i).Range
+            StyName = CType(rng.Style, Microsoft.Office.Interop.Word.Style).NameLocal
+            If styNames.Contains(StyName) Then
+                If Remove_Content.Checked Then
+                    rng.Delete()
+                ElseIf Hide_Content.Checked Then
+                    rng.Font.Hidden = True
+                Else
+                    rng.Font.Hidden = False
+                End If
+            End If
+        Next
+        TrkChgReset(doc)
+
+        Me.DialogResult = DialogResult.OK
+        Me.Close()
+    End Sub
+
     Private Sub WrittenHelpLogo_Click(sender As Object, e As EventArgs) Handles WrittenHelpLogo.Click
         Dim HelpForm As New frmHelp
 

@@ -74,6 +74,58 @@ Public Class frmShowHide
   ChgIconSettings = False
  End Sub
  ''' <summary>
+ ''' Hides or shows, per block type, the icons (the pictures in the type's icon style) and the whole
+ ''' blocks (the table holding the icon, or the icon's own paragraph outside a table), as the two
+ ''' lists are checked. A hidden block hides its icon too. The new state of each type is kept in its
+ ''' StyleArray entry ("Block", "Icon" or "Show").
+ ''' </summary>
+ Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Dim TempSA As String()
+  Dim blkRng As Word.Range
+  Dim idx As Integer
+
+  TrkChgOff(doc)
+  For Each iShape As Word.InlineShape In doc.InlineShapes
+   rng = iShape.Range
+   idx = -1
+   For I As Integer = 0 To StyleArray.Count - 1
+    If Split(StyleArray(I), ",")(1) = CType(rng.Style, Word.Style).NameLocal Then
+     idx = I
+     Exit For
+    End If
+   Next
+   If idx >= 0 Then
+    HideBlock = HiddenBlocks.GetItemChecked(idx)
+    HideIcon = HiddenIcons.GetItemChecked(idx) Or HideBlock
+    If rng.Information(Word.WdInformation.wdWithInTable) Then
+     blkRng = rng.Tables(1).Range
+    Else
+     blkRng = rng.Paragraphs(1).Range
+    End If
+    ' The block first, so that a shown block keeps its icon hidden where asked.
+    blkRng.Font.Hidden = HideBlock
+    rng.Font.Hidden = HideIcon
+   End If
+  Next
+  TrkChgReset(doc)
+
+  For I As Integer = 0 To StyleArray.Count - 1
+   TempSA = Split(StyleArray(I), ",")
+   If HiddenBlocks.GetItemChecked(I) Then
+    TempSA(3) = "Block"
+   ElseIf HiddenIcons.GetItemChecked(I) Then
+    TempSA(3) = "Icon"
+   Else
+    TempSA(3) = "Show"
+   End If
+   StyleArray(I) = Join(TempSA, ",")
+  Next
+
+  Me.DialogResult = System.Windows.Forms.DialogResult.OK
+  Me.Close()
+ End Sub
+
+ ''' <summary>
  ''' Rebuilds one list from StyleArray and reapplies checks to both by position. This relies on both
  ''' lists holding one item per entry.
  ''' </summary>
