@@ -304,6 +304,7 @@ Module Start
         Dim mRng As Word.Range = Nothing
         Dim LGuide As Boolean
         Dim parts() As String
+        Dim partStart As Integer
         Dim libFolder As String
         Dim fName As String
 
@@ -353,12 +354,9 @@ Module Start
             If Not InsertPart(mDoc, parts(1), 2, True) Then Throw New FileNotFoundException(parts(1))
             If LGuide Then
                 For ii As Integer = 2 To 5
-                    If Not InsertPart(mDoc, parts(ii), 2, False, mRng) Then Throw New FileNotFoundException(parts(ii))
-                    If ii = 2 Then
-                        ' The introduction starts with the first paragraph of its master.
-                        mRng.Collapse(Word.WdCollapseDirection.wdCollapseStart)
-                        mDoc.Bookmarks.Add("IntroductionSection", mRng)
-                    End If
+                    If Not InsertPart(mDoc, parts(ii), 2, False, partStart) Then Throw New FileNotFoundException(parts(ii))
+                    ' The introduction starts with the first paragraph of its master.
+                    If ii = 2 Then mDoc.Bookmarks.Add("IntroductionSection", mDoc.Range(partStart, partStart))
                 Next
             End If
 
@@ -464,11 +462,12 @@ Module Start
 
     ''' <summary>
     ''' Copies the whole text of the part master partName of the collection (strPathName) to the
-    ''' end of mDoc; partRng covers the copy. The first part of a section gives the section its page
-    ''' border; a later part starts on a new page. A missing master is reported and gives False.
+    ''' end of mDoc; partStart is where the copy starts. The first part of a section gives the
+    ''' section its page border; a later part starts on a new page. A missing master is reported
+    ''' and gives False.
     ''' </summary>
     Private Function InsertPart(ByRef mDoc As Word.Document, ByVal partName As String, ByVal secNbr As Integer, ByVal firstOfSection As Boolean,
-                                Optional ByRef partRng As Word.Range = Nothing) As Boolean
+                                Optional ByRef partStart As Integer = 0) As Boolean
         Dim iDoc As Word.Document
         If Not File.Exists(Common.strPathName & partName) Then
             MsgBox(My.Resources.mod_Start_FileMissing & vbCr & Common.strPathName & partName, MsgBoxStyle.Exclamation, My.Resources.cMsg_MissingFile)
@@ -476,8 +475,8 @@ Module Start
         End If
         iDoc = wApp.Documents.Open(Common.strPathName & partName, AddToRecentFiles:=False, Visible:=False)
         If Not firstOfSection Then EndRange(mDoc).InsertBreak(Word.WdBreakType.wdPageBreak)
-        partRng = EndRange(mDoc)
-        partRng.FormattedText = iDoc.Content.FormattedText
+        partStart = EndRange(mDoc).Start
+        EndRange(mDoc).FormattedText = iDoc.Content.FormattedText
         If firstOfSection Then AddPageBorder(iDoc, mDoc, secNbr)
         iDoc.Close(SaveChanges:=Word.WdSaveOptions.wdDoNotSaveChanges)
         mDoc.Activate()
