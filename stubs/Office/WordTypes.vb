@@ -10,6 +10,11 @@ Namespace Microsoft.Office.Interop.Word
         Public Property Value As Object
         Public Property Value2 As Object
     End Class
+    Partial Public Class Selection
+        Public Function SplitTable(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
+            Return Nothing
+        End Function
+    End Class
     Partial Public Class Simple3Des
         Public Property DecryptData As Object
         Public Property EncryptData As Object
@@ -108,6 +113,17 @@ Namespace Microsoft.Office.Interop.Word
     End Enum
     Public Enum WdListApplyTo
         wdListApplyToWholeList = 0
+        wdListApplyToThisPointForward = 1
+        wdListApplyToSelection = 2
+    End Enum
+    Public Enum WdListType
+        wdListNoNumbering = 0
+        wdListListNumOnly = 1
+        wdListBullet = 2
+        wdListSimpleNumbering = 3
+        wdListOutlineNumbering = 4
+        wdListMixedNumbering = 5
+        wdListPictureBullet = 6
     End Enum
     Public Enum WdMeasurementUnits
         wdInches = 0
