@@ -40,6 +40,35 @@ Public Class frmArticulate
 
     End Sub
 
+    Private Sub Button_Run_Click(sender As Object, e As EventArgs)
+
+        doc = wApp.ActiveDocument
+
+        ' The guide itself is left as it is: a new document takes a copy of its content and
+        ' becomes the active one, so the routines below, which also work through the Selection,
+        ' all act on the copy.
+        iDoc = wApp.Documents.Add()
+        iDoc.Content.FormattedText = doc.Content.FormattedText
+
+        RemoveTOC()
+
+        RemoveHF()
+
+        RemoveBreaks()
+
+        RemoveColumns()
+
+        MarkHeadings()
+
+        Beep()
+        MsgText.Text = My.Resources.cMsg_ActionSuccessful
+
+        Utils.GoHome()
+
+        Me.Close()
+
+    End Sub
+
 
 #Region "Routines"
 
@@ -132,6 +161,36 @@ Public Class frmArticulate
     End Sub
 
 #End Region
+
+    ''' <summary>
+    ''' An authoring tool builds its outline from Word's headings, so the program name becomes the
+    ''' Title, modules Heading 1, lessons Heading 2 and block titles Heading 3.
+    ''' </summary>
+    Private Sub MarkHeadings()
+
+        MsgText.Text = Label_Styles.Text
+        Me.Refresh()
+        Application.DoEvents()
+
+        strLGPTitle = "LGP Title"
+        strHeading3 = "Heading 3"
+        strModuleName = "LGP Module Name"
+        strLessonName = "LGP Lesson Name"
+
+        For Each iPara As Word.Paragraph In iDoc.Paragraphs
+            Select Case CType(iPara.Style, Word.Style).NameLocal
+                Case "LGP Program Name"
+                    iPara.Style = "Title"
+                Case strModuleName
+                    iPara.Style = "Heading 1"
+                Case strLessonName
+                    iPara.Style = "Heading 2"
+                Case strLGPTitle
+                    iPara.Style = strHeading3
+            End Select
+        Next
+
+    End Sub
 
 
 #End Region

@@ -62,6 +62,7 @@ Namespace Microsoft.Office.Interop.Word
         Public Property FullName As Object
         Public Property [Name] As Object
         Public Property PageSetup As Object
+        Public Property Paragraphs As Object
         Public Property Password As Object
         Public Property Path As Object
         Public Function Save(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
@@ -116,6 +117,7 @@ Namespace Microsoft.Office.Interop.Word
     End Class
     Partial Public Class Paragraph
         Public Property Range As Object
+        Public Property [Style] As Object
     End Class
     Partial Public Class Range
         Public Property Bookmarks As Object
