@@ -106,6 +106,41 @@ NoStyles:
 
     End Sub
 
+    Private Sub Button_Run_Click(sender As Object, e As EventArgs)
+        If ComboBox_Find.SelectedIndex < 0 Or ComboBox_Replace.SelectedIndex < 0 Then
+            Beep()
+            MsgText.ForeColor = Color.Red
+            MsgText.Text = My.Resources.frmSync_NothingSelected
+            Exit Sub
+        End If
+
+        ' The scope is the block at the cursor, the selection, or the whole document.
+        If RadioButton_ThisOne.Checked Then
+            rng = wApp.Selection.Rows(1).Range
+        ElseIf RadioButton_Selective.Checked Then
+            rng = wApp.Selection.Range
+        Else
+            rng = wApp.ActiveDocument.Content
+        End If
+
+        ' A block's type is the style of its first cell, so each row of the scope that starts
+        ' with the Find style gets the Replace style there.
+        For Each tbl As Microsoft.Office.Interop.Word.Table In rng.Tables
+            For Each tblRow As Microsoft.Office.Interop.Word.Row In tbl.Rows
+                If tblRow.Range.Start < rng.End And tblRow.Range.End > rng.Start Then
+                    sty = tblRow.Cells(1).Range.Style
+                    If sty.NameLocal = ComboBox_Find.Text Then
+                        tblRow.Cells(1).Range.Style = ComboBox_Replace.Text
+                        MadeChanges = True
+                    End If
+                End If
+            Next
+        Next
+
+        MsgText.ForeColor = Color.Blue
+        MsgText.Text = My.Resources.cMsg_ActionSuccessful
+    End Sub
+
     Private Sub Button_Close_Click(sender As Object, e As EventArgs) Handles Button_Close.Click
         ' Yes falls through to Close. No and Cancel skip the Close call.
         If MadeChanges = True Then

@@ -135,13 +135,14 @@ Namespace Microsoft.Office.Interop.Word
         Public Function [Delete](Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing
         End Function
+        Public Property [End] As Object
         Public Property Fields As Object
         Public Property Find As Object
         Public Property Font As Object
         Public Property FormattedText As Object
-        Public Property InRange As Object
         Public Property Information As Object
         Public Property InlineShapes As Object
+        Public Property InRange As Object
         Public Function InsertBreak(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing
         End Function
@@ -181,6 +182,7 @@ Namespace Microsoft.Office.Interop.Word
         Public Function ConvertToText(Optional Separator As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing
         End Function
+        Public Property Range As Object
     End Class
     Partial Public Class Section
         Public Property Footers As Object
