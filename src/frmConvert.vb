@@ -4,6 +4,11 @@ Imports c = DrateVel.Common
 Public Class frmConvert
     Private doc As Document
     Private rng As Range
+
+    Private Sub frmConvert_Load(sender As Object, e As EventArgs) Handles Me.Load
+        MsgText.Text = My.Resources.cMsg_ForHelp
+    End Sub
+
     Private Sub Button_Run_Click(sender As Object, e As EventArgs) Handles Button_Run.Click
         MsgText.Text = My.Resources.cMsg_ForHelp
         MsgText.ForeColor = Color.Blue
@@ -47,6 +52,92 @@ Public Class frmConvert
 
         Me.Close()
     End Sub
+    ''' <summary>
+    ''' The cover is the first section when there are several, otherwise the first page.
+    ''' </summary>
+    Private Sub RemoveCover()
+        If doc.Sections.Count > 1 Then
+            doc.Sections(1).Range.Delete()
+        Else
+            rng = doc.GoTo(What:=WdGoToItem.wdGoToPage, Which:=WdGoToDirection.wdGoToAbsolute, Count:=2)
+            rng.SetRange(doc.Content.Start, rng.Start)
+            rng.Delete()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Text boxes float over the page, so each one's text goes into the body ahead of the paragraph
+    ''' it is anchored to, and the box itself is removed. Counting down keeps the indexes of the
+    ''' boxes still to do.
+    ''' </summary>
+    Private Sub ConvertTextBoxes()
+        MsgText.Text = Label_Textbox.Text
+        Me.Refresh()
+        System.Windows.Forms.Application.DoEvents()
+
+        Dim shp As Shape
+        For i As Integer = doc.Shapes.Count To 1 Step -1
+            shp = doc.Shapes(i)
+            If shp.Type = Microsoft.Office.Core.MsoShapeType.msoTextBox Then
+                If shp.TextFrame.HasText Then
+                    rng = shp.Anchor.Paragraphs(1).Range
+                    rng.Collapse(WdCollapseDirection.wdCollapseStart)
+                    rng.FormattedText = shp.TextFrame.TextRange.FormattedText
+                    rng.InsertParagraphAfter()
+                End If
+                shp.Delete()
+            End If
+        Next
+    End Sub
+
+    Private Sub ConvertShapes()
+        MsgText.Text = Label_Shapes.Text
+        Me.Refresh()
+        System.Windows.Forms.Application.DoEvents()
+
+        ' A shape that Word cannot place in line stays floating, and the rest are still converted.
+        On Error Resume Next
+
+        For i As Integer = doc.Shapes.Count To 1 Step -1
+            doc.Shapes(i).ConvertToInlineShape()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The LGP style conversion maps the heading and name styles it knows; the other Word styles
+    ''' map here, and any style that is not a product style becomes LGP Text.
+    ''' </summary>
+    Private Sub ConvertStyles()
+        MsgText.Text = Label_Styles.Text
+        Me.Refresh()
+        System.Windows.Forms.Application.DoEvents()
+
+        PerformLGPStyleConversion(doc)
+
+        Dim styName As String
+        For Each para As Paragraph In doc.Paragraphs
+            styName = CType(para.Style, Style).NameLocal
+            Select Case styName
+                Case "Title"
+                    para.Style = "LGP Program Name"
+                Case "Heading 3"
+                    para.Style = "LGP Title"
+                Case "List Bullet"
+                    para.Style = "LGP Bullet 1"
+                Case "List Bullet 2", "List Bullet 3", "List Bullet 4", "List Bullet 5"
+                    para.Style = "LGP Bullet " & styName.Substring(12)
+                Case "List Number"
+                    para.Style = "LGP Number 1"
+                Case "List Number 2", "List Number 3", "List Number 4", "List Number 5"
+                    para.Style = "LGP Number " & styName.Substring(12)
+                Case "Caption", "Endnote Text", "Footnote Text"
+                    If Not CheckBox_Caption.Checked Then para.Style = "LGP Text"
+                Case Else
+                    If Not (styName.StartsWith("LGP ") Or styName.StartsWith("zLGP")) Then para.Style = "LGP Text"
+            End Select
+        Next
+    End Sub
+
     Private Sub RemoveTOC()
         MsgText.Text = Label_TOC.Text
         Me.Refresh()

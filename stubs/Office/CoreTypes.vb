@@ -38,4 +38,7 @@ Namespace Microsoft.Office.Core
         msoTrue = -1
         msoFalse = 0
     End Enum
+    Public Enum MsoShapeType
+        msoTextBox = 17
+    End Enum
 End Namespace

@@ -60,6 +60,9 @@ Namespace Microsoft.Office.Interop.Word
             Return Nothing
         End Function
         Public Property FullName As Object
+        Public Function [GoTo](Optional What As Object = Nothing, Optional Which As Object = Nothing, Optional Count As Object = Nothing, Optional Name As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
+            Return Nothing
+        End Function
         Public Property [Name] As Object
         Public Property PageSetup As Object
         Public Property Paragraphs As Object
@@ -76,6 +79,7 @@ Namespace Microsoft.Office.Interop.Word
         End Function
         Public Property Saved As Object
         Public Property Sections As Object
+        Public Property Shapes As Object
         Public Property Styles As Object
         Public Property Tables As Object
         Public Property TablesOfContents As Object
@@ -189,8 +193,14 @@ Namespace Microsoft.Office.Interop.Word
         Public Property Headers As Object
     End Class
     Partial Public Class Shape
+        Public Property Anchor As Object
+        Public Function [Delete](Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
+            Return Nothing
+        End Function
         Public Property Height As Object
         Public Property LockAspectRatio As Object
+        Public Property TextFrame As Object
+        Public Property [Type] As Object
         Public Property Width As Object
     End Class
     Partial Public Class Simple3Des
@@ -420,4 +430,10 @@ Namespace Microsoft.Office.Interop.Word
             Return New Object() {}.GetEnumerator()
         End Function
     End Class
+    Public Enum WdGoToItem
+        wdGoToPage = 1
+    End Enum
+    Public Enum WdGoToDirection
+        wdGoToAbsolute = 1
+    End Enum
 End Namespace
