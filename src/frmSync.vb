@@ -40,7 +40,7 @@ Public Class frmSync
         TrkChgOff(wApp.ActiveDocument)
 
         srceModRng = srceDocRng
-        destModRng = destModRng
+        destModRng = destDocRng
 
         ' First pass only checks counts and confirms mismatches. Nothing is synced until every
         ' ticked block has been checked.
@@ -119,6 +119,116 @@ Public Class frmSync
 
         TrkChgReset(wApp.ActiveDocument)
     End Sub
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim OK As Boolean
+        For i As Integer = 0 To SyncContent.Items.Count - 1
+            If SyncContent.GetItemCheckState(i) = CheckState.Checked Or SyncPageRefs.GetItemCheckState(i) = CheckState.Checked Then
+                OK = True
+                Exit For
+            End If
+        Next
+        If OK = False Then
+            Beep()
+            MsgText.ForeColor = Color.Red
+            MsgText.Text = My.Resources.frmSync_NothingSelected
+            Exit Sub
+        End If
+
+        ' frmSyncPG leaves its choice in Extracts.
+        Dim frmSelect As New frmSyncPG
+        If frmSelect.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
+
+        ' Both documents must be guides, and a leader guide syncs only into a participant guide.
+        If Not (srceLGuide Or srcePGuide) Or Not (destLGuide Or destPGuide) Then
+            Beep()
+            MsgText.ForeColor = Color.Red
+            MsgText.Text = My.Resources.frmSync_LGProOnly
+            Exit Sub
+        ElseIf srceLGuide And Not destPGuide Then
+            Beep()
+            MsgText.ForeColor = Color.Red
+            MsgText.Text = My.Resources.frmSync_NotPGuide
+            Exit Sub
+        End If
+
+        For Each oDoc As Document In wApp.Documents
+            If oDoc.FullName = srDoc Then srceDoc = oDoc
+            If oDoc.FullName = dsDoc Then destDoc = oDoc
+        Next
+
+        MsgText.ForeColor = Color.Blue
+        MsgText.Text = My.Resources.frmSync_Processing
+        Me.Refresh()
+
+        RefreshRefs()
+
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+    Private Function CountsAreOkay(ByVal blockName As String, ByVal styleName As String) As Boolean
+        MsgText.Text = My.Resources.frmSync_Counting & " " & blockName
+        Me.Refresh()
+        srceCount = BlockRows(srceModRng, styleName).Count
+        destCount = BlockRows(destModRng, styleName).Count
+        Return srceCount = destCount
+    End Function
+
+    ''' <summary>
+    ''' Blocks pair up in document order. SyncRef 1 copies column 2, 2 the page reference in column
+    ''' 3, and 3 both. With uPrefSyncPageCol3 the page reference is the number of the page the source
+    ''' block is on; otherwise it is the source's own column 3.
+    ''' </summary>
+    Private Sub PrecessedBlocksOkay(ByVal blockName As String, ByVal styleName As String, ByVal SyncRef As Integer)
+        MsgText.Text = My.Resources.frmSync_Processing & " " & blockName
+        Me.Refresh()
+        Dim srceRows As List(Of Row) = BlockRows(srceModRng, styleName)
+        Dim destRows As List(Of Row) = BlockRows(destModRng, styleName)
+
+        ' When the user went on with counts that differ, the blocks past the shorter list are left.
+        ' The pairs are done from the last one back, so a changed block does not move those still
+        ' to do.
+        For k As Integer = Math.Min(srceRows.Count, destRows.Count) - 1 To 0 Step -1
+            If SyncRef <> 2 Then
+                rng = CellText(destRows(k), 2)
+                rng.FormattedText = CellText(srceRows(k), 2).FormattedText
+            End If
+            If SyncRef <> 1 And srceRows(k).Cells.Count > 2 And destRows(k).Cells.Count > 2 Then
+                srceModC3Rng = CellText(srceRows(k), 3)
+                destModC3rng = CellText(destRows(k), 3)
+                If ThisAddIn.uPrefSyncPageCol3 Then
+                    pgNbr = srceRows(k).Range.Information(WdInformation.wdActiveEndPageNumber)
+                    destModC3rng.Text = My.Resources.cMsg_Page & " " & pgNbr.ToString
+                Else
+                    destModC3rng.FormattedText = srceModC3Rng.FormattedText
+                End If
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The rows of the tables in inRng whose first cell has the block's style, in document order.
+    ''' </summary>
+    Private Function BlockRows(ByRef inRng As Range, ByVal styleName As String) As List(Of Row)
+        Dim found As New List(Of Row)
+        For Each tbl As Table In inRng.Tables
+            For Each tblRow As Row In tbl.Rows
+                sty = tblRow.Cells(1).Range.Style
+                If sty.NameLocal = styleName Then found.Add(tblRow)
+            Next
+        Next
+        Return found
+    End Function
+
+    ''' <summary>
+    ''' Cell c of the row without its end-of-cell mark.
+    ''' </summary>
+    Private Function CellText(ByRef tblRow As Row, ByVal c As Integer) As Range
+        Dim cRng As Range = tblRow.Cells(c).Range
+        cRng.MoveEnd(WdUnits.wdCharacter, -1)
+        Return cRng
+    End Function
 
     Private Sub frmSync_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MsgText.Text = My.Resources.cMsg_ForHelp

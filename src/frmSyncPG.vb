@@ -35,4 +35,73 @@ Partial Public Class frmSyncPG
         Next
 
     End Sub
+
+    Private Sub Browse_Click(sender As Object, e As EventArgs)
+        Dim fDialog As Microsoft.Office.Core.FileDialog = Common.wApp.FileDialog(Microsoft.Office.Core.MsoFileDialogType.msoFileDialogFilePicker)
+        fDialog.Title = My.Resources.frmPGWrkBkPg_SelectFile
+        fDialog.AllowMultiSelect = False
+        If fDialog.Show = 0 Then Exit Sub
+
+        ' The chosen guide is opened, so every entry of the list is an open document.
+        Dim bDoc As Document = Common.wApp.Documents.Open(fDialog.SelectedItems.Item(1))
+        ListBox1.Items.Add(bDoc.Name)
+        ReDim Preserve fileArray(0, ListBox1.Items.Count - 1)
+        fileArray(0, ListBox1.Items.Count - 1) = bDoc.FullName
+        ListBox1.SelectedIndex = ListBox1.Items.Count - 1
+    End Sub
+
+    Private Sub SelectSource_Click(sender As Object, e As EventArgs)
+        If ListBox1.SelectedIndex < 0 Then
+            Beep()
+            Exit Sub
+        End If
+        Dim sDoc As Document = ListedDocument(ListBox1.SelectedIndex)
+        Textbox_Source.Text = ListBox1.SelectedItem
+        CheckBox_SrceLG.Checked = (getDocVar("LGProDoc", sDoc) = "1")
+        CheckBox_SrcePG.Checked = (getDocVar("PGProDoc", sDoc) = "1")
+        OK_Button.Enabled = (TextBox_Destination.Text <> "")
+    End Sub
+
+    Private Sub SelectDest_Click(sender As Object, e As EventArgs)
+        If ListBox1.SelectedIndex < 0 Then
+            Beep()
+            Exit Sub
+        End If
+        Dim dDoc As Document = ListedDocument(ListBox1.SelectedIndex)
+        TextBox_Destination.Text = ListBox1.SelectedItem
+        CheckBox_DestLG.Checked = (getDocVar("LGProDoc", dDoc) = "1")
+        CheckBox_DestPG.Checked = (getDocVar("PGProDoc", dDoc) = "1")
+        OK_Button.Enabled = (Textbox_Source.Text <> "")
+    End Sub
+
+    Private Sub OK_Button_Click(sender As Object, e As EventArgs)
+        Dim srcePath As String = fileArray(0, ListBox1.Items.IndexOf(Textbox_Source.Text))
+        Dim destPath As String = fileArray(0, ListBox1.Items.IndexOf(TextBox_Destination.Text))
+        If srcePath = destPath Then
+            Beep()
+            MsgText.ForeColor = Color.Red
+            MsgText.Text = My.Resources.frmSync_SourceDestSame
+            Exit Sub
+        End If
+
+        Extracts.srDoc = srcePath
+        Extracts.dsDoc = destPath
+        Extracts.srceLGuide = CheckBox_SrceLG.Checked
+        Extracts.srcePGuide = CheckBox_SrcePG.Checked
+        Extracts.destLGuide = CheckBox_DestLG.Checked
+        Extracts.destPGuide = CheckBox_DestPG.Checked
+
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The open document whose full path is entry idx of fileArray.
+    ''' </summary>
+    Private Function ListedDocument(ByVal idx As Integer) As Document
+        For Each lDoc As Document In Common.wApp.Documents
+            If lDoc.FullName = fileArray(0, idx) Then Return lDoc
+        Next
+        Return Nothing
+    End Function
 End Class

@@ -313,6 +313,7 @@ Namespace Microsoft.Office.Interop.Word
     Public Enum WdInformation
         wdWithInTable = 12
         wdAtEndOfRowMarker = 31
+        wdActiveEndPageNumber = 3
     End Enum
     Public Enum WdInlineShapeType
         wdInlineShapePicture = 3
