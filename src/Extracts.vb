@@ -175,8 +175,80 @@ Module Extracts
         rng = Nothing
     End Sub
 
+    ''' <summary>
+    ''' Marks every block of the style in the active document the way MarkBlocks marks one.
+    ''' </summary>
+    Public Sub MarkNext(ByVal styleName As String)
+        MarkStyle(wApp.ActiveDocument, styleName)
+    End Sub
+
+    ''' <summary>
+    ''' Marks the module and lesson names of doc like blocks and lists them in document order in
+    ''' Module_Lesson's bMrkKey (bookmark), bMrkVal (name) and bMrkMLN ("M" module, "L" lesson).
+    ''' </summary>
+    Public Sub MarkNamesOnly(ByRef doc As Word.Document)
+        Dim names As New List(Of String())
+        For Each found As String() In MarkStyle(doc, "LGP Module Name")
+            names.Add({found(0), found(1), "M"})
+        Next
+        For Each found As String() In MarkStyle(doc, "LGP Lesson Name")
+            names.Add({found(0), found(1), "L"})
+        Next
+        ' The bookmark names hold the padded start, so they sort in document order.
+        names.Sort(Function(a, b) String.CompareOrdinal(a(0), b(0)))
+
+        ReDim bMrkKey(names.Count - 1)
+        ReDim bMrkVal(names.Count - 1)
+        ReDim bMrkMLN(names.Count - 1)
+        For i As Integer = 0 To names.Count - 1
+            bMrkKey(i) = names(i)(0)
+            bMrkVal(i) = names(i)(1)
+            bMrkMLN(i) = names(i)(2)
+        Next
+    End Sub
+
     '--------------------------------
     ' Supporting functions
+
+    ''' <summary>
+    ''' Bookmarks the row (in a table) or the paragraph of each text in the style, as MarkBlocks does
+    ''' for the selection; a row or paragraph already marked keeps its mark. Returns the bookmark
+    ''' name and the text found for each.
+    ''' </summary>
+    Private Function MarkStyle(ByRef doc As Word.Document, ByVal styleName As String) As List(Of String())
+        Dim marked As New List(Of String())
+        Dim fRng As Word.Range = doc.Content
+        Dim mRng As Word.Range
+        Dim bmName As String
+
+        With fRng.Find
+            .ClearFormatting()
+            .Text = ""
+            .Format = True
+            .Forward = True
+            .Wrap = Word.WdFindWrap.wdFindStop
+            Try
+                .Style = styleName
+            Catch ex As Exception
+                ' Word refuses a style the document does not have, so there is nothing to mark.
+                Return marked
+            End Try
+        End With
+
+        Do While fRng.Find.Execute()
+            If CBool(fRng.Information(Word.WdInformation.wdWithInTable)) Then
+                mRng = fRng.Rows(1).Range
+            Else
+                mRng = fRng.Paragraphs(1).Range
+            End If
+            bmName = "LGProExtract" & Format(mRng.Start, "000000000000")
+            If Not doc.Bookmarks.Exists(bmName) Then doc.Bookmarks.Add(bmName, Range:=mRng)
+            marked.Add({bmName, Trim(Replace(Replace(fRng.Paragraphs(1).Range.Text, vbCr, ""), Chr(7), ""))})
+            ' The search goes on after the row or paragraph just marked.
+            fRng.SetRange(mRng.End, doc.Content.End)
+        Loop
+        Return marked
+    End Function
 
     Public Sub CleanupDocument(ByRef doc As Word.Document)
         ' Contains, not StartsWith, so any bookmark with LGProExtract anywhere in its name is
