@@ -4,6 +4,9 @@ Namespace Microsoft.Office.Interop.Word
         Public Property First As Object
         Public Property Last As Object
     End Class
+    Partial Public Class Document
+        Public Property [GoTo] As Object
+    End Class
     Partial Public Class Range
         Public Property Row As Object
         Public Property Sort As Object
@@ -82,6 +85,21 @@ Namespace Microsoft.Office.Interop.Word
         wdFindContinue = 1
         wdFindAsk = 2
     End Enum
+    Public Enum WdGoToDirection
+        wdGoToFirst = 1
+        wdGoToLast = -1
+        wdGoToNext = 2
+        wdGoToRelative = 2
+        wdGoToPrevious = 3
+        wdGoToAbsolute = 1
+    End Enum
+    Public Enum WdGoToItem
+        wdGoToBookmark = -1
+        wdGoToSection = 0
+        wdGoToPage = 1
+        wdGoToTable = 2
+        wdGoToLine = 3
+    End Enum
     Public Enum WdGutterStyle
         wdGutterPosLeft = 0
         wdGutterPosTop = 1
@@ -95,6 +113,7 @@ Namespace Microsoft.Office.Interop.Word
     Public Enum WdInformation
         wdWithInTable = 12
         wdAtEndOfRowMarker = 31
+        wdActiveEndPageNumber = 2
     End Enum
     Public Enum WdInlineShapeType
         wdInlineShapePicture = 3
