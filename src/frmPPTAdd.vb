@@ -83,7 +83,7 @@ Public Class frmPPTAdd
 
         ' Document variables come back as strings and are compared with string literals, so "3"
         ' and "3H" are distinct values.
-        Dim dataName As String = "docLocation"
+        Dim dataName As String = "docLayout"
         docLayout = getDocVar(dataName, doc)
         dataName = "docBlock"
         docBlock = getDocVar(dataName, doc)
@@ -242,6 +242,176 @@ Public Class frmPPTAdd
         frmHelp.RichTextBox1.Text = My.Resources.frmPPTAdd_Help
         frmHelp.Show()
     End Sub
+    ''' <summary>
+    ''' The import itself. The slides are exported again at the resolution now set for PowerPoint
+    ''' (this form and its Options set it after frmPPTOpen's export), then each slide becomes a
+    ''' slide block at the insertion point: its picture in the chosen column (in column one it takes
+    ''' the place of the block's icon), its notes in the chosen column or in a new row beneath,
+    ''' and after the block the chosen bundle. The picture is titled "Slide" and its number, which
+    ''' is how Replace Slides finds it again. The chosen locations are kept in the document.
+    ''' </summary>
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim imgCol As Integer = 2
+        Dim noteCol As Integer = 0
+        Dim tbl As Word.Table
+        Dim oCell As Word.Cell
+        Dim cRng As Word.Range
+        Dim pRng As Word.Range
+        Dim iShp As Word.InlineShape
+        Dim sNotes As String
+        Dim slideCount As Integer
+
+        Try
+            MsgText.ForeColor = Color.Blue
+            If ImgInCol1.Checked Then
+                imgCol = 1
+            ElseIf ImgInCol3.Checked Then
+                imgCol = 3
+            End If
+            ' 0 is no notes, 1 a new row beneath, 2 and 3 the column.
+            If NotesBelow.Checked Then
+                noteCol = 1
+            ElseIf NotesInCol2.Checked Then
+                noteCol = 2
+            ElseIf NotesInCol3.Checked Then
+                noteCol = 3
+            End If
+            If ImportSlides.SlideOnlyExtract Then noteCol = 0
+
+            Common.slideLocation = CStr(imgCol)
+            Common.noteLocation = CStr(noteCol)
+            setDocVar("slideLocation", Common.slideLocation, doc)
+            setDocVar("noteLocation", Common.noteLocation, doc)
+
+            Me.Cursor = Cursors.WaitCursor
+            slideCount = ppt.Slides.Count
+            If Not ImportSlides.NotesOnlyExtract Then
+                MsgText.Text = My.Resources.frmSlides_CreatingPictureFiles
+                Me.Refresh()
+                For Each foundFile As String In IO.Directory.GetFiles(wrkDir, "*." & ImportSlides.strFormat, IO.SearchOption.TopDirectoryOnly)
+                    IO.File.Delete(foundFile)
+                Next
+                ppt.Export(wrkDir, ImportSlides.strFormat)
+            End If
+
+            For i As Integer = 1 To slideCount
+                MsgText.Text = My.Resources.frmSlides_ProcessingSlide & " " & i & " " & My.Resources.frmSlides_of & " " & slideCount
+                Me.Refresh()
+                ' The block leaves the insertion point in its second cell.
+                Blocks.InsertBlock("zLGPIconLCD", 1)
+                tbl = Common.wApp.Selection.Tables(1)
+
+                If Not ImportSlides.NotesOnlyExtract Then
+                    oCell = tbl.Rows(1).Cells(imgCol)
+                    If imgCol = 1 And oCell.Range.InlineShapes.Count > 0 Then
+                        cRng = oCell.Range.InlineShapes(1).Range
+                        cRng.Delete()
+                    Else
+                        cRng = CellEnd(oCell)
+                    End If
+                    iShp = cRng.InlineShapes.AddPicture(wrkDir & "Slide" & i & "." & ImportSlides.strFormat)
+                    ' The icon style marks the picture as a slide picture for Resize.
+                    iShp.Range.Style = "zLGPIconLCD"
+                    iShp.LockAspectRatio = Microsoft.Office.Core.MsoTriState.msoTrue
+                    If iShp.Width > oCell.Width - Common.wApp.InchesToPoints(0.2) Then
+                        iShp.Width = oCell.Width - Common.wApp.InchesToPoints(0.2)
+                    End If
+                    If ThisAddIn.uPrefSlideFrame Then
+                        iShp.Line.Visible = Microsoft.Office.Core.MsoTriState.msoTrue
+                    Else
+                        iShp.Line.Visible = Microsoft.Office.Core.MsoTriState.msoFalse
+                    End If
+                    iShp.Title = "Slide" & i
+                    iShp.AlternativeText = "Slide" & i
+                End If
+
+                If noteCol > 0 Then
+                    sNotes = SlideNotes(ppt.Slides(i))
+                    If sNotes <> "" Then
+                        If noteCol = 1 Then
+                            tbl.Rows.Add()
+                            cRng = CellEnd(tbl.Rows(tbl.Rows.Count).Cells(2))
+                        Else
+                            cRng = CellEnd(tbl.Rows(1).Cells(noteCol))
+                        End If
+                        cRng.InsertAfter(sNotes)
+                        For Each oPara As Word.Paragraph In cRng.Paragraphs
+                            pRng = oPara.Range
+                            FormateNoteContent(pRng)
+                        Next
+                    End If
+                End If
+
+                ' The next slide, or the bundle, goes below this block.
+                cRng = tbl.Range
+                cRng.Collapse(Word.WdCollapseDirection.wdCollapseEnd)
+                cRng.Select()
+                If ImportSlides.AddBundle > 0 Then
+                    Blocks.InsertCBlkBundle(CStr(ImportSlides.AddBundle))
+                End If
+            Next
+
+            Me.Cursor = Cursors.Default
+            MsgText.Text = ""
+            DialogResult = Windows.Forms.DialogResult.OK
+            Me.Close()
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MsgBox(My.Resources.mod_ImportSlides_Error1 & vbCr & ex.Message, MsgBoxStyle.Exclamation, ThisAddIn.LGPVersion)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A collapsed range at the end of the cell's content; when the cell already holds something,
+    ''' on a new paragraph of its own.
+    ''' </summary>
+    Private Function CellEnd(ByVal oCell As Word.Cell) As Word.Range
+        Dim r As Word.Range = oCell.Range
+        r.MoveEnd(Word.WdUnits.wdCharacter, -1)
+        If r.Start < r.End Then r.InsertParagraphAfter()
+        r.Collapse(Word.WdCollapseDirection.wdCollapseEnd)
+        Return r
+    End Function
+
+    ''' <summary>
+    ''' The slide's notes, one paragraph per line, after the slide's own text when Slide Text is
+    ''' chosen. With a Presenter, Participant or Producer Only choice, only the sections between
+    ''' that kind's opening and closing tags are kept, tags included.
+    ''' </summary>
+    Private Function SlideNotes(ByVal sld As PowerPoint.Slide) As String
+        Dim sText As String = ""
+        Dim sKept As String = ""
+        Dim inside As Boolean = False
+        Dim sNotes As String = sld.NotesPage.Shapes.Placeholders(2).TextFrame.TextRange.Text.Replace(Chr(11), vbCr)
+
+        If ImportSlides.PresenterOnlyNotes Or ImportSlides.ParticipantOnlyNotes Or ImportSlides.ProducerOnlyNotes Then
+            For Each sLine As String In sNotes.Split(Chr(13))
+                If (ImportSlides.PresenterOnlyNotes And sLine.Contains("<presenter only")) Or
+                        (ImportSlides.ParticipantOnlyNotes And sLine.Contains("<participant only")) Or
+                        (ImportSlides.ProducerOnlyNotes And sLine.Contains("<producer only")) Then
+                    inside = True
+                End If
+                If inside Then sKept &= sLine & vbCr
+                If (ImportSlides.PresenterOnlyNotes And sLine.Contains("</end presenter only>")) Or
+                        (ImportSlides.ParticipantOnlyNotes And sLine.Contains("</end participant only>")) Or
+                        (ImportSlides.ProducerOnlyNotes And sLine.Contains("</end producer only>")) Then
+                    inside = False
+                End If
+            Next
+            sNotes = sKept
+        End If
+
+        If ImportSlides.SlideTextExtract Then
+            For Each shp As PowerPoint.Shape In sld.Shapes
+                If shp.HasTextFrame = Microsoft.Office.Core.MsoTriState.msoTrue Then
+                    If shp.TextFrame.TextRange.Text <> "" Then sText &= shp.TextFrame.TextRange.Text.Replace(Chr(11), vbCr) & vbCr
+                End If
+            Next
+        End If
+
+        Return (sText & sNotes).TrimEnd(Chr(13))
+    End Function
+
     ''' <summary>
     ''' Formats only the first paragraph of xRng. Lines holding a role marker turn blue, and a
     ''' leading label with its colon is bolded; for example, "BREAKOUT:" is 9 characters, so the

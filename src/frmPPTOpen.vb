@@ -118,4 +118,23 @@ Public Class frmPPTOpen
         ' exports whichever one this sets.
         ppt = pApp.Presentations.Item(ListBox1.SelectedItem)
     End Sub
+
+    ''' <summary>
+    ''' Lists the guide's module and lesson names in document order: dtOutline(i, 0) is the name,
+    ''' dtOutline(i, 1) is "M" for a module or "L" for a lesson, and dtMLCnt is the count. Names are
+    ''' the paragraphs in the facilitator or participant module and lesson name styles.
+    ''' </summary>
+    Private Sub FillDTOutlineArray()
+        Dim styName As String
+        dtMLCnt = 0
+        For Each para As Word.Paragraph In doc.Paragraphs
+            styName = CType(para.Style, Word.Style).NameLocal
+            If styName = "LGP Module Name" Or styName = "PGP Module Name" Or styName = "LGP Lesson Name" Or styName = "PGP Lesson Name" Then
+                dtOutline(dtMLCnt, 0) = Trim(para.Range.Text.TrimEnd(Chr(13), Chr(7)))
+                dtOutline(dtMLCnt, 1) = If(styName.EndsWith("Module Name"), "M", "L")
+                dtMLCnt += 1
+                If dtMLCnt > 1499 Then Exit For
+            End If
+        Next
+    End Sub
 End Class

@@ -36,6 +36,10 @@ Namespace Microsoft.Office.Interop.Word
         Public Property [Name] As Object
         Public Property Range As Object
     End Class
+    Partial Public Class Cell
+        Public Property Range As Object
+        Public Property Width As Object
+    End Class
     Partial Public Class Characters
         Public Property First As Object
         Public Property Last As Object
@@ -62,6 +66,7 @@ Namespace Microsoft.Office.Interop.Word
         Public Property FullName As Object
         Public Property [Name] As Object
         Public Property PageSetup As Object
+        Public Property Paragraphs As Object
         Public Property Password As Object
         Public Property Path As Object
         Public Function Save(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
@@ -104,18 +109,22 @@ Namespace Microsoft.Office.Interop.Word
     End Class
     Partial Public Class InlineShape
         Public Property AlternativeText As Object
+        Public Property Line As Object
+        Public Property LockAspectRatio As Object
         Public Property Range As Object
         Public Function [Select](Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing
         End Function
         Public Property Title As Object
         Public Property [Type] As Object
+        Public Property Width As Object
     End Class
     Partial Public Class InlineShapes
         Inherits StubCollection
     End Class
     Partial Public Class Paragraph
         Public Property Range As Object
+        Public Property Style As Object
     End Class
     Partial Public Class Range
         Public Property Bookmarks As Object
@@ -133,6 +142,7 @@ Namespace Microsoft.Office.Interop.Word
         Public Function [Delete](Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing
         End Function
+        Public Property [End] As Object
         Public Property Fields As Object
         Public Property Find As Object
         Public Property Font As Object
@@ -140,6 +150,9 @@ Namespace Microsoft.Office.Interop.Word
         Public Property InRange As Object
         Public Property Information As Object
         Public Property InlineShapes As Object
+        Public Function InsertAfter(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
+            Return Nothing
+        End Function
         Public Function InsertBreak(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing
         End Function
@@ -214,6 +227,7 @@ Namespace Microsoft.Office.Interop.Word
             Return Nothing
         End Function
         Public Property PreferredWidth As Object
+        Public Property Range As Object
         Public Property Rows As Object
     End Class
     Partial Public Class TableOfContents
