@@ -64,6 +64,7 @@ Namespace Microsoft.Office.Interop.Word
             Return Nothing
         End Function
         Public Property FullName As Object
+        Public Property InlineShapes As Object
         Public Property [Name] As Object
         Public Property PageSetup As Object
         Public Property Paragraphs As Object
