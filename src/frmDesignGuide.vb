@@ -417,7 +417,7 @@ Public Class frmDesignGuide
             Dim FileNum As Integer = FreeFile()
             Dim s() As String
             ' A custom file must follow the same "NNname|value" format written by LGProSave_Click.
-            FileOpen(FileNum, myFileDialog.SelectedItems(0), OpenMode.Input)
+            FileOpen(FileNum, myFileDialog.SelectedItems(1), OpenMode.Input)
             Do Until EOF(FileNum)
                 Dim line As String = LineInput(FileNum)
                 s = Split(line, "|")

@@ -341,7 +341,7 @@ Public Class frmDesignGuide2
                     dlg.Filters.Clear()
                     Me.TopMost = True
                     filenum = FreeFile()
-                    FileOpen(filenum, dlg.SelectedItems(0), OpenMode.Input)
+                    FileOpen(filenum, dlg.SelectedItems(1), OpenMode.Input)
                     ReadDesignFile(filenum)
                     FileClose(filenum)
                     sSelected = 99

@@ -45,6 +45,90 @@ Public Class frmInsertImages
         AddHandler Button_InsertObject.Click, AddressOf Button_InsertObject_Click
     End Sub
 
+    ''' <summary>
+    ''' Fills the border style and width lists and the caption labels Word knows, and starts with
+    ''' the grey Auto border colour. Choosing a style or width switches the border on, so No Border
+    ''' is set again after the lists are set.
+    ''' </summary>
+    Private Sub frmInsertImages_Load(sender As Object, e As EventArgs)
+        MsgText.Text = "For help click the logo"
+        MsgText.ForeColor = Drawing.Color.Blue
+        Border_Color_Auto.BackColor = Drawing.Color.FromArgb(179, 179, 179)
+        Border_Color_Blue.BackColor = Drawing.Color.FromArgb(153, 204, 255)
+        Border_Color_Green.BackColor = Drawing.Color.FromArgb(153, 204, 0)
+        Border_Color_Red.BackColor = Drawing.Color.FromArgb(255, 153, 204)
+        ' The order matters: OK turns index 0 to 4 into line styles 1 to 5 and index 5 into -2.
+        Border_Style.Items.Add("Single")
+        Border_Style.Items.Add("ThinThin")
+        Border_Style.Items.Add("ThinThick")
+        Border_Style.Items.Add("ThickThin")
+        Border_Style.Items.Add("ThinThickThin")
+        Border_Style.Items.Add("Mixed")
+        Border_Width.Items.Add("1")
+        Border_Width.Items.Add("2")
+        Border_Width.Items.Add("3")
+        Border_Width.Items.Add("4")
+        Border_Style.SelectedIndex = 0
+        Border_Width.SelectedIndex = 0
+        For Each cLabel As CaptionLabel In wApp.CaptionLabels
+            Caption_Label.Items.Add(cLabel.Name)
+        Next
+        ' OK takes the first label while this prompt is still showing.
+        Caption_Label.Text = "Select Label"
+        colorIndex = 11776947
+        lineStyle = 1
+        lineWidth = 1
+        Rcolor = 179
+        Gcolor = 179
+        Bcolor = 179
+        Border_Color_R.Text = Rcolor
+        Border_Color_G.Text = Gcolor
+        Border_Color_B.Text = Bcolor
+        Border_No.Checked = True
+        ' Insert is enabled once a source document is open.
+        Button_InsertObject.Enabled = False
+        doneOK = False
+    End Sub
+
+    ''' <summary>
+    ''' Copies what is selected in the source document to the place saved in the target when OK
+    ''' was clicked, then sets the place after the copy, so each further Insert follows the last.
+    ''' Content from a document that is not a guide goes through the temporary document, where its
+    ''' headings and program name are turned into the guide's styles first.
+    ''' </summary>
+    Private Sub Button_InsertObject_Click(sender As Object, e As EventArgs)
+        Dim srcRng As Range
+        On Error GoTo ERR_Renamed
+
+        MsgText.ForeColor = Drawing.Color.Blue
+        xDoc.Activate()
+        srcRng = wApp.Selection.Range
+        If srcRng.Start = srcRng.End Then
+            Beep()
+            MsgText.Text = "Select the content to insert in the source document, then click Insert."
+            MsgText.ForeColor = Drawing.Color.Red
+            Exit Sub
+        End If
+
+        If xDocFormat Then
+            trnsRng = trnsDoc.Content
+            trnsRng.Delete()
+            trnsRng.FormattedText = srcRng.FormattedText
+            PerformLGPStyleConversion(trnsDoc)
+            srcRng = trnsDoc.Range(0, trnsDoc.Content.End - 1)
+        End If
+
+        rng.FormattedText = srcRng.FormattedText
+        rng.Collapse(WdCollapseDirection.wdCollapseEnd)
+        doneOK = True
+
+        MsgText.Text = "Inserted. Select more content in the source document and click Insert, or click Close."
+        xDoc.Activate()
+        Exit Sub
+ERR_Renamed:
+        MsgBox("Insert Object Error" & vbCr & Err.Description, vbCritical, ThisAddIn.LGPVersion)
+    End Sub
+
     Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
         On Error Resume Next
 
@@ -211,7 +295,7 @@ Public Class frmInsertImages
 
         FD.Filters.Clear()
         TopMost = True
-        xDoc = wApp.Documents.Open(FD.SelectedItems(0))
+        xDoc = wApp.Documents.Open(FD.SelectedItems(1))
         xRng = xDoc.Content
         FD = Nothing
 
@@ -287,7 +371,7 @@ ERR_Renamed:
         End If
         TopMost = True
 
-        For i = 0 To FD.SelectedItems.Count - 1
+        For i = 1 To FD.SelectedItems.Count
 
             ' When Word's default picture wrap is not inline and a caption is wanted, each picture
             ' goes into a floating one-cell table so picture and caption move together.

@@ -6,6 +6,7 @@ Namespace Microsoft.Office.Interop.Word
         Public Property Application As Object
         Public Property AutoCorrect As Object
         Public Property Browser As Object
+        Public Property CaptionLabels As Object
         Public Property CentimetersToPoints As Object
         Public Property Documents As Object
         Public Property FileDialog As Object
@@ -35,6 +36,9 @@ Namespace Microsoft.Office.Interop.Word
         End Function
         Public Property [Name] As Object
         Public Property Range As Object
+    End Class
+    Partial Public Class CaptionLabel
+        Public Property [Name] As Object
     End Class
     Partial Public Class Cell
         Public Property Range As Object
@@ -70,6 +74,7 @@ Namespace Microsoft.Office.Interop.Word
         Public Property Paragraphs As Object
         Public Property Password As Object
         Public Property Path As Object
+        Public Property Range As Object
         Public Function Save(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing
         End Function
