@@ -142,7 +142,11 @@ Public Class frmLibrarianAssociate
     Private Sub frmLibrarianAssociate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             'Get a reference variable for working with the Excel application instance
-            xApp = DirectCast(Runtime.InteropServices.Marshal.GetActiveObject("Excel.Application"), Microsoft.Office.Interop.Excel.Application)
+            If Process.GetProcessesByName("EXCEL").Count > 0 Then
+                xApp = DirectCast(Runtime.InteropServices.Marshal.GetActiveObject("Excel.Application"), Microsoft.Office.Interop.Excel.Application)
+            Else
+                xApp = New Microsoft.Office.Interop.Excel.Application
+            End If
             xApp.Visible = True
 
             OK_Button.Enabled = False

@@ -163,7 +163,7 @@ Public Class frmLibrarianRegistrySelection
 
                 ' Starts a new Excel instance. newXL marks it as created here, so OK may release
                 ' it.
-                xApp = CType(Activator.CreateInstance(System.Runtime.InteropServices.Marshal.GetTypeFromCLSID(New Guid("00024500-0000-0000-C000-000000000046"))), Excel.Application)
+                xApp = New Excel.Application
                 xApp.Visible = True
                 newXL = True
 
@@ -358,6 +358,205 @@ Public Class frmLibrarianRegistrySelection
 
     End Function
 
+#End Region
+
+#Region "Master Registry Record"
+    ''' <summary>
+    ''' Opens the master record form for the mode and delivery type chosen here: its lists come
+    ''' from the meta tags document, its name list from the "1" records of the type's sheet, and
+    ''' its title (Add, Update or Remove and the type) sets its mode. The type's sheet is made the
+    ''' active sheet of every registry the form searches.
+    ''' </summary>
+    Private Sub MasterRegistryRec()
+
+        Dim masterFrm As New frmLibrarianMasterRecords
+        Dim DocLGMetaTags As Word.Document = Nothing
+        Dim TagRange As Word.Range
+        Dim EachParagraph As Word.Range
+        Dim tagsIdx As Integer = 0
+        Dim metaValue As String = Nothing
+        Dim sheetName As String = Nothing
+
+        Try
+            'Libraries missing meta tags file error check
+            If System.IO.File.Exists(ThisAddIn.LGProLibLclz & My.Resources.fileName_LGPro_Registry_Meta_Tags) = False Then
+
+                RegError = True
+                Label1.Text = My.Resources.frmLibrarianArchive_MetaTagsMissing
+                Label1.ForeColor = Drawing.Color.Red
+                Exit Sub
+
+            End If
+
+            LoadMetaTagsTbl()
+
+            DocLGMetaTags = Common.wApp.Documents.Open(ThisAddIn.LGProLibLclz & My.Resources.fileName_LGPro_Registry_Meta_Tags,
+                                                            Visible:=True)
+
+            For tagsIdx = 0 To 7
+
+                TagRange = FindTags(DocLGMetaTags.Content, metaTagsTbl(tagsIdx))
+
+                For Each tagParagraph As Word.Paragraph In TagRange.Paragraphs
+
+                    EachParagraph = tagParagraph.Range
+
+                    If EachParagraph.Text.StartsWith(My.Resources.frmLibrarianArchive_Leave) = True Or EachParagraph.Text.StartsWith(My.Resources.frmLibrarianArchive_DoNotDelete) = True Or
+                        EachParagraph.Text.StartsWith(My.Resources.frmLibrarianArchive_EnterSpecific) = True Then
+
+                        Continue For
+
+                    End If
+
+                    metaValue = EachParagraph.Text.TrimEnd(Chr(13), Chr(7))
+
+                    ' The order follows metaTagsTbl; the competencies fill all three KPI lists.
+                    Select Case tagsIdx
+                        Case 0
+                            masterFrm.CurriculumBox.Items.Add(metaValue)
+                        Case 1
+                            masterFrm.SubjectBox.Items.Add(metaValue)
+                        Case 2
+                            masterFrm.KPI1Box.Items.Add(metaValue)
+                            masterFrm.KPI2Box.Items.Add(metaValue)
+                            masterFrm.KPI3Box.Items.Add(metaValue)
+                        Case 3
+                            masterFrm.AudienceBox.Items.Add(metaValue)
+                        Case 4
+                            masterFrm.SourceBox.Items.Add(metaValue)
+                        Case 5
+                            masterFrm.Meta1Box.Items.Add(metaValue)
+                        Case 6
+                            masterFrm.Meta2Box.Items.Add(metaValue)
+                        Case 7
+                            masterFrm.Meta3Box.Items.Add(metaValue)
+                    End Select
+
+                Next
+
+            Next
+
+            DocLGMetaTags.Close(Word.WdSaveOptions.wdDoNotSaveChanges)
+            DocLGMetaTags = Nothing
+
+            doc.Activate()
+
+            ' The title carries the mode and the type; frmLibrarianMasterRecords reads its mode from it.
+            If ButTypeVirtual.Checked = True Then
+
+                sheetName = My.Resources.frmLibrarianRegistrySelection_VirtualClassroom
+                If AddRecord Then masterFrm.Text = My.Resources.frmLibrarianSel_VirtualTitle
+                If UpdateRecord Then masterFrm.Text = My.Resources.frmLibrarianSel_VirtualUpdateTitle
+                If RemoveRecord Then masterFrm.Text = My.Resources.frmLibrarianSel_VirtualRemoveTitle
+
+            ElseIf ButTypeSelfpaced.Checked = True Then
+
+                sheetName = My.Resources.frmLibrarianRegistrySelection_SelfPacedLearning
+                If AddRecord Then masterFrm.Text = My.Resources.frmLibrarianSel_SelfPacedTitle
+                If UpdateRecord Then masterFrm.Text = My.Resources.frmLibrarianSel_SelfPacedUpdateTitle
+                If RemoveRecord Then masterFrm.Text = My.Resources.frmLibrarianSel_SelfPacedRemoveTitle
+
+            Else
+
+                sheetName = My.Resources.frmLibrarianRegistrySelection_ClassroomBased
+                If AddRecord Then masterFrm.Text = My.Resources.frmLibrarianSel_ClassroomTitle
+                If UpdateRecord Then masterFrm.Text = My.Resources.frmLibrarianSel_ClassroomUpdateTitle
+                If RemoveRecord Then masterFrm.Text = My.Resources.frmLibrarianSel_ClassroomRemoveTitle
+
+            End If
+
+            ' The master first, so that the local registry, when searched, is the active one after.
+            If masterOnly = True Or bothLibs = True Then
+
+                masterReg.Activate()
+                xApp.ActiveWorkbook.Worksheets(sheetName).Activate
+
+            End If
+
+            If localOnly = True Or bothLibs = True Then
+
+                localReg.Activate()
+                xApp.ActiveWorkbook.Worksheets(sheetName).Activate
+
+            End If
+
+            Dim curRow As Integer
+            Dim rngLastRow As Integer
+            Dim rng As Excel.Range
+            Dim stopLp As Boolean
+
+            ' As in AssociateToMasterRec: the first empty cell of column A ends the records, and
+            ' the "1" rows from row 3 give their names from column E.
+            curRow = 1
+            rng = xApp.Cells(curRow, 1)
+
+            Do Until rng.Value = vbNullString
+
+                curRow = curRow + 1
+                rng = xApp.Cells(curRow, 1)
+
+                If rng.Value = vbNullString Then
+
+                    rngLastRow = rng.Row
+
+                End If
+
+            Loop
+
+            curRow = 3
+            stopLp = False
+
+            Do Until stopLp = True
+
+                rng = xApp.Cells(curRow, 1)
+
+                If curRow = rngLastRow Then
+
+                    stopLp = True
+
+                Else
+
+                    If rng.Value2 = "1" Then
+
+                        rng = xApp.Cells(curRow, 5)
+                        masterFrm.NameBox.Items.Add(rng.Value)
+
+                    End If
+
+                End If
+
+                curRow += 1
+
+            Loop
+
+            masterFrm.Label1.Text = My.Resources.frmLibrarianSel_EnterData
+            masterFrm.Label1.ForeColor = Drawing.Color.Blue
+
+            frmLibrarianMasterRecords.localOnly = localOnly
+            frmLibrarianMasterRecords.masterOnly = masterOnly
+            frmLibrarianMasterRecords.bothLibs = bothLibs
+
+            ScreenOn()
+            masterFrm.ShowDialog()
+            masterFrm = Nothing
+
+        Catch ex As Exception
+
+            ScreenOn()
+
+            MsgBox("frmLibrarianSelection_MasterRegistryRec" & vbCr & ex.Message, MsgBoxStyle.Critical, ThisAddIn.LGPVersion)
+
+            If DocLGMetaTags IsNot Nothing Then
+
+                DocLGMetaTags.Close(Word.WdSaveOptions.wdDoNotSaveChanges)
+
+            End If
+
+            Exit Sub
+
+        End Try
+
+    End Sub
 #End Region
 
 #Region "Associate to Master Record"
