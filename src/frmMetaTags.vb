@@ -200,6 +200,17 @@ Public Class frmMetaTags
         mDoc = Common.wApp.Documents.Open(ThisAddIn.LGProLibLclz + ThisAddIn.MetaTagsDoc)
     End Sub
 
+    ''' <summary>
+    ''' Fills the lists again from the reference document, so changes made to it through Edit are
+    ''' offered; the tags already chosen stay. As in Load, the document is closed afterwards.
+    ''' </summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs)
+        MsgText.Text = ""
+        mDoc = Common.wApp.Documents.Open(ThisAddIn.LGProLibLclz + ThisAddIn.MetaTagsDoc)
+        getPreDefinedTags()
+        mDoc.Close()
+    End Sub
+
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         Dim Form101 As New frmHelp
         Form101.Text = My.Resources.Help_WithMetaTagging
