@@ -1,0 +1,222 @@
+Partial Public Class frmLibrarianArchive
+
+#Region " OK_Button_Click "
+    ''' <summary>
+    ''' Archives the chosen module or lesson: its part of the guide becomes a document of its own,
+    ''' on the guide's template and with the guide's document variables, saved under its name in
+    ''' the library chosen (local, master or both), in the folder for its guide type, kind and
+    ''' column layout. A demonstration guide's archive gets the demonstration password. Then, unless
+    ''' registration is declined, the registry form opens with the archive's details and the meta
+    ''' tag lists. The dialog stays open for the next item.
+    ''' </summary>
+    Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs)
+        Dim regFrm As frmLibrarianRegistryArchive
+        Dim mDoc As Microsoft.Office.Interop.Word.Document = Nothing
+        Dim bmRng As Microsoft.Office.Interop.Word.Range
+        Dim TagRange As Microsoft.Office.Interop.Word.Range
+        Dim sName As String
+        Dim metaValue As String
+        Dim libPaths As New List(Of String)
+        Dim lessonNames As New List(Of String)
+
+        MsgText.ForeColor = Drawing.Color.Blue
+        MsgText2.ForeColor = Drawing.Color.Blue
+        MsgText2.Text = Nothing
+        index = ListBox1.SelectedIndex
+        If index = -1 Then
+            Beep()
+            MsgText.Text = My.Resources.frmLibrarianArchive_NothingSelected
+            MsgText.ForeColor = Drawing.Color.Red
+            Exit Sub
+        End If
+        ModRecord = (ListArray(index, 0) = "M")
+        sName = Trim(ListBox1.Items(index))
+        MsgText.Text = My.Resources.frmLibrarianArchive_Saving
+        Me.Refresh()
+
+        Try
+            bmRng = doc.Bookmarks(ListArray(index, 1)).Range
+
+            '-------------------------------------------------------------------------------------
+            ' Library folders: guide type, modules or lessons, then the column layout.
+            '-------------------------------------------------------------------------------------
+            If docType = "PGP" Then
+                iPath = If(ModRecord, My.Resources.folder_ParticipantModules, My.Resources.folder_ParticipantLessons)
+            Else
+                iPath = If(ModRecord, My.Resources.folder_FacilitatorModules, My.Resources.folder_FacilitatorLessons)
+            End If
+            iPath = iPath & "\" & If(Start.docBlock = "3", My.Resources.folder_3_Column, My.Resources.folder_2_Column_Wide) & "\"
+            If RadioButton1.Checked Or RadioButton3.Checked Then libPaths.Add(LGProLibLcl & iPath)
+            If RadioButton2.Checked Or RadioButton3.Checked Then libPaths.Add(LGProLibMst & iPath)
+
+            '-------------------------------------------------------------------------------------
+            ' The archive document
+            '-------------------------------------------------------------------------------------
+            newDoc = wApp.Documents.Add(doc.AttachedTemplate.FullName)
+            For Each dVar As Microsoft.Office.Interop.Word.Variable In doc.Variables
+                newDoc.Variables.Add(dVar.Name, dVar.Value)
+            Next
+            newDoc.Content.FormattedText = bmRng.FormattedText
+            If getDocVar("LGPDemo", doc) = "1" Or getDocVar("PGPDemo", doc) = "1" Then
+                newDoc.Password = GetLGPword()
+            End If
+            newDocFullName = Nothing
+            For Each libPath As String In libPaths
+                newDoc.SaveAs2(libPath & sName & ".docx")
+                If newDocFullName = Nothing Then newDocFullName = newDoc.FullName
+            Next
+            newDocName = newDoc.Name
+            newDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
+            newDoc = Nothing
+            doc.Activate()
+
+            '-------------------------------------------------------------------------------------
+            ' Registration
+            '-------------------------------------------------------------------------------------
+            If RadioButton5.Checked Then
+                regFrm = New frmLibrarianRegistryArchive
+                frmLibrarianRegistryArchive.localOnly = RadioButton1.Checked
+                frmLibrarianRegistryArchive.masterOnly = RadioButton2.Checked
+                frmLibrarianRegistryArchive.bothLibs = RadioButton3.Checked
+
+                If System.IO.File.Exists(LGProLibLclz & My.Resources.fileName_LGPro_Registry_Meta_Tags) Then
+                    LoadMetaTagsTbl()
+                    mDoc = wApp.Documents.Open(LGProLibLclz & My.Resources.fileName_LGPro_Registry_Meta_Tags, Visible:=True)
+                    ' The registry has no curriculum or delivery source (0 and 4); the
+                    ' competencies fill all three KPI lists.
+                    For tagsIdx As Integer = 1 To 7
+                        If tagsIdx = 4 Then Continue For
+                        TagRange = FindTags(mDoc.Content, metaTagsTbl(tagsIdx))
+                        For Each tagParagraph As Microsoft.Office.Interop.Word.Paragraph In TagRange.Paragraphs
+                            metaValue = tagParagraph.Range.Text
+                            If metaValue.StartsWith(My.Resources.frmLibrarianArchive_Leave) Or metaValue.StartsWith(My.Resources.frmLibrarianArchive_DoNotDelete) Or
+                                metaValue.StartsWith(My.Resources.frmLibrarianArchive_EnterSpecific) Then
+                                Continue For
+                            End If
+                            metaValue = metaValue.TrimEnd(Chr(13), Chr(7))
+                            Select Case tagsIdx
+                                Case 1
+                                    regFrm.SubjectBox.Items.Add(metaValue)
+                                Case 2
+                                    regFrm.KPI1Box.Items.Add(metaValue)
+                                    regFrm.KPI2Box.Items.Add(metaValue)
+                                    regFrm.KPI3Box.Items.Add(metaValue)
+                                Case 3
+                                    regFrm.AudienceBox.Items.Add(metaValue)
+                                Case 5
+                                    regFrm.Meta1Box.Items.Add(metaValue)
+                                Case 6
+                                    regFrm.Meta2Box.Items.Add(metaValue)
+                                Case 7
+                                    regFrm.Meta3Box.Items.Add(metaValue)
+                            End Select
+                        Next
+                    Next
+                    mDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
+                    mDoc = Nothing
+                    doc.Activate()
+                Else
+                    MsgText2.Text = My.Resources.frmLibrarianArchive_MetaTagsMissing
+                    MsgText2.ForeColor = Drawing.Color.Red
+                End If
+
+                regFrm.NameBox.Text = sName
+                regFrm.SourcePathBox.Text = newDocFullName
+                regFrm.DateBox.Text = Today.ToShortDateString()
+                regFrm.ModuleButton.Checked = ModRecord
+                regFrm.LessonButton.Checked = Not ModRecord
+                regFrm.LGdocTypeButton.Checked = (docType <> "PGP")
+                regFrm.PGdocTypeButton.Checked = (docType = "PGP")
+                ' A module is registered with its lessons: those listed after it up to the next module.
+                If ModRecord Then
+                    For i As Integer = index + 1 To Array2ItemCount - 1
+                        If ListArray(i, 0) = "M" Then Exit For
+                        lessonNames.Add(Trim(ListBox1.Items(i)))
+                    Next
+                    regFrm.LessonNbrBox.Text = lessonNames.Count
+                    regFrm.LessonNamesBox.Text = String.Join("; ", lessonNames)
+                End If
+                regFrm.ShowDialog()
+                regFrm = Nothing
+            End If
+
+            MsgText.Text = If(ModRecord, My.Resources.frmLibrarianArchive_ArchivedModule, My.Resources.frmLibrarianArchive_ArchivedLesson)
+            If MsgText2.Text = Nothing Then MsgText2.Text = My.Resources.frmLibrarianArchive_DoneOrContinue
+            Cancel_Button.Text = My.Resources.frmLibrarianArchive_Close
+
+        Catch ex As Exception
+            If mDoc IsNot Nothing Then mDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
+            If newDoc IsNot Nothing Then newDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
+            newDoc = Nothing
+            MsgBox("frmLibrarianArchive_ClickOk" & vbCr & ex.Message, MsgBoxStyle.Critical, ThisAddIn.LGPVersion)
+        End Try
+    End Sub
+#End Region
+
+#Region " LoadListBox "
+    ''' <summary>
+    ''' Lists the modules and lessons of the guide, lessons indented, and bookmarks the part of the
+    ''' guide each one covers: from its name (from the start of the name's table when the name is
+    ''' in one) to the next module for a module, to the next lesson or module for a lesson, or to
+    ''' the end of the guide. ListArray(i, 0) holds "M" or "L" and ListArray(i, 1) the bookmark.
+    ''' </summary>
+    Private Function LoadListBox(ByRef d As Microsoft.Office.Interop.Word.Document) As Boolean
+        Dim starts As New List(Of Integer)
+        Dim kinds As New List(Of String)
+        Dim names As New List(Of String)
+        Dim styName As String
+        Dim pRng As Microsoft.Office.Interop.Word.Range
+        Dim endPos As Integer
+
+        Try
+            ClearLibrarianBookmarks(d)
+            ListBox1.Items.Clear()
+            For Each para As Microsoft.Office.Interop.Word.Paragraph In d.Paragraphs
+                styName = CType(para.Style, Microsoft.Office.Interop.Word.Style).NameLocal
+                If styName = "LGP Module Name" Or styName = "PGP Module Name" Or styName = "LGP Lesson Name" Or styName = "PGP Lesson Name" Then
+                    pRng = para.Range
+                    If CBool(pRng.Information(Microsoft.Office.Interop.Word.WdInformation.wdWithInTable)) Then
+                        starts.Add(pRng.Tables(1).Range.Start)
+                    Else
+                        starts.Add(pRng.Start)
+                    End If
+                    kinds.Add(If(styName.EndsWith("Module Name"), "M", "L"))
+                    names.Add(Trim(pRng.Text.TrimEnd(Chr(13), Chr(7))))
+                End If
+            Next
+
+            For i As Integer = 0 To Math.Min(starts.Count, 1000) - 1
+                endPos = d.Content.End
+                For j As Integer = i + 1 To starts.Count - 1
+                    If kinds(i) = "L" Or kinds(j) = "M" Then
+                        endPos = starts(j)
+                        Exit For
+                    End If
+                Next
+                ListArray(i, 0) = kinds(i)
+                ListArray(i, 1) = "LGProLibrary" & Format(i, "0000")
+                d.Bookmarks.Add(ListArray(i, 1), d.Range(starts(i), endPos))
+                ListBox1.Items.Add(If(kinds(i) = "M", names(i), "    " & names(i)))
+            Next
+            Array2ItemCount = ListBox1.Items.Count
+            Return True
+        Catch ex As Exception
+            MsgText.Text = My.Resources.frmLibrarianArchive_ErrorLoadList
+            MsgText.ForeColor = Drawing.Color.Red
+            Return False
+        End Try
+    End Function
+#End Region
+
+#Region " ClearLibrarianBookmarks "
+    ''' <summary>
+    ''' Deletes the bookmarks LoadListBox made.
+    ''' </summary>
+    Private Sub ClearLibrarianBookmarks(ByRef d As Microsoft.Office.Interop.Word.Document)
+        For i As Integer = d.Bookmarks.Count To 1 Step -1
+            If d.Bookmarks(i).Name.StartsWith("LGProLibrary") Then d.Bookmarks(i).Delete()
+        Next
+    End Sub
+#End Region
+
+End Class
