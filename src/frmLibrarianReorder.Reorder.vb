@@ -1,0 +1,141 @@
+Partial Public Class frmLibrarianReorder
+
+    ''' <summary>
+    ''' The move: the items of the new list, in its order, take the place where the first of them
+    ''' began in the guide. They are gathered in a scratch document, taken out of their old places
+    ''' (the last first, so the earlier places stay put) and put back together at that place. The
+    ''' lists are then read again from the guide, and the guide is saved if the user agrees.
+    ''' </summary>
+    Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs)
+        Dim order As New List(Of Integer)
+        Dim byPlace As New List(Of Integer)
+        Dim tmpDoc As Microsoft.Office.Interop.Word.Document = Nothing
+        Dim tRng As Microsoft.Office.Interop.Word.Range
+        Dim insertAt As Integer = Integer.MaxValue
+
+        MsgText.Text = ""
+        MsgText2.Text = My.Resources.cMsg_ForHelp
+        If ListBox2.Items.Count = 0 Then
+            Beep()
+            MsgText.Text = My.Resources.frmLibrarianReorder_Empty
+            Exit Sub
+        End If
+        For i As Integer = 0 To ListBox2.Items.Count - 1
+            order.Add(CInt(ListArray2(i)))
+        Next
+        MsgText.Text = My.Resources.frmLibrarianReorder_Reordering
+        Me.Refresh()
+
+        Try
+            For Each k As Integer In order
+                insertAt = Math.Min(insertAt, doc.Bookmarks(ListArray(k, 1)).Range.Start)
+            Next
+
+            tmpDoc = wApp.Documents.Add()
+            For Each k As Integer In order
+                tRng = tmpDoc.Range(tmpDoc.Content.End - 1, tmpDoc.Content.End - 1)
+                tRng.FormattedText = doc.Bookmarks(ListArray(k, 1)).Range.FormattedText
+            Next
+
+            byPlace.AddRange(order)
+            byPlace.Sort(Function(a, b) doc.Bookmarks(ListArray(b, 1)).Range.Start.CompareTo(doc.Bookmarks(ListArray(a, 1)).Range.Start))
+            For Each k As Integer In byPlace
+                doc.Bookmarks(ListArray(k, 1)).Range.Delete()
+            Next
+
+            tRng = doc.Range(insertAt, insertAt)
+            tRng.FormattedText = tmpDoc.Range(0, tmpDoc.Content.End - 1).FormattedText
+            tmpDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
+            tmpDoc = Nothing
+            doc.Activate()
+
+            ' The new order becomes the list to reorder from.
+            ListBox2.Items.Clear()
+            For i As Integer = 0 To 999
+                ListArray(i, 0) = ""
+                ListArray(i, 1) = ""
+                ListArray(i, 2) = ""
+                ListArray2(i) = ""
+            Next
+            LoadListBox(doc)
+            OK_Button.Enabled = False
+            MsgText.Text = My.Resources.frmLibrarianReorder_CompleteMessage1
+            MsgText2.Text = My.Resources.frmLibrarianReorder_CompleteMessage2
+            Me.Refresh()
+
+            If MsgBox(My.Resources.frmLibrarianReorder_SaveMessage, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, ThisAddIn.LGPVersion) = MsgBoxResult.Yes Then
+                doc.Save()
+            End If
+        Catch ex As Exception
+            If tmpDoc IsNot Nothing Then tmpDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
+            MsgBox("frmLibrarianReorder_ClickOk" & vbCr & ex.Message, vbCritical + vbOKOnly, ThisAddIn.LGPVersion)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Lists the modules and lessons of the guide, lessons indented, and bookmarks the part of the
+    ''' guide each one covers: from its name (from the start of the name's table when the name is
+    ''' in one) to the next module for a module, to the next lesson or module for a lesson, or to
+    ''' the end of the guide. ListArray(i, 0) holds "M" or "L", ListArray(i, 1) the bookmark and
+    ''' ListArray(i, 2), filled by Add, the item's place in the new list.
+    ''' </summary>
+    Private Function LoadListBox(ByRef d As Microsoft.Office.Interop.Word.Document) As Boolean
+        Dim starts As New List(Of Integer)
+        Dim kinds As New List(Of String)
+        Dim names As New List(Of String)
+        Dim styName As String
+        Dim pRng As Microsoft.Office.Interop.Word.Range
+        Dim endPos As Integer
+
+        Try
+            ClearLibrarianBookmarks(d)
+            ListBox1.Items.Clear()
+            For Each para As Microsoft.Office.Interop.Word.Paragraph In d.Paragraphs
+                styName = CType(para.Style, Microsoft.Office.Interop.Word.Style).NameLocal
+                If styName = "LGP Module Name" Or styName = "PGP Module Name" Or styName = "LGP Lesson Name" Or styName = "PGP Lesson Name" Then
+                    pRng = para.Range
+                    If CBool(pRng.Information(Microsoft.Office.Interop.Word.WdInformation.wdWithInTable)) Then
+                        starts.Add(pRng.Tables(1).Range.Start)
+                    Else
+                        starts.Add(pRng.Start)
+                    End If
+                    kinds.Add(If(styName.EndsWith("Module Name"), "M", "L"))
+                    names.Add(Trim(pRng.Text.TrimEnd(Chr(13), Chr(7))))
+                End If
+            Next
+
+            For i As Integer = 0 To Math.Min(starts.Count, 1000) - 1
+                endPos = d.Content.End
+                For j As Integer = i + 1 To starts.Count - 1
+                    If kinds(i) = "L" Or kinds(j) = "M" Then
+                        endPos = starts(j)
+                        Exit For
+                    End If
+                Next
+                ListArray(i, 0) = kinds(i)
+                ListArray(i, 1) = "LGProLibrary" & Format(i, "0000")
+                ListArray(i, 2) = ""
+                d.Bookmarks.Add(ListArray(i, 1), d.Range(starts(i), endPos))
+                ListBox1.Items.Add(If(kinds(i) = "M", names(i), "    " & names(i)))
+            Next
+            If ListBox1.Items.Count = 0 Then
+                MsgText.Text = My.Resources.frmLibrarianReorder_EmptyList
+                MsgText.ForeColor = Color.Red
+            End If
+            Return True
+        Catch ex As Exception
+            MsgText.Text = My.Resources.frmLibrarianArchive_ErrorLoadList
+            MsgText.ForeColor = Color.Red
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Deletes the bookmarks LoadListBox made.
+    ''' </summary>
+    Private Sub ClearLibrarianBookmarks(ByRef d As Microsoft.Office.Interop.Word.Document)
+        For i As Integer = d.Bookmarks.Count To 1 Step -1
+            If d.Bookmarks(i).Name.StartsWith("LGProLibrary") Then d.Bookmarks(i).Delete()
+        Next
+    End Sub
+End Class
