@@ -503,6 +503,9 @@ Namespace Microsoft.Office.Interop.Word
                 For Each kv In marks
                     fr.Marks.Add(Tuple.Create(kv.Key, kv.Value(0), If(kv.Value(1) < 0, kv.Value(0), kv.Value(1))))
                 Next
+                For Each c In ccs
+                    fr.Ccs.Add(Tuple.Create(If(CStr(c.Item1.Attribute("tag")), ""), If(CStr(c.Item1.Attribute("title")), ""), CInt(If(CStr(c.Item1.Attribute("type")), "1")), c.Item2, c.Item3))
+                Next
                 Return fr
             End Function
         End Class

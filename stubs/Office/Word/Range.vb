@@ -138,6 +138,7 @@ Namespace Microsoft.Office.Interop.Word
                 Dim a = S
                 St.Delete(a, E)
                 Dim n = St.InsertFragment(a, fr)
+                a = St.LastInsertStart
                 S = a : E = a + n
             End Set
         End Property
@@ -182,6 +183,7 @@ Namespace Microsoft.Office.Interop.Word
                 Case 8 ' column break
                     St.InsertRaw(a, ChrW(14), New List(Of CharFmt) From {fm})
                 Case 0, 2, 3, 4, 5 ' section breaks
+                    If St.TablesAt(Math.Min(a, St.Length - 1)).Count > 0 AndAlso a < St.Length Then Throw WordError("This command is not available: a section break cannot go in a table.")
                     If St.Owner Is Nothing AndAlso St.Doc IsNot Nothing Then
                         Dim cur = St.Doc.SectionAt(a)
                         fm.Section = cur.Split()
@@ -838,6 +840,7 @@ Namespace Microsoft.Office.Interop.Word
             Dim a = S
             St.Delete(a, E)
             Dim n = St.InsertFragment(a, clip)
+            a = St.LastInsertStart
             S = a : E = a + n
             Return Nothing
         End Function

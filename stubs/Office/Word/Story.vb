@@ -62,6 +62,7 @@ Namespace Microsoft.Office.Interop.Word
         Friend ReadOnly Fm As New List(Of CharFmt)()
         Friend Version As Integer
         Friend Owner As HeaderFooter
+        Friend LastInsertStart As Integer
         Private ReadOnly live As New List(Of WeakReference)()
         Private idxVersion As Integer = -1
         Private tabSpans As Dictionary(Of Object, Integer())
@@ -383,6 +384,9 @@ Namespace Microsoft.Office.Interop.Word
                 For Each bm In Doc.Bookmarks.InStory(Me)
                     If bm.Rng.S >= a AndAlso bm.Rng.E <= b AndAlso bm.Rng.E > bm.Rng.S Then fr.Marks.Add(Tuple.Create(bm.Name, bm.Rng.S - a, bm.Rng.E - a))
                 Next
+                For Each cc In Doc.ContentControls.List
+                    If cc.Rng.St Is Me AndAlso cc.Rng.S >= a AndAlso cc.Rng.E <= b Then fr.Ccs.Add(Tuple.Create(cc.Tag, cc.Title, cc.Type, cc.Rng.S - a, cc.Rng.E - a))
+                Next
             End If
             Return fr.Cloned()
         End Function
@@ -404,8 +408,15 @@ Namespace Microsoft.Office.Interop.Word
 
         ' Inserts a formatted copy at p and returns its length.
         Friend Function InsertFragment(p As Integer, fr As Fragment) As Integer
+            LastInsertStart = p
             If fr.Text.Length = 0 Then Return 0
             Dim c = fr.Cloned()
+            ' a table can only start a paragraph
+            If (c.Fmts(0).Cell IsNot Nothing OrElse c.Fmts(0).RowEnd IsNot Nothing) AndAlso p > ParaAt(p)(0) AndAlso p < Txt.Length Then
+                InsertText(p, vbCr)
+                p += 1
+                LastInsertStart = p
+            End If
             Dim ctx = CellContext(p)
             For Each f In c.Fmts
                 If f.RowEnd IsNot Nothing Then
@@ -438,6 +449,10 @@ Namespace Microsoft.Office.Interop.Word
                 For Each m In c.Marks
                     If Not Doc.Bookmarks.Exists(m.Item1) Then Doc.Bookmarks.AddAt(m.Item1, Me, p + m.Item2, p + m.Item3)
                 Next
+                For Each cc In c.Ccs
+                    Dim n = Doc.ContentControls.Add(Range:=New Range(Me, p + cc.Item4, p + cc.Item5))
+                    n.Tag = cc.Item1 : n.Title = cc.Item2 : n.Type = cc.Item3
+                Next
                 For Each f In c.Fmts
                     If f.Section IsNot Nothing Then f.Section.Doc = Doc
                 Next
@@ -460,6 +475,7 @@ Namespace Microsoft.Office.Interop.Word
         Friend Text As String = ""
         Friend Fmts As New List(Of CharFmt)
         Friend Marks As New List(Of Tuple(Of String, Integer, Integer))
+        Friend Ccs As New List(Of Tuple(Of String, String, Integer, Integer, Integer))
 
         ' Drops the marks of tables not wholly in the copy; detaches the outer cells.
         Friend Sub Normalize(whole As HashSet(Of Table))
@@ -506,6 +522,7 @@ Namespace Microsoft.Office.Interop.Word
             Dim res As New Fragment With {.Text = Text}
             res.whole = Nothing
             res.Marks.AddRange(Marks)
+            res.Ccs.AddRange(Ccs)
             For Each f In Fmts
                 Dim g = f.Clone()
                 If g.Cell IsNot Nothing Then g.Cell = CloneCell(g.Cell, m)

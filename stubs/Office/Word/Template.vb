@@ -128,6 +128,7 @@ Namespace Microsoft.Office.Interop.Word
                 n = st.InsertText(a, Content.Text.Replace(CellMark, ""))
             Else
                 n = st.InsertFragment(a, Content)
+                a = st.LastInsertStart
             End If
             Return New Range(st, a, a + n)
         End Function
