@@ -253,6 +253,14 @@ Namespace Microsoft.Office.Interop.Word
             Dim st = target.St
             Dim r As New Range(st, m.Item1, m.Item2)
             Dim rep = If(mReplacement.Text, "")
+            ' an empty replacement with replacement formatting only formats the match
+            If rep = "" AndAlso (mReplacement.StyleName IsNot Nothing OrElse mReplacement.Font.Keys.Any()) Then
+                If mReplacement.StyleName IsNot Nothing Then r.Style = mReplacement.StyleName
+                For Each k In mReplacement.Font.Keys
+                    r.Font.SetValue(k, mReplacement.Font.GetValue(k, Nothing))
+                Next
+                Return m.Item2 - m.Item1
+            End If
             Dim fmt = If(m.Item1 < st.Length, st.Fm(m.Item1).Clone(), Nothing)
             Dim pieces = ExpandReplacement(rep, m.Item3, MatchWildcards)
             Dim a = r.S

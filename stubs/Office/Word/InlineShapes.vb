@@ -251,12 +251,15 @@ Namespace Microsoft.Office.Interop.Word
             Dim r As Range = If(Given(Range), DirectCast(Range, Range), rng)
             Dim st = r.St
             Dim a = r.S
+            Dim replacing = r.E > r.S
             st.Delete(a, r.E)
             a = Math.Min(a, st.LastEditable())
             Dim sh As New InlineShape(st.Doc, FileName, Truth(LinkToFile), Not Given(SaveWithDocument) OrElse Truth(SaveWithDocument))
             Dim f = st.TextFmt(a)
             f.Shape = sh
             st.InsertRaw(a, ChrW(1), New List(Of CharFmt) From {f})
+            ' a picture that replaces a span takes its place in the range
+            If replacing Then r.S = a : r.E = a + 1
             Return sh
         End Function
     End Class
