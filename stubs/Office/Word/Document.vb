@@ -577,8 +577,9 @@ Namespace Microsoft.Office.Interop.Word
                 Next
                 sb.Append(s)
             Else
-                For Each e In entries
-                    Dim s = e.Item1 & vbTab & e.Item3.ToString() & vbCr
+                For k = 0 To entries.Count - 1
+                    Dim e = entries(k)
+                    Dim s = e.Item1 & vbTab & e.Item3.ToString() & If(k < entries.Count - 1, vbCr, "")
                     For Each c In s
                         Dim cf = baseFmt.Clone()
                         cf.Style = "TOC " & e.Item2.ToString()
@@ -590,6 +591,9 @@ Namespace Microsoft.Office.Interop.Word
             fr.Text = sb.ToString()
             Main.RemoveRaw(w.Item2, w.Item3)
             Main.InsertRaw(w.Item2, fr.Text, fr.Fmts)
+            ' the paragraph mark after the field ends the last entry
+            Dim after = w.Item2 + fr.Text.Length
+            If entries.Count > 0 AndAlso after < Main.Length AndAlso Main.Txt(after) = vbCr(0) Then Main.Fm(after).Style = "TOC " & entries(entries.Count - 1).Item2.ToString()
         End Sub
     End Class
 

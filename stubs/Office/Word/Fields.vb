@@ -392,7 +392,16 @@ Namespace Microsoft.Office.Interop.Word
                             Optional IncludePageNumbers As Object = Nothing, Optional AddedStyles As Object = Nothing, Optional UseHyperlinks As Object = Nothing,
                             Optional HidePageNumbersInWeb As Object = Nothing, Optional UseOutlineLevels As Object = Nothing) As TableOfContents
             Dim up = CInt(Arg(UpperHeadingLevel, 1)), lo = CInt(Arg(LowerHeadingLevel, 3))
-            Dim fld = doc.Content.Fields.Add(Range, CType(13, WdFieldType), "\o """ & up.ToString() & "-" & lo.ToString() & """ \h \z \u")
+            ' the table of contents stands in paragraphs of its own
+            Dim st = Range.St
+            Dim at As New Range(st, Range.S, Range.E)
+            If at.S > st.ParaAt(at.S)(0) Then at.InsertBefore(vbCr) : at.S += 1
+            If at.E < st.Length AndAlso Not st.IsParaEnd(at.E) Then
+                Dim keepS = at.S, keepE = at.E
+                st.InsertText(keepE, vbCr)
+                at.SetRange(keepS, keepE)
+            End If
+            Dim fld = doc.Content.Fields.Add(at, CType(13, WdFieldType), "\o """ & up.ToString() & "-" & lo.ToString() & """ \h \z \u")
             Dim toc = doc.TocFor(fld)
             toc.UpperHeadingLevel = up
             toc.LowerHeadingLevel = lo

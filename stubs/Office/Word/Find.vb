@@ -121,8 +121,14 @@ Namespace Microsoft.Office.Interop.Word
             End If
             If mode = WdReplace.wdReplaceAll Then
                 Dim n = ReplaceAllIn(rx, a, b)
-                If collapsed AndAlso Wrap = WdFindWrap.wdFindContinue Then
-                    n += If(Forward, ReplaceAllIn(rx, 0, target.S), ReplaceAllIn(rx, target.E, st.Length))
+                If Wrap = WdFindWrap.wdFindContinue Then
+                    If collapsed Then
+                        n += If(Forward, ReplaceAllIn(rx, 0, target.S), ReplaceAllIn(rx, target.E, st.Length))
+                    Else
+                        ' the rest of the story: after the range, then before it
+                        n += ReplaceAllIn(rx, target.E, st.Length)
+                        n += ReplaceAllIn(rx, 0, target.S)
+                    End If
                 End If
                 Return n > 0
             End If

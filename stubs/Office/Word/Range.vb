@@ -308,7 +308,7 @@ Namespace Microsoft.Office.Interop.Word
 
         Public ReadOnly Property PageSetup As PageSetup
             Get
-                Return Sections(1).PageSetup
+                Return Sections.PageSetup
             End Get
         End Property
 
