@@ -642,9 +642,13 @@ Namespace Microsoft.Office.Interop.Word
             If n = 0 Then Return 0
             Dim moved = 0
             If S <> E Then
+                ' collapsing counts as one text unit; by table, row, cell or section it only
+                ' starts the move
                 If n > 0 Then S = E Else E = S
-                moved = 1
-                n -= Math.Sign(n)
+                If u <= WdUnits.wdLine Then
+                    moved = 1
+                    n -= Math.Sign(n)
+                End If
             End If
             Dim q = NextBoundary(u, S, n)
             If u = WdUnits.wdCharacter Then moved += Math.Abs(q - S) Else If q <> S Then moved += Math.Abs(n)
