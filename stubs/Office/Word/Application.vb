@@ -180,7 +180,9 @@ Namespace Microsoft.Office.Interop.Word
         Friend Function TemplateFor(path As String, doc As Document) As Template
             Dim full = path
             If Not IO.File.Exists(Document.Disk(full)) AndAlso doc IsNot Nothing AndAlso doc.Path <> "" Then full = doc.Path & "\" & Document.FileNameOf(path)
-            If Not IO.File.Exists(Document.Disk(full)) Then full = Options.DefaultFilePath(CType(2, WdDefaultFilePath)) & "\" & Document.FileNameOf(path)
+            For Each where In {2, 3, 8}
+                If Not IO.File.Exists(Document.Disk(full)) Then full = Options.DefaultFilePath(CType(where, WdDefaultFilePath)) & "\" & Document.FileNameOf(path)
+            Next
             If Not IO.File.Exists(Document.Disk(full)) Then Return NormalTemplate
             Dim t As Template = Nothing
             If Not tplCache.TryGetValue(full, t) Then

@@ -533,7 +533,6 @@ Namespace Microsoft.Office.Interop.Word
             x.Add(vars)
             Dim styles As New XElement("styles")
             For Each s In d.Styles.Items()
-                If s.BuiltIn AndAlso Not s.Modified Then Continue For
                 Dim e As New XElement("style", New XAttribute("name", s.NameLocal))
                 e.SetAttributeValue("type", {"", "paragraph", "character", "table", "list"}(CInt(s.Type)))
                 If s.BaseName IsNot Nothing Then e.SetAttributeValue("base", s.BaseName)
