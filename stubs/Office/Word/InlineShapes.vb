@@ -93,8 +93,8 @@ Namespace Microsoft.Office.Interop.Word
         Public Property AlternativeText As String = ""
         Public Property Title As String = ""
         Public Property LockAspectRatio As Integer = -1
-        Public Property ScaleWidth As Single = 100
-        Public Property ScaleHeight As Single = 100
+        Private mScaleW As Single = 100
+        Private mScaleH As Single = 100
 
         Friend Sub New(doc As Document, file As String, linked As Boolean, saved As Boolean)
             Me.Doc = doc
@@ -110,14 +110,53 @@ Namespace Microsoft.Office.Interop.Word
             Doc = d
         End Sub
 
+        Private Sub New()
+        End Sub
+
         Friend Function Copy() As InlineShape
-            Dim c = DirectCast(MemberwiseClone(), InlineShape)
+            Dim c As New InlineShape() With {.Doc = Doc, .FileName = FileName, .Linked = Linked, .Saved = Saved, .OrigW = OrigW, .OrigH = OrigH,
+                                             .mW = mW, .mH = mH, .mScaleW = mScaleW, .mScaleH = mScaleH, .AlternativeText = AlternativeText,
+                                             .Title = Title, .LockAspectRatio = LockAspectRatio}
+            c.mLine.CopyFrom(mLine)
+            c.mShadow.CopyFrom(mShadow)
+            c.mBorders.CopyFrom(mBorders)
             Return c
         End Function
 
         Friend Sub SetSize(w As Single, h As Single)
             mW = w : mH = h
+            If OrigW > 0 Then mScaleW = mW * 100 / OrigW
+            If OrigH > 0 Then mScaleH = mH * 100 / OrigH
         End Sub
+
+        ' Percent of the picture's own size; with the aspect ratio locked the other side follows.
+        Public Property ScaleWidth As Single
+            Get
+                Return mScaleW
+            End Get
+            Set(value As Single)
+                mScaleW = value
+                mW = OrigW * value / 100
+                If LockAspectRatio <> 0 Then
+                    mScaleH = value
+                    mH = OrigH * value / 100
+                End If
+            End Set
+        End Property
+
+        Public Property ScaleHeight As Single
+            Get
+                Return mScaleH
+            End Get
+            Set(value As Single)
+                mScaleH = value
+                mH = OrigH * value / 100
+                If LockAspectRatio <> 0 Then
+                    mScaleW = value
+                    mW = OrigW * value / 100
+                End If
+            End Set
+        End Property
 
         Friend ReadOnly Property LineStore As LineFormat
             Get
@@ -138,8 +177,8 @@ Namespace Microsoft.Office.Interop.Word
             Set(value As Single)
                 If LockAspectRatio <> 0 AndAlso mW > 0 Then mH = mH * value / mW
                 mW = value
-                If OrigW > 0 Then ScaleWidth = mW * 100 / OrigW
-                If OrigH > 0 Then ScaleHeight = mH * 100 / OrigH
+                If OrigW > 0 Then mScaleW = mW * 100 / OrigW
+                If OrigH > 0 Then mScaleH = mH * 100 / OrigH
                 Doc.Dirty()
             End Set
         End Property
@@ -151,8 +190,8 @@ Namespace Microsoft.Office.Interop.Word
             Set(value As Single)
                 If LockAspectRatio <> 0 AndAlso mH > 0 Then mW = mW * value / mH
                 mH = value
-                If OrigW > 0 Then ScaleWidth = mW * 100 / OrigW
-                If OrigH > 0 Then ScaleHeight = mH * 100 / OrigH
+                If OrigW > 0 Then mScaleW = mW * 100 / OrigW
+                If OrigH > 0 Then mScaleH = mH * 100 / OrigH
                 Doc.Dirty()
             End Set
         End Property
@@ -211,7 +250,7 @@ Namespace Microsoft.Office.Interop.Word
         ' Back to the picture's own size.
         Public Function Reset() As Object
             mW = OrigW : mH = OrigH
-            ScaleWidth = 100 : ScaleHeight = 100
+            mScaleW = 100 : mScaleH = 100
             Return Nothing
         End Function
 
