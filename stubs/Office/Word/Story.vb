@@ -347,10 +347,12 @@ Namespace Microsoft.Office.Interop.Word
         Friend Function ParaAt(p As Integer) As Integer()
             Dim l = Paras()
             If l.Count = 0 Then Return {0, 0}
-            For Each sp In l
-                If p < sp(1) Then Return sp
-            Next
-            Return l(l.Count - 1)
+            Dim lo = 0, hi = l.Count - 1
+            Do While lo < hi
+                Dim mid = (lo + hi) \ 2
+                If p < l(mid)(1) Then hi = mid Else lo = mid + 1
+            Loop
+            Return l(lo)
         End Function
 
         ' Nesting depth of a table (0 for a table in the text).
@@ -525,6 +527,19 @@ Namespace Microsoft.Office.Interop.Word
             res.Ccs.AddRange(Ccs)
             For Each f In Fmts
                 Dim g = f.Clone()
+                If g.Para IsNot Nothing AndAlso g.Para.Keys.Any(Function(k) k.StartsWith("#")) Then
+                    Dim d As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+                    For Each kv In g.Para
+                        If TypeOf kv.Value Is PlainProps Then
+                            Dim pp = DirectCast(Activator.CreateInstance(kv.Value.GetType()), PlainProps)
+                            pp.CopyFrom(DirectCast(kv.Value, PlainProps))
+                            d(kv.Key) = pp
+                        Else
+                            d(kv.Key) = kv.Value
+                        End If
+                    Next
+                    g.Para = d
+                End If
                 If g.Cell IsNot Nothing Then g.Cell = CloneCell(g.Cell, m)
                 If g.RowEnd IsNot Nothing Then g.RowEnd = CloneRow(g.RowEnd, m)
                 If g.Shape IsNot Nothing Then
