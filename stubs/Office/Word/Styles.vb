@@ -50,7 +50,8 @@ Namespace Microsoft.Office.Interop.Word
 
         Public Property BaseStyle As Object
             Get
-                Return If(BaseName, "")
+                If BaseName Is Nothing Then Return ""
+                Return If(CObj(Doc.Styles.Find(BaseName)), BaseName)
             End Get
             Set(value As Object)
                 Dim n = If(TypeOf value Is Style, DirectCast(value, Style).NameLocal, CStr(value))
