@@ -121,8 +121,14 @@ Namespace Microsoft.Office.Interop.Word
             End If
             If mode = WdReplace.wdReplaceAll Then
                 Dim n = ReplaceAllIn(rx, a, b)
-                If collapsed AndAlso Wrap = WdFindWrap.wdFindContinue Then
-                    n += If(Forward, ReplaceAllIn(rx, 0, target.S), ReplaceAllIn(rx, target.E, st.Length))
+                If Wrap = WdFindWrap.wdFindContinue Then
+                    If collapsed Then
+                        n += If(Forward, ReplaceAllIn(rx, 0, target.S), ReplaceAllIn(rx, target.E, st.Length))
+                    Else
+                        ' the rest of the story: after the range, then before it
+                        n += ReplaceAllIn(rx, target.E, st.Length)
+                        n += ReplaceAllIn(rx, 0, target.S)
+                    End If
                 End If
                 Return n > 0
             End If
@@ -253,6 +259,14 @@ Namespace Microsoft.Office.Interop.Word
             Dim st = target.St
             Dim r As New Range(st, m.Item1, m.Item2)
             Dim rep = If(mReplacement.Text, "")
+            ' an empty replacement with replacement formatting only formats the match
+            If rep = "" AndAlso (mReplacement.StyleName IsNot Nothing OrElse mReplacement.Font.Keys.Any()) Then
+                If mReplacement.StyleName IsNot Nothing Then r.Style = mReplacement.StyleName
+                For Each k In mReplacement.Font.Keys
+                    r.Font.SetValue(k, mReplacement.Font.GetValue(k, Nothing))
+                Next
+                Return m.Item2 - m.Item1
+            End If
             Dim fmt = If(m.Item1 < st.Length, st.Fm(m.Item1).Clone(), Nothing)
             Dim pieces = ExpandReplacement(rep, m.Item3, MatchWildcards)
             Dim a = r.S
