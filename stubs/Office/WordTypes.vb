@@ -6,27 +6,13 @@ Namespace Microsoft.Office.Interop.Word
     Partial Public Class CaptionLabel
         Public Property [Name] As Object
     End Class
-    Partial Public Class Characters
-        Public Property First As Object
-        Public Property Last As Object
-    End Class
     Partial Public Class Document
         Public Property [GoTo] As Object
-    End Class
-    Partial Public Class Range
-        Public Property Row As Object
-        Public Property Sort As Object
-        Public Property Value As Object
-        Public Property Value2 As Object
     End Class
     Partial Public Class Selection
         Public Function SplitTable(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing
         End Function
-    End Class
-    Partial Public Class Simple3Des
-        Public Property DecryptData As Object
-        Public Property EncryptData As Object
     End Class
     Public Enum WdAutoFitBehavior
         wdAutoFitFixed = 0
@@ -219,25 +205,4 @@ Namespace Microsoft.Office.Interop.Word
     Public Enum WdWrapTypeMerged
         wdWrapMergeInline = 7
     End Enum
-    Partial Public Class frmAbout
-    End Class
-    Partial Public Class frmDocSectionRepairIntro
-    End Class
-    Partial Public Class frmHelp
-        Public Property Height As Object
-        Public Property RichTextBox1 As Object
-        Public Function Show(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Function ShowDialog(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-        Public Property [Text] As Object
-        Public Property Width As Object
-    End Class
-    Partial Public Class frmPPTReplace
-        Public Function ShowDialog(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-    End Class
 End Namespace
