@@ -189,7 +189,12 @@ Namespace Microsoft.Office.Interop.Word
 
         Private Sub ReadSection(d As Document, sec As Section, e As XElement, folder As String)
             For Each a In e.Attributes()
-                sec.PageSetup.Assign(a.Name.LocalName, a.Value)
+                ' Borders.n.X are the section's page borders; every other attribute is page setup.
+                If a.Name.LocalName.StartsWith("Borders.") Then
+                    sec.Borders.Assign(a.Name.LocalName.Substring(8), a.Value)
+                Else
+                    sec.PageSetup.Assign(a.Name.LocalName, a.Value)
+                End If
             Next
             For Each hx In e.Elements("header").Concat(e.Elements("footer"))
                 Dim isH = hx.Name.LocalName = "header"
@@ -557,6 +562,7 @@ Namespace Microsoft.Office.Interop.Word
                 Dim se As New XElement("section")
                 Dim kv As New List(Of KeyValuePair(Of String, String))
                 sec.PageSetup.Collect("", kv)
+                sec.Borders.Collect("Borders.", kv)
                 For Each p In kv
                     se.SetAttributeValue(p.Key, p.Value)
                 Next
