@@ -652,8 +652,15 @@ Public Class Ribbon1
 
     Public Sub ClkNewDoc(control As IRibbonControl)
         CkFirstClick()
-        Dim frm As New frmStartNewBook
-        frm.ShowDialog()
+        NewGuidebook()
+    End Sub
+
+    ''' <summary>
+    ''' ClkOpenLG, ClkOpenPG and ClkOpenEG open the library of their kind of guide.
+    ''' </summary>
+    Public Sub ClkOpenDoc(control As IRibbonControl)
+        CkFirstClick()
+        OpenGuidebook(control.Id.Replace("ClkOpen", ""))
     End Sub
 
     Public Sub ClkAttachDoc(control As IRibbonControl)
