@@ -1,0 +1,49 @@
+' Guides on the product template built by the new-guide, attach, module, lesson and break jobs.
+Public Module Books
+    Public Function Var(doc As Object, name As String) As String
+        Return getDocVar(name, doc)
+    End Function
+
+    ' A guide of the given kind on the product template, as the attach job leaves one.
+    Public Function Guide(host As WordHost, Optional kind As String = "LGProDoc", Optional layout As String = "2") As Object
+        Ribbon1.FirstTimeRibbonClick = False
+        Dim doc = host.Word.Documents.Add(Template:=ThisAddIn.UserTemplates & ThisAddIn.ProductTemplate)
+        doc.Variables.Add(kind, "1")
+        doc.Variables.Add("docLayout", layout)
+        doc.Variables.Add("docBlock", "3")
+        Return doc
+    End Function
+End Module
+
+Public Class GuideTests
+    ' N1: a new leader guide holds its parts in four sections, the variables and bookmarks the other
+    ' jobs read, the course name on its cover, and is saved into the library (an unlicensed copy marks
+    ' it as a demonstration).
+    <Fact>
+    Public Sub NewLeaderGuideHasItsPartsSectionsVariablesAndBookmarks()
+        Using host = StartHost()
+            Ribbon1.FirstTimeRibbonClick = False
+            host.WhenShown(Of frmStartNewBook)(Sub(f)
+                                                   f.TextBox_ProgramName.Text = "Safety Basics"
+                                                   f.TextBox_CourseID.Text = "SB-101"
+                                                   f.OK_Button.PerformClick()
+                                               End Sub)
+            host.Click("ClkNewDoc")
+            Dim doc = host.Word.ActiveDocument
+            Assert.Equal(4, doc.Sections.Count)
+            For Each v In {"LGProDoc=1", "docLayout=2", "docBlock=3", "docSections=4", "LGPCourseID=SB-101", "NoTag=False", "Cell1Width=1.2", "LGPDemo=1", "ModuleCount=0"}
+                Assert.Equal(v, v.Split("="c)(0) & "=" & Var(doc, v.Split("="c)(0)))
+            Next
+            For Each b In {"IntroductionSection", "TrainingAtAGlance", "ModuleSection", "zLGPEndOfStory"}
+                Assert.True(doc.Bookmarks.Exists(b), b)
+            Next
+            Assert.StartsWith("Safety Basics", CStr(doc.Sections(1).Range.Paragraphs(1).Range.Text))
+            Assert.Contains("Getting Started", CStr(doc.Sections(2).Range.Text))
+            Assert.Contains("Leader Guide, portrait", CStr(doc.Sections(2).Headers(1).Range.Text))
+            Assert.Equal("Training at a Glance", doc.Bookmarks("TrainingAtAGlance").Range.Tables(1).Title)
+            Assert.True(IO.File.Exists(Setup.Native(ThisAddIn.LGProLibLcl & "Facilitator Guides\3-Column\Safety Basics.docx")))
+            Assert.Equal(1, doc.Sections(1).Borders(-2).LineStyle)
+            Assert.Contains("demonstration", Assert.Single(host.Messages))
+        End Using
+    End Sub
+End Class
