@@ -46,4 +46,40 @@ Public Class GuideTests
             Assert.Contains("demonstration", Assert.Single(host.Messages))
         End Using
     End Sub
+    ' N1 branches: a cancelled dialog builds nothing; a participant guide has no introduction or
+    ' Training at a Glance and its own headers; a reference guide is an Elements guide, saved beside
+    ' a guide of the same name as its copy.
+    <Fact>
+    Public Sub NewGuideCancelledParticipantAndReference()
+        Using host = StartHost()
+            Ribbon1.FirstTimeRibbonClick = False
+            host.WhenShown(Of frmStartNewBook)(Sub(f) f.Cancel_Button.PerformClick())
+            host.Click("ClkNewDoc")
+            Assert.Equal(1, host.Word.Documents.Count)
+            host.WhenShown(Of frmStartNewBook)(Sub(f)
+                                                   f.Button_Type_Participant.Checked = True
+                                                   f.TextBox_ProgramName.Text = "Safety Basics"
+                                                   f.OK_Button.PerformClick()
+                                               End Sub)
+            host.Click("ClkNewDoc")
+            Dim pg = host.Word.ActiveDocument
+            Assert.Equal("1", Var(pg, "PGProDoc"))
+            Assert.Equal("2", Var(pg, "docBlock"))
+            Assert.Equal(4, pg.Sections.Count)
+            Assert.False(pg.Bookmarks.Exists("IntroductionSection") Or pg.Bookmarks.Exists("TrainingAtAGlance"))
+            Assert.True(pg.Bookmarks.Exists("ModuleSection") And pg.Bookmarks.Exists("zLGPEndOfStory"))
+            Assert.Contains("Participant Guide, portrait", CStr(pg.Sections(2).Headers(1).Range.Text))
+            Assert.True(IO.File.Exists(Setup.Native(ThisAddIn.LGProLibLcl & "Participant Guides\2-Column Wide\Safety Basics.docx")))
+            host.WhenShown(Of frmStartNewBook)(Sub(f)
+                                                   f.Button_Type_Reference.Checked = True
+                                                   f.Button_Collection_Default.Checked = True
+                                                   f.Button_Column_Two.Checked = True
+                                                   f.TextBox_ProgramName.Text = "Safety Basics"
+                                                   f.OK_Button.PerformClick()
+                                               End Sub)
+            host.Click("ClkNewDoc")
+            Assert.Equal("1", Var(host.Word.ActiveDocument, "EGProDoc"))
+            Assert.EndsWith("Guides\2-Column Wide\Copy of Safety Basics.docx", CStr(host.Word.ActiveDocument.FullName))
+        End Using
+    End Sub
 End Class
