@@ -82,4 +82,38 @@ Public Class GuideTests
             Assert.EndsWith("Guides\2-Column Wide\Copy of Safety Basics.docx", CStr(host.Word.ActiveDocument.FullName))
         End Using
     End Sub
+    ' N2: attaching writes the guide's variables, template, widths and headers to a plain document
+    ' (an unlicensed copy warns first and marks it); attaching again in landscape, with the user's
+    ' yes to the style and header updates, gives the landscape widths and headers.
+    <Fact>
+    Public Sub AttachWritesTheVariablesThenLandscape()
+        Using host = StartHost()
+            Ribbon1.FirstTimeRibbonClick = False
+            Dim doc = host.Word.ActiveDocument
+            doc.Content.Text = "Course text"
+            doc.Content.InsertParagraphAfter()
+            doc.Paragraphs(2).Range.InsertBreak(2)
+            doc.SaveAs(ThisAddIn.LGProLibLcl & "Plain.docx")
+            host.AnswerMessages(DialogResult.Yes)
+            host.WhenShown(Of frmAttachFormat)(Sub(f) f.OK_Button.PerformClick())
+            host.Click("ClkAttachDoc")
+            For Each v In {"LGProDoc=1", "PGProDoc=0", "docLayout=2", "docBlock=3", "Cell1Width=1.2", "Cell2Width=4", "LGPDemo=1"}
+                Assert.Equal(v, v.Split("="c)(0) & "=" & Var(doc, v.Split("="c)(0)))
+            Next
+            Assert.Equal("LGPro16.dotm", doc.AttachedTemplate.Name)
+            Assert.Contains("Leader Guide, portrait", CStr(doc.Sections(2).Headers(1).Range.Text))
+            Assert.Equal(2, host.Messages.Count)
+            host.WhenShown(Of frmAttachFormat)(Sub(f)
+                                                   Assert.True(f.Button_Column_Three.Checked)
+                                                   f.Button_Orient_Landscape.Checked = True
+                                                   ' Clicked once this handler returns, so the host answers its questions.
+                                                   f.BeginInvoke(New MethodInvoker(AddressOf f.OK_Button.PerformClick))
+                                               End Sub)
+            host.Click("ClkAttachDoc")
+            Assert.Equal("3", Var(doc, "docLayout"))
+            Assert.Equal("5.9", Var(doc, "Cell2Width"))
+            Assert.Contains("Leader Guide, landscape", CStr(doc.Sections(2).Headers(1).Range.Text))
+            Assert.Equal(6, host.Messages.Count)
+        End Using
+    End Sub
 End Class
