@@ -295,9 +295,32 @@ Namespace Microsoft.Office.Interop.Word
 
         Public ReadOnly Property Range As Range
             Get
-                Return New Range(Rng.St, Rng.S, Rng.E)
+                Return New ContentRange(Me)
             End Get
         End Property
+
+        ' The range of a control's contents: text put into it stays inside the control, as in Word.
+        Private Class ContentRange
+            Inherits Range
+
+            Private ReadOnly cc As ContentControl
+
+            Friend Sub New(cc As ContentControl)
+                MyBase.New(cc.Rng.St, cc.Rng.S, cc.Rng.E)
+                Me.cc = cc
+            End Sub
+
+            Public Overrides Property Text As String
+                Get
+                    Return MyBase.Text
+                End Get
+                Set(value As String)
+                    MyBase.Text = value
+                    cc.Rng.S = S
+                    cc.Rng.E = E
+                End Set
+            End Property
+        End Class
 
         Public ReadOnly Property ShowingPlaceholderText As Boolean
             Get
