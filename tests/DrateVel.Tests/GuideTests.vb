@@ -4,6 +4,10 @@ Public Module Books
         Return getDocVar(name, doc)
     End Function
 
+    Public Function Items(collection As Object) As IEnumerable(Of Object)
+        Return CType(collection, IEnumerable).Cast(Of Object)()
+    End Function
+
     ' A guide of the given kind on the product template, as the attach job leaves one.
     Public Function Guide(host As WordHost, Optional kind As String = "LGProDoc", Optional layout As String = "2") As Object
         Ribbon1.FirstTimeRibbonClick = False
@@ -114,6 +118,39 @@ Public Class GuideTests
             Assert.Equal("5.9", Var(doc, "Cell2Width"))
             Assert.Contains("Leader Guide, landscape", CStr(doc.Sections(2).Headers(1).Range.Text))
             Assert.Equal(6, host.Messages.Count)
+        End Using
+    End Sub
+    ' N3 and N4: a new module page and its lesson land at the cursor with their names, objective and
+    ' time, and a new lesson after them; the timing job's counts and minutes are recorded.
+    <Fact>
+    Public Sub NewModuleAndNewLessonLandWithNamesAndTimes()
+        Using host = StartHost()
+            Dim doc = Guide(host)
+            host.WhenShown(Of frmNewModule)(Sub(f)
+                                                f.Module_Name.Text = "Hazards"
+                                                f.Lesson_Name.Text = "Spotting Hazards"
+                                                f.Lesson_Objective.Text = "Name three hazards."
+                                                f.Lesson_Hour.Text = "1"
+                                                f.Lesson_Minute.Text = "30"
+                                                f.OK_Button.PerformClick()
+                                            End Sub)
+            host.Click("ClkNewModule")
+            host.WhenShown(Of frmNewLesson)(Sub(f)
+                                                f.Lesson_Name.Text = "Reporting"
+                                                f.Lesson_Minute.Text = "45"
+                                                f.AddLesson_Yes.Checked = True
+                                                f.Lesson_Name.Text = "Review"
+                                                f.OK_Button.PerformClick()
+                                            End Sub)
+            host.Click("ClkNewLesson")
+            Dim names = Items(doc.Paragraphs).Where(Function(p) CStr(p.Style.NameLocal).StartsWith("LGP Module Name") Or CStr(p.Style.NameLocal) = "LGP Lesson Name").Select(Function(p) CStr(p.Range.Text).Trim(ChrW(12), ChrW(13))).ToList()
+            Assert.Equal({"Hazards", "Spotting Hazards", "Reporting", "Review"}, names)
+            Dim times = Items(doc.ContentControls).Select(Function(c) c.Tag & ":" & CStr(c.Range.Text)).ToList()
+            Assert.Equal({"Lesson Objective:Name three hazards.", "Lesson Time:1 hour 30 minutes", "Lesson Objective:Lesson objective", "Lesson Time:45 minutes", "Lesson Objective:Lesson objective", "Lesson Time:Lesson time"}, times)
+            Assert.Equal("1", Var(doc, "ModuleCount"))
+            Assert.Equal("3", Var(doc, "Module1NumberOfLessons"))
+            Assert.Equal("135", ModLessonTimeArray(0, 0, 0))
+            Assert.Equal("Hazards Module", doc.Tables(1).Title)
         End Using
     End Sub
 End Class
