@@ -370,6 +370,10 @@ Public NotInheritable Class ThisAddIn
                 LGProLibMst = CStr(My.Computer.Registry.GetValue(HKEY_CU, "zLibMaster", Nothing))
             End If
 
+            ' The library set-up below copies its registry files from pfLibrarian, so it is set first.
+            zPfMstr = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86) & CommonSubPath & "MASTER\"
+            pfLibrarian = zPfMstr & "Librarian\"
+
             ' A missing registry-files folder is taken to mean the whole local library needs
             ' building. Otherwise cleanup runs only while the old facilitator 2-column folder
             ' still exists.
@@ -409,9 +413,7 @@ Public NotInheritable Class ThisAddIn
             If Not UserTemplates.EndsWith("\") Then
                 UserTemplates = UserTemplates & "\"
             End If
-            zPfMstr = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86) & CommonSubPath & "MASTER\"
             zPfResources = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86) & CommonSubPath & "DOC\Resources\"
-            pfLibrarian = zPfMstr & "Librarian\"
             pfMstBase = zPfMstr & "Base Guidebooks\"
             pfMstDefault = zPfMstr & LGPDefault
             pfMstUser = zPfMstr & "User\"

@@ -51,6 +51,9 @@ Public Module Setup
     Public Sub Install(setupFolder As String)
         CopyTree(IO.Path.Combine(setupFolder, "ProgramFiles"), ProgramFilesFolder, True)
         CopyTree(IO.Path.Combine(setupFolder, "MasterPath"), MasterPath, False)
+        ' The licence wizard's stand-in, built beside this program, goes where GCL_OnlinePath points.
+        Dim wizard As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LGPro_QLM.exe")
+        If IO.File.Exists(wizard) Then IO.File.Copy(wizard, Native(ProgramFilesFolder) & "LGPro_QLM.exe", True)
         IO.Directory.CreateDirectory(Native(UserTemplatesFolder))
         IO.Directory.CreateDirectory(Native(GroupContentFolder))
 
