@@ -13,7 +13,7 @@ Friend Class HostWindow
     Private ReadOnly paneHolders As New List(Of Control)
     Private openDocuments As New List(Of Object)
     Private showing As Boolean
-    Friend ReadOnly RibbonTabs As New TabControl With {.Dock = DockStyle.Top, .Height = 170}
+    Friend ReadOnly RibbonTabs As New TabControl With {.Dock = DockStyle.Top, .Height = 215}
     Friend ReadOnly DocumentView As New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Both, .WordWrap = False, .Dock = DockStyle.Fill, .Font = New Font(FontFamily.GenericMonospace, 9)}
 
     Public Sub New(host As WordHost)

@@ -87,7 +87,7 @@ Friend Class RibbonHost
             For Each groupElement As XElement In tabElement.Elements(ns + "group")
                 Dim group = Register(groupElement, tab)
                 Dim strip As New ToolStrip With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden, .LayoutStyle = ToolStripLayoutStyle.Flow}
-                group.Box = New GroupBox With {.AutoSize = True, .MinimumSize = New Size(80, 90), .MaximumSize = New Size(900, 0)}
+                group.Box = New GroupBox()
                 group.Box.Controls.Add(strip)
                 flow.Controls.Add(group.Box)
                 For Each child As XElement In groupElement.Elements()
@@ -298,7 +298,17 @@ Friend Class RibbonHost
         End If
     End Sub
 
+    ''' <summary>Sizes each group for about five rows of its visible controls.</summary>
+    Private Sub SizeGroups()
+        For Each group In ordered.Where(Function(c) c.Box IsNot Nothing)
+            Dim strip = DirectCast(group.Box.Controls(0), ToolStrip)
+            Dim shown As Integer = strip.Items.Cast(Of ToolStripItem)().Count(Function(i) i.Available)
+            group.Box.Size = New Size(Math.Min(170 * Math.Max(1, CInt(Math.Ceiling(shown / 5))), 1100), 180)
+        Next
+    End Sub
+
     Private Sub ShowTabs()
+        SizeGroups()
         Dim pages = ordered.Where(Function(c) c.Page IsNot Nothing AndAlso c.Visible).Select(Function(c) c.Page).ToArray()
         If tabs.TabPages.Cast(Of TabPage)().SequenceEqual(pages) Then Exit Sub
         tabs.TabPages.Clear()
