@@ -72,13 +72,16 @@ Friend Class HostWindow
 
     Private Shared Function DocumentText(doc As Object) As String
         Dim text As New System.Text.StringBuilder()
+        Dim tablesShown As New HashSet(Of Integer)
         For Each paragraph As Object In doc.Paragraphs
-            text.AppendLine("[" & CStr(paragraph.Style.NameLocal) & "] " & CStr(paragraph.Range.Text).TrimEnd(ChrW(13), ChrW(7)))
-        Next
-        Dim tableCount As Integer = doc.Tables.Count
-        For t As Integer = 1 To tableCount
-            text.AppendLine("Table " & t & ":")
-            For Each row As Object In doc.Tables.Item(t).Rows
+            If Not paragraph.Range.Information(Microsoft.Office.Interop.Word.WdInformation.wdWithInTable) Then
+                text.AppendLine("[" & CStr(paragraph.Style.NameLocal) & "] " & CStr(paragraph.Range.Text).TrimEnd(ChrW(13)))
+                Continue For
+            End If
+            ' A table shows once, where its first paragraph is, a row to a line.
+            Dim table As Object = paragraph.Range.Tables(1)
+            If Not tablesShown.Add(CInt(table.Range.Start)) Then Continue For
+            For Each row As Object In table.Rows
                 Dim cells As New List(Of String)
                 For Each cell As Object In row.Cells
                     cells.Add(CStr(cell.Range.Text).TrimEnd(ChrW(13), ChrW(7)).Replace(ChrW(13), " / "))
