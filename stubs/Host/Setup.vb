@@ -8,6 +8,8 @@
 ' src/Setup/MasterPath   -> <UserProfile>\Documents\CyvoZa\SyvaTec Pro\16.0\ (DORLETOR_MasterPath:
 '                           LGPMasters is its MASTER\, LGPSupport its Support\), copied only where
 '                           a file is absent, so the user's own changes stay.
+' LGPro_QLM.exe (the licence wizard's stand-in, built beside this program) -> the Program Files
+'                           product folder, where GCL_OnlinePath points.
 Imports Microsoft.Win32
 Imports DrateVel
 
