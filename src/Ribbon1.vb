@@ -474,12 +474,18 @@ Public Class Ribbon1
     End Sub
 
     ''' <summary>
-    ''' The resequenced ClkCB and ClkvILT buttons stand for the block button that
-    ''' LGPro_RI_Reseq_Img.ini names for them.
+    ''' The resequenced ClkCB and ClkvILT buttons carry the Clik that LGPro_RI_Reseq_Img.ini names
+    ''' for them, and act on it as the block panes do: the picture Cliks insert pictures, any other
+    ''' inserts its block.
     ''' </summary>
     Public Sub ClkCB(control As IRibbonControl)
         CkFirstClick()
-        InsertRibbonBlock(wApp.System(ThisAddIn.LGPUserInterface & ThisAddIn.LGPRibbonIconResq, "Content Blocks", control.Id))
+        Dim sClik As String = wApp.System(ThisAddIn.LGPUserInterface & ThisAddIn.LGPRibbonIconResq, "Content Blocks", control.Id)
+        Select Case sClik
+            Case "ClkPicture", "ClkPicBlock" : InsertPics()
+            Case "ClkPicWide" : InsertPicsInContainer()
+            Case Else : InsertRibbonBlock(sClik)
+        End Select
     End Sub
 
     Private Sub InsertRibbonBlock(ByVal sClik As String)

@@ -51,6 +51,10 @@ Public Module Setup
     Public Sub Install(setupFolder As String)
         CopyTree(IO.Path.Combine(setupFolder, "ProgramFiles"), ProgramFilesFolder, True)
         CopyTree(IO.Path.Combine(setupFolder, "MasterPath"), MasterPath, False)
+        ' The licence wizard's stand-in is built beside this program and goes where GCL_OnlinePath
+        ' points, the folder the add-in starts it from.
+        Dim wizard As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LGPro_QLM.exe")
+        If IO.File.Exists(wizard) Then IO.File.Copy(wizard, Native(ProgramFilesFolder) & "LGPro_QLM.exe", True)
         IO.Directory.CreateDirectory(Native(UserTemplatesFolder))
         IO.Directory.CreateDirectory(Native(GroupContentFolder))
 

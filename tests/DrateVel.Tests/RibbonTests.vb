@@ -1,0 +1,79 @@
+Imports System.Reflection
+Imports Microsoft.Win32
+
+Public Class RibbonTests
+    ' Every callback the ribbon XML names (onAction and the get* callbacks) is a public method of Ribbon1.
+    <Fact>
+    Public Sub EveryCallbackInTheRibbonIsAPublicMethod()
+        Dim xml = XDocument.Parse(New Ribbon1().GetCustomUI("Microsoft.Word.Document"))
+        Dim named = xml.Descendants().SelectMany(Function(e) e.Attributes()).
+            Where(Function(a) a.Name.LocalName.StartsWith("on") OrElse a.Name.LocalName.StartsWith("get") OrElse a.Name.LocalName = "loadImage").
+            Select(Function(a) a.Value).Distinct()
+        Dim methods = GetType(Ribbon1).GetMethods(BindingFlags.Public Or BindingFlags.Instance).Select(Function(m) m.Name)
+        Assert.Empty(named.Except(methods))
+        Assert.Contains(xml.Descendants(), Function(e) CStr(e.Attribute("id")) = "LGPTab")
+    End Sub
+
+    ' S2: labels and visibility come from the collection's UI INIs; an empty key falls back to the resource.
+    <Fact>
+    Public Sub LabelsAndVisibilityComeFromTheCollectionINIs()
+        Using host = StartHost()
+            Ribbon1.FirstTimeRibbonClick = False
+            Dim names As String = ThisAddIn.LGPUserInterface & ThisAddIn.LGPRibbonIconName
+            Assert.True(host.IsVisible("ClkObjective"))
+            Assert.False(host.IsVisible("ClkModuleGoal"))
+            host.Word.System.PrivateProfileString(names, "Content Blocks", "ClkObjective") = "Aim"
+            host.Click("ClkRefresh")
+            Assert.Equal("Aim", host.Label("ClkObjective"))
+            Assert.Equal("Next Aim", host.Label("ClkNextObjective"))
+            host.Word.System.PrivateProfileString(names, "Content Blocks", "ClkObjective") = ""
+            host.Click("ClkRefresh")
+            Assert.Equal("Objective", host.Label("ClkObjective"))
+            Assert.Equal("Next Objective", host.Label("ClkNextObjective"))
+        End Using
+    End Sub
+
+    ' S3: a demo document blocks Word's template command, a plain one lets it run; demo mode blocks the header.
+    <Fact>
+    Public Sub DemoDocumentsBlockTheRepurposedCommands()
+        Using host = StartHost()
+            Ribbon1.FirstTimeRibbonClick = False
+            host.NewDocument()
+            host.Command("DocumentTemplate")
+            Assert.Contains("DocumentTemplate", host.CommandsRun)
+            host.NewDocument().Variables.Add("LGPDemo", "1")
+            host.CommandsRun.Clear()
+            host.Command("DocumentTemplate")
+            DemoMode = True
+            host.Command("HeaderFooterInsert")
+            DemoMode = False
+            Assert.Empty(host.CommandsRun)
+            Assert.Contains(host.Messages, Function(m) m.Contains("demo document"))
+            Assert.Contains("Not Allowed", host.Messages)
+        End Using
+    End Sub
+
+    ' S8: the first ribbon click runs the licence check once; the refusing wizard leaves the copy unlicensed.
+    <Fact>
+    Public Sub FirstClickRunsTheLicenceCheckOnce()
+        Using host = StartHost()
+            Registry.SetValue(ThisAddIn.HKEY_CU_Path, "RegFirst", 0)
+            Registry.SetValue(ThisAddIn.HKEY_CU_Path, "Date", Date.Today.AddDays(-1).ToShortDateString())
+            Dim welcomes As Integer = 0
+            host.WhenShown(Of frmHelp)(Sub(f)
+                                           welcomes += 1
+                                           f.Close()
+                                       End Sub)
+            host.Click("ClkRefresh")
+            host.Click("ClkRefresh")
+            host.Click("Register_Button")
+            Assert.Equal(1, welcomes)
+            Assert.Equal("1", CStr(Registry.GetValue(ThisAddIn.HKEY_CU_Path, "RegAct", Nothing)))
+            Assert.Null(Registry.GetValue(ThisAddIn.HKEY_CU_Path, "Reg", Nothing))
+            Assert.False(ThisAddIn.ProductIsLicensed)
+            Assert.True(DemoMode)
+            Assert.Empty(host.Messages)
+            DemoMode = False
+        End Using
+    End Sub
+End Class
