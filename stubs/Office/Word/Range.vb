@@ -138,6 +138,7 @@ Namespace Microsoft.Office.Interop.Word
                 Dim a = S
                 St.Delete(a, E)
                 Dim n = St.InsertFragment(a, fr)
+                a = St.LastInsertStart
                 S = a : E = a + n
             End Set
         End Property
@@ -182,6 +183,7 @@ Namespace Microsoft.Office.Interop.Word
                 Case 8 ' column break
                     St.InsertRaw(a, ChrW(14), New List(Of CharFmt) From {fm})
                 Case 0, 2, 3, 4, 5 ' section breaks
+                    If St.TablesAt(Math.Min(a, St.Length - 1)).Count > 0 AndAlso a < St.Length Then Throw WordError("This command is not available: a section break cannot go in a table.")
                     If St.Owner Is Nothing AndAlso St.Doc IsNot Nothing Then
                         Dim cur = St.Doc.SectionAt(a)
                         fm.Section = cur.Split()
@@ -306,7 +308,7 @@ Namespace Microsoft.Office.Interop.Word
 
         Public ReadOnly Property PageSetup As PageSetup
             Get
-                Return Sections(1).PageSetup
+                Return Sections.PageSetup
             End Get
         End Property
 
@@ -640,9 +642,13 @@ Namespace Microsoft.Office.Interop.Word
             If n = 0 Then Return 0
             Dim moved = 0
             If S <> E Then
+                ' collapsing counts as one text unit; by table, row, cell or section it only
+                ' starts the move
                 If n > 0 Then S = E Else E = S
-                moved = 1
-                n -= Math.Sign(n)
+                If u <= WdUnits.wdLine Then
+                    moved = 1
+                    n -= Math.Sign(n)
+                End If
             End If
             Dim q = NextBoundary(u, S, n)
             If u = WdUnits.wdCharacter Then moved += Math.Abs(q - S) Else If q <> S Then moved += Math.Abs(n)
@@ -838,6 +844,7 @@ Namespace Microsoft.Office.Interop.Word
             Dim a = S
             St.Delete(a, E)
             Dim n = St.InsertFragment(a, clip)
+            a = St.LastInsertStart
             S = a : E = a + n
             Return Nothing
         End Function
