@@ -5,6 +5,8 @@
 '
 ' src/Setup/ProgramFiles -> <Program Files (x86)>\CyvoZa\SyvaTec Pro\16.0\ (zPfMstr is its MASTER\),
 '                           replaced at every install.
+' src/Setup/ProgramFiles/Templates -> also the user's templates folder (zUserTemplates), where
+'                           the guides' attached template LGPro16.dotm is looked for.
 ' src/Setup/MasterPath   -> <UserProfile>\Documents\CyvoZa\SyvaTec Pro\16.0\ (DORLETOR_MasterPath:
 '                           LGPMasters is its MASTER\, LGPSupport its Support\), copied only where
 '                           a file is absent, so the user's own changes stay.
@@ -52,6 +54,7 @@ Public Module Setup
         CopyTree(IO.Path.Combine(setupFolder, "ProgramFiles"), ProgramFilesFolder, True)
         CopyTree(IO.Path.Combine(setupFolder, "MasterPath"), MasterPath, False)
         IO.Directory.CreateDirectory(Native(UserTemplatesFolder))
+        CopyTree(IO.Path.Combine(setupFolder, "ProgramFiles", "Templates"), UserTemplatesFolder, True)
         IO.Directory.CreateDirectory(Native(GroupContentFolder))
 
         ' The default logo sits in Program Files, whose place only the installer knows.
