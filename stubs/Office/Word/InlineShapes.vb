@@ -31,9 +31,24 @@ Namespace Microsoft.Office.Interop.Word
         End Function
 
         Public Function Check(path As String)
+            If Not String.IsNullOrEmpty(path) Then PlaceGdiFile(path)
             If String.IsNullOrEmpty(path) OrElse Not IO.File.Exists(Document.Disk(path)) Then Throw WordError("The file " & path & " could not be found.")
             Return Nothing
         End Function
+
+        <Global.System.Runtime.InteropServices.DllImport("libc")>
+        Private Function rename(oldpath As String, newpath As String) As Integer
+        End Function
+
+        ' Under Mono, Image.Save hands a Windows path to the native GDI+ as it is, which writes one
+        ' file named with the backslashes beside the path's last "/" folder. Such a file (the add-in
+        ' saves its icons to temp folders so) is moved to the place the path names.
+        Private Sub PlaceGdiFile(path As String)
+            Dim disk = Document.Disk(path)
+            Dim cut = path.LastIndexOf("/"c)
+            If disk = path OrElse cut < 0 OrElse IO.File.Exists(disk) OrElse Not IO.Directory.Exists(IO.Path.GetDirectoryName(disk)) Then Exit Sub
+            If IO.Directory.GetFiles(path.Substring(0, cut + 1)).Contains(path) Then rename(path, disk)
+        End Sub
     End Module
 
     Public Class LinkFormat
