@@ -689,7 +689,7 @@ Module Start
     ''' default of that layout, as the librarian uses them.
     ''' </summary>
     Public Sub LoadCellWidthVariables()
-        Dim doc As Word.Document = wApp.ActiveDocument
+        Dim doc As Word.Document = Common.wApp.ActiveDocument
         Dim defaults() As Decimal
         Dim widths(2) As Decimal
 
