@@ -30,9 +30,8 @@ Module Blocks
 								rng.Rows(1).Cells(3).Width = Common.wApp.InchesToPoints(Start.Cell3Width)
 								If rng.Rows(1).Cells.Count = 3 Then
 									' When the row has three cells, cell 2 is set to
-									' Start.Cell2Width plus Start.Cell3Width after cell 3 has been
-									' sized.
-									rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(Start.Cell2Width + Start.Cell3Width)
+									' Start.Cell2Width after cell 3 has been sized.
+									rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(Start.Cell2Width)
 								End If
 								If Start.Cell3Separator = True Then
 									With rng.Rows(1).Cells(3).Borders(Word.WdBorderType.wdBorderLeft)
