@@ -370,7 +370,9 @@ Namespace Microsoft.Office.Interop.Word
                 If S = E AndAlso inner.Count > 0 Then
                     res.Add(inner(0))
                 Else
-                    res.Add(common(0).Row.Table)
+                    ' The innermost table holding the whole range: a nested row's range is in its
+                    ' own table, not in the outer cell that holds both its ends.
+                    res.Add(If(inner.Find(Function(t) St.SpanOf(t)(0) <= S AndAlso St.SpanOf(t)(1) >= E), common(0).Row.Table))
                 End If
                 Return res
             End If
