@@ -1,0 +1,171 @@
+Imports System.Reflection
+
+' Guides on the product template, and clicks on the controls of the add-in's panes.
+Public Module Guides
+    Public Function NewGuide(host As WordHost, Optional layout As String = "2", Optional block As String = "3") As Object
+        Ribbon1.FirstTimeRibbonClick = False
+        Dim doc = host.Word.Documents.Add(Template:=ThisAddIn.UserTemplates & ThisAddIn.ProductTemplate)
+        doc.Variables.Add("docLayout", layout)
+        doc.Variables.Add("docBlock", block)
+        Return doc
+    End Function
+
+    Public Function Pane(Of T As Control)(host As WordHost) As T
+        Return host.Panes.Select(Function(p) p.Control).OfType(Of T)().Single()
+    End Function
+
+    Public Sub ClickOn(host As WordHost, c As Control)
+        host.OnUi(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty}))
+    End Sub
+
+    ' A range's text without paragraph and cell marks.
+    Public Function Txt(rng As Object) As String
+        Return CStr(rng.Text).Replace(ChrW(7), "").Trim(ChrW(13))
+    End Function
+
+    Public Function StyleOf(rng As Object) As String
+        Return rng.Paragraphs(1).Style.NameLocal
+    End Function
+End Module
+
+Public Class BlockTests
+    ' B1: the ILT pane toggles from the ribbon; a slot inserts its block (icon, headlines, selection in
+    ' the content cell), an unused slot inserts nothing.
+    <Fact>
+    Public Sub IltPaneSlotInsertsItsBlock()
+        Using host = StartHost()
+            Dim doc = NewGuide(host)
+            host.Click("ClkGoToILTBlocks")
+            Dim cb = Pane(Of ContentBlockControl)(host)
+            ClickOn(host, cb.Pic09File)
+            Assert.Equal(0, doc.Tables.Count)
+            ClickOn(host, cb.Pic03File)
+            Dim row = doc.Tables(1).Rows(1)
+            Assert.Equal("zLGPIconQA", StyleOf(row.Cells(1).Range))
+            Assert.Equal(1, row.Cells(1).Range.InlineShapes.Count)
+            Assert.Equal("Questions", Txt(row.Cells(2).Range.Paragraphs(1).Range))
+            Assert.Equal("Answers", Txt(row.Cells(3).Range.Paragraphs(1).Range))
+            Assert.Equal(2, host.Word.Selection.Cells(1).ColumnIndex)
+            Assert.Empty(host.Messages)
+            host.Click("ClkGoToILTBlocks")
+            Assert.Empty(host.Panes)
+        End Using
+    End Sub
+
+    ' B2: a VILT pane slot inserts its block.
+    <Fact>
+    Public Sub ViltPaneSlotInsertsItsBlock()
+        Using host = StartHost()
+            Dim doc = NewGuide(host)
+            host.Click("ClkGoToVILTBlock")
+            ClickOn(host, Pane(Of ContentVILTControl)(host).Pic02File)
+            Assert.Equal("zLGPIconChat", StyleOf(doc.Tables(1).Cell(1, 1).Range))
+        End Using
+    End Sub
+
+    ' B3: a custom pane slot inserts its block.
+    <Fact>
+    Public Sub CustomPaneSlotInsertsItsBlock()
+        Using host = StartHost()
+            Dim doc = NewGuide(host)
+            host.Click("ClkGoToCustom")
+            ClickOn(host, Pane(Of CustomControl)(host).Pic01File)
+            Assert.Equal("zLGPIconC1", StyleOf(doc.Tables(1).Cell(1, 1).Range))
+        End Using
+    End Sub
+
+    ' B4: a block button inserts the block its INIs name, with column 3's shading, title style and headline.
+    <Fact>
+    Public Sub BlockButtonInsertsItsBlock()
+        Using host = StartHost()
+            Dim doc = NewGuide(host)
+            host.Click("ClkKeyPoints")
+            Dim row = doc.Tables(1).Rows(1)
+            Assert.Equal("zLGPIconKeyPoints", StyleOf(row.Cells(1).Range))
+            Assert.Equal("Key Points", Txt(row.Cells(2).Range.Paragraphs(1).Range))
+            Assert.Equal(14348258, row.Cells(3).Shading.BackgroundPatternColor)
+            Assert.Equal("Notes", Txt(row.Cells(3).Range.Paragraphs(1).Range))
+            Assert.Equal("LGP Title", StyleOf(row.Cells(3).Range))
+        End Using
+    End Sub
+
+    ' Block widths follow the document's layout, its block cells and its width variables.
+    <Fact>
+    Public Sub BlockWidthsFollowTheLayout()
+        Using host = StartHost()
+            Dim widths = Function(layout As String, block As String)
+                             Dim doc = NewGuide(host, layout, block)
+                             doc.Variables.Add("Cell2Width", "3.5")
+                             host.Click("ClkObjective")
+                             Return String.Join(" ", CType(doc.Tables(1).Rows(1).Cells, IEnumerable).Cast(Of Object).Select(Function(c) CStr(c.Width)))
+                         End Function
+            Assert.Equal("86.4 252", widths("1", "2"))
+            Assert.Equal("86.4 252 151.2", widths("2", "3"))
+            Assert.Equal("86.4 252 194.4", widths("3", "3"))
+        End Using
+    End Sub
+
+    ' B5: a table block has its columns, its title and a heading row, inside a block row.
+    <Fact>
+    Public Sub TableBlockHasItsColumnsAndTitle()
+        Using host = StartHost()
+            Dim doc = NewGuide(host)
+            host.Click("Clk3Column")
+            Dim inner = host.Word.Selection.Tables(1)
+            Assert.Equal(3, inner.Columns.Count)
+            Assert.Equal("3-Column Table", inner.Title)
+            Assert.True(CBool(inner.Rows(1).HeadingFormat))
+            Assert.Equal("zLGPIcon3ColumnTbl", StyleOf(doc.Tables(1).Cell(1, 1).Range))
+            Assert.Equal(36, doc.Tables(1).Cell(1, 1).Width)
+        End Using
+    End Sub
+
+    ' B6: a row is added below the current one and deleted again; outside a table nothing is deleted.
+    <Fact>
+    Public Sub TableRowsAreAddedAndDeletedOnlyInATable()
+        Using host = StartHost()
+            Dim doc = NewGuide(host)
+            host.Click("Clk2Column")
+            Dim inner = host.Word.Selection.Tables(1)
+            host.Click("ClkInsertTblRow")
+            Assert.Equal(3, inner.Rows.Count)
+            host.Click("ClkDeleteRow")
+            Assert.Equal(2, inner.Rows.Count)
+            doc.Content.Paragraphs.Last.Range.Select()
+            host.Click("ClkDeleteRow")
+            Assert.Equal(2, inner.Rows.Count)
+            Assert.Equal("Please place the cursor in a table first.", host.Messages.Single())
+        End Using
+    End Sub
+
+    ' B7: a bundle inserts its blocks in order; a bundle with empty keys inserts nothing.
+    <Fact>
+    Public Sub BundleInsertsItsBlocksInOrder()
+        Using host = StartHost()
+            Dim doc = NewGuide(host)
+            host.Click("ClkBundle2")
+            Assert.Equal(0, doc.Tables.Count)
+            host.Click("ClkBundle1")
+            Dim styles = Enumerable.Range(1, doc.Tables.Count).Select(Function(i) StyleOf(doc.Tables(i).Cell(1, 1).Range))
+            Assert.Equal({"zLGPIconObjective", "zLGPIconKeyPoints", "zLGPIconQA"}, styles)
+        End Using
+    End Sub
+
+    ' B8: the chosen pictures go into a new picture block, or into a one-cell container.
+    <Fact>
+    Public Sub PicturesGoIntoABlockOrAContainer()
+        Using host = StartHost()
+            Dim doc = NewGuide(host)
+            Dim pic As String = ThisAddIn.LGPUserMYIcons & "MyCue.png"
+            Microsoft.Office.Core.FileDialog.PresetAnswer = {pic}
+            host.Click("ClkPicBlock")
+            Assert.Equal("zLGPIconPicHolder", StyleOf(doc.Tables(1).Cell(1, 1).Range))
+            Assert.Equal("MyCue.png ", doc.Tables(1).Cell(1, 2).Range.InlineShapes(1).Title)
+            doc.Content.Paragraphs.Last.Range.Select()
+            Microsoft.Office.Core.FileDialog.PresetAnswer = {pic, pic}
+            host.Click("ClkPicWide")
+            Assert.Equal(1, doc.Tables(2).Range.Cells.Count)
+            Assert.Equal(2, doc.Tables(2).Range.InlineShapes.Count)
+        End Using
+    End Sub
+End Class
