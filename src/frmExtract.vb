@@ -173,6 +173,247 @@ Partial Public Class frmExtract
     End Sub
 
     ''' <summary>
+    ''' The ribbon's extract commands name both guide types; Extract Guide keeps the type of this
+    ''' guide. The new guide starts as a copy of the front of this one (cover, contents, Training at
+    ''' a Glance, introduction, up to the module section) with its variables, and the extracted
+    ''' modules are added after it.
+    ''' </summary>
+    Private Sub frmExtract_Load(ByVal sender As Object, ByVal e As EventArgs)
+        MsgText.Text = My.Resources.cMsg_ForHelp
+        doc = wApp.ActiveDocument
+
+        If LGtoLGextract Or LGtoPGextract Or PGtoLGextract Or PGtoPGextract Then
+            curLGuide = LGtoLGextract Or LGtoPGextract
+            curPGuide = PGtoLGextract Or PGtoPGextract
+            newLGuide = LGtoLGextract Or PGtoLGextract
+            newPGuide = LGtoPGextract Or PGtoPGextract
+        Else
+            curLGuide = (getDocVar("LGProDoc", doc) = "1")
+            curPGuide = (getDocVar("PGProDoc", doc) = "1")
+            newLGuide = curLGuide
+            newPGuide = curPGuide
+        End If
+        Label1.Text = If(curLGuide, My.Resources.frmExtract_LG, My.Resources.frmExtract_PG)
+        Label2.Text = If(newLGuide, My.Resources.frmExtract_LG, My.Resources.frmExtract_PG)
+
+        curDocLayout = getDocVar("docLayout", doc)
+        curDocBlock = getDocVar("docBlock", doc)
+        curCustomCollection = getDocVar("CustomTemplate", doc)
+        slideLocation = getDocVar("slideLocation", doc)
+
+        nDoc = wApp.Documents.Add(Template:=doc.AttachedTemplate.FullName)
+        Dim frontRng As Range = Nothing
+        If doc.Bookmarks.Exists("ModuleSection") Then
+            frontRng = doc.Range(doc.Content.Start, doc.Bookmarks("ModuleSection").Range.Start)
+        ElseIf doc.Sections.Count > 2 Then
+            frontRng = doc.Range(doc.Content.Start, doc.Sections(3).Range.Start)
+        End If
+        If frontRng IsNot Nothing Then nDoc.Content.FormattedText = frontRng.FormattedText
+        For Each dVar As Variable In doc.Variables
+            setDocVar(dVar.Name, dVar.Value, nDoc)
+        Next
+        setDocVar("LGProDoc", If(newLGuide, "1", "0"), nDoc)
+        setDocVar("PGProDoc", If(newPGuide, "1", "0"), nDoc)
+        newDocLayout = getDocVar("docLayout", nDoc)
+        newDocBlock = getDocVar("docBlock", nDoc)
+        newCustomCollection = getDocVar("CustomTemplate", nDoc)
+        SameCollection = (newCustomCollection = curCustomCollection)
+        ' Marking works on the active document, which must be the source again.
+        doc.Activate()
+
+        '    Add the content blocks of each group to the StyleArray
+        Dim strDocName As String = ThisAddIn.LGPUserInterface & ThisAddIn.LGPContentBlocks
+        StyleArray = New List(Of String)
+        LoadStyleArray(doc, strDocName, "ILT Blocks")
+        LoadStyleArray(doc, strDocName, "VILT Blocks")
+        LoadStyleArray(doc, strDocName, "Custom Blocks")
+        LoadStyleArray(doc, strDocName, "Data Table Blocks")
+        LoadStyleArray(doc, strDocName, "Numbered Blocks")
+        LoadStyleArray(doc, strDocName, "Other Blocks")
+        ' Item i of the list is entry i of StyleArray, so the sort comes before the list is filled.
+        StyleArray.Sort()
+        For Each x As String In StyleArray
+            CheckedListBox1.Items.Add(Split(x, ",")(0))
+        Next
+    End Sub
+
+    Private Sub ExtractLGtoLG(ByRef sDoc As Document, ByRef tDoc As Document)
+        ExtractMarked(sDoc, tDoc)
+        ' Module times of the older format come across in zLGP Module Process paragraphs, which
+        ' the OK handler turns into text and asks to be checked.
+        Dim fRng As Range = tDoc.Content
+        With fRng.Find
+            .ClearFormatting()
+            .Text = ""
+            .Format = True
+            .Wrap = WdFindStop
+            Try
+                .Style = "zLGP Module Process"
+                bConvertedTime = .Execute()
+            Catch ex As Exception
+                ' The new guide has no such style.
+                bConvertedTime = False
+            End Try
+        End With
+        FormatStyles(tDoc)
+    End Sub
+
+    Private Sub ExtractLGtoPG(ByRef sDoc As Document, ByRef tDoc As Document)
+        ExtractMarked(sDoc, tDoc)
+        FormatStyles(tDoc)
+    End Sub
+
+    Private Sub ExtractPGtoPG(ByRef sDoc As Document, ByRef tDoc As Document)
+        ExtractMarked(sDoc, tDoc)
+        FormatStyles(tDoc)
+    End Sub
+
+    Private Sub ExtractPGtoLG(ByRef sDoc As Document, ByRef tDoc As Document)
+        ExtractMarked(sDoc, tDoc)
+        FormatStyles(tDoc)
+    End Sub
+
+    ''' <summary>
+    ''' Copies the marked names, blocks and bracketed text of sDoc, in document order, to the end of
+    ''' tDoc, then removes the marks from both. Module and lesson names come across with their
+    ''' tables sized for the new layout, blocks through SimpleFormatContent, and bracketed text as
+    ''' text without its block.
+    ''' </summary>
+    Private Sub ExtractMarked(ByRef sDoc As Document, ByRef tDoc As Document)
+        Dim marks As New List(Of String)
+        Dim curRng As Range
+        Dim newRng As Range = Nothing
+        Dim idx As Integer
+        Dim fmtError As Boolean = False
+
+        MsgText.Text = My.Resources.frmExtract_Extracting
+        Refresh()
+
+        For Each bm As Bookmark In sDoc.Bookmarks
+            If bm.Name.StartsWith("LGProExtract") Then marks.Add(bm.Name)
+        Next
+        ' The padded start in each name puts the marks in document order.
+        marks.Sort(AddressOf String.CompareOrdinal)
+
+        For Each mark As String In marks
+            curRng = sDoc.Bookmarks(mark).Range
+            GoEndRange(tDoc, newRng)
+            idx = Array.IndexOf(bMrkKey, mark)
+            If mark.EndsWith("Brk") Then
+                newRng.FormattedText = curRng.FormattedText
+                If newRng.Tables.Count > 0 Then stripFormating(newRng)
+            ElseIf idx >= 0 Then
+                If bMrkMLN(idx) = "M" Then modName = bMrkVal(idx) Else lesName = bMrkVal(idx)
+                Try
+                    newRng.FormattedText = curRng.FormattedText
+                    AdjustModuleAndLessonTables(newRng)
+                Catch ex As Exception
+                    MsgBox(If(bMrkMLN(idx) = "M", My.Resources.frmExtract_ErrorAddNewModule, My.Resources.frmExtract_ErrorAddNewLesson) _
+                           & vbCr & bMrkVal(idx), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, ThisAddIn.LGPVersion)
+                    fmtError = True
+                End Try
+            ElseIf CBool(curRng.Information(WdInformation.wdWithInTable)) Then
+                If Not SimpleFormatContent(curRng, newRng) Then fmtError = True
+            Else
+                newRng.FormattedText = curRng.FormattedText
+            End If
+        Next
+        If fmtError Then
+            MsgBox(My.Resources.frmExtract_ErrorFormattingExplained, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, ThisAddIn.LGPVersion)
+        End If
+
+        MsgText.Text = My.Resources.frmExtract_RemoveTagsSourceDoc
+        Refresh()
+        CleanupDocument(sDoc)
+        MsgText.Text = My.Resources.frmExtract_RemoveTagsNewDoc
+        Refresh()
+        CleanupDocument(tDoc)
+    End Sub
+
+    ''' <summary>
+    ''' Applies the style set of the new guide's type.
+    ''' </summary>
+    Private Sub FormatStyles(ByRef tDoc As Document)
+        If newLGuide Then
+            MsgText.Text = My.Resources.frmExtract_FormatLGPStyles
+            Refresh()
+            PerformLGPStyleConversion(tDoc)
+        Else
+            MsgText.Text = My.Resources.frmExtract_FormatPGPStyles
+            Refresh()
+            PerformPGPStyleConversion(tDoc)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Refills the Training at a Glance table (bookmark TrainingAtAGlance) from the module and
+    ''' lesson names and times of tagDoc: the heading row stays, then one row per module with its
+    ''' time, its name, and its lessons with their times. A guide without the table is left as it
+    ''' is. With bShowMsg the message line reports the update.
+    ''' </summary>
+    Private Sub GenerateTAG(ByRef tagDoc As Document, ByVal bShowMsg As Boolean)
+        If Not tagDoc.Bookmarks.Exists("TrainingAtAGlance") Then Exit Sub
+        Dim tagTbl As Table = tagDoc.Bookmarks("TrainingAtAGlance").Range.Tables(1)
+        Dim tagRow As Row
+        Dim modMinutes As Integer
+        Dim lessons As String
+        Dim modCount As Integer = RecordModuleLessonTimes(tagDoc)
+
+        Do While tagTbl.Rows.Count > 1
+            tagTbl.Rows(tagTbl.Rows.Count).Delete()
+        Loop
+        For m As Integer = 1 To modCount
+            modMinutes = 0
+            lessons = ""
+            Dim l As Integer = 1
+            Do While ModLessonTimeArray(m, l, 1) <> ""
+                modMinutes += CInt(ModLessonTimeArray(m, l, 0))
+                If lessons <> "" Then lessons &= vbCr
+                lessons &= ModLessonTimeArray(m, l, 1) & " (" & TAGTime(CInt(ModLessonTimeArray(m, l, 0))) & ")"
+                l += 1
+            Loop
+            tagRow = tagTbl.Rows.Add()
+            tagRow.Cells(1).Range.Text = TAGTime(modMinutes)
+            tagRow.Cells(2).Range.Text = ModLessonTimeArray(m, 0, 1)
+            tagRow.Cells(3).Range.Text = lessons
+        Next
+        ' The bookmark is set again so that it covers the rows added.
+        tagDoc.Bookmarks.Add("TrainingAtAGlance", tagTbl.Range)
+
+        If bShowMsg Then
+            MsgText.Text = My.Resources.TAG_Msg
+            Refresh()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Minutes as hours and minutes, 135 as "2:15".
+    ''' </summary>
+    Private Function TAGTime(ByVal minutes As Integer) As String
+        Return (minutes \ 60).ToString & ":" & (minutes Mod 60).ToString("00")
+    End Function
+
+    ''' <summary>
+    ''' The field update that the style conversions also use; it always includes the tables of
+    ''' contents, which bTOC asks for.
+    ''' </summary>
+    Private Sub UpdateAllFields(ByRef uDoc As Document, ByVal bTOC As Boolean)
+        Update_AllFields(uDoc)
+    End Sub
+
+    ''' <summary>
+    ''' The numbered-list scan of the restart command, on the active document.
+    ''' </summary>
+    Private Function RestartNbrs() As Boolean
+        Return RestartNumbers()
+    End Function
+
+    Private Sub GoEndRange(ByRef gDoc As Document, ByRef rng As Range)
+        rng = gDoc.Content
+        rng.Collapse(WdCollapseEnd)
+    End Sub
+
+    ''' <summary>
     ''' Item i of the list corresponds to StyleArray(i), so both must keep the same order. Each
     ''' entry is comma-separated: field 0 is the shown name, field 1 the style marked in the source.
     ''' </summary>
