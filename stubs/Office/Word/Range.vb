@@ -140,6 +140,16 @@ Namespace Microsoft.Office.Interop.Word
                 Dim n = St.InsertFragment(a, fr)
                 a = St.LastInsertStart
                 S = a : E = a + n
+                ' Text copied from another document brings the styles it uses that this one lacks.
+                If value.St.Doc IsNot St.Doc Then
+                    For Each f In fr.Fmts
+                        For Each nm In {f.Style, f.CharStyle}
+                            If Not String.IsNullOrEmpty(nm) AndAlso St.Doc.Styles.Find(nm) Is Nothing AndAlso value.St.Doc.Styles.Find(nm) IsNot Nothing Then
+                                St.Doc.Styles.Put(value.St.Doc.Styles.Find(nm).Copy(St.Doc))
+                            End If
+                        Next
+                    Next
+                End If
             End Set
         End Property
 
