@@ -431,12 +431,13 @@ Module Extracts
 
             ' Clean offending tables
             rng = newDocument.Content
-            ' Only the first table is processed, and each row is classified by the style of its
-            ' first cell.
-            If rng.Tables.Count > 0 Then
+            ' Each copied block can be a table of its own, so every table is processed, from the
+            ' last one back so that a table turned into text does not move those still to do. Each
+            ' row is classified by the style of its first cell.
+            For t As Integer = rng.Tables.Count To 1 Step -1
                 Dim tableRow As Word.Row
                 Dim tableTref As String
-                For Each tableRow In rng.Tables.Item(1).Rows
+                For Each tableRow In rng.Tables.Item(t).Rows
                     tableTref = CType(tableRow.Cells.Item(1).Range.Style, Word.Style).NameLocal
                     Select Case tableTref
                         Case "zLGPIconHandouts", "zLGPIconAssessment", "zLGPIconCaseStudy",
@@ -451,7 +452,7 @@ Module Extracts
                         Case Else
                     End Select
                 Next
-            End If
+            Next
 
             ' Delete hidden paragraphs
             For Each par As Word.Paragraph In rng.Paragraphs
