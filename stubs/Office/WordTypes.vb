@@ -6,9 +6,6 @@ Namespace Microsoft.Office.Interop.Word
     Partial Public Class CaptionLabel
         Public Property [Name] As Object
     End Class
-    Partial Public Class Document
-        Public Property [GoTo] As Object
-    End Class
     Partial Public Class Selection
         Public Function SplitTable(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
             Return Nothing

@@ -528,6 +528,11 @@ Namespace Microsoft.Office.Interop.Word
             Return New Range(Main, p, p)
         End Function
 
+        ' Like the selection's GoTo: the start of the item, counted from the selection.
+        Public Function [GoTo](Optional What As Object = Nothing, Optional Which As Object = Nothing, Optional Count As Object = Nothing, Optional Name As Object = Nothing) As Range
+            Return GoToPosition(mWindow.Selection, What, Which, Count, Name)
+        End Function
+
         ' ---- tables of contents ----
 
         Friend Function TocFor(f As Field) As TableOfContents
