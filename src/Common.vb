@@ -130,7 +130,7 @@ Module Common
             If Not doc.Bookmarks.Exists("zLGPEndOfStory") AndAlso Not RepairEOS(doc) Then
                 hasError = True
             End If
-            If Not doc.Bookmarks.Exists("ModuleSection") AndAlso RepairEOS(doc) Then
+            If Not doc.Bookmarks.Exists("ModuleSection") AndAlso Not RepairEOS(doc) Then
                 hasError = True
             End If
         End If
@@ -139,6 +139,62 @@ Module Common
         Else
             Return True
         End If
+    End Function
+
+    ''' <summary>
+    ''' Restores the TrainingAtAGlance bookmark on the table of the introduction (the section that
+    ''' holds IntroductionSection, else section 2). A guide without such a table gets NoTag, which
+    ''' turns the Training at a Glance off for it, and is told so. False when the repair fails.
+    ''' </summary>
+    Public Function RepairTAG(ByRef doc As Word.Document) As Boolean
+        Dim secRng As Word.Range = Nothing
+        Try
+            If doc.Bookmarks.Exists("IntroductionSection") Then
+                secRng = doc.Bookmarks("IntroductionSection").Range.Sections(1).Range
+            ElseIf doc.Sections.Count >= 2 Then
+                secRng = doc.Sections(2).Range
+            End If
+            If secRng IsNot Nothing AndAlso secRng.Tables.Count > 0 Then
+                doc.Bookmarks.Add("TrainingAtAGlance", secRng.Tables(1).Range)
+            Else
+                setDocVar("NoTag", "True", doc)
+                MsgBox(My.Resources.frmDocSectionRepairTAG_DisableTAG, MsgBoxStyle.Information, ThisAddIn.LGPVersion)
+            End If
+            Return True
+        Catch ex As Exception
+            Err.Clear()
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Restores the bookmarks that bound the module section: ModuleSection at its start and
+    ''' zLGPEndOfStory at its end, before its section break. The module section is the one that
+    ''' holds ModuleSection, else section 3 (the last section of a shorter document). A bookmark
+    ''' that exists is kept. False when the repair fails.
+    ''' </summary>
+    Public Function RepairEOS(ByRef doc As Word.Document) As Boolean
+        Dim secRng As Word.Range
+        Dim bRng As Word.Range
+        Try
+            If doc.Bookmarks.Exists("ModuleSection") Then
+                secRng = doc.Bookmarks("ModuleSection").Range.Sections(1).Range
+            Else
+                secRng = doc.Sections(Math.Min(3, doc.Sections.Count)).Range
+                bRng = secRng.Duplicate
+                bRng.Collapse(Word.WdCollapseDirection.wdCollapseStart)
+                doc.Bookmarks.Add("ModuleSection", bRng)
+            End If
+            If Not doc.Bookmarks.Exists("zLGPEndOfStory") Then
+                ' The section's last character is its break (or the final paragraph mark).
+                bRng = doc.Range(secRng.End - 1, secRng.End - 1)
+                doc.Bookmarks.Add("zLGPEndOfStory", bRng)
+            End If
+            Return True
+        Catch ex As Exception
+            Err.Clear()
+            Return False
+        End Try
     End Function
 
     Private Function RepairSections(ByRef doc As Word.Document) As Boolean
@@ -332,6 +388,21 @@ Module Common
         Next
         Return result
     End Function
+
+    ''' <summary>
+    ''' The counterpart of getDocVar: sets the variable vName of doc to vValue, adding it when the
+    ''' document does not hold it yet (Word raises an error when Add meets an existing name).
+    ''' </summary>
+    Public Sub setDocVar(ByRef vName As String, ByVal vValue As String, ByRef doc As Word.Document)
+        Dim myVar As Word.Variable
+        For Each myVar In doc.Variables
+            If myVar.Name = vName Then
+                myVar.Value = vValue
+                Exit Sub
+            End If
+        Next
+        doc.Variables.Add(vName, vValue)
+    End Sub
 
     Public Sub BuildDocVariableINI()
         Dim doc As Word.Document = wApp.ActiveDocument
@@ -547,6 +618,79 @@ Module Common
     Dim elegantName As String = My.Resources.pane_Collection_Elegant
     Dim modernName As String = My.Resources.pane_Collection_Modern
     Dim newName(33) As String
+
+    Public Function LoadStyleArray(ByRef doc As Word.Document,
+                                    ByRef CollName As String,
+                                    ByRef GrpName As String,
+                                    Optional ByRef Count As Integer = 0)
+        'loads the Extracts.StyleArray from a predefined style group Collection that is passed from the calling routine
+        'individual entries are added to the Extracts.StyleArray from this collection. 
+        'The format is (PicName, StyleName, FilePath, and Click Flag)
+        Dim c As Integer
+        Dim StyleName As String
+        Dim PicName As String
+        Dim Entry As String
+        Dim FilePath As String
+        Dim Clik As String
+        Dim StyleLoaded As Boolean
+
+        On Error GoTo Err_Section
+
+        c = 1
+        'for C = 1 to the size of Section Jumper Citation Collection
+        ' retrieve the Name, Style, and Path 
+        c = wApp.System(CollName, GrpName, "Count")
+        Entry = ""
+        ' The upper bound is read once when the loop starts, so reusing c as the counter is
+        ' harmless. A Count of 0 or less adds nothing.
+        For c = 1 To c
+            ' Keys are two-digit padded: entry 3 reads "Pic03Style", "Pic03Name", "Pic03File" and
+            ' "Pic03Clik".
+            Entry = Microsoft.VisualBasic.Format(c, "00")
+            StyleName = wApp.System(CollName, GrpName, "Pic" & Entry & "Style")
+            ' graphics cannot be added twice if they are already loaded
+            ' each graphic is a reference to another style -- we only need to load the style once and then ignore any others that reference it.
+            ' Streamlines Ext_HideifEmpty fix
+            If (StyleName = "zLGPIconInfo") Then
+                StyleName = "zLGPIconTrainerNote"
+            End If
+            PicName = wApp.System(CollName, GrpName, "Pic" & Entry & "Name")
+            FilePath = wApp.System(CollName, GrpName, "Pic" & Entry & "File")
+            Clik = wApp.System(CollName, GrpName, "Pic" & Entry & "Clik")
+
+            ' Styles not starting with zLGPIconNbr are always added, even if an equal entry is
+            ' already present.
+            If Not StyleName.StartsWith("zLGPIconNbr") Then
+                Extracts.StyleArray.Add(PicName & "," & StyleName & "," & FilePath & "," & Clik)
+                Count += 1
+            Else
+                StyleLoaded = False
+                ' dont load the style if it was already loaded
+                For Each StyleEntry As String In Extracts.StyleArray
+                    ' This is a substring test over the whole comma-joined entry, not an exact
+                    ' compare of the style name.
+                    If StyleEntry.Contains(StyleName) Then
+                        StyleLoaded = True
+                        Exit For
+                    End If
+                Next
+                If Not StyleLoaded Then
+                    ' dont load the style if it was already loaded
+                    Extracts.StyleArray.Add(PicName & "," & StyleName & "," & FilePath & "," & Clik)
+                    Count += 1
+                End If
+            End If
+        Next
+
+' The loop falls through to this label too, so Err.Number is 0 unless a read or Add failed. A
+' failure stops the remaining entries, and the function still returns True.
+Err_Section:
+        If Err.Number Then
+            MsgBox(Err.Description)
+        End If
+        Return True
+
+    End Function
 
     Private Function LoadStyleArray(ByRef CollName As String, ByRef GrpName As String) As Boolean
         ' Any runtime error jumps to label 16 at the end, shows its description and still returns
