@@ -4,10 +4,10 @@ Partial Public Class frmLibrarianArchive
     ''' <summary>
     ''' Archives the chosen module or lesson: its part of the guide becomes a document of its own,
     ''' on the guide's template and with the guide's document variables, saved under its name in
-    ''' the library chosen (local, master or both), in the folder for its guide type, kind and
-    ''' column layout. A demonstration guide's archive gets the demonstration password. Then, unless
-    ''' registration is declined, the registry form opens with the archive's details and the meta
-    ''' tag lists. The dialog stays open for the next item.
+    ''' the local library, in the folder for its guide type, for a module or a lesson as chosen,
+    ''' and for the table layout chosen. A demonstration guide's archive gets the demonstration
+    ''' password. Then the registry form opens with the archive's details and the meta tag lists,
+    ''' to register it in the local registry. The dialog stays open for the next item.
     ''' </summary>
     Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs)
         Dim regFrm As frmLibrarianRegistryArchive
@@ -16,7 +16,6 @@ Partial Public Class frmLibrarianArchive
         Dim TagRange As Microsoft.Office.Interop.Word.Range
         Dim sName As String
         Dim metaValue As String
-        Dim libPaths As New List(Of String)
         Dim lessonNames As New List(Of String)
 
         MsgText.ForeColor = Drawing.Color.Blue
@@ -29,7 +28,7 @@ Partial Public Class frmLibrarianArchive
             MsgText.ForeColor = Drawing.Color.Red
             Exit Sub
         End If
-        ModRecord = (ListArray(index, 0) = "M")
+        ModRecord = RadioButton4.Checked
         sName = Trim(ListBox1.Items(index))
         MsgText.Text = My.Resources.frmLibrarianArchive_Saving
         Me.Refresh()
@@ -38,16 +37,22 @@ Partial Public Class frmLibrarianArchive
             bmRng = doc.Bookmarks(ListArray(index, 1)).Range
 
             '-------------------------------------------------------------------------------------
-            ' Library folders: guide type, modules or lessons, then the column layout.
+            ' Library folder: guide type, modules or lessons, then the table layout.
             '-------------------------------------------------------------------------------------
             If docType = "PGP" Then
                 iPath = If(ModRecord, My.Resources.folder_ParticipantModules, My.Resources.folder_ParticipantLessons)
             Else
                 iPath = If(ModRecord, My.Resources.folder_FacilitatorModules, My.Resources.folder_FacilitatorLessons)
             End If
-            iPath = iPath & "\" & If(Start.docBlock = "3", My.Resources.folder_3_Column, My.Resources.folder_2_Column_Wide) & "\"
-            If RadioButton1.Checked Or RadioButton3.Checked Then libPaths.Add(LGProLibLcl & iPath)
-            If RadioButton2.Checked Or RadioButton3.Checked Then libPaths.Add(LGProLibMst & iPath)
+            If RadioButton3.Checked Then
+                iPath = iPath & "\" & My.Resources.folder_3_Column & "\"
+            ElseIf RadioButton2.Checked Then
+                iPath = iPath & "\" & My.Resources.folder_2_Column_Wide & "\"
+            Else
+                iPath = iPath & "\" & My.Resources.folder_2_Column & "\"
+            End If
+            ' The library makes only some of the layout folders at start-up.
+            System.IO.Directory.CreateDirectory(LGProLibLcl & iPath)
 
             '-------------------------------------------------------------------------------------
             ' The archive document
@@ -60,11 +65,8 @@ Partial Public Class frmLibrarianArchive
             If getDocVar("LGPDemo", doc) = "1" Or getDocVar("PGPDemo", doc) = "1" Then
                 newDoc.Password = GetLGPword()
             End If
-            newDocFullName = Nothing
-            For Each libPath As String In libPaths
-                newDoc.SaveAs2(libPath & sName & ".docx")
-                If newDocFullName = Nothing Then newDocFullName = newDoc.FullName
-            Next
+            newDoc.SaveAs2(LGProLibLcl & iPath & sName & ".docx")
+            newDocFullName = newDoc.FullName
             newDocName = newDoc.Name
             newDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
             newDoc = Nothing
@@ -73,72 +75,70 @@ Partial Public Class frmLibrarianArchive
             '-------------------------------------------------------------------------------------
             ' Registration
             '-------------------------------------------------------------------------------------
-            If RadioButton5.Checked Then
-                regFrm = New frmLibrarianRegistryArchive
-                frmLibrarianRegistryArchive.localOnly = RadioButton1.Checked
-                frmLibrarianRegistryArchive.masterOnly = RadioButton2.Checked
-                frmLibrarianRegistryArchive.bothLibs = RadioButton3.Checked
+            regFrm = New frmLibrarianRegistryArchive
+            frmLibrarianRegistryArchive.localOnly = True
+            frmLibrarianRegistryArchive.masterOnly = False
+            frmLibrarianRegistryArchive.bothLibs = False
 
-                If System.IO.File.Exists(LGProLibLclz & My.Resources.fileName_LGPro_Registry_Meta_Tags) Then
-                    LoadMetaTagsTbl()
-                    mDoc = wApp.Documents.Open(LGProLibLclz & My.Resources.fileName_LGPro_Registry_Meta_Tags, Visible:=True)
-                    ' The registry has no curriculum or delivery source (0 and 4); the
-                    ' competencies fill all three KPI lists.
-                    For tagsIdx As Integer = 1 To 7
-                        If tagsIdx = 4 Then Continue For
-                        TagRange = FindTags(mDoc.Content, metaTagsTbl(tagsIdx))
-                        For Each tagParagraph As Microsoft.Office.Interop.Word.Paragraph In TagRange.Paragraphs
-                            metaValue = tagParagraph.Range.Text
-                            If metaValue.StartsWith(My.Resources.frmLibrarianArchive_Leave) Or metaValue.StartsWith(My.Resources.frmLibrarianArchive_DoNotDelete) Or
-                                metaValue.StartsWith(My.Resources.frmLibrarianArchive_EnterSpecific) Then
-                                Continue For
-                            End If
-                            metaValue = metaValue.TrimEnd(Chr(13), Chr(7))
-                            Select Case tagsIdx
-                                Case 1
-                                    regFrm.SubjectBox.Items.Add(metaValue)
-                                Case 2
-                                    regFrm.KPI1Box.Items.Add(metaValue)
-                                    regFrm.KPI2Box.Items.Add(metaValue)
-                                    regFrm.KPI3Box.Items.Add(metaValue)
-                                Case 3
-                                    regFrm.AudienceBox.Items.Add(metaValue)
-                                Case 5
-                                    regFrm.Meta1Box.Items.Add(metaValue)
-                                Case 6
-                                    regFrm.Meta2Box.Items.Add(metaValue)
-                                Case 7
-                                    regFrm.Meta3Box.Items.Add(metaValue)
-                            End Select
-                        Next
+            If System.IO.File.Exists(LGProLibLclz & My.Resources.fileName_LGPro_Registry_Meta_Tags) Then
+                LoadMetaTagsTbl()
+                mDoc = wApp.Documents.Open(LGProLibLclz & My.Resources.fileName_LGPro_Registry_Meta_Tags, Visible:=True)
+                ' The registry has no curriculum or delivery source (0 and 4); the
+                ' competencies fill all three KPI lists.
+                For tagsIdx As Integer = 1 To 7
+                    If tagsIdx = 4 Then Continue For
+                    TagRange = FindTags(mDoc.Content, metaTagsTbl(tagsIdx))
+                    For Each tagParagraph As Microsoft.Office.Interop.Word.Paragraph In TagRange.Paragraphs
+                        metaValue = tagParagraph.Range.Text
+                        If metaValue.StartsWith(My.Resources.frmLibrarianArchive_Leave) Or metaValue.StartsWith(My.Resources.frmLibrarianArchive_DoNotDelete) Or
+                            metaValue.StartsWith(My.Resources.frmLibrarianArchive_EnterSpecific) Then
+                            Continue For
+                        End If
+                        metaValue = metaValue.TrimEnd(Chr(13), Chr(7))
+                        Select Case tagsIdx
+                            Case 1
+                                regFrm.SubjectBox.Items.Add(metaValue)
+                            Case 2
+                                regFrm.KPI1Box.Items.Add(metaValue)
+                                regFrm.KPI2Box.Items.Add(metaValue)
+                                regFrm.KPI3Box.Items.Add(metaValue)
+                            Case 3
+                                regFrm.AudienceBox.Items.Add(metaValue)
+                            Case 5
+                                regFrm.Meta1Box.Items.Add(metaValue)
+                            Case 6
+                                regFrm.Meta2Box.Items.Add(metaValue)
+                            Case 7
+                                regFrm.Meta3Box.Items.Add(metaValue)
+                        End Select
                     Next
-                    mDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
-                    mDoc = Nothing
-                    doc.Activate()
-                Else
-                    MsgText2.Text = My.Resources.frmLibrarianArchive_MetaTagsMissing
-                    MsgText2.ForeColor = Drawing.Color.Red
-                End If
-
-                regFrm.NameBox.Text = sName
-                regFrm.SourcePathBox.Text = newDocFullName
-                regFrm.DateBox.Text = Today.ToShortDateString()
-                regFrm.ModuleButton.Checked = ModRecord
-                regFrm.LessonButton.Checked = Not ModRecord
-                regFrm.LGdocTypeButton.Checked = (docType <> "PGP")
-                regFrm.PGdocTypeButton.Checked = (docType = "PGP")
-                ' A module is registered with its lessons: those listed after it up to the next module.
-                If ModRecord Then
-                    For i As Integer = index + 1 To Array2ItemCount - 1
-                        If ListArray(i, 0) = "M" Then Exit For
-                        lessonNames.Add(Trim(ListBox1.Items(i)))
-                    Next
-                    regFrm.LessonNbrBox.Text = lessonNames.Count
-                    regFrm.LessonNamesBox.Text = String.Join("; ", lessonNames)
-                End If
-                regFrm.ShowDialog()
-                regFrm = Nothing
+                Next
+                mDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
+                mDoc = Nothing
+                doc.Activate()
+            Else
+                MsgText2.Text = My.Resources.frmLibrarianArchive_MetaTagsMissing
+                MsgText2.ForeColor = Drawing.Color.Red
             End If
+
+            regFrm.NameBox.Text = sName
+            regFrm.SourcePathBox.Text = newDocFullName
+            regFrm.DateBox.Text = Today.ToShortDateString()
+            regFrm.ModuleButton.Checked = ModRecord
+            regFrm.LessonButton.Checked = Not ModRecord
+            regFrm.LGdocTypeButton.Checked = (docType <> "PGP")
+            regFrm.PGdocTypeButton.Checked = (docType = "PGP")
+            ' A module is registered with its lessons: those listed after it up to the next module.
+            If ModRecord Then
+                For i As Integer = index + 1 To Array2ItemCount - 1
+                    If ListArray(i, 0) = "M" Then Exit For
+                    lessonNames.Add(Trim(ListBox1.Items(i)))
+                Next
+                regFrm.LessonNbrBox.Text = lessonNames.Count
+                regFrm.LessonNamesBox.Text = String.Join("; ", lessonNames)
+            End If
+            regFrm.ShowDialog()
+            regFrm = Nothing
 
             MsgText.Text = If(ModRecord, My.Resources.frmLibrarianArchive_ArchivedModule, My.Resources.frmLibrarianArchive_ArchivedLesson)
             If MsgText2.Text = Nothing Then MsgText2.Text = My.Resources.frmLibrarianArchive_DoneOrContinue
