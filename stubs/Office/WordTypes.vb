@@ -1,11 +1,5 @@
 ' Stand-in for Word's object model (Microsoft.Office.Interop.Word): types and members the add-in names.
 Namespace Microsoft.Office.Interop.Word
-    Partial Public Class Application
-        Public Property CaptionLabels As Object
-    End Class
-    Partial Public Class CaptionLabel
-        Public Property [Name] As Object
-    End Class
     Partial Public Class Document
         Public Property [GoTo] As Object
     End Class

@@ -16,6 +16,7 @@ Namespace Microsoft.Office.Interop.Word
         Private ReadOnly mAutoCorrect As New AutoCorrect()
         Private ReadOnly mBrowser As Browser
         Private ReadOnly mKeys As New KeyBindings()
+        Private ReadOnly mCaptionLabels As New CaptionLabels()
 
         ' Names of the macros Run was asked for, in order (the template's macros are not run).
         Public ReadOnly RunLog As New List(Of String)
@@ -119,6 +120,13 @@ Namespace Microsoft.Office.Interop.Word
         Public ReadOnly Property Options As Options
             Get
                 Return mOptions
+            End Get
+        End Property
+
+        ' The labels captions can take: Word's built-in Equation, Figure and Table, and those added.
+        Public ReadOnly Property CaptionLabels As CaptionLabels
+            Get
+                Return mCaptionLabels
             End Get
         End Property
 
@@ -326,6 +334,41 @@ Namespace Microsoft.Office.Interop.Word
 
         Public Function PicasToPoints(Picas As Single) As Single
             Return Picas * 12
+        End Function
+    End Class
+
+    Public Class CaptionLabel
+        Public ReadOnly Property Name As String
+        Public ReadOnly Property BuiltIn As Boolean
+
+        Friend Sub New(name As String, builtIn As Boolean)
+            Me.Name = name
+            Me.BuiltIn = builtIn
+        End Sub
+    End Class
+
+    Public Class CaptionLabels
+        Inherits WordCollection(Of CaptionLabel)
+        Private ReadOnly list As New List(Of CaptionLabel) From {New CaptionLabel("Equation", True), New CaptionLabel("Figure", True), New CaptionLabel("Table", True)}
+
+        Friend Overrides Function Items() As List(Of CaptionLabel)
+            Return list
+        End Function
+
+        Friend Overrides Function ByName(name As String) As CaptionLabel
+            Dim l = list.Find(Function(c) String.Equals(c.Name, name, StringComparison.OrdinalIgnoreCase))
+            If l Is Nothing Then Throw NoMember()
+            Return l
+        End Function
+
+        ' Adding a label Word already has returns that label.
+        Public Function Add(Name As String) As CaptionLabel
+            Dim l = list.Find(Function(c) String.Equals(c.Name, Name, StringComparison.OrdinalIgnoreCase))
+            If l Is Nothing Then
+                l = New CaptionLabel(Name, False)
+                list.Add(l)
+            End If
+            Return l
         End Function
     End Class
 
