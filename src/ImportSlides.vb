@@ -77,11 +77,11 @@ Module ImportSlides
         Dim doc As Word.Document = wApp.ActiveDocument
         TrkChgOff(doc)
 
-        GetPPTfile(True)
-        Dim frm As New frmPPTAdd()
-        frm.ShowDialog()
-
-        frm = Nothing
+        If GetPPTfile(True) Then
+            Dim frm As New frmPPTAdd()
+            frm.ShowDialog()
+            frm = Nothing
+        End If
 
         'Remove any image files created
         For Each foundFile As String In Directory.GetFiles(wrkDir, "*.PNG", SearchOption.TopDirectoryOnly)
@@ -110,11 +110,11 @@ Module ImportSlides
         Dim doc As Word.Document = wApp.ActiveDocument
         TrkChgOff(doc)
 
-        GetPPTfile(True)
-        Dim frm As New frmPPTReplace()
-        frm.ShowDialog()
-
-        frm = Nothing
+        If GetPPTfile(True) Then
+            Dim frm As New frmPPTReplace()
+            frm.ShowDialog()
+            frm = Nothing
+        End If
 
         'Remove any image files created
         For Each foundFile As String In Directory.GetFiles(wrkDir, "*.PNG", SearchOption.TopDirectoryOnly)
