@@ -613,9 +613,9 @@ Public Class frmLibrarianRegistrySelection
 
                     End If
 
-                    ' Word paragraph text ends with a paragraph mark, Chr(13), which would
-                    ' otherwise end up in the list items.
-                    metaValue = EachParagraph.Text.TrimEnd(Chr(13))
+                    ' Word paragraph text ends with a paragraph mark, Chr(13), and the cell's last
+                    ' paragraph also with the cell mark, Chr(7); either would end up in the list items.
+                    metaValue = EachParagraph.Text.TrimEnd(Chr(13), Chr(7))
 
                     ' Indexes 2 and 4 are read but fill no list.
                     If tagsIdx = 0 Then

@@ -45,8 +45,9 @@ Public Class frmMetaTags
 
         For Each tbl As Microsoft.Office.Interop.Word.Table In mDoc.Tables
             ' A table is picked by the label text in its first cell. Its values are the paragraphs
-            ' of the second cell. Paragraphs containing "Do not" or "Leave" are skipped, and
-            ' Continue For stops a table from filling more than one list.
+            ' of the second cell, without their paragraph and cell marks. Paragraphs containing
+            ' "Do not" or "Leave" are skipped, and Continue For stops a table from filling more
+            ' than one list.
             If tbl.Rows(1).Cells(1).Range.Text.Contains("Curriculum Names") Then
                 mODC = tbl.Rows(1).Cells(2).Range
                 Combo_Curriculum.Items.Clear()
@@ -54,7 +55,7 @@ Public Class frmMetaTags
                     If mPara.Range.Text.Contains("Do not") Or
                        mPara.Range.Text.Contains("Leave") Then
                     Else
-                        Combo_Curriculum.Items.Add(mPara.Range.Text)
+                        Combo_Curriculum.Items.Add(mPara.Range.Text.TrimEnd(Chr(13), Chr(7)))
                     End If
                 Next
                 Continue For
@@ -65,7 +66,7 @@ Public Class frmMetaTags
                     If mPara.Range.Text.Contains("Do not") Or
                        mPara.Range.Text.Contains("Leave") Then
                     Else
-                        Combo_Subject.Items.Add(mPara.Range.Text)
+                        Combo_Subject.Items.Add(mPara.Range.Text.TrimEnd(Chr(13), Chr(7)))
                     End If
                 Next
                 Continue For
@@ -76,7 +77,7 @@ Public Class frmMetaTags
                     If mPara.Range.Text.Contains("Do not") Or
                        mPara.Range.Text.Contains("Leave") Then
                     Else
-                        Combo_Competency.Items.Add(mPara.Range.Text)
+                        Combo_Competency.Items.Add(mPara.Range.Text.TrimEnd(Chr(13), Chr(7)))
                     End If
                 Next
                 Continue For
@@ -87,7 +88,7 @@ Public Class frmMetaTags
                     If mPara.Range.Text.Contains("Do not") Or
                        mPara.Range.Text.Contains("Leave") Then
                     Else
-                        Combo_TargetAudience.Items.Add(mPara.Range.Text)
+                        Combo_TargetAudience.Items.Add(mPara.Range.Text.TrimEnd(Chr(13), Chr(7)))
                     End If
                 Next
                 Continue For
@@ -98,7 +99,7 @@ Public Class frmMetaTags
                     If mPara.Range.Text.Contains("Do not") Or
                        mPara.Range.Text.Contains("Leave") Then
                     Else
-                        Combo_Source.Items.Add(mPara.Range.Text)
+                        Combo_Source.Items.Add(mPara.Range.Text.TrimEnd(Chr(13), Chr(7)))
                     End If
                 Next
                 Continue For
@@ -109,7 +110,7 @@ Public Class frmMetaTags
                     If mPara.Range.Text.Contains("Do not") Or
                        mPara.Range.Text.Contains("Leave") Then
                     Else
-                        Combo_Owner.Items.Add(mPara.Range.Text)
+                        Combo_Owner.Items.Add(mPara.Range.Text.TrimEnd(Chr(13), Chr(7)))
                     End If
                 Next
                 Continue For
@@ -120,7 +121,7 @@ Public Class frmMetaTags
                     If mPara.Range.Text.Contains("Do not") Or
                        mPara.Range.Text.Contains("Leave") Then
                     Else
-                        Combo_OptionTag1.Items.Add(mPara.Range.Text)
+                        Combo_OptionTag1.Items.Add(mPara.Range.Text.TrimEnd(Chr(13), Chr(7)))
                     End If
                 Next
                 Continue For
@@ -131,7 +132,7 @@ Public Class frmMetaTags
                     If mPara.Range.Text.Contains("Do not") Or
                        mPara.Range.Text.Contains("Leave") Then
                     Else
-                        Combo_OptionTag2.Items.Add(mPara.Range.Text)
+                        Combo_OptionTag2.Items.Add(mPara.Range.Text.TrimEnd(Chr(13), Chr(7)))
                     End If
                 Next
             End If
