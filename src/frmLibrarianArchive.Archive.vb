@@ -158,7 +158,7 @@ Partial Public Class frmLibrarianArchive
     ''' Lists the modules and lessons of the guide, lessons indented, and bookmarks the part of the
     ''' guide each one covers: from its name (from the start of the name's table when the name is
     ''' in one) to the next module for a module, to the next lesson or module for a lesson, or to
-    ''' the end of the guide. ListArray(i, 0) holds "M" or "L" and ListArray(i, 1) the bookmark.
+    ''' the guide's last paragraph mark. ListArray(i, 0) holds "M" or "L" and ListArray(i, 1) the bookmark.
     ''' </summary>
     Private Function LoadListBox(ByRef d As Microsoft.Office.Interop.Word.Document) As Boolean
         Dim starts As New List(Of Integer)
@@ -186,7 +186,7 @@ Partial Public Class frmLibrarianArchive
             Next
 
             For i As Integer = 0 To Math.Min(starts.Count, 1000) - 1
-                endPos = d.Content.End
+                endPos = d.Content.End - 1
                 For j As Integer = i + 1 To starts.Count - 1
                     If kinds(i) = "L" Or kinds(j) = "M" Then
                         endPos = starts(j)

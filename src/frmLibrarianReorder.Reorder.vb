@@ -35,6 +35,8 @@ Partial Public Class frmLibrarianReorder
             For Each k As Integer In order
                 tRng = tmpDoc.Range(tmpDoc.Content.End - 1, tmpDoc.Content.End - 1)
                 tRng.FormattedText = doc.Bookmarks(ListArray(k, 1)).Range.FormattedText
+                ' The guide's last item comes without the guide's last paragraph mark.
+                If Not tRng.Text.EndsWith(vbCr) Then tRng.InsertParagraphAfter()
             Next
 
             byPlace.AddRange(order)
@@ -76,7 +78,7 @@ Partial Public Class frmLibrarianReorder
     ''' Lists the modules and lessons of the guide, lessons indented, and bookmarks the part of the
     ''' guide each one covers: from its name (from the start of the name's table when the name is
     ''' in one) to the next module for a module, to the next lesson or module for a lesson, or to
-    ''' the end of the guide. ListArray(i, 0) holds "M" or "L", ListArray(i, 1) the bookmark and
+    ''' the guide's last paragraph mark. ListArray(i, 0) holds "M" or "L", ListArray(i, 1) the bookmark and
     ''' ListArray(i, 2), filled by Add, the item's place in the new list.
     ''' </summary>
     Private Function LoadListBox(ByRef d As Microsoft.Office.Interop.Word.Document) As Boolean
@@ -105,7 +107,7 @@ Partial Public Class frmLibrarianReorder
             Next
 
             For i As Integer = 0 To Math.Min(starts.Count, 1000) - 1
-                endPos = d.Content.End
+                endPos = d.Content.End - 1
                 For j As Integer = i + 1 To starts.Count - 1
                     If kinds(i) = "L" Or kinds(j) = "M" Then
                         endPos = starts(j)
