@@ -167,7 +167,7 @@ Public Class CustomDefaultParts
         fd.Title = My.Resources.pane_Collection_SelectFoldersToImport
         If fd.Show = 0 Then Label1.Text = My.Resources.pane_Collection_ImportCancelled : Exit Sub
         Dim lastSlash As Integer, exportPath As String
-        For iRem As Integer = 0 To fd.SelectedItems.Count - 1
+        For iRem As Integer = 1 To fd.SelectedItems.Count
             lastSlash = InStrRev(fd.SelectedItems(iRem), "\")
             exportPath = Mid((fd.SelectedItems(iRem)), lastSlash + 1)
             ' A name clash skips only that folder and the rest are still copied. The success
@@ -210,6 +210,18 @@ Public Class CustomDefaultParts
             If Folder <> defaultName Then ListBox1.Items.Add(Folder)
         Next
         ListBox1.Items.Add(My.Resources.cMsg_Other) : Me.Refresh()
+    End Sub
+    ''' <summary>
+    ''' After the user agrees, copies the default collection laid down in Program Files over the
+    ''' user's default collection. Files of the same name are replaced; files the user added stay.
+    ''' </summary>
+    Private Sub RestoreInternalCollection()
+        Select Case MsgBox(My.Resources.mod_Common_ConfirmRestore & vbCr & vbCr & My.Resources.cMsg_WantToContinue, vbExclamation + vbYesNo, ThisAddIn.LGPVersion)
+            Case vbNo : Beep() : Exit Sub
+            Case vbYes
+        End Select
+        My.Computer.FileSystem.CopyDirectory(ThisAddIn.pfMstDefault, ThisAddIn.LGPMasters & ThisAddIn.LGPDefault, True)
+        MsgBox(My.Resources.cMsg_ActionSuccessful, vbInformation, ThisAddIn.LGPVersion)
     End Sub
     Private Sub Button_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Close.Click
         ' The active document is closed before the task panes are removed. Word quits only when no

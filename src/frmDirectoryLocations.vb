@@ -89,7 +89,7 @@ Public Class frmDirectoryLocations
             ' labeled Open or the one labeled Cancel).
             If .Show Then
                 ' If the user selects a folder, do what ever you want here.
-                NewLocal.Text = .SelectedItems(0) + "\"
+                NewLocal.Text = .SelectedItems(1) + "\"
 
                 'Test
                 '----------
@@ -132,7 +132,7 @@ Public Class frmDirectoryLocations
             If .Show Then
                 ' If the user selects a folder, do what ever you want here.
 
-                NewMaster.Text = .SelectedItems(0) + "\"
+                NewMaster.Text = .SelectedItems(1) + "\"
 
                 'Test
                 '----------
@@ -163,7 +163,7 @@ Public Class frmDirectoryLocations
 
             If .Show Then
 
-                NewGCL.Text = .SelectedItems(0) + "\"
+                NewGCL.Text = .SelectedItems(1) + "\"
 
                 'Test
                 '----------

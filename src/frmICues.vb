@@ -116,7 +116,7 @@ Public Class frmICues
                 .Filters.Clear()
                 ' Only the bare file name is kept; the picture itself is copied into the user's MY
                 ' folder below.
-                Dim PicName As String = Path.GetFileName(.SelectedItems(0))
+                Dim PicName As String = Path.GetFileName(.SelectedItems(1))
                 CustomFileName.Text = PicName
 
                 'copy the picture to LGPUserMY directory if it not already there
@@ -125,11 +125,11 @@ Public Class frmICues
                 ' deleting it first would destroy the only copy. The comparison is an exact string
                 ' match. In every other case an older file of the same name is deleted and
                 ' replaced.
-                If Not strPathName & PicName = .SelectedItems(0) Then
+                If Not strPathName & PicName = .SelectedItems(1) Then
                     If File.Exists(strPathName & PicName) Then
                         File.Delete(strPathName & PicName)
                     End If
-                    File.Copy(.SelectedItems(0), strPathName & PicName)
+                    File.Copy(.SelectedItems(1), strPathName & PicName)
 
                 End If
             End With

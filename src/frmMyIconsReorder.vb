@@ -219,7 +219,7 @@ Public Class frmMyIconsReorder
                 End If
                 ' Only the file name is kept. The picture is copied into the MY folder and later
                 ' found by name.
-                fName = Path.GetFileName(.SelectedItems(0)) '    Returns short name
+                fName = Path.GetFileName(.SelectedItems(1)) '    Returns short name
                 strPathName = ThisAddIn.LGPUserInterface + "MY\"
                 ' A file with the same name is reused, not overwritten. A different picture with
                 ' that name shows the old image.
@@ -227,7 +227,7 @@ Public Class frmMyIconsReorder
                     MsgText.Text = "File name already exists. Using existing image."
                     Beep()
                 Else
-                    File.Copy(.SelectedItems(0), strPathName + fName) ' ****Replaces file
+                    File.Copy(.SelectedItems(1), strPathName + fName) ' ****Replaces file
                 End If
                 CustomFileName.Text = fName
                 IconImage.ImageLocation = (strPathName + fName)

@@ -1055,20 +1055,20 @@ L11:
                     .Filters.Clear()
                 Else
                     .Filters.Clear()
-                    Dim FileName As String = Path.GetFileName(CStr(.SelectedItems(0)))
+                    Dim FileName As String = Path.GetFileName(CStr(.SelectedItems(1)))
                     CustomFileName.Text = FileName
                     If RibbonIconCustom.Checked = True Then
                         strPathName = RibbonPath
                     Else
                         strPathName = BlockPath
                     End If
-                    If Not strPathName = .SelectedItems(0) Then
+                    If Not strPathName = .SelectedItems(1) Then
                         ' The picked file replaces any file of the same name in UI\CR or UI\CB,
                         ' and only the bare name is kept for the settings.
                         If IO.File.Exists(strPathName & FileName) Then
                             IO.File.Delete(strPathName & FileName)
                         End If
-                        IO.File.Copy(CStr(.SelectedItems(0)), strPathName & FileName)
+                        IO.File.Copy(CStr(.SelectedItems(1)), strPathName & FileName)
                     End If
                     If RibbonIconCustom.Checked = True Then
                         NewRibbonIconImage = FileName
