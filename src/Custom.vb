@@ -91,11 +91,7 @@ Module Custom
                   "If you do, this will take a few minutes while we unzip the downloaded MP4 files and transfer them to your directory. " &
                   "Your screen will go blank and Word may put up a ""not responding"" message." & vbCr & vbCr &
                   "Wait for our completion message.",
-                  vbYesNo, ThisAddIn.LGPVersion) = vbYes Then
-            ' The preference is written before the zip is checked or unpacked.
-            wApp.System(gPrefFile, "Pref", "LocalHelp") = "True"
-            ThisAddIn.uPrefLocalHelp = True
-        Else
+                  vbYesNo, ThisAddIn.LGPVersion) <> vbYes Then
             wApp.System(gPrefFile, "Pref", "LocalHelp") = "False"
             ThisAddIn.uPrefLocalHelp = False
             Exit Sub
@@ -128,6 +124,9 @@ Module Custom
 
         'Delete the ZIP file
         File.Delete(downloadPath & "Support_LGPro.zip")
+        ' The preference is written only once the videos are in place.
+        wApp.System(gPrefFile, "Pref", "LocalHelp") = "True"
+        ThisAddIn.uPrefLocalHelp = True
 
         MsgBox("Local video help files are now setup and ready to use.")
 
