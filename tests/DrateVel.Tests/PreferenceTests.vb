@@ -47,7 +47,7 @@ Public Class PreferenceTests
         Using host = StartHost()
             Ribbon1.FirstTimeRibbonClick = False
             host.Click("ClkLGPLocations")
-            Assert.Contains(Global.DrateVel.My.Resources.Resources.mod_Custom_RUmessage, host.Messages)
+            Assert.Contains(DrateVel.My.Resources.Resources.mod_Custom_RUmessage, host.Messages)
             Dim oldPlace As String = ThisAddIn.LGProLibMst
             Dim parent As String = Setup.MasterPath & "Moved"
             IO.Directory.CreateDirectory(Setup.Native(parent))
@@ -67,8 +67,8 @@ Public Class PreferenceTests
             Finally
                 ThisAddIn.ProductIsLicensed = False
             End Try
-            Dim newPlace As String = parent & "\" & Global.DrateVel.My.Resources.Resources.folder_LGPro_Library_Master & "\"
-            Assert.StartsWith(Global.DrateVel.My.Resources.Resources.frmDirectory_FailedToSet, setFailed)
+            Dim newPlace As String = parent & "\" & DrateVel.My.Resources.Resources.folder_LGPro_Library_Master & "\"
+            Assert.StartsWith(DrateVel.My.Resources.Resources.frmDirectory_FailedToSet, setFailed)
             Assert.Equal(newPlace, Registry.GetValue(ThisAddIn.HKEY_CU, "zLibMaster", Nothing))
             Assert.Equal(newPlace, ThisAddIn.LGProLibMst)
             Assert.True(IO.Directory.Exists(Setup.Native(newPlace & "Participant Modules\3-Column")))

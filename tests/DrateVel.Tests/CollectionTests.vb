@@ -1,0 +1,59 @@
+Public Class CollectionTests
+    ' C1: Go is refused to an unlicensed copy. Licensed, Create copies the selected collection under
+    ' the name given, an empty name is refused, Remove keeps the default collection, Restore puts
+    ' the Program Files default collection back.
+    <Fact>
+    Public Sub CollectionManagerCreatesRemovesAndRestores()
+        Using host = StartHost()
+            Ribbon1.FirstTimeRibbonClick = False
+            host.AnswerMessages(DialogResult.Yes)
+            host.Click("ClkCustParts")
+            Dim pane = DirectCast(host.Panes.Last().Control, CustomDefaultParts)
+            Dim go = Sub(collection As String, action As RadioButton)
+                         host.OnUi(Sub()
+                                       pane.ListBox1.SelectedItem = collection
+                                       action.Checked = True
+                                       pane.Button1.PerformClick()
+                                   End Sub)
+                     End Sub
+            go("Default", pane.ButtonCreate)
+            Assert.Contains(DrateVel.My.Resources.Resources.mod_Custom_RUmessage, host.Messages)
+
+            Dim masters As String = Setup.Native(ThisAddIn.LGPMasters)
+            Try
+                ThisAddIn.ProductIsLicensed = True
+                AnswerInput(host, "Sales")
+                go("Default", pane.ButtonCreate)
+                Assert.Equal(Files(masters & "Default"), Files(masters & "Sales"))
+
+                AnswerInput(host, "")
+                go("Default", pane.ButtonCreate)
+                Assert.Equal(DrateVel.My.Resources.Resources.pane_Collection_CreateCancelled, pane.Label1.Text)
+
+                go("Default", pane.ButtonRemove)
+                Assert.StartsWith(DrateVel.My.Resources.Resources.pane_Collection_CannotRemoveDefault, pane.Label1.Text)
+                Assert.True(IO.Directory.Exists(masters & "Default"))
+
+                IO.File.Delete(masters & "Default/UI/" & ThisAddIn.LGPNamingConventions)
+                go("Default", pane.ButtonRestore)
+                Assert.True(IO.File.Exists(masters & "Default/UI/" & ThisAddIn.LGPNamingConventions))
+            Finally
+                ThisAddIn.ProductIsLicensed = False
+                If IO.Directory.Exists(masters & "Sales") Then IO.Directory.Delete(masters & "Sales", True)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>Types the answer into the next input box and presses OK.</summary>
+    Friend Shared Sub AnswerInput(host As WordHost, answer As String)
+        host.WhenShown(Of Form)(Sub(f)
+                                    f.Controls.OfType(Of TextBox)().First().Text = answer
+                                    f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                                End Sub)
+    End Sub
+
+    ''' <summary>The files under a folder, relative to it.</summary>
+    Friend Shared Function Files(folder As String) As String()
+        Return IO.Directory.GetFiles(folder, "*", IO.SearchOption.AllDirectories).Select(Function(f) f.Substring(folder.Length)).OrderBy(Function(f) f).ToArray()
+    End Function
+End Class
