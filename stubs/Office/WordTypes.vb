@@ -1,19 +1,5 @@
 ' Stand-in for Word's object model (Microsoft.Office.Interop.Word): types and members the add-in names.
 Namespace Microsoft.Office.Interop.Word
-    Partial Public Class Application
-        Public Property CaptionLabels As Object
-    End Class
-    Partial Public Class CaptionLabel
-        Public Property [Name] As Object
-    End Class
-    Partial Public Class Document
-        Public Property [GoTo] As Object
-    End Class
-    Partial Public Class Selection
-        Public Function SplitTable(Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing, Optional a4 As Object = Nothing, Optional a5 As Object = Nothing, Optional a6 As Object = Nothing, Optional a7 As Object = Nothing, Optional a8 As Object = Nothing) As Object
-            Return Nothing
-        End Function
-    End Class
     Public Enum WdAutoFitBehavior
         wdAutoFitFixed = 0
         wdAutoFitContent = 1

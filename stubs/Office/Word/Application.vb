@@ -1,7 +1,7 @@
 ' Stands in for Word's Application and Documents: the open documents, the active one and its
-' window, the in-process clipboard, options, unit conversions, the INI access (System), macro runs
-' (logged, nothing to run), and the events the add-in handles (raised by Activate, PrintOut,
-' Open and document switches).
+' window, the in-process clipboard, options, caption labels, unit conversions, the INI access
+' (System), macro runs (logged, nothing to run), and the events the add-in handles (raised by
+' Activate, PrintOut, Open and document switches).
 Namespace Microsoft.Office.Interop.Word
 
     Public Class Application
@@ -16,6 +16,7 @@ Namespace Microsoft.Office.Interop.Word
         Private ReadOnly mAutoCorrect As New AutoCorrect()
         Private ReadOnly mBrowser As Browser
         Private ReadOnly mKeys As New KeyBindings()
+        Private ReadOnly mLabels As New CaptionLabels()
 
         ' Names of the macros Run was asked for, in order (the template's macros are not run).
         Public ReadOnly RunLog As New List(Of String)
@@ -143,6 +144,12 @@ Namespace Microsoft.Office.Interop.Word
         Public ReadOnly Property KeyBindings As KeyBindings
             Get
                 Return mKeys
+            End Get
+        End Property
+
+        Public ReadOnly Property CaptionLabels As CaptionLabels
+            Get
+                Return mLabels
             End Get
         End Property
 
@@ -427,6 +434,23 @@ Namespace Microsoft.Office.Interop.Word
             If t Is Nothing Then Throw NoMember()
             Return t
         End Function
+    End Class
+
+    Public Class CaptionLabel
+        Public ReadOnly Property Name As String
+
+        Friend Sub New(name As String)
+            Me.Name = name
+        End Sub
+    End Class
+
+    ' The labels captions can take; Word starts with Equation, Figure and Table.
+    Public Class CaptionLabels
+        Inherits ListCollection(Of CaptionLabel)
+
+        Friend Sub New()
+            MyBase.New({"Equation", "Figure", "Table"}.Select(Function(n) New CaptionLabel(n)))
+        End Sub
     End Class
 
     Public Class LanguageSettings

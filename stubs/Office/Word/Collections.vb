@@ -1,5 +1,6 @@
 ' Stands in for the common shape of Word's collections: Count, a 1-based default Item (by name
-' where Word allows one), First/Last and For Each. A missing item raises Word's error.
+' where Word allows one), First/Last and For Each, over a list or over what the document holds.
+' A missing item raises Word's error.
 Namespace Microsoft.Office.Interop.Word
 
     Public MustInherit Class WordCollection(Of T)
@@ -42,6 +43,21 @@ Namespace Microsoft.Office.Interop.Word
 
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return Items().GetEnumerator()
+        End Function
+    End Class
+
+    ' A collection over a list of its own (or one it is given).
+    Public Class ListCollection(Of T)
+        Inherits WordCollection(Of T)
+
+        Friend ReadOnly List As List(Of T)
+
+        Friend Sub New(Optional l As IEnumerable(Of T) = Nothing)
+            List = If(l Is Nothing, New List(Of T), l.ToList())
+        End Sub
+
+        Friend Overrides Function Items() As List(Of T)
+            Return List.ToList()
         End Function
     End Class
 

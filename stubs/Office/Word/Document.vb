@@ -459,13 +459,13 @@ Namespace Microsoft.Office.Interop.Word
             End Set
         End Property
 
-        ' Rough counts: words, characters, paragraphs, pages (breaks + 1), lines (paragraphs).
+        ' Rough counts: words, characters, paragraphs, pages (as PageStarts counts them), lines (paragraphs).
         Public Function ComputeStatistics(Statistic As Integer, Optional IncludeFootnotesAndEndnotes As Object = Nothing) As Integer
             Dim txt = Main.Txt.ToString()
             Select Case Statistic
                 Case 0 : Return txt.Split(New Char() {" "c, vbCr(0), vbTab(0), CellMark}, StringSplitOptions.RemoveEmptyEntries).Length
                 Case 1, 1 : Return Main.Paras().Count
-                Case 2 : Return txt.Count(Function(c) c = ChrW(12)) + 1
+                Case 2 : Return Main.PageStarts().Count
                 Case 3 : Return txt.Count(Function(c) Not Char.IsControl(c))
                 Case 4 : Return Main.Paras().Count
                 Case 5 : Return txt.Count(Function(c) Not Char.IsControl(c) AndAlso c <> " "c)
@@ -474,6 +474,12 @@ Namespace Microsoft.Office.Interop.Word
         End Function
 
         ' ---- go to ----
+
+        ' Goes from the selection when it is in the main text, else from the start of the document.
+        Public Function [GoTo](Optional What As Object = Nothing, Optional Which As Object = Nothing, Optional Count As Object = Nothing, Optional Name As Object = Nothing) As Range
+            Dim sel = mWindow.Selection
+            Return GoToPosition(If(sel.St Is Main, sel, Content), What, Which, Count, Name)
+        End Function
 
         ' Where GoTo (What: wdGoToBookmark = -1, section 0, page 1, table 2, line 3, graphic 8,
         ' heading 11; Which: first 1, last -1, next 2, previous 3) lands.
@@ -488,10 +494,7 @@ Namespace Microsoft.Office.Interop.Word
                 Case 0
                     starts.AddRange(SectionList().Select(Function(s) s.Span()(0)))
                 Case 1
-                    starts.Add(0)
-                    For i = 0 To Main.Length - 1
-                        If Main.Txt(i) = ChrW(12) Then starts.Add(i + 1)
-                    Next
+                    starts.AddRange(Main.PageStarts())
                 Case 2
                     starts.AddRange(Main.AllTables().Where(Function(t) Story.Depth(t) = 0).Select(Function(t) Main.SpanOf(t)(0)))
                 Case 3
@@ -550,14 +553,9 @@ Namespace Microsoft.Office.Interop.Word
             If w Is Nothing OrElse w.Item1 IsNot Main Then Return
             Dim toc = TocFor(f)
             Dim entries As New List(Of Tuple(Of String, Integer, Integer))
-            Dim page = 1
-            Dim paras = Main.Paras()
-            Dim pos = 0
-            For Each sp In paras
-                For i = pos To sp(0) - 1
-                    If Main.Txt(i) = ChrW(12) Then page += 1
-                Next
-                pos = sp(0)
+            Dim pages = Main.PageStarts()
+            For Each sp In Main.Paras()
+                Dim page = pages.FindLastIndex(Function(x) x <= sp(0)) + 1
                 If sp(0) >= w.Item2 AndAlso sp(1) <= w.Item3 Then Continue For
                 Dim lvl = CInt(If(mStyles.ParaValue(Main.Fm(sp(1) - 1).Style, "OutlineLevel"), 10))
                 If Main.Fm(sp(1) - 1).Para IsNot Nothing AndAlso Main.Fm(sp(1) - 1).Para.ContainsKey("OutlineLevel") Then lvl = CInt(Main.Fm(sp(1) - 1).Para("OutlineLevel"))

@@ -187,7 +187,7 @@ Namespace Microsoft.Office.Interop.Word
                     If St.Owner Is Nothing AndAlso St.Doc IsNot Nothing Then
                         Dim cur = St.Doc.SectionAt(a)
                         fm.Section = cur.Split()
-                        fm.Section.PageSetup.SectionStart = If(kind = 3, 0, If(kind = 0, 2, kind))
+                        cur.PageSetup.SectionStart = If(kind = 3, 0, If(kind = 0, 2, kind))
                     End If
                     St.InsertRaw(a, ChrW(12), New List(Of CharFmt) From {fm})
                 Case Else ' page break
@@ -504,11 +504,7 @@ Namespace Microsoft.Office.Interop.Word
         End Property
 
         Private Function PageAt(p As Integer) As Integer
-            Dim n = 1
-            For i = 0 To Math.Min(p, St.Length) - 1
-                If St.Txt(i) = ChrW(12) Then n += 1
-            Next
-            Return n
+            Return St.PageStarts().FindLastIndex(Function(x) x <= p) + 1
         End Function
 
         ' ---- moving ----

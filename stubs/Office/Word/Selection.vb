@@ -1,5 +1,6 @@
 ' Stands in for Word's Selection: the insertion point or selected span of a window, a Range with
-' Word's keyboard movement (a line is taken to be a paragraph here), typing and row insertion.
+' Word's keyboard movement (a line is taken to be a paragraph here), typing, row insertion and
+' table splitting.
 Namespace Microsoft.Office.Interop.Word
 
     Public Class Selection
@@ -151,6 +152,22 @@ Namespace Microsoft.Office.Interop.Word
             Next
             Dim spans = made.Select(Function(r) St.SpanOf(r)).ToList()
             S = spans.Min(Function(sp) sp(0)) : E = spans.Max(Function(sp) sp(1))
+            Return Nothing
+        End Function
+
+        ' Splits the table above the selection's first row: an empty paragraph goes in there and
+        ' the rows from that one on become a table of their own (above a table's first row only
+        ' the paragraph goes in). The insertion point goes to the new paragraph.
+        Public Function SplitTable() As Object
+            Dim rl = RowList()
+            If rl.Count = 0 Then Throw WordError("The selection is not in a table.")
+            Dim t = rl(0).Table, i = rl(0).Index
+            If i > 1 Then t.Detach(St.RowsOf(t).Skip(i - 1))
+            Dim a = St.SpanOf(rl(0))(0)
+            Dim f = St.TextFmt(a)
+            f.Cell = t.OuterCell : f.Para = Nothing
+            St.InsertRaw(a, vbCr, New List(Of CharFmt) From {f})
+            SetTo(St, a, a)
             Return Nothing
         End Function
 

@@ -337,6 +337,16 @@ Namespace Microsoft.Office.Interop.Word
             Return New List(Of Cell)
         End Function
 
+        ' Where pages begin: at 0, after each page break, and after each section break but one whose
+        ' next section starts on the same page (SectionStart wdSectionContinuous = 0).
+        Friend Function PageStarts() As List(Of Integer)
+            Dim res As New List(Of Integer) From {0}
+            For i = 0 To Txt.Length - 1
+                If Txt(i) = ChrW(12) AndAlso (Fm(i).Section Is Nothing OrElse Doc.SectionAt(i + 1).PageSetup.SectionStart <> 0) Then res.Add(i + 1)
+            Next
+            Return res
+        End Function
+
         ' Paragraph spans {start, end} in story order.
         Friend Function Paras() As List(Of Integer())
             Index()

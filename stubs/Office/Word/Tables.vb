@@ -272,16 +272,19 @@ Namespace Microsoft.Office.Interop.Word
             Next
             St.RemoveRaw(a, b)
             St.InsertRaw(a, sb.ToString(), fm)
-            If after.Count > 0 AndAlso rows.Count < all.Count AndAlso all.IndexOf(rows(0)) > 0 Then
-                Dim rest = CopyProps()
-                rest.OuterCell = OuterCell
-                For Each r In after
-                    r.Table = rest
-                Next
-                St.Version += 1
-            End If
+            If after.Count > 0 AndAlso rows.Count < all.Count AndAlso all.IndexOf(rows(0)) > 0 Then Detach(after)
             Return New Range(St, a, a + sb.Length)
         End Function
+
+        ' The rows become a table of their own, with this one's settings, where they stand.
+        Friend Sub Detach(rows As IEnumerable(Of Row))
+            Dim rest = CopyProps()
+            rest.OuterCell = OuterCell
+            For Each r In rows
+                r.Table = rest
+            Next
+            St.Version += 1
+        End Sub
 
         Friend Function LastEditableCheck() As Boolean
             Return True
