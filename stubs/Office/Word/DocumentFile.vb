@@ -454,7 +454,7 @@ Namespace Microsoft.Office.Interop.Word
                 For Each f In fm
                     Dim t = If(f.RowEnd IsNot Nothing, f.RowEnd.Table, If(f.Cell IsNot Nothing, f.Cell.Row.Table, Nothing))
                     Do While t IsNot Nothing
-                        t.St = st
+                        t.Home = st
                         t = If(t.OuterCell IsNot Nothing, t.OuterCell.Row.Table, Nothing)
                     Loop
                 Next

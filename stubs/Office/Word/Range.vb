@@ -316,10 +316,7 @@ Namespace Microsoft.Office.Interop.Word
 
         ' Paragraph spans the range touches (a collapsed range: the paragraph holding it).
         Friend Function ParaSpans() As List(Of Integer())
-            Dim res As New List(Of Integer())
-            For Each sp In St.Paras()
-                If Overlaps(sp(0), sp(1)) Then res.Add(sp)
-            Next
+            Dim res = St.Paras().Where(Function(sp) Overlaps(sp)).ToList()
             If res.Count = 0 AndAlso St.Length > 0 Then res.Add(St.ParaAt(Math.Min(S, St.Length - 1)))
             Return res
         End Function
@@ -327,6 +324,10 @@ Namespace Microsoft.Office.Interop.Word
         Friend Function Overlaps(a As Integer, b As Integer) As Boolean
             If S = E Then Return a <= S AndAlso S < b
             Return a < E AndAlso b > S
+        End Function
+
+        Friend Function Overlaps(sp As Integer()) As Boolean
+            Return Overlaps(sp(0), sp(1))
         End Function
 
         Public ReadOnly Property Paragraphs As Paragraphs
@@ -374,34 +375,16 @@ Namespace Microsoft.Office.Interop.Word
                 End If
                 Return res
             End If
-            For Each t In St.AllTables()
-                If Story.Depth(t) <> common.Count Then Continue For
-                Dim sp = St.SpanOf(t)
-                If Overlaps(sp(0), sp(1)) Then res.Add(t)
-            Next
+            res.AddRange(St.AllTables().Where(Function(t) Story.Depth(t) = common.Count AndAlso Overlaps(St.SpanOf(t))))
             Return res
         End Function
 
         Friend Function RowList() As List(Of Row)
-            Dim res As New List(Of Row)
-            For Each t In TableList()
-                For Each r In St.RowsOf(t)
-                    Dim sp = St.SpanOf(r)
-                    If Overlaps(sp(0), sp(1)) Then res.Add(r)
-                Next
-            Next
-            Return res
+            Return TableList().SelectMany(Function(t) St.RowsOf(t)).Where(Function(r) Overlaps(St.SpanOf(r))).ToList()
         End Function
 
         Friend Function CellList() As List(Of Cell)
-            Dim res As New List(Of Cell)
-            For Each r In RowList()
-                For Each c In St.CellsOf(r)
-                    Dim sp = St.SpanOf(c)
-                    If Overlaps(sp(0), sp(1)) Then res.Add(c)
-                Next
-            Next
-            Return res
+            Return RowList().SelectMany(Function(r) St.CellsOf(r)).Where(Function(c) Overlaps(St.SpanOf(c))).ToList()
         End Function
 
         Public ReadOnly Property Tables As Tables
@@ -750,8 +733,7 @@ Namespace Microsoft.Office.Interop.Word
                     Dim cs = St.CellsAt(Math.Min(S, St.Length - 1))
                     If cs.Count > 0 Then Return St.SpanOf(cs(0))
                 Case WdUnits.wdRow
-                    Dim rl = RowList()
-                    If rl.Count > 0 Then Return {St.SpanOf(rl(0))(0), St.SpanOf(rl(rl.Count - 1))(1)}
+                    Return St.SpanOver(RowList())
                 Case WdUnits.wdTable
                     Dim tl = TableList()
                     If tl.Count > 0 Then Return St.SpanOf(tl(0))

@@ -224,10 +224,7 @@ Namespace Microsoft.Office.Interop.Word
         Friend Overrides Function Items() As List(Of Section)
             Dim l = doc.SectionList()
             If within Is Nothing OrElse within.St IsNot doc.Main Then Return l
-            Return l.Where(Function(s)
-                               Dim sp = s.Span()
-                               Return within.Overlaps(sp(0), sp(1))
-                           End Function).ToList()
+            Return l.Where(Function(s) within.Overlaps(s.Span())).ToList()
         End Function
 
         Public Function Add(Optional Range As Object = Nothing, Optional Start As Object = Nothing) As Section

@@ -118,18 +118,12 @@ Namespace Microsoft.Office.Interop.Word
         End Function
 
         Public Function SelectRow() As Object
-            Dim rl = RowList()
-            If rl.Count > 0 Then
-                S = St.SpanOf(rl(0))(0) : E = St.SpanOf(rl(rl.Count - 1))(1)
-            End If
+            St.SelectOver(RowList())
             Return Nothing
         End Function
 
         Public Function SelectCell() As Object
-            Dim cl = CellList()
-            If cl.Count > 0 Then
-                S = St.SpanOf(cl(0))(0) : E = St.SpanOf(cl(cl.Count - 1))(1)
-            End If
+            St.SelectOver(CellList())
             Return Nothing
         End Function
 

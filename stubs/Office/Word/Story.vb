@@ -318,6 +318,18 @@ Namespace Microsoft.Office.Interop.Word
             Return Nothing
         End Function
 
+        ' {start, end} from the first of the parts (tables, rows or cells) to the last; Nothing for none.
+        Friend Function SpanOver(parts As IList) As Integer()
+            If parts.Count = 0 Then Return Nothing
+            Return {SpanOf(parts(0))(0), SpanOf(parts(parts.Count - 1))(1)}
+        End Function
+
+        ' Selects from the first of the parts to the end of the last.
+        Friend Sub SelectOver(parts As IList)
+            Dim sp = SpanOver(parts)
+            If sp IsNot Nothing Then Doc.ActiveWindow.Selection.SetTo(Me, sp(0), sp(1))
+        End Sub
+
         Friend Function AllTables() As List(Of Table)
             Index()
             Return New List(Of Table)(tabOrder)
@@ -451,7 +463,7 @@ Namespace Microsoft.Office.Interop.Word
                     If TypeOf tc Is Cell Then t = DirectCast(tc, Cell).Row.Table
                     If TypeOf tc Is Row Then t = DirectCast(tc, Row).Table
                     Do While t IsNot Nothing
-                        t.St = Me
+                        t.Home = Me
                         t = If(t.OuterCell Is Nothing, Nothing, t.OuterCell.Row.Table)
                     Loop
                 Next

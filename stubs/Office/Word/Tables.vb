@@ -4,13 +4,15 @@
 ' like are plain values kept on the objects.
 Namespace Microsoft.Office.Interop.Word
 
-    Public Class Table
+    ' What a table, a row and a cell share: borders and shading of their own (saved and copied with
+    ' them) and their span of the story.
+    Public MustInherit Class TablePart
         Inherits PlainProps
 
-        Friend St As Story
-        Friend OuterCell As Cell
         Private ReadOnly mBorders As New Borders()
         Private ReadOnly mShading As New Shading()
+
+        Friend MustOverride ReadOnly Property St As Story
 
         Friend Overrides Function Child(name As String) As PlainProps
             Select Case name.ToLowerInvariant()
@@ -22,12 +24,6 @@ Namespace Microsoft.Office.Interop.Word
 
         Friend Overrides Function ChildNames() As IEnumerable(Of String)
             Return {"Borders", "Shading"}
-        End Function
-
-        Friend Function CopyProps() As Table
-            Dim t As New Table With {.St = St}
-            t.CopyFrom(Me)
-            Return t
         End Function
 
         Friend Function Span() As Integer()
@@ -42,6 +38,48 @@ Namespace Microsoft.Office.Interop.Word
                 Return New Range(St, sp(0), sp(1))
             End Get
         End Property
+
+        Public Overridable ReadOnly Property Borders As Borders
+            Get
+                Return mBorders
+            End Get
+        End Property
+
+        Public Overridable ReadOnly Property Shading As Shading
+            Get
+                Return mShading
+            End Get
+        End Property
+
+        Public Function [Select]() As Object
+            Return Range.Select()
+        End Function
+
+        ' Takes the part's span out of the text.
+        Protected Function RemoveSpan() As Object
+            Dim sp = Span()
+            St.RemoveRaw(sp(0), sp(1))
+            Return Nothing
+        End Function
+    End Class
+
+    Public Class Table
+        Inherits TablePart
+
+        Friend Home As Story ' the story the table stands in
+        Friend OuterCell As Cell
+
+        Friend Overrides ReadOnly Property St As Story
+            Get
+                Return Home
+            End Get
+        End Property
+
+        Friend Function CopyProps() As Table
+            Dim t As New Table With {.Home = Home}
+            t.CopyFrom(Me)
+            Return t
+        End Function
 
         Public ReadOnly Property Rows As Rows
             Get
@@ -68,18 +106,6 @@ Namespace Microsoft.Office.Interop.Word
         Public ReadOnly Property NestingLevel As Integer
             Get
                 Return Story.Depth(Me) + 1
-            End Get
-        End Property
-
-        Public ReadOnly Property Borders As Borders
-            Get
-                Return mBorders
-            End Get
-        End Property
-
-        Public ReadOnly Property Shading As Shading
-            Get
-                Return mShading
             End Get
         End Property
 
@@ -216,14 +242,8 @@ Namespace Microsoft.Office.Interop.Word
             Return Nothing
         End Function
 
-        Public Function [Select]() As Object
-            Return Range.Select()
-        End Function
-
         Public Function Delete() As Object
-            Dim sp = Span()
-            St.RemoveRaw(sp(0), sp(1))
-            Return Nothing
+            Return RemoveSpan()
         End Function
 
         ' Turns the rows into text: cells separated by Separator (tab by default), rows by
@@ -248,8 +268,7 @@ Namespace Microsoft.Office.Interop.Word
                 End If
             End If
             If rows.Count = 0 Then Return Nothing
-            Dim a = St.SpanOf(rows(0))(0)
-            Dim b = St.SpanOf(rows(rows.Count - 1))(1)
+            Dim sp = St.SpanOver(rows), a = sp(0), b = sp(1)
             Dim all = St.RowsOf(Me)
             Dim after = all.Skip(all.IndexOf(rows(rows.Count - 1)) + 1).ToList()
             Dim sb As New Global.System.Text.StringBuilder()
@@ -292,11 +311,9 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Row
-        Inherits PlainProps
+        Inherits TablePart
 
         Friend Table As Table
-        Private ReadOnly mBorders As New Borders()
-        Private ReadOnly mShading As New Shading()
 
         Public Sub New()
         End Sub
@@ -305,40 +322,15 @@ Namespace Microsoft.Office.Interop.Word
             Table = t
         End Sub
 
-        Friend Overrides Function Child(name As String) As PlainProps
-            Select Case name.ToLowerInvariant()
-                Case "borders" : Return mBorders
-                Case "shading" : Return mShading
-            End Select
-            Return Nothing
-        End Function
-
-        Friend Overrides Function ChildNames() As IEnumerable(Of String)
-            Return {"Borders", "Shading"}
-        End Function
-
         Friend Function CopyProps(t As Table) As Row
             Dim r As New Row(t)
             r.CopyFrom(Me)
             Return r
         End Function
 
-        Private ReadOnly Property St As Story
+        Friend Overrides ReadOnly Property St As Story
             Get
                 Return Table.St
-            End Get
-        End Property
-
-        Friend Function Span() As Integer()
-            Dim sp = St.SpanOf(Me)
-            If sp Is Nothing Then Throw WordError("Object has been deleted.")
-            Return sp
-        End Function
-
-        Public ReadOnly Property Range As Range
-            Get
-                Dim sp = Span()
-                Return New Range(St, sp(0), sp(1))
             End Get
         End Property
 
@@ -388,13 +380,14 @@ Namespace Microsoft.Office.Interop.Word
             End Get
         End Property
 
-        Public ReadOnly Property Borders As Borders
+        ' A row's borders and shading are its cells'.
+        Public Overrides ReadOnly Property Borders As Borders
             Get
                 Return Borders.Over(St.CellsOf(Me).Select(Function(c) c.Borders))
             End Get
         End Property
 
-        Public ReadOnly Property Shading As Shading
+        Public Overrides ReadOnly Property Shading As Shading
             Get
                 Return Shading.Over(St.CellsOf(Me).Select(Function(c) c.Shading))
             End Get
@@ -460,14 +453,8 @@ Namespace Microsoft.Office.Interop.Word
             Return Nothing
         End Function
 
-        Public Function [Select]() As Object
-            Return Range.Select()
-        End Function
-
         Public Function Delete() As Object
-            Dim sp = Span()
-            St.RemoveRaw(sp(0), sp(1))
-            Return Nothing
+            Return RemoveSpan()
         End Function
 
         Public Function ConvertToText(Optional Separator As Object = Nothing, Optional NestedTables As Object = Nothing) As Range
@@ -497,11 +484,9 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Cell
-        Inherits PlainProps
+        Inherits TablePart
 
         Friend Row As Row
-        Private ReadOnly mBorders As New Borders()
-        Private ReadOnly mShading As New Shading()
 
         Public Sub New()
         End Sub
@@ -510,35 +495,15 @@ Namespace Microsoft.Office.Interop.Word
             Row = r
         End Sub
 
-        Friend Overrides Function Child(name As String) As PlainProps
-            Select Case name.ToLowerInvariant()
-                Case "borders" : Return mBorders
-                Case "shading" : Return mShading
-            End Select
-            Return Nothing
-        End Function
-
-        Friend Overrides Function ChildNames() As IEnumerable(Of String)
-            Return {"Borders", "Shading"}
-        End Function
-
         Friend Function CopyProps(r As Row) As Cell
             Dim c As New Cell(r)
             c.CopyFrom(Me)
             Return c
         End Function
 
-        Private ReadOnly Property St As Story
+        Friend Overrides ReadOnly Property St As Story
             Get
                 Return Row.Table.St
-            End Get
-        End Property
-
-        Public ReadOnly Property Range As Range
-            Get
-                Dim sp = St.SpanOf(Me)
-                If sp Is Nothing Then Throw WordError("Object has been deleted.")
-                Return New Range(St, sp(0), sp(1))
             End Get
         End Property
 
@@ -582,18 +547,6 @@ Namespace Microsoft.Office.Interop.Word
         Public ReadOnly Property Tables As Tables
             Get
                 Return New Tables(Range, Function() St.AllTables().Where(Function(t) t.OuterCell Is Me).ToList())
-            End Get
-        End Property
-
-        Public ReadOnly Property Borders As Borders
-            Get
-                Return mBorders
-            End Get
-        End Property
-
-        Public ReadOnly Property Shading As Shading
-            Get
-                Return mShading
             End Get
         End Property
 
@@ -694,16 +647,10 @@ Namespace Microsoft.Office.Interop.Word
             Return Nothing
         End Function
 
-        Public Function [Select]() As Object
-            Return Range.Select()
-        End Function
-
         ' Removes the cell (the cells to its right move left); the last cell takes its row along.
         Public Function Delete(Optional ShiftCells As Object = Nothing) As Object
             If St.CellsOf(Row).Count = 1 Then Return Row.Delete()
-            Dim sp = St.SpanOf(Me)
-            St.RemoveRaw(sp(0), sp(1))
-            Return Nothing
+            Return RemoveSpan()
         End Function
     End Class
 
@@ -779,11 +726,7 @@ Namespace Microsoft.Office.Interop.Word
         End Function
 
         Public Function [Select]() As Object
-            Dim l = CellList()
-            If l.Count > 0 Then
-                Dim a = tbl.St.SpanOf(l(0))(0), b = tbl.St.SpanOf(l(l.Count - 1))(1)
-                tbl.St.Doc.ActiveWindow.Selection.SetTo(tbl.St, a, b)
-            End If
+            tbl.St.SelectOver(CellList())
             Return Nothing
         End Function
 
@@ -836,7 +779,7 @@ Namespace Microsoft.Office.Interop.Word
                 st.InsertText(p, vbCr)
                 p += 1
             End If
-            Dim t As New Table With {.St = st, .OuterCell = st.CellContext(p)}
+            Dim t As New Table With {.Home = st, .OuterCell = st.CellContext(p)}
             Dim width = 468.0F / Math.Max(1, nCols)
             If t.OuterCell IsNot Nothing Then width = t.OuterCell.Width / Math.Max(1, nCols)
             Dim sb As New Global.System.Text.StringBuilder()
@@ -906,10 +849,7 @@ Namespace Microsoft.Office.Interop.Word
 
         Public Function [Select]() As Object
             Dim l = Items()
-            If l.Count > 0 Then
-                Dim st = l(0).Table.St
-                st.Doc.ActiveWindow.Selection.SetTo(st, st.SpanOf(l(0))(0), st.SpanOf(l(l.Count - 1))(1))
-            End If
+            If l.Count > 0 Then l(0).Table.St.SelectOver(l)
             Return Nothing
         End Function
 
