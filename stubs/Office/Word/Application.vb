@@ -350,10 +350,8 @@ Namespace Microsoft.Office.Interop.Word
         End Function
 
         Friend Overrides Function ByName(name As String) As Document
-            Dim d = app.Docs.FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase) OrElse
-                                                         String.Equals(Document.Disk(x.FullName), Document.Disk(name), StringComparison.OrdinalIgnoreCase))
-            If d Is Nothing Then Throw NoMember()
-            Return d
+            Return Found(app.Docs.FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase) OrElse
+                                                               String.Equals(Document.Disk(x.FullName), Document.Disk(name), StringComparison.OrdinalIgnoreCase)))
         End Function
 
         ' A new document: empty on Normal, or the template's styles, text, headers and variables.
@@ -417,22 +415,14 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Templates
-        Inherits WordCollection(Of Template)
-
-        Private ReadOnly list As List(Of Template)
+        Inherits ListCollection(Of Template)
 
         Friend Sub New(l As List(Of Template))
-            list = l
+            MyBase.New(l)
         End Sub
 
-        Friend Overrides Function Items() As List(Of Template)
-            Return list.ToList()
-        End Function
-
         Friend Overrides Function ByName(name As String) As Template
-            Dim t = list.FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase) OrElse String.Equals(x.FullName, name, StringComparison.OrdinalIgnoreCase))
-            If t Is Nothing Then Throw NoMember()
-            Return t
+            Return Found(List.FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase) OrElse String.Equals(x.FullName, name, StringComparison.OrdinalIgnoreCase)))
         End Function
     End Class
 
@@ -449,7 +439,7 @@ Namespace Microsoft.Office.Interop.Word
         Inherits ListCollection(Of CaptionLabel)
 
         Friend Sub New()
-            MyBase.New({"Equation", "Figure", "Table"}.Select(Function(n) New CaptionLabel(n)))
+            MyBase.New({"Equation", "Figure", "Table"}.Select(Function(n) New CaptionLabel(n)).ToList())
         End Sub
     End Class
 
@@ -518,13 +508,7 @@ Namespace Microsoft.Office.Interop.Word
 
     ' Key assignments are kept, not acted on.
     Public Class KeyBindings
-        Inherits WordCollection(Of KeyBinding)
-
-        Friend ReadOnly List As New List(Of KeyBinding)
-
-        Friend Overrides Function Items() As List(Of KeyBinding)
-            Return List.ToList()
-        End Function
+        Inherits ListCollection(Of KeyBinding)
 
         Public Function Add(KeyCategory As Integer, Command As String, KeyCode As Integer, Optional KeyCode2 As Object = Nothing, Optional CommandParameter As Object = Nothing) As KeyBinding
             List.RemoveAll(Function(k) k.KeyCode = KeyCode)
@@ -556,18 +540,14 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class AutoCorrectEntries
-        Inherits WordCollection(Of AutoCorrectEntry)
-
-        Friend ReadOnly List As New List(Of AutoCorrectEntry)
+        Inherits ListCollection(Of AutoCorrectEntry)
 
         Friend Overrides Function Items() As List(Of AutoCorrectEntry)
             Return List.OrderBy(Function(e) e.Name, StringComparer.OrdinalIgnoreCase).ToList()
         End Function
 
         Friend Overrides Function ByName(name As String) As AutoCorrectEntry
-            Dim e = List.FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase))
-            If e Is Nothing Then Throw NoMember()
-            Return e
+            Return Found(List.FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase)))
         End Function
 
         Public Function Add(Name As String, Value As String) As AutoCorrectEntry

@@ -118,9 +118,7 @@ Namespace Microsoft.Office.Interop.Word
         End Function
 
         Friend Overrides Function ByName(name As String) As Bookmark
-            Dim b = Find(name)
-            If b Is Nothing Then Throw NoMember()
-            Return b
+            Return Found(Find(name))
         End Function
 
         Public Function Exists(Name As String) As Boolean

@@ -13,6 +13,12 @@ Namespace Microsoft.Office.Interop.Word
             Throw NoMember()
         End Function
 
+        ' The item a look-up found; Word's error when it found none.
+        Protected Shared Function Found(item As T) As T
+            If item Is Nothing Then Throw NoMember()
+            Return item
+        End Function
+
         Public ReadOnly Property Count As Integer
             Get
                 Return Items().Count
@@ -52,8 +58,8 @@ Namespace Microsoft.Office.Interop.Word
 
         Friend ReadOnly List As List(Of T)
 
-        Friend Sub New(Optional l As IEnumerable(Of T) = Nothing)
-            List = If(l Is Nothing, New List(Of T), l.ToList())
+        Friend Sub New(Optional l As List(Of T) = Nothing)
+            List = If(l, New List(Of T))
         End Sub
 
         Friend Overrides Function Items() As List(Of T)

@@ -313,15 +313,14 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class ContentControls
-        Inherits WordCollection(Of ContentControl)
+        Inherits ListCollection(Of ContentControl)
 
         Private ReadOnly doc As Document
-        Friend ReadOnly List As List(Of ContentControl)
         Private ReadOnly scope As Range
 
         Friend Sub New(doc As Document, Optional list As List(Of ContentControl) = Nothing, Optional within As Range = Nothing)
+            MyBase.New(list)
             Me.doc = doc
-            Me.List = If(list, New List(Of ContentControl))
             Me.scope = within
         End Sub
 

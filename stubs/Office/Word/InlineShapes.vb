@@ -431,23 +431,16 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Shapes
-        Inherits WordCollection(Of Shape)
+        Inherits ListCollection(Of Shape)
 
         Private ReadOnly doc As Document
-        Friend ReadOnly List As New List(Of Shape)
 
         Friend Sub New(doc As Document)
             Me.doc = doc
         End Sub
 
-        Friend Overrides Function Items() As List(Of Shape)
-            Return List.ToList()
-        End Function
-
         Friend Overrides Function ByName(name As String) As Shape
-            Dim s = List.FirstOrDefault(Function(x) x.Name = name)
-            If s Is Nothing Then Throw NoMember()
-            Return s
+            Return Found(List.FirstOrDefault(Function(x) x.Name = name))
         End Function
 
         Friend Function Make(anchor As Range, type As Integer) As Shape
@@ -490,17 +483,11 @@ Namespace Microsoft.Office.Interop.Word
 
     ' Several shapes (floating or inline) at once: what is set goes to each of them.
     Public Class ShapeRange
-        Inherits WordCollection(Of Object)
-
-        Private ReadOnly list As List(Of Object)
+        Inherits ListCollection(Of Object)
 
         Friend Sub New(items As IEnumerable(Of Object))
-            list = items.ToList()
+            MyBase.New(items.ToList())
         End Sub
-
-        Friend Overrides Function Items() As List(Of Object)
-            Return list.ToList()
-        End Function
 
         Public ReadOnly Property Line As LineFormat
             Get

@@ -197,17 +197,11 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class HeadersFooters
-        Inherits WordCollection(Of HeaderFooter)
-
-        Private ReadOnly arr As HeaderFooter()
+        Inherits ListCollection(Of HeaderFooter)
 
         Friend Sub New(arr As HeaderFooter())
-            Me.arr = arr
+            MyBase.New(arr.ToList())
         End Sub
-
-        Friend Overrides Function Items() As List(Of HeaderFooter)
-            Return arr.ToList()
-        End Function
     End Class
 
     Public Class Sections

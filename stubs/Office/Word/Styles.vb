@@ -128,18 +128,13 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Styles
-        Inherits WordCollection(Of Style)
+        Inherits ListCollection(Of Style)
 
         Private ReadOnly doc As Document
-        Private ReadOnly list As New List(Of Style)
 
         Friend Sub New(doc As Document)
             Me.doc = doc
         End Sub
-
-        Friend Overrides Function Items() As List(Of Style)
-            Return New List(Of Style)(list)
-        End Function
 
         ' A name matches the style's name or one of its comma-separated aliases.
         Friend Function Find(name As String) As Style
@@ -154,9 +149,7 @@ Namespace Microsoft.Office.Interop.Word
         End Function
 
         Friend Overrides Function ByName(name As String) As Style
-            Dim s = Find(name)
-            If s Is Nothing Then Throw NoMember()
-            Return s
+            Return Found(Find(name))
         End Function
 
         ' A Style, a style name or a built-in style number (WdBuiltinStyle).

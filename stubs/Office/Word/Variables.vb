@@ -50,18 +50,13 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Variables
-        Inherits WordCollection(Of Variable)
+        Inherits ListCollection(Of Variable)
 
         Private ReadOnly doc As Document
-        Private ReadOnly list As New List(Of Variable)
 
         Friend Sub New(doc As Document)
             Me.doc = doc
         End Sub
-
-        Friend Overrides Function Items() As List(Of Variable)
-            Return New List(Of Variable)(list)
-        End Function
 
         Friend Function Find(name As String) As Variable
             Return list.FirstOrDefault(Function(v) String.Equals(v.Name, name, StringComparison.OrdinalIgnoreCase))
@@ -110,9 +105,8 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class DocumentProperties
-        Inherits WordCollection(Of DocumentProperty)
+        Inherits ListCollection(Of DocumentProperty)
 
-        Friend ReadOnly List As New List(Of DocumentProperty)
         Private ReadOnly builtIn As Boolean
 
         Friend Sub New(builtIn As Boolean)
@@ -124,10 +118,6 @@ Namespace Microsoft.Office.Interop.Word
                 Next
             End If
         End Sub
-
-        Friend Overrides Function Items() As List(Of DocumentProperty)
-            Return New List(Of DocumentProperty)(List)
-        End Function
 
         Friend Overrides Function ByName(name As String) As DocumentProperty
             Dim p = List.FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase))

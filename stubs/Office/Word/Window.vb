@@ -94,22 +94,14 @@ Namespace Microsoft.Office.Interop.Word
     ' Word's Windows collection (named WindowList here so that Windows.Forms still resolves in
     ' files that import this namespace).
     Public Class WindowList
-        Inherits WordCollection(Of Window)
-
-        Private ReadOnly list As List(Of Window)
+        Inherits ListCollection(Of Window)
 
         Friend Sub New(l As List(Of Window))
-            list = l
+            MyBase.New(l)
         End Sub
 
-        Friend Overrides Function Items() As List(Of Window)
-            Return list.ToList()
-        End Function
-
         Friend Overrides Function ByName(name As String) As Window
-            Dim w = list.FirstOrDefault(Function(x) String.Equals(x.Caption, name, StringComparison.OrdinalIgnoreCase))
-            If w Is Nothing Then Throw NoMember()
-            Return w
+            Return Found(List.FirstOrDefault(Function(x) String.Equals(x.Caption, name, StringComparison.OrdinalIgnoreCase)))
         End Function
 
         Public Function Arrange(Optional ArrangeStyle As Object = Nothing) As Object
@@ -158,17 +150,11 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Panes
-        Inherits WordCollection(Of Pane)
-
-        Private ReadOnly list As List(Of Pane)
+        Inherits ListCollection(Of Pane)
 
         Friend Sub New(l As List(Of Pane))
-            list = l
+            MyBase.New(l)
         End Sub
-
-        Friend Overrides Function Items() As List(Of Pane)
-            Return list.ToList()
-        End Function
     End Class
 
     Public Class Zoom
