@@ -279,16 +279,10 @@ Namespace Microsoft.Office.Interop.Word
                 Add(vbCr(0), f)
                 For Each a In e.Attributes()
                     Dim k = a.Name.LocalName
-                    If k.StartsWith("Borders.") Then ParaChild(f, "#Borders", New Borders()).Assign(k.Substring(8), a.Value)
-                    If k.StartsWith("Shading.") Then ParaChild(f, "#Shading", New Shading()).Assign(k.Substring(8), a.Value)
+                    If k.StartsWith("Borders.") Then Story.ParaPart(f, "#Borders", Function() New Borders()).Assign(k.Substring(8), a.Value)
+                    If k.StartsWith("Shading.") Then Story.ParaPart(f, "#Shading", Function() New Shading()).Assign(k.Substring(8), a.Value)
                 Next
             End Sub
-
-            Private Shared Function ParaChild(f As CharFmt, key As String, make As PlainProps) As PlainProps
-                If f.Para Is Nothing Then f.Para = New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
-                If Not f.Para.ContainsKey(key) Then f.Para(key) = make
-                Return DirectCast(f.Para(key), PlainProps)
-            End Function
 
             ' Inline content of a paragraph (text, runs, pictures, fields, marks).
             Private Sub Inline(e As XElement, style As String, Optional font As Dictionary(Of String, Object) = Nothing, Optional cstyle As String = Nothing)

@@ -175,8 +175,7 @@ Namespace Microsoft.Office.Interop.Word
             For i = w.Item2 To w.Item3 - 1
                 w.Item1.Fm(i).Field = Nothing
             Next
-            w.Item1.Version += 1
-            Doc.Dirty()
+            w.Item1.Changed()
             Return Nothing
         End Function
 

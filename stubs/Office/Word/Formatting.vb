@@ -190,8 +190,17 @@ Namespace Microsoft.Office.Interop.Word
             End Get
         End Property
 
+        Private Shared ReadOnly Outside As Integer() = {-1, -2, -3, -4}, Inside As Integer() = {-5, -6}
+
+        ' Sets one value on each of the borders named (by WdBorderType).
+        Private Sub SetEach(kinds As Integer(), key As String, value As Object)
+            For Each k In kinds
+                Child(k.ToString()).P(key, value)
+            Next
+        End Sub
+
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return New Border() {Item(WdBorderType.wdBorderTop), Item(WdBorderType.wdBorderLeft), Item(WdBorderType.wdBorderBottom), Item(WdBorderType.wdBorderRight)}.GetEnumerator()
+            Return Outside.Select(Function(k) Item(CType(k, WdBorderType))).ToArray().GetEnumerator()
         End Function
 
         ' Setting Enable draws (or removes) the four outside borders.
@@ -200,9 +209,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return If(Item(WdBorderType.wdBorderTop).Visible OrElse Item(WdBorderType.wdBorderLeft).Visible, -1, 0)
             End Get
             Set(value As Integer)
-                For Each k In {-1, -2, -3, -4}
-                    Item(CType(k, WdBorderType)).LineStyle = If(value <> 0, If(value = -1 OrElse value = 1, 1, value), 0)
-                Next
+                SetEach(Outside, "LineStyle", If(value <> 0, If(value = -1 OrElse value = 1, 1, value), 0))
             End Set
         End Property
 
@@ -211,9 +218,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return Item(WdBorderType.wdBorderTop).LineStyle
             End Get
             Set(value As Integer)
-                For Each k In {-1, -2, -3, -4}
-                    Item(CType(k, WdBorderType)).LineStyle = value
-                Next
+                SetEach(Outside, "LineStyle", value)
             End Set
         End Property
 
@@ -222,9 +227,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return Item(WdBorderType.wdBorderTop).LineWidth
             End Get
             Set(value As Integer)
-                For Each k In {-1, -2, -3, -4}
-                    Item(CType(k, WdBorderType)).LineWidth = value
-                Next
+                SetEach(Outside, "LineWidth", value)
             End Set
         End Property
 
@@ -233,9 +236,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return Item(WdBorderType.wdBorderTop).Color
             End Get
             Set(value As Integer)
-                For Each k In {-1, -2, -3, -4}
-                    Item(CType(k, WdBorderType)).Color = value
-                Next
+                SetEach(Outside, "Color", value)
             End Set
         End Property
 
@@ -244,9 +245,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return Item(WdBorderType.wdBorderTop).ColorIndex
             End Get
             Set(value As Integer)
-                For Each k In {-1, -2, -3, -4}
-                    Item(CType(k, WdBorderType)).ColorIndex = value
-                Next
+                SetEach(Outside, "ColorIndex", value)
             End Set
         End Property
 
@@ -255,8 +254,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return Item(WdBorderType.wdBorderHorizontal).LineStyle
             End Get
             Set(value As Integer)
-                Item(WdBorderType.wdBorderHorizontal).LineStyle = value
-                Item(WdBorderType.wdBorderVertical).LineStyle = value
+                SetEach(Inside, "LineStyle", value)
             End Set
         End Property
 
@@ -265,8 +263,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return Item(WdBorderType.wdBorderHorizontal).LineWidth
             End Get
             Set(value As Integer)
-                Item(WdBorderType.wdBorderHorizontal).LineWidth = value
-                Item(WdBorderType.wdBorderVertical).LineWidth = value
+                SetEach(Inside, "LineWidth", value)
             End Set
         End Property
 
@@ -275,8 +272,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return Item(WdBorderType.wdBorderHorizontal).Color
             End Get
             Set(value As Integer)
-                Item(WdBorderType.wdBorderHorizontal).Color = value
-                Item(WdBorderType.wdBorderVertical).Color = value
+                SetEach(Inside, "Color", value)
             End Set
         End Property
 
@@ -789,13 +785,9 @@ Namespace Microsoft.Office.Interop.Word
             End If
             Dim st = rng.St
             For i = rng.S To Math.Min(rng.E, st.Length) - 1
-                Dim f = st.Fm(i)
-                Dim d = If(f.Font Is Nothing, New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase), New Dictionary(Of String, Object)(f.Font, StringComparer.OrdinalIgnoreCase))
-                d(key) = value
-                f.Font = d
+                st.Fm(i).Font = CopyWith(st.Fm(i).Font, key, value)
             Next
-            st.Version += 1
-            If st.Doc IsNot Nothing Then st.Doc.Dirty()
+            st.Changed()
         End Sub
 
         Friend Sub CopyTo(other As Font)
@@ -1008,13 +1000,9 @@ Namespace Microsoft.Office.Interop.Word
             End If
             Dim st = rng.St
             For Each sp In rng.ParaSpans()
-                Dim f = st.Fm(sp(1) - 1)
-                Dim d = If(f.Para Is Nothing, New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase), New Dictionary(Of String, Object)(f.Para, StringComparer.OrdinalIgnoreCase))
-                d(key) = value
-                f.Para = d
+                st.Fm(sp(1) - 1).Para = CopyWith(st.Fm(sp(1) - 1).Para, key, value)
             Next
-            st.Version += 1
-            If st.Doc IsNot Nothing Then st.Doc.Dirty()
+            st.Changed()
         End Sub
 
         Private Function N(key As String) As Single

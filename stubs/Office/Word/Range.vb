@@ -235,8 +235,7 @@ Namespace Microsoft.Office.Interop.Word
                         Next
                     Next
                 End If
-                St.Version += 1
-                St.Doc.Dirty()
+                St.Changed()
             End Set
         End Property
 

@@ -41,6 +41,14 @@ Namespace Microsoft.Office.Interop.Word
             Return New Global.System.Runtime.InteropServices.COMException(msg, &H800A1066)
         End Function
 
+        ' A copy of a format's dictionary (Nothing: an empty one) with key set to value; the
+        ' characters share their formats until one is changed.
+        Public Function CopyWith(d As Dictionary(Of String, Object), key As String, value As Object) As Dictionary(Of String, Object)
+            Dim res = If(d Is Nothing, New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase), New Dictionary(Of String, Object)(d, StringComparer.OrdinalIgnoreCase))
+            res(key) = value
+            Return res
+        End Function
+
         Public Function NoMember() As Exception
             Return WordError("The requested member of the collection does not exist.")
         End Function
@@ -99,7 +107,7 @@ Namespace Microsoft.Office.Interop.Word
             Return res
         End Function
 
-        Private Sub Changed()
+        Friend Sub Changed()
             Version += 1
             If Doc IsNot Nothing Then Doc.Dirty()
         End Sub
@@ -213,22 +221,20 @@ Namespace Microsoft.Office.Interop.Word
 
         ' The borders and shading of the paragraph whose mark is character i.
         Friend Function ParaBorders(i As Integer) As Borders
-            Return DirectCast(ParaPart(i, "#Borders", Function() New Borders()), Borders)
+            Return DirectCast(ParaPart(Fm(i), "#Borders", Function() New Borders()), Borders)
         End Function
 
         Friend Function ParaShading(i As Integer) As Shading
-            Return DirectCast(ParaPart(i, "#Shading", Function() New Shading()), Shading)
+            Return DirectCast(ParaPart(Fm(i), "#Shading", Function() New Shading()), Shading)
         End Function
 
-        Private Function ParaPart(i As Integer, key As String, make As Func(Of Object)) As Object
-            Dim f = Fm(i)
+        ' The named part of a paragraph mark's format, made when it has none.
+        Friend Shared Function ParaPart(f As CharFmt, key As String, make As Func(Of PlainProps)) As PlainProps
             Dim v As Object = Nothing
-            If f.Para IsNot Nothing AndAlso f.Para.TryGetValue(key, v) Then Return v
-            Dim d = If(f.Para Is Nothing, New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase), New Dictionary(Of String, Object)(f.Para, StringComparer.OrdinalIgnoreCase))
-            v = make()
-            d(key) = v
-            f.Para = d
-            Return v
+            If f.Para IsNot Nothing AndAlso f.Para.TryGetValue(key, v) Then Return DirectCast(v, PlainProps)
+            Dim p = make()
+            f.Para = CopyWith(f.Para, key, p)
+            Return p
         End Function
 
         ' ---- structure derived from the marks ----
