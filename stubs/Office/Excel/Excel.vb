@@ -20,6 +20,7 @@ Imports System.Globalization
 Imports System.Linq
 Imports System.Runtime.InteropServices
 Imports System.Xml.Linq
+Imports Microsoft.Office.Core
 
 Namespace Microsoft.Office.Interop.Excel
 
@@ -94,7 +95,7 @@ Namespace Microsoft.Office.Interop.Excel
 
         ' Closes every workbook without saving and ends the program.
         Public Sub Quit()
-            For Each wb In Workbooks.Books.ToArray()
+            For Each wb In Workbooks.List.ToArray()
                 wb.Close(False)
             Next
             If running Is Workbooks Then running = Nothing
@@ -107,43 +108,23 @@ Namespace Microsoft.Office.Interop.Excel
     End Class
 
     Public Class Workbooks
-        Implements IEnumerable
-        Friend ReadOnly Books As New List(Of Workbook)
+        Inherits OfficeList(Of Workbook)
         Friend Active As Workbook
         Public ReadOnly Property Application As Application
 
         Friend Sub New(app As Application)
+            MyBase.New(New List(Of Workbook), Function(b) b.Name, "Invalid index.")
             Application = app
         End Sub
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Books.Count
-            End Get
-        End Property
-
-        ' By position (1-based) or by workbook name.
-        Default Public ReadOnly Property Item(Index As Object) As Workbook
-            Get
-                Dim wb As Workbook = Nothing
-                If TypeOf Index Is String Then
-                    wb = Books.Find(Function(b) String.Equals(b.Name, CStr(Index), StringComparison.OrdinalIgnoreCase))
-                ElseIf CInt(Index) >= 1 AndAlso CInt(Index) <= Books.Count Then
-                    wb = Books(CInt(Index) - 1)
-                End If
-                If wb Is Nothing Then Throw New COMException("Invalid index.", &H8002000B)
-                Return wb
-            End Get
-        End Property
-
         ' A workbook that is already open is returned as it is, as Excel does.
         Public Function Open(Filename As String, Optional UpdateLinks As Object = Nothing, Optional [ReadOnly] As Object = Nothing) As Workbook
-            Dim wb As Workbook = Books.Find(Function(b) Workbook.SamePath(b.FullName, Filename))
+            Dim wb As Workbook = List.Find(Function(b) SamePath(b.FullName, Filename))
             If wb Is Nothing Then
                 wb = New Workbook(Me, Filename)
                 wb.Load()
                 wb.ReadOnly = [ReadOnly] IsNot Nothing AndAlso CBool([ReadOnly])
-                Books.Add(wb)
+                List.Add(wb)
             End If
             Active = wb
             Return wb
@@ -152,18 +133,14 @@ Namespace Microsoft.Office.Interop.Excel
         ' A new workbook "BookN" with one sheet "Sheet1", not yet saved anywhere.
         Public Function Add() As Workbook
             Dim n As Integer = 1
-            While Books.Exists(Function(b) b.Name = "Book" & n)
+            While List.Exists(Function(b) b.Name = "Book" & n)
                 n += 1
             End While
             Dim wb As New Workbook(Me, "Book" & n)
             wb.SheetList.Add(New Worksheet(wb, "Sheet1"))
-            Books.Add(wb)
+            List.Add(wb)
             Active = wb
             Return wb
-        End Function
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return Books.ToArray().GetEnumerator()
         End Function
     End Class
 
@@ -190,13 +167,13 @@ Namespace Microsoft.Office.Interop.Excel
 
         Public ReadOnly Property Name As String
             Get
-                Return FullName.Substring(FullName.LastIndexOfAny({"\"c, "/"c}) + 1)
+                Return FileNameOf(FullName)
             End Get
         End Property
 
         Public ReadOnly Property Path As String
             Get
-                Return FullName.Substring(0, Math.Max(FullName.LastIndexOfAny({"\"c, "/"c}), 0))
+                Return FolderOf(FullName)
             End Get
         End Property
 
@@ -239,8 +216,8 @@ Namespace Microsoft.Office.Interop.Excel
             If SaveChanges IsNot Nothing AndAlso CBool(SaveChanges) Then
                 If Filename IsNot Nothing Then SaveAs(Filename) Else Save()
             End If
-            books.Books.Remove(Me)
-            If books.Active Is Me Then books.Active = books.Books.LastOrDefault()
+            books.List.Remove(Me)
+            If books.Active Is Me Then books.Active = books.List.LastOrDefault()
         End Sub
 
         Friend Sub Load()
@@ -251,47 +228,14 @@ Namespace Microsoft.Office.Interop.Excel
             Next
             If SheetList.Count = 0 Then SheetList.Add(New Worksheet(Me, "Sheet1"))
         End Sub
-
-        Friend Shared Function LocalPath(p As String) As String
-            Return If(IO.Path.DirectorySeparatorChar = "/"c, p.Replace("\"c, "/"c), p)
-        End Function
-
-        Friend Shared Function SamePath(a As String, b As String) As Boolean
-            Return String.Equals(IO.Path.GetFullPath(LocalPath(a)), IO.Path.GetFullPath(LocalPath(b)), StringComparison.OrdinalIgnoreCase)
-        End Function
     End Class
 
     Public Class Sheets
-        Implements IEnumerable
-        Private ReadOnly book As Workbook
+        Inherits OfficeList(Of Worksheet)
 
         Friend Sub New(owner As Workbook)
-            book = owner
+            MyBase.New(owner.SheetList, Function(s) s.Name, "Invalid index.")
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return book.SheetList.Count
-            End Get
-        End Property
-
-        ' By position (1-based) or by sheet name (any case).
-        Default Public ReadOnly Property Item(Index As Object) As Worksheet
-            Get
-                Dim ws As Worksheet = Nothing
-                If TypeOf Index Is String Then
-                    ws = book.SheetList.Find(Function(s) String.Equals(s.Name, CStr(Index), StringComparison.OrdinalIgnoreCase))
-                ElseIf CInt(Index) >= 1 AndAlso CInt(Index) <= book.SheetList.Count Then
-                    ws = book.SheetList(CInt(Index) - 1)
-                End If
-                If ws Is Nothing Then Throw New COMException("Invalid index.", &H8002000B)
-                Return ws
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return book.SheetList.ToArray().GetEnumerator()
-        End Function
     End Class
 
     Public Class Worksheet

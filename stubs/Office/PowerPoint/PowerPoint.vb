@@ -66,40 +66,20 @@ Namespace Microsoft.Office.Interop.PowerPoint
     End Class
 
     Public Class Presentations
-        Implements IEnumerable
-        Friend ReadOnly List As New List(Of Presentation)
+        Inherits OfficeList(Of Presentation)
         Friend Active As Presentation
         Public ReadOnly Property Application As Application
 
         Friend Sub New(app As Application)
+            MyBase.New(New List(Of Presentation), Function(p) p.Name, "Presentations (unknown member): Integer out of range.")
             Application = app
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return List.Count
-            End Get
-        End Property
-
-        ' By position (1-based) or by presentation name.
-        Default Public ReadOnly Property Item(Index As Object) As Presentation
-            Get
-                Dim p As Presentation = Nothing
-                If TypeOf Index Is String Then
-                    p = List.Find(Function(x) String.Equals(x.Name, CStr(Index), StringComparison.OrdinalIgnoreCase))
-                ElseIf Index IsNot Nothing AndAlso CInt(Index) >= 1 AndAlso CInt(Index) <= List.Count Then
-                    p = List(CInt(Index) - 1)
-                End If
-                If p Is Nothing Then Throw New COMException("Presentations (unknown member): Integer out of range.", &H8002000B)
-                Return p
-            End Get
-        End Property
 
         ' A presentation already open is returned as it is. Untitled:=msoTrue opens it as a copy
         ' without a file name.
         Public Function Open(FileName As String, Optional [ReadOnly] As MsoTriState = MsoTriState.msoFalse,
                              Optional Untitled As MsoTriState = MsoTriState.msoFalse, Optional WithWindow As MsoTriState = MsoTriState.msoTrue) As Presentation
-            Dim p As Presentation = If(Untitled = MsoTriState.msoTrue, Nothing, List.Find(Function(x) Presentation.SamePath(x.FullName, FileName)))
+            Dim p As Presentation = If(Untitled = MsoTriState.msoTrue, Nothing, List.Find(Function(x) SamePath(x.FullName, FileName)))
             If p Is Nothing Then
                 p = New Presentation(Me, FileName)
                 If Untitled = MsoTriState.msoTrue Then p.FullName = "Presentation" & (List.Count + 1)
@@ -108,10 +88,6 @@ Namespace Microsoft.Office.Interop.PowerPoint
             End If
             Active = p
             Return p
-        End Function
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return List.ToArray().GetEnumerator()
         End Function
     End Class
 
@@ -142,13 +118,13 @@ Namespace Microsoft.Office.Interop.PowerPoint
 
         Public ReadOnly Property Name As String
             Get
-                Return FullName.Substring(FullName.LastIndexOfAny({"\"c, "/"c}) + 1)
+                Return FileNameOf(FullName)
             End Get
         End Property
 
         Public ReadOnly Property Path As String
             Get
-                Return FullName.Substring(0, Math.Max(FullName.LastIndexOfAny({"\"c, "/"c}), 0))
+                Return FolderOf(FullName)
             End Get
         End Property
 
@@ -184,43 +160,14 @@ Namespace Microsoft.Office.Interop.PowerPoint
                 sl.Export(IO.Path.Combine(folder, "Slide" & sl.SlideIndex & "." & FilterName), FilterName, ScaleWidth, ScaleHeight)
             Next
         End Sub
-
-        Friend Shared Function LocalPath(p As String) As String
-            Return If(IO.Path.DirectorySeparatorChar = "/"c, p.Replace("\"c, "/"c), p)
-        End Function
-
-        Friend Shared Function SamePath(a As String, b As String) As Boolean
-            Return String.Equals(IO.Path.GetFullPath(LocalPath(a)), IO.Path.GetFullPath(LocalPath(b)), StringComparison.OrdinalIgnoreCase)
-        End Function
     End Class
 
     Public Class Slides
-        Implements IEnumerable
-        Friend ReadOnly List As New List(Of Slide)
+        Inherits OfficeList(Of Slide)
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return List.Count
-            End Get
-        End Property
-
-        ' By position (1-based) or by slide name.
-        Default Public ReadOnly Property Item(Index As Object) As Slide
-            Get
-                Dim s As Slide = Nothing
-                If TypeOf Index Is String Then
-                    s = List.Find(Function(x) String.Equals(x.Name, CStr(Index), StringComparison.OrdinalIgnoreCase))
-                ElseIf CInt(Index) >= 1 AndAlso CInt(Index) <= List.Count Then
-                    s = List(CInt(Index) - 1)
-                End If
-                If s Is Nothing Then Throw New COMException("Slides (unknown member): Integer out of range.", &H8002000B)
-                Return s
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return List.ToArray().GetEnumerator()
-        End Function
+        Friend Sub New()
+            MyBase.New(New List(Of Slide), Function(s) s.Name, "Slides (unknown member): Integer out of range.")
+        End Sub
     End Class
 
     Partial Public Class Slide
@@ -266,7 +213,7 @@ Namespace Microsoft.Office.Interop.PowerPoint
             End Select
             Using bmp As New Drawing.Bitmap(w, h), g = Drawing.Graphics.FromImage(bmp)
                 g.Clear(Drawing.Color.White)
-                bmp.Save(Presentation.LocalPath(FileName), format)
+                bmp.Save(LocalPath(FileName), format)
             End Using
         End Sub
     End Class
@@ -277,28 +224,11 @@ Namespace Microsoft.Office.Interop.PowerPoint
     End Class
 
     Public Class Shapes
-        Implements IEnumerable
-        Private ReadOnly list As New List(Of Shape)
+        Inherits OfficeList(Of Shape)
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return list.Count
-            End Get
-        End Property
-
-        ' By position (1-based) or by shape name.
-        Default Public ReadOnly Property Item(Index As Object) As Shape
-            Get
-                Dim s As Shape = Nothing
-                If TypeOf Index Is String Then
-                    s = list.Find(Function(x) String.Equals(x.Name, CStr(Index), StringComparison.OrdinalIgnoreCase))
-                ElseIf CInt(Index) >= 1 AndAlso CInt(Index) <= list.Count Then
-                    s = list(CInt(Index) - 1)
-                End If
-                If s Is Nothing Then Throw New COMException("Shapes (unknown member): Integer out of range.", &H8002000B)
-                Return s
-            End Get
-        End Property
+        Friend Sub New()
+            MyBase.New(New List(Of Shape), Function(s) s.Name, "Shapes (unknown member): Integer out of range.")
+        End Sub
 
         ' Every shape here is a placeholder, in the same order.
         Public ReadOnly Property Placeholders As Shapes
@@ -316,10 +246,6 @@ Namespace Microsoft.Office.Interop.PowerPoint
             End If
             list.Add(s)
             Return s
-        End Function
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return list.GetEnumerator()
         End Function
     End Class
 

@@ -9,15 +9,15 @@ Namespace Microsoft.Office.Interop.Word
     Public MustInherit Class TablePart
         Inherits PlainProps
 
-        Private ReadOnly mBorders As New Borders()
-        Private ReadOnly mShading As New Shading()
+        Friend ReadOnly OwnBorders As New Borders()
+        Friend ReadOnly OwnShading As New Shading()
 
         Friend MustOverride ReadOnly Property St As Story
 
         Friend Overrides Function Child(name As String) As PlainProps
             Select Case name.ToLowerInvariant()
-                Case "borders" : Return mBorders
-                Case "shading" : Return mShading
+                Case "borders" : Return OwnBorders
+                Case "shading" : Return OwnShading
             End Select
             Return Nothing
         End Function
@@ -36,18 +36,6 @@ Namespace Microsoft.Office.Interop.Word
             Get
                 Dim sp = Span()
                 Return New Range(St, sp(0), sp(1))
-            End Get
-        End Property
-
-        Public Overridable ReadOnly Property Borders As Borders
-            Get
-                Return mBorders
-            End Get
-        End Property
-
-        Public Overridable ReadOnly Property Shading As Shading
-            Get
-                Return mShading
             End Get
         End Property
 
@@ -106,6 +94,18 @@ Namespace Microsoft.Office.Interop.Word
         Public ReadOnly Property NestingLevel As Integer
             Get
                 Return Story.Depth(Me) + 1
+            End Get
+        End Property
+
+        Public ReadOnly Property Borders As Borders
+            Get
+                Return OwnBorders
+            End Get
+        End Property
+
+        Public ReadOnly Property Shading As Shading
+            Get
+                Return OwnShading
             End Get
         End Property
 
@@ -381,13 +381,13 @@ Namespace Microsoft.Office.Interop.Word
         End Property
 
         ' A row's borders and shading are its cells'.
-        Public Overrides ReadOnly Property Borders As Borders
+        Public ReadOnly Property Borders As Borders
             Get
                 Return Borders.Over(St.CellsOf(Me).Select(Function(c) c.Borders))
             End Get
         End Property
 
-        Public Overrides ReadOnly Property Shading As Shading
+        Public ReadOnly Property Shading As Shading
             Get
                 Return Shading.Over(St.CellsOf(Me).Select(Function(c) c.Shading))
             End Get
@@ -547,6 +547,18 @@ Namespace Microsoft.Office.Interop.Word
         Public ReadOnly Property Tables As Tables
             Get
                 Return New Tables(Range, Function() St.AllTables().Where(Function(t) t.OuterCell Is Me).ToList())
+            End Get
+        End Property
+
+        Public ReadOnly Property Borders As Borders
+            Get
+                Return OwnBorders
+            End Get
+        End Property
+
+        Public ReadOnly Property Shading As Shading
+            Get
+                Return OwnShading
             End Get
         End Property
 
