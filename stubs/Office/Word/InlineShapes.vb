@@ -175,10 +175,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return mW
             End Get
             Set(value As Single)
-                If LockAspectRatio <> 0 AndAlso mW > 0 Then mH = mH * value / mW
-                mW = value
-                If OrigW > 0 Then mScaleW = mW * 100 / OrigW
-                If OrigH > 0 Then mScaleH = mH * 100 / OrigH
+                SetSize(value, If(LockAspectRatio <> 0 AndAlso mW > 0, mH * value / mW, mH))
                 Doc.Dirty()
             End Set
         End Property
@@ -188,10 +185,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return mH
             End Get
             Set(value As Single)
-                If LockAspectRatio <> 0 AndAlso mH > 0 Then mW = mW * value / mH
-                mH = value
-                If OrigW > 0 Then mScaleW = mW * 100 / OrigW
-                If OrigH > 0 Then mScaleH = mH * 100 / OrigH
+                SetSize(If(LockAspectRatio <> 0 AndAlso mH > 0, mW * value / mH, mW), value)
                 Doc.Dirty()
             End Set
         End Property

@@ -213,25 +213,21 @@ Namespace Microsoft.Office.Interop.Word
             doc.RestyleAll(old, name)
         End Sub
 
-        ' A font value set on the style or one it is based on, else Nothing.
+        ' A font (paragraph) value set on the style or one it is based on, else Nothing.
         Friend Function FontValue(name As String, key As String) As Object
-            Dim s = Find(name)
-            Dim guard = 0
-            Do While s IsNot Nothing AndAlso guard < 20
-                Dim v As Object = Nothing
-                If s.FontStore.TryGetValue(key, v) Then Return v
-                s = Find(s.BaseName)
-                guard += 1
-            Loop
-            Return Nothing
+            Return Inherited(name, key, Function(s) s.FontStore)
         End Function
 
         Friend Function ParaValue(name As String, key As String) As Object
+            Return Inherited(name, key, Function(s) s.ParaStore)
+        End Function
+
+        Private Function Inherited(name As String, key As String, store As Func(Of Style, Dictionary(Of String, Object))) As Object
             Dim s = Find(name)
             Dim guard = 0
             Do While s IsNot Nothing AndAlso guard < 20
                 Dim v As Object = Nothing
-                If s.ParaStore.TryGetValue(key, v) Then Return v
+                If store(s).TryGetValue(key, v) Then Return v
                 s = Find(s.BaseName)
                 guard += 1
             Loop

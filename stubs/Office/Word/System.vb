@@ -21,19 +21,12 @@ Namespace Microsoft.Office.Interop.Word
         Default Public Property PrivateProfileString(FileName As String, Section As String, Key As String) As String
             Get
                 Dim lines = ReadLines(FileName)
-                Dim sec = FindSection(lines, Section)
-                If sec < 0 Then Return ""
-                For i = sec + 1 To lines.Count - 1
-                    Dim t = lines(i).Trim()
-                    If t.StartsWith("[") Then Exit For
-                    Dim eq = t.IndexOf("="c)
-                    If eq > 0 AndAlso String.Equals(t.Substring(0, eq).Trim(), Key, StringComparison.OrdinalIgnoreCase) Then
-                        Dim v = t.Substring(eq + 1).Trim()
-                        If v.Length >= 2 AndAlso ((v.StartsWith("""") AndAlso v.EndsWith("""")) OrElse (v.StartsWith("'") AndAlso v.EndsWith("'"))) Then v = v.Substring(1, v.Length - 2)
-                        Return v
-                    End If
-                Next
-                Return ""
+                Dim sec = FindSection(lines, Section), last = 0
+                Dim i = If(sec < 0, -1, FindKey(lines, sec, Key, last))
+                If i < 0 Then Return ""
+                Dim v = lines(i).Substring(lines(i).IndexOf("="c) + 1).Trim()
+                If v.Length >= 2 AndAlso ((v.StartsWith("""") AndAlso v.EndsWith("""")) OrElse (v.StartsWith("'") AndAlso v.EndsWith("'"))) Then v = v.Substring(1, v.Length - 2)
+                Return v
             End Get
             Set(value As String)
                 Dim path = Document.Disk(FileName)
@@ -46,20 +39,13 @@ Namespace Microsoft.Office.Interop.Word
                     lines.Add("[" & Section & "]")
                     lines.Add(Key & "=" & value)
                 Else
-                    Dim insertAt = sec + 1
-                    Dim done = False
-                    For i = sec + 1 To lines.Count - 1
+                    Dim last = 0, i = FindKey(lines, sec, Key, last)
+                    If i >= 0 Then
                         Dim t = lines(i).Trim()
-                        If t.StartsWith("[") Then Exit For
-                        If t.Length > 0 Then insertAt = i + 1
-                        Dim eq = t.IndexOf("="c)
-                        If eq > 0 AndAlso String.Equals(t.Substring(0, eq).Trim(), Key, StringComparison.OrdinalIgnoreCase) Then
-                            If value Is Nothing Then lines.RemoveAt(i) Else lines(i) = t.Substring(0, eq).Trim() & "=" & value
-                            done = True
-                            Exit For
-                        End If
-                    Next
-                    If Not done AndAlso value IsNot Nothing Then lines.Insert(insertAt, Key & "=" & value)
+                        If value Is Nothing Then lines.RemoveAt(i) Else lines(i) = t.Substring(0, t.IndexOf("="c)).Trim() & "=" & value
+                    ElseIf value IsNot Nothing Then
+                        lines.Insert(last + 1, Key & "=" & value)
+                    End If
                 End If
                 IO.File.WriteAllText(path, String.Join(vbCrLf, lines) & vbCrLf)
             End Set
@@ -72,6 +58,20 @@ Namespace Microsoft.Office.Interop.Word
             Dim l = txt.Replace(vbCrLf, vbLf).Replace(vbCr, vbLf).Split(New Char() {vbLf(0)}).ToList()
             If l.Count > 0 AndAlso l(l.Count - 1) = "" Then l.RemoveAt(l.Count - 1)
             Return l
+        End Function
+
+        ' The line of key in the section whose header is line sec (-1 when missing); last: the
+        ' section's last line that is not empty.
+        Private Shared Function FindKey(lines As List(Of String), sec As Integer, key As String, ByRef last As Integer) As Integer
+            last = sec
+            For i = sec + 1 To lines.Count - 1
+                Dim t = lines(i).Trim()
+                If t.StartsWith("[") Then Exit For
+                If t.Length > 0 Then last = i
+                Dim eq = t.IndexOf("="c)
+                If eq > 0 AndAlso String.Equals(t.Substring(0, eq).Trim(), key, StringComparison.OrdinalIgnoreCase) Then Return i
+            Next
+            Return -1
         End Function
 
         Private Shared Function FindSection(lines As List(Of String), section As String) As Integer
