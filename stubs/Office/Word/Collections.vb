@@ -50,6 +50,18 @@ Namespace Microsoft.Office.Interop.Word
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return Items().GetEnumerator()
         End Function
+
+        ' What the first item reads (dflt when there is none); what is set goes to every item.
+        Friend Function FirstOr(Of V)(read As Func(Of T, V), Optional dflt As V = Nothing) As V
+            Dim l = Items()
+            Return If(l.Count = 0, dflt, read(l(0)))
+        End Function
+
+        Friend Sub SetEach(act As Action(Of T))
+            For Each x In Items()
+                act(x)
+            Next
+        End Sub
     End Class
 
     ' A collection over a list of its own (or one it is given).

@@ -491,34 +491,28 @@ Namespace Microsoft.Office.Interop.Word
 
         Public Property Width As Single
             Get
-                Return If(list.Count = 0, 0, CSng(CallByName(list(0), "Width", CallType.Get)))
+                Return CSng(FirstOr(Function(x) CallByName(x, "Width", CallType.Get)))
             End Get
             Set(value As Single)
-                For Each x In list
-                    CallByName(x, "Width", CallType.Let, value)
-                Next
+                SetEach(Sub(x) CallByName(x, "Width", CallType.Let, value))
             End Set
         End Property
 
         Public Property Height As Single
             Get
-                Return If(list.Count = 0, 0, CSng(CallByName(list(0), "Height", CallType.Get)))
+                Return CSng(FirstOr(Function(x) CallByName(x, "Height", CallType.Get)))
             End Get
             Set(value As Single)
-                For Each x In list
-                    CallByName(x, "Height", CallType.Let, value)
-                Next
+                SetEach(Sub(x) CallByName(x, "Height", CallType.Let, value))
             End Set
         End Property
 
         Public Property LockAspectRatio As Integer
             Get
-                Return If(list.Count = 0, 0, CInt(CallByName(list(0), "LockAspectRatio", CallType.Get)))
+                Return CInt(FirstOr(Function(x) CallByName(x, "LockAspectRatio", CallType.Get)))
             End Get
             Set(value As Integer)
-                For Each x In list
-                    CallByName(x, "LockAspectRatio", CallType.Let, value)
-                Next
+                SetEach(Sub(x) CallByName(x, "LockAspectRatio", CallType.Let, value))
             End Set
         End Property
 

@@ -383,13 +383,13 @@ Namespace Microsoft.Office.Interop.Word
         ' A row's borders and shading are its cells'.
         Public ReadOnly Property Borders As Borders
             Get
-                Return Borders.Over(St.CellsOf(Me).Select(Function(c) c.Borders))
+                Return Cells.Borders
             End Get
         End Property
 
         Public ReadOnly Property Shading As Shading
             Get
-                Return Shading.Over(St.CellsOf(Me).Select(Function(c) c.Shading))
+                Return Cells.Shading
             End Get
         End Property
 
@@ -698,37 +698,31 @@ Namespace Microsoft.Office.Interop.Word
 
         Public Property Width As Single
             Get
-                Dim l = CellList()
-                Return If(l.Count = 0, 0, l(0).Width)
+                Return Cells.FirstOr(Function(c) c.Width)
             End Get
             Set(value As Single)
-                For Each c In CellList()
-                    c.Width = value
-                Next
+                Cells.SetEach(Sub(c) c.Width = value)
             End Set
         End Property
 
         Public Property PreferredWidth As Single
             Get
-                Dim l = CellList()
-                Return If(l.Count = 0, 0, l(0).PreferredWidth)
+                Return Cells.FirstOr(Function(c) c.PreferredWidth)
             End Get
             Set(value As Single)
-                For Each c In CellList()
-                    c.PreferredWidth = value
-                Next
+                Cells.SetEach(Sub(c) c.PreferredWidth = value)
             End Set
         End Property
 
         Public ReadOnly Property Borders As Borders
             Get
-                Return Borders.Over(CellList().Select(Function(c) c.Borders))
+                Return Cells.Borders
             End Get
         End Property
 
         Public ReadOnly Property Shading As Shading
             Get
-                Return Shading.Over(CellList().Select(Function(c) c.Shading))
+                Return Cells.Shading
             End Get
         End Property
 
@@ -836,14 +830,11 @@ Namespace Microsoft.Office.Interop.Word
         End Function
 
         Private Sub SetAll(key As String, value As Object)
-            For Each r In Items()
-                r.P(key, value)
-            Next
+            SetEach(Sub(r) r.P(key, value))
         End Sub
 
         Private Function GetFirst(key As String, dflt As Object) As Object
-            Dim l = Items()
-            Return If(l.Count = 0, dflt, l(0).G(key, dflt))
+            Return FirstOr(Function(r) r.G(key, dflt), dflt)
         End Function
 
         Public Function Add(Optional BeforeRow As Object = Nothing) As Row
@@ -1054,37 +1045,28 @@ Namespace Microsoft.Office.Interop.Word
 
         Public Property Width As Single
             Get
-                Dim l = Items()
-                Return If(l.Count = 0, 0, l(0).Width)
+                Return FirstOr(Function(c) c.Width)
             End Get
             Set(value As Single)
-                For Each c In Items()
-                    c.Width = value
-                Next
+                SetEach(Sub(c) c.Width = value)
             End Set
         End Property
 
         Public Property Height As Single
             Get
-                Dim l = Items()
-                Return If(l.Count = 0, 0, l(0).Height)
+                Return FirstOr(Function(c) c.Height)
             End Get
             Set(value As Single)
-                For Each c In Items()
-                    c.Height = value
-                Next
+                SetEach(Sub(c) c.Height = value)
             End Set
         End Property
 
         Public Property VerticalAlignment As Integer
             Get
-                Dim l = Items()
-                Return If(l.Count = 0, 0, l(0).VerticalAlignment)
+                Return FirstOr(Function(c) c.VerticalAlignment)
             End Get
             Set(value As Integer)
-                For Each c In Items()
-                    c.VerticalAlignment = value
-                Next
+                SetEach(Sub(c) c.VerticalAlignment = value)
             End Set
         End Property
 
@@ -1135,25 +1117,19 @@ Namespace Microsoft.Office.Interop.Word
 
         Public Property Width As Single
             Get
-                Dim l = Items()
-                Return If(l.Count = 0, 0, l(0).Width)
+                Return FirstOr(Function(c) c.Width)
             End Get
             Set(value As Single)
-                For Each c In Items()
-                    c.Width = value
-                Next
+                SetEach(Sub(c) c.Width = value)
             End Set
         End Property
 
         Public Property PreferredWidth As Single
             Get
-                Dim l = Items()
-                Return If(l.Count = 0, 0, l(0).PreferredWidth)
+                Return FirstOr(Function(c) c.PreferredWidth)
             End Get
             Set(value As Single)
-                For Each c In Items()
-                    c.PreferredWidth = value
-                Next
+                SetEach(Sub(c) c.PreferredWidth = value)
             End Set
         End Property
 
