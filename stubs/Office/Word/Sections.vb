@@ -197,17 +197,11 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class HeadersFooters
-        Inherits WordCollection(Of HeaderFooter)
-
-        Private ReadOnly arr As HeaderFooter()
+        Inherits ListCollection(Of HeaderFooter)
 
         Friend Sub New(arr As HeaderFooter())
-            Me.arr = arr
+            MyBase.New(arr.ToList())
         End Sub
-
-        Friend Overrides Function Items() As List(Of HeaderFooter)
-            Return arr.ToList()
-        End Function
     End Class
 
     Public Class Sections
@@ -224,10 +218,7 @@ Namespace Microsoft.Office.Interop.Word
         Friend Overrides Function Items() As List(Of Section)
             Dim l = doc.SectionList()
             If within Is Nothing OrElse within.St IsNot doc.Main Then Return l
-            Return l.Where(Function(s)
-                               Dim sp = s.Span()
-                               Return within.Overlaps(sp(0), sp(1))
-                           End Function).ToList()
+            Return l.Where(Function(s) within.Overlaps(s.Span())).ToList()
         End Function
 
         Public Function Add(Optional Range As Object = Nothing, Optional Start As Object = Nothing) As Section

@@ -41,6 +41,14 @@ Namespace Microsoft.Office.Interop.Word
             Return New Global.System.Runtime.InteropServices.COMException(msg, &H800A1066)
         End Function
 
+        ' A copy of a format's dictionary (Nothing: an empty one) with key set to value; the
+        ' characters share their formats until one is changed.
+        Public Function CopyWith(d As Dictionary(Of String, Object), key As String, value As Object) As Dictionary(Of String, Object)
+            Dim res = If(d Is Nothing, New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase), New Dictionary(Of String, Object)(d, StringComparer.OrdinalIgnoreCase))
+            res(key) = value
+            Return res
+        End Function
+
         Public Function NoMember() As Exception
             Return WordError("The requested member of the collection does not exist.")
         End Function
@@ -99,7 +107,7 @@ Namespace Microsoft.Office.Interop.Word
             Return res
         End Function
 
-        Private Sub Changed()
+        Friend Sub Changed()
             Version += 1
             If Doc IsNot Nothing Then Doc.Dirty()
         End Sub
@@ -213,22 +221,20 @@ Namespace Microsoft.Office.Interop.Word
 
         ' The borders and shading of the paragraph whose mark is character i.
         Friend Function ParaBorders(i As Integer) As Borders
-            Return DirectCast(ParaPart(i, "#Borders", Function() New Borders()), Borders)
+            Return DirectCast(ParaPart(Fm(i), "#Borders", Function() New Borders()), Borders)
         End Function
 
         Friend Function ParaShading(i As Integer) As Shading
-            Return DirectCast(ParaPart(i, "#Shading", Function() New Shading()), Shading)
+            Return DirectCast(ParaPart(Fm(i), "#Shading", Function() New Shading()), Shading)
         End Function
 
-        Private Function ParaPart(i As Integer, key As String, make As Func(Of Object)) As Object
-            Dim f = Fm(i)
+        ' The named part of a paragraph mark's format, made when it has none.
+        Friend Shared Function ParaPart(f As CharFmt, key As String, make As Func(Of PlainProps)) As PlainProps
             Dim v As Object = Nothing
-            If f.Para IsNot Nothing AndAlso f.Para.TryGetValue(key, v) Then Return v
-            Dim d = If(f.Para Is Nothing, New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase), New Dictionary(Of String, Object)(f.Para, StringComparer.OrdinalIgnoreCase))
-            v = make()
-            d(key) = v
-            f.Para = d
-            Return v
+            If f.Para IsNot Nothing AndAlso f.Para.TryGetValue(key, v) Then Return DirectCast(v, PlainProps)
+            Dim p = make()
+            f.Para = CopyWith(f.Para, key, p)
+            Return p
         End Function
 
         ' ---- structure derived from the marks ----
@@ -318,6 +324,18 @@ Namespace Microsoft.Office.Interop.Word
             Return Nothing
         End Function
 
+        ' {start, end} from the first of the parts (tables, rows or cells) to the last; Nothing for none.
+        Friend Function SpanOver(parts As IList) As Integer()
+            If parts.Count = 0 Then Return Nothing
+            Return {SpanOf(parts(0))(0), SpanOf(parts(parts.Count - 1))(1)}
+        End Function
+
+        ' Selects from the first of the parts to the end of the last.
+        Friend Sub SelectOver(parts As IList)
+            Dim sp = SpanOver(parts)
+            If sp IsNot Nothing Then Doc.ActiveWindow.Selection.SetTo(Me, sp(0), sp(1))
+        End Sub
+
         Friend Function AllTables() As List(Of Table)
             Index()
             Return New List(Of Table)(tabOrder)
@@ -335,6 +353,16 @@ Namespace Microsoft.Office.Interop.Word
             Dim l As List(Of Cell) = Nothing
             If cellMap.TryGetValue(r, l) Then Return New List(Of Cell)(l)
             Return New List(Of Cell)
+        End Function
+
+        ' Where pages begin: at 0, after each page break, and after each section break but one whose
+        ' next section starts on the same page (SectionStart wdSectionContinuous = 0).
+        Friend Function PageStarts() As List(Of Integer)
+            Dim res As New List(Of Integer) From {0}
+            For i = 0 To Txt.Length - 1
+                If Txt(i) = ChrW(12) AndAlso (Fm(i).Section Is Nothing OrElse Doc.SectionAt(i + 1).PageSetup.SectionStart <> 0) Then res.Add(i + 1)
+            Next
+            Return res
         End Function
 
         ' Paragraph spans {start, end} in story order.
@@ -441,7 +469,7 @@ Namespace Microsoft.Office.Interop.Word
                     If TypeOf tc Is Cell Then t = DirectCast(tc, Cell).Row.Table
                     If TypeOf tc Is Row Then t = DirectCast(tc, Row).Table
                     Do While t IsNot Nothing
-                        t.St = Me
+                        t.Home = Me
                         t = If(t.OuterCell Is Nothing, Nothing, t.OuterCell.Row.Table)
                     Loop
                 Next
