@@ -62,7 +62,7 @@ Public Module GuideDocs
         Return "<table><tr><tc><p style=""" & style & """/></tc><tc><p>" & text & "</p></tc></tr></table><p/>"
     End Function
 
-    Public Function Var(name As String, value As String) As String
+    Public Function DocVar(name As String, value As String) As String
         Return "<var name=""" & name & """ value=""" & value & """/>"
     End Function
 

@@ -23,8 +23,8 @@ Public Class SyncConvertTests
     <Fact>
     Public Sub SyncCopiesABlockFromTheLeaderToTheParticipantGuide()
         Using host = StartHost()
-            Dim lg = OpenGuide(host, Block("zLGPIconKeyPoints", "New point"), Var("LGProDoc", "1"))
-            Dim pg = OpenGuide(host, Block("zLGPIconKeyPoints", "Old point"), Var("PGProDoc", "1"))
+            Dim lg = OpenGuide(host, Block("zLGPIconKeyPoints", "New point"), DocVar("LGProDoc", "1"))
+            Dim pg = OpenGuide(host, Block("zLGPIconKeyPoints", "Old point"), DocVar("PGProDoc", "1"))
             host.WhenShown(Of frmSync)(Sub(f)
                                            f.SyncContent.SetItemChecked(f.SyncContent.Items.IndexOf("Key Points"), True)
                                            Later(f, AddressOf f.OK_Button.PerformClick)
@@ -40,8 +40,8 @@ Public Class SyncConvertTests
     <Fact>
     Public Sub SyncStopsWithoutATickTheSameGuideOrCountsThatDiffer()
         Using host = StartHost()
-            Dim lg = OpenGuide(host, Block("zLGPIconKeyPoints", "New point"), Var("LGProDoc", "1"))
-            Dim pg = OpenGuide(host, Block("zLGPIconKeyPoints", "Old point") & Block("zLGPIconKeyPoints", "Other"), Var("PGProDoc", "1"))
+            Dim lg = OpenGuide(host, Block("zLGPIconKeyPoints", "New point"), DocVar("LGProDoc", "1"))
+            Dim pg = OpenGuide(host, Block("zLGPIconKeyPoints", "Old point") & Block("zLGPIconKeyPoints", "Other"), DocVar("PGProDoc", "1"))
             Dim noTick, same As String
             host.WhenShown(Of frmSync)(Sub(f)
                                            f.OK_Button.PerformClick()
