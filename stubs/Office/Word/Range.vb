@@ -140,6 +140,16 @@ Namespace Microsoft.Office.Interop.Word
                 Dim n = St.InsertFragment(a, fr)
                 a = St.LastInsertStart
                 S = a : E = a + n
+                ' Text copied from another document brings the styles it uses that this one lacks.
+                If value.St.Doc IsNot St.Doc Then
+                    For Each f In fr.Fmts
+                        For Each nm In {f.Style, f.CharStyle}
+                            If Not String.IsNullOrEmpty(nm) AndAlso St.Doc.Styles.Find(nm) Is Nothing AndAlso value.St.Doc.Styles.Find(nm) IsNot Nothing Then
+                                St.Doc.Styles.Put(value.St.Doc.Styles.Find(nm).Copy(St.Doc))
+                            End If
+                        Next
+                    Next
+                End If
             End Set
         End Property
 
@@ -187,7 +197,7 @@ Namespace Microsoft.Office.Interop.Word
                     If St.Owner Is Nothing AndAlso St.Doc IsNot Nothing Then
                         Dim cur = St.Doc.SectionAt(a)
                         fm.Section = cur.Split()
-                        fm.Section.PageSetup.SectionStart = If(kind = 3, 0, If(kind = 0, 2, kind))
+                        cur.PageSetup.SectionStart = If(kind = 3, 0, If(kind = 0, 2, kind))
                     End If
                     St.InsertRaw(a, ChrW(12), New List(Of CharFmt) From {fm})
                 Case Else ' page break
@@ -235,8 +245,7 @@ Namespace Microsoft.Office.Interop.Word
                         Next
                     Next
                 End If
-                St.Version += 1
-                St.Doc.Dirty()
+                St.Changed()
             End Set
         End Property
 
@@ -316,10 +325,7 @@ Namespace Microsoft.Office.Interop.Word
 
         ' Paragraph spans the range touches (a collapsed range: the paragraph holding it).
         Friend Function ParaSpans() As List(Of Integer())
-            Dim res As New List(Of Integer())
-            For Each sp In St.Paras()
-                If Overlaps(sp(0), sp(1)) Then res.Add(sp)
-            Next
+            Dim res = St.Paras().Where(Function(sp) Overlaps(sp)).ToList()
             If res.Count = 0 AndAlso St.Length > 0 Then res.Add(St.ParaAt(Math.Min(S, St.Length - 1)))
             Return res
         End Function
@@ -327,6 +333,10 @@ Namespace Microsoft.Office.Interop.Word
         Friend Function Overlaps(a As Integer, b As Integer) As Boolean
             If S = E Then Return a <= S AndAlso S < b
             Return a < E AndAlso b > S
+        End Function
+
+        Friend Function Overlaps(sp As Integer()) As Boolean
+            Return Overlaps(sp(0), sp(1))
         End Function
 
         Public ReadOnly Property Paragraphs As Paragraphs
@@ -370,38 +380,22 @@ Namespace Microsoft.Office.Interop.Word
                 If S = E AndAlso inner.Count > 0 Then
                     res.Add(inner(0))
                 Else
-                    res.Add(common(0).Row.Table)
+                    ' The innermost table holding the whole range: a nested row's range is in its
+                    ' own table, not in the outer cell that holds both its ends.
+                    res.Add(If(inner.Find(Function(t) St.SpanOf(t)(0) <= S AndAlso St.SpanOf(t)(1) >= E), common(0).Row.Table))
                 End If
                 Return res
             End If
-            For Each t In St.AllTables()
-                If Story.Depth(t) <> common.Count Then Continue For
-                Dim sp = St.SpanOf(t)
-                If Overlaps(sp(0), sp(1)) Then res.Add(t)
-            Next
+            res.AddRange(St.AllTables().Where(Function(t) Story.Depth(t) = common.Count AndAlso Overlaps(St.SpanOf(t))))
             Return res
         End Function
 
         Friend Function RowList() As List(Of Row)
-            Dim res As New List(Of Row)
-            For Each t In TableList()
-                For Each r In St.RowsOf(t)
-                    Dim sp = St.SpanOf(r)
-                    If Overlaps(sp(0), sp(1)) Then res.Add(r)
-                Next
-            Next
-            Return res
+            Return TableList().SelectMany(Function(t) St.RowsOf(t)).Where(Function(r) Overlaps(St.SpanOf(r))).ToList()
         End Function
 
         Friend Function CellList() As List(Of Cell)
-            Dim res As New List(Of Cell)
-            For Each r In RowList()
-                For Each c In St.CellsOf(r)
-                    Dim sp = St.SpanOf(c)
-                    If Overlaps(sp(0), sp(1)) Then res.Add(c)
-                Next
-            Next
-            Return res
+            Return RowList().SelectMany(Function(r) St.CellsOf(r)).Where(Function(c) Overlaps(St.SpanOf(c))).ToList()
         End Function
 
         Public ReadOnly Property Tables As Tables
@@ -504,11 +498,7 @@ Namespace Microsoft.Office.Interop.Word
         End Property
 
         Private Function PageAt(p As Integer) As Integer
-            Dim n = 1
-            For i = 0 To Math.Min(p, St.Length) - 1
-                If St.Txt(i) = ChrW(12) Then n += 1
-            Next
-            Return n
+            Return St.PageStarts().FindLastIndex(Function(x) x <= p) + 1
         End Function
 
         ' ---- moving ----
@@ -754,8 +744,7 @@ Namespace Microsoft.Office.Interop.Word
                     Dim cs = St.CellsAt(Math.Min(S, St.Length - 1))
                     If cs.Count > 0 Then Return St.SpanOf(cs(0))
                 Case WdUnits.wdRow
-                    Dim rl = RowList()
-                    If rl.Count > 0 Then Return {St.SpanOf(rl(0))(0), St.SpanOf(rl(rl.Count - 1))(1)}
+                    Return St.SpanOver(RowList())
                 Case WdUnits.wdTable
                     Dim tl = TableList()
                     If tl.Count > 0 Then Return St.SpanOf(tl(0))
