@@ -1,7 +1,20 @@
 ' Guides on the product template built by the new-guide, attach, module, lesson and break jobs.
 Public Module Books
+    ' A host whose Word the Start module works on: Start keeps the Word it meets first (one per
+    ' process in Office), and every test brings its own.
+    Public Function StartGuideHost() As WordHost
+        Dim host = StartHost()
+        GetType(ThisAddIn).Assembly.GetType("DrateVel.Start").GetField("wApp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, host.Word)
+        Return host
+    End Function
+
     Public Function Var(doc As Object, name As String) As String
         Return getDocVar(name, doc)
+    End Function
+
+    ' A string of the add-in's resources.
+    Public Function Res(name As String) As String
+        Return New Resources.ResourceManager("DrateVel.Resources", GetType(ThisAddIn).Assembly).GetString(name)
     End Function
 
     Public Function Items(collection As Object) As IEnumerable(Of Object)
@@ -25,7 +38,7 @@ Public Class GuideTests
     ' it as a demonstration).
     <Fact>
     Public Sub NewLeaderGuideHasItsPartsSectionsVariablesAndBookmarks()
-        Using host = StartHost()
+        Using host = StartGuideHost()
             Ribbon1.FirstTimeRibbonClick = False
             host.WhenShown(Of frmStartNewBook)(Sub(f)
                                                    f.TextBox_ProgramName.Text = "Safety Basics"
@@ -47,7 +60,7 @@ Public Class GuideTests
             Assert.Equal("Training at a Glance", doc.Bookmarks("TrainingAtAGlance").Range.Tables(1).Title)
             Assert.True(IO.File.Exists(Setup.Native(ThisAddIn.LGProLibLcl & "Facilitator Guides\3-Column\Safety Basics.docx")))
             Assert.Equal(1, doc.Sections(1).Borders(-2).LineStyle)
-            Assert.Contains("demonstration", Assert.Single(host.Messages))
+            Assert.Equal(Res("frmStartNewBook_DemoMode"), Assert.Single(host.Messages))
         End Using
     End Sub
     ' N1 branches: a cancelled dialog builds nothing; a participant guide has no introduction or
@@ -55,7 +68,7 @@ Public Class GuideTests
     ' a guide of the same name as its copy.
     <Fact>
     Public Sub NewGuideCancelledParticipantAndReference()
-        Using host = StartHost()
+        Using host = StartGuideHost()
             Ribbon1.FirstTimeRibbonClick = False
             host.WhenShown(Of frmStartNewBook)(Sub(f) f.Cancel_Button.PerformClick())
             host.Click("ClkNewDoc")
@@ -91,7 +104,7 @@ Public Class GuideTests
     ' yes to the style and header updates, gives the landscape widths and headers.
     <Fact>
     Public Sub AttachWritesTheVariablesThenLandscape()
-        Using host = StartHost()
+        Using host = StartGuideHost()
             Ribbon1.FirstTimeRibbonClick = False
             Dim doc = host.Word.ActiveDocument
             doc.Content.Text = "Course text"
@@ -124,7 +137,7 @@ Public Class GuideTests
     ' time, and a new lesson after them; the timing job's counts and minutes are recorded.
     <Fact>
     Public Sub NewModuleAndNewLessonLandWithNamesAndTimes()
-        Using host = StartHost()
+        Using host = StartGuideHost()
             Dim doc = Guide(host)
             host.WhenShown(Of frmNewModule)(Sub(f)
                                                 f.Module_Name.Text = "Hazards"
@@ -151,6 +164,43 @@ Public Class GuideTests
             Assert.Equal("3", Var(doc, "Module1NumberOfLessons"))
             Assert.Equal("135", ModLessonTimeArray(0, 0, 0))
             Assert.Equal("Hazards Module", doc.Tables(1).Title)
+        End Using
+    End Sub
+    ' N5: a lesson break and a module break land with their names, lengths, types and the
+    ' collection's break icon; a participant guide refuses the break.
+    <Fact>
+    Public Sub BreakPagesLandAndParticipantGuidesRefuseThem()
+        Using host = StartGuideHost()
+            Dim doc = Guide(host)
+            host.AnswerMessages(DialogResult.No)
+            For Each kind In {"Lesson", "Module"}
+                host.WhenShown(Of frmInsertBreak)(Sub(f)
+                                                      f.Break_Name.Text = kind & " Lunch"
+                                                      f.Break_Length.Text = "45"
+                                                      f.Break_Type.Text = "Meal"
+                                                      If kind = "Module" Then f.Button_NewModule.Checked = True Else f.Button_NewLesson.Checked = True
+                                                      f.BeginInvoke(New MethodInvoker(AddressOf f.OK_Button.PerformClick))
+                                                  End Sub)
+                host.Click("ClkNewBreak")
+            Next
+            Assert.Equal(2, host.Messages.Count)
+            For Each t In {1, 2}
+                Dim row = doc.Tables(t).Rows(3)
+                Assert.Equal(If(t = 1, "Lesson Lunch", "Module Lunch"), doc.Tables(t).Title)
+                Assert.Equal("45 minutes, Meal", CStr(row.Cells(2).Range.Text).Trim(ChrW(13), ChrW(7)))
+                Assert.Equal(Res("zLGPIconBreak"), row.Cells(1).Range.InlineShapes(1).AlternativeText)
+            Next
+            Dim pg = Guide(host, "PGProDoc")
+            host.WhenShown(Of frmInsertBreak)(Sub(f)
+                                                  f.Break_Name.Text = "Lunch"
+                                                  f.BeginInvoke(New MethodInvoker(Sub()
+                                                                                      f.OK_Button.PerformClick()
+                                                                                      f.Cancel_Button.PerformClick()
+                                                                                  End Sub))
+                                              End Sub)
+            host.Click("ClkNewBreak")
+            Assert.Equal(0, pg.Tables.Count)
+            Assert.Equal(Res("mod_ModuleLesson_BreakNotForPGPro"), host.Messages.Last())
         End Using
     End Sub
 End Class
