@@ -203,4 +203,45 @@ Public Class GuideTests
             Assert.Equal(Res("mod_ModuleLesson_BreakNotForPGPro"), host.Messages.Last())
         End Using
     End Sub
+    ' N6: a table splits before the cursor's row once the user agrees.
+    <Fact>
+    Public Sub TableSplitsAtTheCursor()
+        Using host = StartGuideHost()
+            Dim doc = Guide(host)
+            host.OnUi(Sub() doc.Tables.Add(doc.Content, 3, 2).Cell(2, 1).Range.Select())
+            host.AnswerMessages(DialogResult.Yes)
+            host.Click("ClkBreakTable")
+            Assert.Equal(2, doc.Tables.Count)
+            Assert.Equal(1, doc.Tables(1).Rows.Count)
+            Assert.Equal(Res("mod_Common_BreakTable"), Assert.Single(host.Messages))
+        End Using
+    End Sub
+
+    ' N7 and N8: a guide opened from the library gets back a missing zLGPEndOfStory, and in another a
+    ' missing ModuleSection, with no formatting error.
+    <Fact>
+    Public Sub OpenedGuideMissingItsModuleBoundsIsRepaired()
+        Using host = StartGuideHost()
+            For Each missing In {"zLGPEndOfStory", "ModuleSection"}
+                Dim doc = Guide(host)
+                doc.Variables.Add("NoTag", "True")
+                doc.Variables.Add("docSections", "3")
+                doc.Content.Text = "Cover" & vbCr & "Introduction" & vbCr & "Modules"
+                doc.Paragraphs(3).Range.InsertBreak(2)
+                doc.Paragraphs(2).Range.InsertBreak(2)
+                doc.Bookmarks.Add("ModuleSection", doc.Sections(3).Range.Paragraphs(1).Range)
+                doc.Bookmarks.Add("zLGPEndOfStory", doc.Sections(3).Range.Paragraphs(1).Range)
+                doc.Bookmarks(missing).Delete()
+                Dim path = ThisAddIn.LGProLibLcl & "Facilitator Guides\3-Column\" & missing & ".docx"
+                doc.SaveAs(path)
+                doc.Close()
+                Microsoft.Office.Core.FileDialog.PresetAnswer = {path}
+                host.Click("ClkOpenLG")
+                Assert.EndsWith(missing & ".docx", CStr(host.Word.ActiveDocument.FullName))
+                Assert.True(host.Word.ActiveDocument.Bookmarks.Exists(missing))
+                Assert.Equal(host.Word.ActiveDocument.Sections(3).Range.Start, host.Word.ActiveDocument.Bookmarks("ModuleSection").Range.Start)
+            Next
+            Assert.Empty(host.Messages)
+        End Using
+    End Sub
 End Class
