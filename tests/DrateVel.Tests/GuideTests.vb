@@ -244,4 +244,38 @@ Public Class GuideTests
             Assert.Empty(host.Messages)
         End Using
     End Sub
+    ' N8: a one-section guide (its cover found by the program name) gets its introduction and module
+    ' sections before the names the user picks, with their bookmarks.
+    <Fact>
+    Public Sub SectionRepairStartsTheSectionsAtTheChosenNames()
+        Using host = StartGuideHost()
+            Dim doc = Guide(host)
+            doc.Variables.Add("NoTag", "True")
+            doc.Content.Text = "Safety" & vbCr & "Welcome" & vbCr & "Hazards"
+            doc.Paragraphs(1).Style = "LGP Program Name"
+            doc.Paragraphs(2).Style = "LGP Lesson Name"
+            doc.Paragraphs(3).Style = "LGP Module Name"
+            Dim path = ThisAddIn.LGProLibLcl & "Facilitator Guides\3-Column\One.docx"
+            doc.SaveAs(path)
+            doc.Close()
+            host.WhenShown(Of frmDocSectionRepair)(Sub(f)
+                                                       Assert.Equal(Res("frmDocSectionRepair_CoverPage"), f.TextBox_Section1.Text)
+                                                       f.TextBox_Sections.Text = "3"
+                                                       f.ListBox1.SelectedIndex = 0
+                                                       f.Button_Section2.PerformClick()
+                                                       f.ListBox1.SelectedIndex = 1
+                                                       f.Button_Section3.PerformClick()
+                                                       f.OK_Button.PerformClick()
+                                                   End Sub)
+            Microsoft.Office.Core.FileDialog.PresetAnswer = {path}
+            host.Click("ClkOpenDoc")
+            doc = host.Word.ActiveDocument
+            Assert.Equal({"Safety", "Welcome", "Hazards"}, Items(doc.Sections).Select(Function(x) CStr(x.Range.Text).Trim(ChrW(12), ChrW(13))))
+            Assert.Equal("3", Var(doc, "docSections"))
+            Assert.Equal(doc.Sections(2).Range.Start, doc.Bookmarks("IntroductionSection").Range.Start)
+            Assert.Equal(doc.Sections(3).Range.Start, doc.Bookmarks("ModuleSection").Range.Start)
+            Assert.False(Items(doc.Bookmarks).Any(Function(b) CStr(b.Name).StartsWith("LGProExtract")))
+            Assert.Empty(host.Messages)
+        End Using
+    End Sub
 End Class
