@@ -1167,6 +1167,33 @@ Namespace Microsoft.Office.Interop.Word
             End Get
         End Property
 
+        ' The number of the range's first paragraph in its list: a list goes on over other
+        ' paragraphs until a paragraph of it restarts at 1 (0 outside a list).
+        Public ReadOnly Property ListValue As Integer
+            Get
+                Dim st = rng.St
+                Dim paras = st.Paras()
+                Dim own = rng.ParaSpans()(0)
+                Dim i = paras.FindIndex(Function(sp) sp(0) = own(0))
+                Dim tmpl = ParaListValue(paras(i), "ListTemplate")
+                If tmpl Is Nothing Then Return 0
+                Dim n = 1
+                Do While Not Object.Equals(ParaListValue(paras(i), "ListRestart"), -1)
+                    i -= 1
+                    If i < 0 Then Exit Do
+                    If Object.Equals(ParaListValue(paras(i), "ListTemplate"), tmpl) Then n += 1
+                Loop
+                Return n
+            End Get
+        End Property
+
+        Private Function ParaListValue(sp As Integer(), key As String) As Object
+            Dim f = rng.St.Fm(sp(1) - 1)
+            Dim v As Object = Nothing
+            If f.Para IsNot Nothing AndAlso f.Para.TryGetValue(key, v) Then Return v
+            Return Nothing
+        End Function
+
         Public Property ListLevelNumber As Integer
             Get
                 Return CInt(New ParagraphFormat(rng).GetValue("ListLevelNumber", 1))
