@@ -9,6 +9,9 @@ Namespace Microsoft.Office.Interop.Word
         Private mFont As Font = Font.Plain()
         Private mPara As ParagraphFormat = ParagraphFormat.Plain()
         Private mFound As Boolean
+        ' The last match, as the searched range became: executing again on it goes on after it.
+        Private lastS As Integer = -1
+        Private lastE As Integer = -1
 
         Public Property Text As String = ""
         Public Property Forward As Boolean = True
@@ -118,6 +121,14 @@ Namespace Microsoft.Office.Interop.Word
             Dim a = target.S, b = target.E
             If collapsed Then
                 If Forward Then b = st.Length Else a = 0
+            ElseIf mode = WdReplace.wdReplaceNone AndAlso target.S = lastS AndAlso target.E = lastE Then
+                ' The range is still the previous match, so the search goes on from it, as a
+                ' "Do While .Execute" loop over a range expects.
+                If Forward Then
+                    a = target.E : b = st.Length
+                Else
+                    a = 0 : b = target.S
+                End If
             End If
             If mode = WdReplace.wdReplaceAll Then
                 Dim n = ReplaceAllIn(rx, a, b)
@@ -142,6 +153,7 @@ Namespace Microsoft.Office.Interop.Word
                 target.S = m.Item1 : target.E = m.Item1 + n
             Else
                 target.S = m.Item1 : target.E = m.Item2
+                lastS = target.S : lastE = target.E
             End If
             Return True
         End Function
