@@ -1149,15 +1149,21 @@ Namespace Microsoft.Office.Interop.Word
             rng = r
         End Sub
 
+        ' Nothing for a paragraph in no list (the format's default is 0).
         Public ReadOnly Property ListTemplate As Object
             Get
-                Return New ParagraphFormat(rng).GetValue("ListTemplate", Nothing)
+                Dim v = New ParagraphFormat(rng).GetValue("ListTemplate", Nothing)
+                If v Is Nothing OrElse Object.Equals(v, 0) Then Return Nothing
+                Return v
             End Get
         End Property
 
+        ' wdListNoNumbering out of a list, wdListBullet for bullets, else simple numbering.
         Public ReadOnly Property ListType As Integer
             Get
-                Return If(ListTemplate Is Nothing, 0, 3)
+                Dim t = ListTemplate
+                If t Is Nothing Then Return 0
+                Return If(Object.Equals(t, "Bullet"), 2, 3)
             End Get
         End Property
 
