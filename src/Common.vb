@@ -253,7 +253,7 @@ Module Common
         Loop
         RestoreBrowser()
         TrkChgReset(doc)
-        If MyRange IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(MyRange)
+        If MyRange IsNot Nothing Then releaseObject(MyRange)
         MsgBox(My.Resources.cMsg_ActionSuccessful, , ThisAddIn.LGPVersion)
     End Sub
 
