@@ -1,0 +1,163 @@
+' The formatting and document utilities (jobs F1-F12), each from its control.
+Public Class FormattingTests
+    Private Shared ReadOnly Property Picture As String
+        Get
+            Return ThisAddIn.zPfMstr & "DORLETOR_Logo.png"
+        End Get
+    End Property
+
+    ' A guide whose paragraphs hold these texts, each "style:text".
+    Private Shared Function Doc(host As WordHost, ParamArray paras As String()) As Object
+        Dim d = Guide(host)
+        d.Content.Text = String.Join(vbCr, paras.Select(Function(p) p.Split(":"c)(1)))
+        For i = 0 To paras.Length - 1
+            d.Paragraphs(i + 1).Style = paras(i).Split(":"c)(0)
+        Next
+        Return d
+    End Function
+
+    ' F1: the icons (pictures in an icon style) hide and show: in a table only the first of a row, out
+    ' of a table each one; a picture in another style stays.
+    <Fact>
+    Public Sub IconsHideAndShowInTablesAndLooseParagraphs()
+        Using host = StartGuideHost()
+            Dim d = Doc(host, "zLGPIconSay:", "LGP Text:", "LGP Text:end")
+            Dim cell = d.Tables.Add(d.Paragraphs(3).Range, 1, 2).Cell(1, 1).Range
+            cell.Style = "zLGPIconSay"
+            For Each p In {cell.Start, cell.Start, d.Paragraphs(2).Range.Start, d.Paragraphs(1).Range.Start}
+                d.InlineShapes.AddPicture(Picture, Range:=d.Range(p, p))
+            Next
+            host.Click("ClkPGPHideIcons")
+            Dim hidden = Function() Items(d.InlineShapes).Select(Function(s) CInt(s.Range.Font.Hidden) <> 0).ToArray()
+            Assert.Equal({True, False, True, False}, hidden())
+            host.Click("ClkPGPShowIcons")
+            Assert.DoesNotContain(True, hidden())
+            Assert.Equal(2, host.Messages.Count)
+        End Using
+    End Sub
+    ' F2: a linked picture is stored in the document, with tracked changes paused and on again.
+    <Fact>
+    Public Sub UnlinkStoresLinkedPictures()
+        Using host = StartGuideHost()
+            Dim d = Doc(host, "LGP Text:a")
+            d.InlineShapes.AddPicture(Picture, LinkToFile:=True, Range:=d.Range(0, 0))
+            d.TrackRevisions = True
+            host.Click("ClkUnlink")
+            Assert.Equal(3, d.InlineShapes(1).Type)
+            Assert.True(d.TrackRevisions)
+        End Using
+    End Sub
+
+    ' F3 and F4: the shortcuts switch flips Word's AutoCorrect replacement; Paste Text puts the
+    ' clipboard's text in place of the selection.
+    <Fact>
+    Public Sub ShortcutsToggleAndPasteText()
+        Using host = StartGuideHost()
+            Dim d = Doc(host, "LGP Text:old words", "LGP Text:next")
+            Dim before As Boolean = host.Word.AutoCorrect.ReplaceText
+            host.Click("ClkInstTerm")
+            Assert.Equal(Not before, host.Word.AutoCorrect.ReplaceText)
+            host.OnUi(Sub()
+                          Clipboard.SetText("plain words")
+                          d.Range(0, 9).Select()
+                      End Sub)
+            host.Click("ClkPastSpecial")
+            Assert.Equal("plain words", CStr(d.Paragraphs(1).Range.Text).Trim(ChrW(13)))
+        End Using
+    End Sub
+
+    ' F5: the document's variables are written to <document>.ini, which the editor is given.
+    <Fact>
+    Public Sub DocumentVariablesGoToAnIniFile()
+        Using host = StartGuideHost()
+            Dim d = Doc(host, "LGP Text:a")
+            d.SaveAs(ThisAddIn.LGProLibLcl & "Vars.docx")
+            Dim here = Environment.CurrentDirectory
+            ' notepad.exe, the editor's stand-in, lies beside the tests.
+            Environment.CurrentDirectory = IO.Path.GetDirectoryName(New Uri(GetType(FormattingTests).Assembly.CodeBase).LocalPath)
+            Try
+                host.Click("ClkDocVariables")
+            Finally
+                Environment.CurrentDirectory = here
+            End Try
+            Dim ini = IO.File.ReadAllText(Setup.Native(ThisAddIn.LGProLibLcl & "Vars.ini"))
+            Assert.Contains("[Variables]", ini)
+            Assert.Contains("docLayout=2", ini)
+        End Using
+    End Sub
+
+    ' F6: the rows of the table at the cursor may break across pages; out of a table, the user is
+    ' told to put the cursor in one.
+    <Fact>
+    Public Sub FlowTableLetsTheRowsBreak()
+        Using host = StartGuideHost()
+            Dim d = Doc(host, "LGP Text:a", "LGP Text:b")
+            Dim t = d.Tables.Add(d.Paragraphs(1).Range, 2, 2)
+            t.Rows.AllowBreakAcrossPages = 0
+            host.OnUi(Sub() t.Cell(2, 2).Range.Select())
+            host.Click("ClkFlowTable")
+            Assert.Equal(-1, t.Rows.AllowBreakAcrossPages)
+            host.OnUi(Sub() d.Paragraphs(d.Paragraphs.Count).Range.Select())
+            host.Click("ClkFlowTable")
+            Assert.Equal(Res("mod_Style_CursorNotInTable"), Assert.Single(host.Messages))
+        End Using
+    End Sub
+
+    ' F7: No continues the list at the cursor from the list before it, Yes restarts it at 1; the
+    ' scan (when agreed to) restarts every list that follows other text.
+    <Fact>
+    Public Sub RestartNumbersContinuesRestartsAndScans()
+        Using host = StartGuideHost()
+            Dim d = Doc(host, "LGP Number 1:a", "LGP Number 1:b", "LGP Text:text", "LGP Number 1:c", "LGP Number 1:d")
+            For Each i In {1, 2, 4, 5}
+                d.Paragraphs(i).Range.ListFormat.ApplyNumberDefault()
+            Next
+            Dim values = Function() {1, 2, 4, 5}.Select(Function(i) CInt(d.Paragraphs(i).Range.ListFormat.ListValue)).ToArray()
+            host.OnUi(Sub() d.Paragraphs(4).Range.Select())
+            host.AnswerMessages(DialogResult.No, DialogResult.No)
+            host.Click("ClkRestartNbrs")
+            Assert.Equal({1, 2, 3, 4}, values())
+            host.AnswerMessages(DialogResult.No, DialogResult.Yes, DialogResult.OK)
+            host.Click("ClkRestartNbrs")
+            Assert.Equal({1, 2, 1, 2}, values())
+            host.OnUi(Sub() d.Paragraphs(2).Range.Select())
+            host.AnswerMessages(DialogResult.Yes, DialogResult.No)
+            host.Click("ClkRestartNbrs")
+            Assert.Equal({1, 1, 1, 2}, values())
+            Assert.Equal(Res("cMsg_ActionSuccessful"), host.Messages(4))
+        End Using
+    End Sub
+
+    ' F8: the participant styles take the leader guide's; a document that holds neither is left
+    ' alone, with no error.
+    <Fact>
+    Public Sub StyleConversionChangesEveryUseOfTheStyle()
+        Using host = StartGuideHost()
+            Dim plain = host.Word.ActiveDocument
+            plain.Content.Text = "plain"
+            Dim d = Doc(host, "PGP Text:one", "PGP Bullet 1:two", "LGP Text:three")
+            d.Sections(1).Headers(1).Range.Style = "PGP Text"
+            host.Click("ClkLGPCustConvPG")
+            Assert.Equal({"LGP Text", "LGP Bullet 1", "LGP Text"}, Items(d.Paragraphs).Select(Function(p) CStr(p.Style.NameLocal)))
+            Assert.Equal("LGP Text", d.Sections(1).Headers(1).Range.Paragraphs(1).Style.NameLocal)
+            host.SwitchTo(plain)
+            host.Click("ClkLGPCustConvPG")
+            Assert.Equal("Normal", plain.Paragraphs(1).Style.NameLocal)
+            Assert.Empty(host.Messages)
+        End Using
+    End Sub
+
+    ' F9: the fields of the text and of the headers show the document's values again.
+    <Fact>
+    Public Sub UpdateFieldsReachesEveryStory()
+        Using host = StartGuideHost()
+            Dim d = Doc(host, "LGP Text:a")
+            d.Variables.Add("Course", "Safety")
+            d.Fields.Add(d.Range(0, 0), -1, "DOCVARIABLE Course")
+            d.Fields.Add(d.Sections(1).Headers(1).Range, -1, "DOCVARIABLE Course")
+            host.Click("ClkUpdateAllFields")
+            Assert.Equal("Safety", d.Fields(1).Result.Text)
+            Assert.Equal("Safety", d.Sections(1).Headers(1).Range.Fields(1).Result.Text)
+        End Using
+    End Sub
+End Class
