@@ -160,4 +160,75 @@ Public Class FormattingTests
             Assert.Equal("Safety", d.Sections(1).Headers(1).Range.Fields(1).Result.Text)
         End Using
     End Sub
+    ' F10: the lesson times spread over the day go into the Training at a Glance table; a day that
+    ' ends when it starts is refused without an error.
+    <Fact>
+    Public Sub AgendaWritesTheLessonTimesAndRefusesAnEmptyDay()
+        Using host = StartGuideHost()
+            Dim d = Doc(host, "LGP Text:Agenda", "LGP Text:")
+            d.Bookmarks.Add("TrainingAtAGlance", d.Tables.Add(d.Paragraphs(2).Range, 1, 2).Range)
+            host.OnUi(Sub() d.Paragraphs(d.Paragraphs.Count).Range.Select())
+            host.WhenShown(Of frmNewModule)(Sub(f)
+                                                f.Module_Name.Text = "Hazards"
+                                                f.Lesson_Name.Text = "Spotting"
+                                                f.Lesson_Hour.Text = "1"
+                                                f.Lesson_Minute.Text = "30"
+                                                f.AddLesson_Yes.Checked = True
+                                                f.Lesson_Name.Text = "Reporting"
+                                                f.Lesson_Minute.Text = "45"
+                                                f.OK_Button.PerformClick()
+                                            End Sub)
+            host.Click("ClkNewModule")
+            host.AnswerMessages(DialogResult.Yes)
+            host.WhenShown(Of frmTiming)(Sub(f)
+                                             Assert.Equal({"Hazards", "Spotting (90 minutes)", "Reporting (45 minutes)"}, {f.TreeView2.Nodes(0).Nodes(0).Text, f.TreeView2.Nodes(0).Nodes(0).Nodes(0).Text, f.TreeView2.Nodes(0).Nodes(0).Nodes(1).Text})
+                                             f.BeginInvoke(New MethodInvoker(Sub()
+                                                                                 f.Button_Agenda.PerformClick()
+                                                                                 f.DateTimePicker2.Value = f.DateTimePicker1.Value
+                                                                                 f.Button_Refresh.PerformClick()
+                                                                                 Assert.Equal(Res("cMsg_InvalidSelection"), f.MsgText.Text)
+                                                                                 f.Close()
+                                                                             End Sub))
+                                         End Sub)
+            host.Click("ClkAgendaTiming")
+            Dim rows = Items(d.Tables(1).Rows).Select(Function(r) CStr(r.Range.Text).Replace(ChrW(13), "").Replace(ChrW(7), "|")).ToArray()
+            Dim t = Function(h As Integer, m As Integer) New Date(2016, 3, 1, h, m, 0).ToShortTimeString()
+            Assert.Equal({"Hazards|||", "Spotting|" & t(8, 30) & " - " & t(10, 0) & "||", "Reporting|" & t(10, 0) & " - " & t(10, 45) & "||"}, rows.Skip(1))
+            Assert.Equal(Res("frmTiming_TAG_Message"), Assert.Single(host.Messages))
+        End Using
+    End Sub
+
+    ' F11: the checked block types' blocks (the table holding the icon) are hidden.
+    <Fact>
+    Public Sub ShowHideHidesTheBlocksOfATickedType()
+        Using host = StartGuideHost()
+            Dim d = Doc(host, "LGP Text:", "LGP Text:after")
+            Dim t = d.Tables.Add(d.Paragraphs(1).Range, 1, 2)
+            t.Cell(1, 1).Range.Style = "zLGPIconObjective"
+            d.InlineShapes.AddPicture(Picture, Range:=d.Range(t.Range.Start, t.Range.Start))
+            t.Cell(1, 2).Range.Text = "Objective text"
+            host.WhenShown(Of frmShowHide)(Sub(f)
+                                               f.HiddenBlocks.SetItemChecked(f.HiddenBlocks.Items.IndexOf("Objective"), True)
+                                               f.OK_Button.PerformClick()
+                                           End Sub)
+            host.OnUi(Sub() Call New frmShowHide().ShowDialog())
+            Assert.Equal(-1, CInt(t.Range.Font.Hidden))
+            Assert.Equal(0, CInt(d.Paragraphs(d.Paragraphs.Count).Range.Font.Hidden))
+        End Using
+    End Sub
+
+    ' F12: the paragraphs in the ticked answer style are removed.
+    <Fact>
+    Public Sub RemoveAnswersRemovesTheAnswerParagraphs()
+        Using host = StartGuideHost()
+            Dim d = Doc(host, "LGP Number 3:answer one", "LGP Text:question", "LGP Number 3:answer two")
+            host.WhenShown(Of frmRemoveAnswers)(Sub(f)
+                                                    f.Style1_Checked.Checked = True
+                                                    f.Remove_Content.Checked = True
+                                                    f.OK_Button.PerformClick()
+                                                End Sub)
+            host.Click("ClkRemove")
+            Assert.Equal("question", CStr(d.Content.Text).Trim(ChrW(13)))
+        End Using
+    End Sub
 End Class
