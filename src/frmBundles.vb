@@ -215,9 +215,8 @@ Public Class frmBundles
 
         i = 0
         Dim CB As String
-        ' The pass with i = 0 writes the ILT header row in place of entry 01, so ILT entries are
-        ' read from 02 onward. With a Count of 0, no ILT header is added at all.
-        For x As Integer = 1 To Count
+        ' The pass with x = 0 (i = 0) writes the ILT header row; entries 01 to Count follow it.
+        For x As Integer = 0 To Count
             If i > 0 Then
                 CB = Format(x, "00")
                 If wApp.System(CBColl, "ILT Blocks", "Pic" & CB & "Clik") = "ClkImportant" Then
