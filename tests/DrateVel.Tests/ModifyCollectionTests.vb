@@ -45,6 +45,31 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
+    ' C6: a bundle edited in the bundles dialog is what its ribbon button then inserts; the button
+    ' shows the new label.
+    <Fact>
+    Public Sub EditedBundleIsWhatItsButtonInserts()
+        Using host = StartHost()
+            Dim pane = ModifyPane(host)
+            host.WhenShown(Of frmBundles)(Sub(f)
+                                              ClickOn(host, f.Bundle02)
+                                              For Each name In {"Objective", "Q & A"}
+                                                  f.ListView1.SelectedItems.Clear()
+                                                  f.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = name).Selected = True
+                                                  f.Add_Button.PerformClick()
+                                              Next
+                                              f.Update_Button.PerformClick()
+                                              f.Close_Button.PerformClick()
+                                          End Sub)
+            host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 2)
+            Assert.Equal("Sequence Assigned", host.Label("ClkBundle2"))
+            Dim doc = NewGuide(host)
+            host.Click("ClkBundle2")
+            Assert.Equal({"zLGPIconObjective", "zLGPIconQA"}, {StyleOf(doc.Tables(1).Cell(1, 1).Range), StyleOf(doc.Tables(2).Cell(1, 1).Range)})
+            Assert.Empty(host.Messages)
+        End Using
+    End Sub
+
     ''' <summary>A control the designer keeps private, by its name.</summary>
     Friend Shared Function Ctl(f As Control, name As String) As Object
         Return f.Controls.Find(name, True).Single()
