@@ -20,7 +20,6 @@ Public Class frmLessonBlocks
     End Sub
     Private Sub InitializeForm()
         MsgText.Text = My.Resources.ForHelpWritten
-        fName = ThisAddIn.LGPUserInterface & ThisAddIn.LGPTableFormat       'Reads LGP Lesson Blocks
 
         If File.Exists(fName) = False Then CreateTableFormatFile(fName)
         CheckBox_Vertical.Checked = CBool(wApp.System(fName, "Column 3", "Border"))
