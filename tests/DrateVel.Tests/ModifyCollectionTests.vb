@@ -70,20 +70,49 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
+    ' C7: widths recorded in the lesson blocks dialog are the widths InsertBlock gives a block in a
+    ' guide formatted afterwards.
+    <Fact>
+    Public Sub RecordedLessonWidthsAreReadBackByInsertBlock()
+        Using host = StartHost()
+            Dim pane = ModifyPane(host, "Default")
+            Dim table As String = Setup.Native(ThisAddIn.LGPUserInterface & ThisAddIn.LGPTableFormat)
+            Dim saved As String = IO.File.ReadAllText(table)
+            Try
+                host.WhenShown(Of frmLessonBlocks)(Sub(f)
+                                                       f.Cell2Portrait_Width.Value = 3.9D
+                                                       f.Record_Settings.PerformClick()
+                                                       f.Button_Close.PerformClick()
+                                                   End Sub)
+                host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 3)
+                host.NewDocument()
+                host.AnswerMessages(DialogResult.Yes)
+                host.WhenShown(Of frmAttachFormat)(Sub(f) f.OK_Button.PerformClick())
+                host.Click("ClkAttachDoc")
+                host.Click("ClkQA")
+                Dim row = host.Word.ActiveDocument.Tables(1).Rows(1)
+                Assert.Equal(3.9 * 72, CDbl(row.Cells(2).Width), 1)
+                Assert.Equal(2.2 * 72, CDbl(row.Cells(3).Width), 1)
+            Finally
+                IO.File.WriteAllText(table, saved)
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>A control the designer keeps private, by its name.</summary>
     Friend Shared Function Ctl(f As Control, name As String) As Object
         Return f.Controls.Find(name, True).Single()
     End Function
 
     ''' <summary>
-    ''' Opens the Modify pane on the second collection as the collection manager does: its zMod.docx,
-    ''' then ThisAddIn.CustomPartsModify.
+    ''' Opens the Modify pane on a collection (the second one unless named) as the collection manager
+    ''' does: its zMod.docx, then ThisAddIn.CustomPartsModify.
     ''' </summary>
-    Friend Shared Function ModifyPane(host As WordHost) As CustomPartsModify
+    Friend Shared Function ModifyPane(host As WordHost, Optional collection As String = "Modern") As CustomPartsModify
         Ribbon1.FirstTimeRibbonClick = False
         host.OnUi(Sub()
-                      host.Word.Documents.Open(ThisAddIn.LGPMasters & "Modern\zMod.docx")
-                      host.AddIn.CustomPartsModify("Modern", host.Word.ActiveDocument, -1, False, False, False, False, False, "", "", True)
+                      host.Word.Documents.Open(ThisAddIn.LGPMasters & collection & "\zMod.docx")
+                      host.AddIn.CustomPartsModify(collection, host.Word.ActiveDocument, -1, False, False, False, False, False, "", "", True)
                   End Sub)
         Return DirectCast(host.Panes.Last().Control, CustomPartsModify)
     End Function
