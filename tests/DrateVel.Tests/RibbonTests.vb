@@ -53,6 +53,19 @@ Public Class RibbonTests
         End Using
     End Sub
 
+    ' S4: the eL gallery inserts the picked item's AutoText entry from the attached template.
+    <Fact>
+    Public Sub TheELGalleryInsertsItsEntry()
+        Using host = StartHost()
+            Ribbon1.FirstTimeRibbonClick = False
+            host.Word.Documents.Add(ThisAddIn.UserTemplates & ThisAddIn.ProductTemplate)
+            Assert.Equal(4, host.ItemLabels("ClkEL").Count)
+            host.ClickItem("ClkEL", 2)
+            Assert.Contains("eLearning icon 2", host.DocumentText)
+            Assert.DoesNotContain("eLearning icon 1", host.DocumentText)
+        End Using
+    End Sub
+
     ' S8: the first ribbon click runs the licence check once; the refusing wizard leaves the copy unlicensed.
     <Fact>
     Public Sub FirstClickRunsTheLicenceCheckOnce()
