@@ -20,7 +20,7 @@ Public Module Guides
 
     ' A range's text without paragraph and cell marks.
     Public Function Txt(rng As Object) As String
-        Return CStr(rng.Text).Replace(ChrW(7), "").Trim(ChrW(13))
+        Return CStr(rng.Text).Replace(ChrW(7), "").Replace(ChrW(1), "").Trim(ChrW(13))
     End Function
 
     Public Function StyleOf(rng As Object) As String
