@@ -24,9 +24,6 @@ Namespace Microsoft.Office.Core
         msoFileDialogFilePicker = 3
         msoFileDialogFolderPicker = 4
     End Enum
-    Public Enum MsoShapeType
-        msoTextBox = 0
-    End Enum
     Public Enum MsoTriState
         msoTrue = -1
         msoFalse = 0
