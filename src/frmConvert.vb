@@ -66,9 +66,9 @@ Public Class frmConvert
     End Sub
 
     ''' <summary>
-    ''' Text boxes float over the page, so each one's text goes into the body ahead of the paragraph
-    ''' it is anchored to, and the box itself is removed. Counting down keeps the indexes of the
-    ''' boxes still to do.
+    ''' Text boxes float over the page, so each one's text, which ends with its own paragraph mark,
+    ''' goes into the body ahead of the paragraph it is anchored to, and the box itself is removed.
+    ''' Counting down keeps the indexes of the boxes still to do.
     ''' </summary>
     Private Sub ConvertTextBoxes()
         MsgText.Text = Label_Textbox.Text
@@ -83,7 +83,6 @@ Public Class frmConvert
                     rng = shp.Anchor.Paragraphs(1).Range
                     rng.Collapse(WdCollapseDirection.wdCollapseStart)
                     rng.FormattedText = shp.TextFrame.TextRange.FormattedText
-                    rng.InsertParagraphAfter()
                 End If
                 shp.Delete()
             End If
@@ -112,6 +111,9 @@ Public Class frmConvert
         Me.Refresh()
         System.Windows.Forms.Application.DoEvents()
 
+        ' A foreign document holds none of the product's styles, so they come from the product
+        ' template before any paragraph takes one.
+        doc.CopyStylesFromTemplate(ThisAddIn.UserTemplates & ThisAddIn.ProductTemplate)
         PerformLGPStyleConversion(doc)
 
         Dim styName As String
