@@ -1,7 +1,7 @@
 ' Stands in for Word's Application and Documents: the open documents, the active one and its
-' window, the in-process clipboard, options, unit conversions, the INI access (System), macro runs
-' (logged, nothing to run), and the events the add-in handles (raised by Activate, PrintOut,
-' Open and document switches).
+' window, the in-process clipboard, options, caption labels, unit conversions, the INI access
+' (System), macro runs (logged, nothing to run), and the events the add-in handles (raised by
+' Activate, PrintOut, Open and document switches).
 Namespace Microsoft.Office.Interop.Word
 
     Public Class Application
@@ -16,6 +16,7 @@ Namespace Microsoft.Office.Interop.Word
         Private ReadOnly mAutoCorrect As New AutoCorrect()
         Private ReadOnly mBrowser As Browser
         Private ReadOnly mKeys As New KeyBindings()
+        Private ReadOnly mLabels As New CaptionLabels()
 
         ' Names of the macros Run was asked for, in order (the template's macros are not run).
         Public ReadOnly RunLog As New List(Of String)
@@ -143,6 +144,12 @@ Namespace Microsoft.Office.Interop.Word
         Public ReadOnly Property KeyBindings As KeyBindings
             Get
                 Return mKeys
+            End Get
+        End Property
+
+        Public ReadOnly Property CaptionLabels As CaptionLabels
+            Get
+                Return mLabels
             End Get
         End Property
 
@@ -343,10 +350,8 @@ Namespace Microsoft.Office.Interop.Word
         End Function
 
         Friend Overrides Function ByName(name As String) As Document
-            Dim d = app.Docs.FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase) OrElse
-                                                         String.Equals(Document.Disk(x.FullName), Document.Disk(name), StringComparison.OrdinalIgnoreCase))
-            If d Is Nothing Then Throw NoMember()
-            Return d
+            Return Found(app.Docs.FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase) OrElse
+                                                               String.Equals(Document.Disk(x.FullName), Document.Disk(name), StringComparison.OrdinalIgnoreCase)))
         End Function
 
         ' A new document: empty on Normal, or the template's styles, text, headers and variables.
@@ -410,23 +415,32 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Templates
-        Inherits WordCollection(Of Template)
-
-        Private ReadOnly list As List(Of Template)
+        Inherits ListCollection(Of Template)
 
         Friend Sub New(l As List(Of Template))
-            list = l
+            MyBase.New(l)
         End Sub
 
-        Friend Overrides Function Items() As List(Of Template)
-            Return list.ToList()
-        End Function
-
         Friend Overrides Function ByName(name As String) As Template
-            Dim t = list.FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase) OrElse String.Equals(x.FullName, name, StringComparison.OrdinalIgnoreCase))
-            If t Is Nothing Then Throw NoMember()
-            Return t
+            Return Found(List.FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase) OrElse String.Equals(x.FullName, name, StringComparison.OrdinalIgnoreCase)))
         End Function
+    End Class
+
+    Public Class CaptionLabel
+        Public ReadOnly Property Name As String
+
+        Friend Sub New(name As String)
+            Me.Name = name
+        End Sub
+    End Class
+
+    ' The labels captions can take; Word starts with Equation, Figure and Table.
+    Public Class CaptionLabels
+        Inherits ListCollection(Of CaptionLabel)
+
+        Friend Sub New()
+            MyBase.New({"Equation", "Figure", "Table"}.Select(Function(n) New CaptionLabel(n)).ToList())
+        End Sub
     End Class
 
     Public Class LanguageSettings
@@ -494,13 +508,7 @@ Namespace Microsoft.Office.Interop.Word
 
     ' Key assignments are kept, not acted on.
     Public Class KeyBindings
-        Inherits WordCollection(Of KeyBinding)
-
-        Friend ReadOnly List As New List(Of KeyBinding)
-
-        Friend Overrides Function Items() As List(Of KeyBinding)
-            Return List.ToList()
-        End Function
+        Inherits ListCollection(Of KeyBinding)
 
         Public Function Add(KeyCategory As Integer, Command As String, KeyCode As Integer, Optional KeyCode2 As Object = Nothing, Optional CommandParameter As Object = Nothing) As KeyBinding
             List.RemoveAll(Function(k) k.KeyCode = KeyCode)
@@ -532,18 +540,14 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class AutoCorrectEntries
-        Inherits WordCollection(Of AutoCorrectEntry)
-
-        Friend ReadOnly List As New List(Of AutoCorrectEntry)
+        Inherits ListCollection(Of AutoCorrectEntry)
 
         Friend Overrides Function Items() As List(Of AutoCorrectEntry)
             Return List.OrderBy(Function(e) e.Name, StringComparer.OrdinalIgnoreCase).ToList()
         End Function
 
         Friend Overrides Function ByName(name As String) As AutoCorrectEntry
-            Dim e = List.FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase))
-            If e Is Nothing Then Throw NoMember()
-            Return e
+            Return Found(List.FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase)))
         End Function
 
         Public Function Add(Name As String, Value As String) As AutoCorrectEntry

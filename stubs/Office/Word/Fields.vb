@@ -175,8 +175,7 @@ Namespace Microsoft.Office.Interop.Word
             For i = w.Item2 To w.Item3 - 1
                 w.Item1.Fm(i).Field = Nothing
             Next
-            w.Item1.Version += 1
-            Doc.Dirty()
+            w.Item1.Changed()
             Return Nothing
         End Function
 
@@ -313,15 +312,14 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class ContentControls
-        Inherits WordCollection(Of ContentControl)
+        Inherits ListCollection(Of ContentControl)
 
         Private ReadOnly doc As Document
-        Friend ReadOnly List As List(Of ContentControl)
         Private ReadOnly scope As Range
 
         Friend Sub New(doc As Document, Optional list As List(Of ContentControl) = Nothing, Optional within As Range = Nothing)
+            MyBase.New(list)
             Me.doc = doc
-            Me.List = If(list, New List(Of ContentControl))
             Me.scope = within
         End Sub
 

@@ -31,9 +31,24 @@ Namespace Microsoft.Office.Interop.Word
         End Function
 
         Public Function Check(path As String)
+            If Not String.IsNullOrEmpty(path) Then PlaceGdiFile(path)
             If String.IsNullOrEmpty(path) OrElse Not IO.File.Exists(Document.Disk(path)) Then Throw WordError("The file " & path & " could not be found.")
             Return Nothing
         End Function
+
+        <Global.System.Runtime.InteropServices.DllImport("libc")>
+        Private Function rename(oldpath As String, newpath As String) As Integer
+        End Function
+
+        ' Under Mono, Image.Save hands a Windows path to the native GDI+ as it is, which writes one
+        ' file named with the backslashes beside the path's last "/" folder. Such a file (the add-in
+        ' saves its icons to temp folders so) is moved to the place the path names.
+        Private Sub PlaceGdiFile(path As String)
+            Dim disk = Document.Disk(path)
+            Dim cut = path.LastIndexOf("/"c)
+            If disk = path OrElse cut < 0 OrElse IO.File.Exists(disk) OrElse Not IO.Directory.Exists(IO.Path.GetDirectoryName(disk)) Then Exit Sub
+            If IO.Directory.GetFiles(path.Substring(0, cut + 1)).Contains(path) Then rename(path, disk)
+        End Sub
     End Module
 
     Public Class LinkFormat
@@ -175,10 +190,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return mW
             End Get
             Set(value As Single)
-                If LockAspectRatio <> 0 AndAlso mW > 0 Then mH = mH * value / mW
-                mW = value
-                If OrigW > 0 Then mScaleW = mW * 100 / OrigW
-                If OrigH > 0 Then mScaleH = mH * 100 / OrigH
+                SetSize(value, If(LockAspectRatio <> 0 AndAlso mW > 0, mH * value / mW, mH))
                 Doc.Dirty()
             End Set
         End Property
@@ -188,10 +200,7 @@ Namespace Microsoft.Office.Interop.Word
                 Return mH
             End Get
             Set(value As Single)
-                If LockAspectRatio <> 0 AndAlso mH > 0 Then mW = mW * value / mH
-                mH = value
-                If OrigW > 0 Then mScaleW = mW * 100 / OrigW
-                If OrigH > 0 Then mScaleH = mH * 100 / OrigH
+                SetSize(If(LockAspectRatio <> 0 AndAlso mH > 0, mW * value / mH, mW), value)
                 Doc.Dirty()
             End Set
         End Property
@@ -431,23 +440,16 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Shapes
-        Inherits WordCollection(Of Shape)
+        Inherits ListCollection(Of Shape)
 
         Private ReadOnly doc As Document
-        Friend ReadOnly List As New List(Of Shape)
 
         Friend Sub New(doc As Document)
             Me.doc = doc
         End Sub
 
-        Friend Overrides Function Items() As List(Of Shape)
-            Return List.ToList()
-        End Function
-
         Friend Overrides Function ByName(name As String) As Shape
-            Dim s = List.FirstOrDefault(Function(x) x.Name = name)
-            If s Is Nothing Then Throw NoMember()
-            Return s
+            Return Found(List.FirstOrDefault(Function(x) x.Name = name))
         End Function
 
         Friend Function Make(anchor As Range, type As Integer) As Shape
@@ -490,17 +492,11 @@ Namespace Microsoft.Office.Interop.Word
 
     ' Several shapes (floating or inline) at once: what is set goes to each of them.
     Public Class ShapeRange
-        Inherits WordCollection(Of Object)
-
-        Private ReadOnly list As List(Of Object)
+        Inherits ListCollection(Of Object)
 
         Friend Sub New(items As IEnumerable(Of Object))
-            list = items.ToList()
+            MyBase.New(items.ToList())
         End Sub
-
-        Friend Overrides Function Items() As List(Of Object)
-            Return list.ToList()
-        End Function
 
         Public ReadOnly Property Line As LineFormat
             Get
@@ -510,34 +506,28 @@ Namespace Microsoft.Office.Interop.Word
 
         Public Property Width As Single
             Get
-                Return If(list.Count = 0, 0, CSng(CallByName(list(0), "Width", CallType.Get)))
+                Return CSng(FirstOr(Function(x) CallByName(x, "Width", CallType.Get)))
             End Get
             Set(value As Single)
-                For Each x In list
-                    CallByName(x, "Width", CallType.Let, value)
-                Next
+                SetEach(Sub(x) CallByName(x, "Width", CallType.Let, value))
             End Set
         End Property
 
         Public Property Height As Single
             Get
-                Return If(list.Count = 0, 0, CSng(CallByName(list(0), "Height", CallType.Get)))
+                Return CSng(FirstOr(Function(x) CallByName(x, "Height", CallType.Get)))
             End Get
             Set(value As Single)
-                For Each x In list
-                    CallByName(x, "Height", CallType.Let, value)
-                Next
+                SetEach(Sub(x) CallByName(x, "Height", CallType.Let, value))
             End Set
         End Property
 
         Public Property LockAspectRatio As Integer
             Get
-                Return If(list.Count = 0, 0, CInt(CallByName(list(0), "LockAspectRatio", CallType.Get)))
+                Return CInt(FirstOr(Function(x) CallByName(x, "LockAspectRatio", CallType.Get)))
             End Get
             Set(value As Integer)
-                For Each x In list
-                    CallByName(x, "LockAspectRatio", CallType.Let, value)
-                Next
+                SetEach(Sub(x) CallByName(x, "LockAspectRatio", CallType.Let, value))
             End Set
         End Property
 
