@@ -49,6 +49,8 @@ Public Class frmArticulate
         ' all act on the copy.
         iDoc = wApp.Documents.Add()
         iDoc.Content.FormattedText = doc.Content.FormattedText
+        ' The break search runs from the selection onward, so it starts at the top of the copy.
+        Utils.GoHome()
 
         RemoveTOC()
 

@@ -48,13 +48,16 @@ End Class
 ''' </summary>
 Public Module GuideDocs
 
-    ''' <summary>Writes a document with this body (and variables, and attached template) and opens it.</summary>
+    ''' <summary>Writes a guide with this body and variables on the product template (or another) and opens it.</summary>
     Public Function OpenGuide(host As WordHost, body As String, Optional vars As String = "", Optional template As String = "") As Object
         Ribbon1.FirstTimeRibbonClick = False
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".docx")
-        IO.File.WriteAllText(path, "<document" & If(template = "", "", " template=""" & template & """") &
-                             "><variables>" & vars & "</variables><body>" & body & "</body></document>")
-        Return host.Open(path)
+        IO.File.WriteAllText(path, "<document template=""" & If(template = "", ThisAddIn.UserTemplates & ThisAddIn.ProductTemplate, template) &
+                             """><variables>" & vars & "</variables><body>" & body & "</body></document>")
+        Dim doc = host.Open(path)
+        ' A guide holds the styles of the template it was made on.
+        host.OnUi(Sub() doc.CopyStylesFromTemplate(doc.AttachedTemplate.FullName))
+        Return doc
     End Function
 
     ''' <summary>A one-row block: the icon cell in the block's style, then its text.</summary>

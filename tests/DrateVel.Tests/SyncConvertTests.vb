@@ -63,4 +63,53 @@ Public Class SyncConvertTests
         End Using
     End Sub
 
+    ' X2: a foreign document loses its cover, headers, breaks and text box, and its Word styles
+    ' become the product's.
+    <Fact>
+    Public Sub ConvertGivesAForeignDocumentTheProductStyles()
+        Using host = StartHost()
+            Dim doc = OpenGuide(host, "<section><p style=""Title"">Cover page</p></section><section><header type=""primary""><p>Head</p></header>" &
+                                "<p style=""Heading 1"">Intro</p><shape kind=""textbox""><p>Boxed</p></shape><p style=""Heading 2"">First lesson</p><p>Body</p></section>")
+            host.WhenShown(Of frmConvert)(Sub(f)
+                                              f.CheckBox_Cover.Checked = True
+                                              Later(f, AddressOf f.Button_Run.PerformClick)
+                                          End Sub)
+            host.WhenShown(Of frmAttachFormat)(Sub(f) f.Cancel_Button.PerformClick())
+            host.Click("ClkConversion")
+            Assert.Equal({"LGP Module Name|Intro", "LGP Text|Boxed", "LGP Lesson Name|First lesson", "LGP Text|Body"}, Paras(host, doc).ToArray())
+            Assert.Equal(0, host.OnUi(Function() CInt(doc.Shapes.Count)))
+            Assert.Equal("", host.OnUi(Function() CStr(doc.Sections(1).Headers(1).Range.Text).Trim(ChrW(13))))
+        End Using
+    End Sub
+
+    ' X3: with the cursor in a block's icon cell, the swap restyles that block alone.
+    <Fact>
+    Public Sub SwapRestylesTheChosenBlock()
+        Using host = StartHost()
+            Dim doc = OpenGuide(host, Block("zLGPIconKeyPoints", "One") & Block("zLGPIconKeyPoints", "Two"))
+            host.OnUi(Sub() doc.Tables(1).Rows(1).Cells(1).Range.Characters(1).Select())
+            host.WhenShown(Of frmConvertSwap)(Sub(f)
+                                                  f.ComboBox_Replace.SelectedItem = "zLGPIconQA"
+                                                  f.Button_Run.PerformClick()
+                                                  Later(f, AddressOf f.Button_Close.PerformClick)
+                                              End Sub)
+            host.Click("ClkSwap")
+            Assert.Equal({"zLGPIconQA", "zLGPIconKeyPoints"}, host.OnUi(Function() {CStr(doc.Tables(1).Rows(1).Cells(1).Range.Style.NameLocal), CStr(doc.Tables(2).Rows(1).Cells(1).Range.Style.NameLocal)}))
+        End Using
+    End Sub
+
+    ' X4: the import works on a copy, flattened, with the guide's names as Word headings.
+    <Fact>
+    Public Sub ImportPreparesAFlatCopyWithHeadings()
+        Using host = StartHost()
+            Dim doc = OpenGuide(host, "<p style=""LGP Module Name"">Module A<br/></p><p style=""LGP Lesson Name"">Lesson 1</p><p style=""LGP Title"">Steps</p>")
+            host.WhenShown(Of frmArticulate)(Sub(f) f.Button_Run.PerformClick())
+            host.Click("ClkArticulate")
+            Dim copy = host.Word.ActiveDocument
+            Assert.NotSame(doc, copy)
+            Assert.Equal({"Heading 1|Module A", "Heading 2|Lesson 1", "Heading 3|Steps"}, Paras(host, copy).Where(Function(p) Not p.EndsWith("|")).ToArray())
+            Assert.Equal("LGP Module Name", Paras(host, doc)(0).Split("|"c)(0))
+        End Using
+    End Sub
+
 End Class
