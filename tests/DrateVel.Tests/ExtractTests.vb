@@ -41,6 +41,93 @@ Public Class ExtractTests
         End Using
     End Sub
 
+    ' A guide with a cover, a Training at a Glance table, one module with a lesson and two blocks.
+    Private Shared Function Guide(blocks As String) As String
+        Return "<section><p style=""LGP Program Name"">Course</p></section><section><bookmarkStart name=""TrainingAtAGlance""/><table>" &
+               "<tr><tc><p>Time</p></tc><tc><p>Module</p></tc><tc><p>Lessons</p></tc></tr><tr><tc><p>9:99</p></tc><tc><p>Old</p></tc><tc/></tr>" &
+               "</table><bookmarkEnd name=""TrainingAtAGlance""/><p/></section><section><bookmark name=""ModuleSection""/>" &
+               "<p style=""LGP Module Name"">Module A</p><p style=""LGP Lesson Name"">Lesson 1</p>" & blocks & "</section>"
+    End Function
+
+    ' Ticks the named blocks of the extract dialog, then runs it and closes it.
+    Private Shared Sub RunExtract(f As frmExtract, ParamArray names As String())
+        For Each n In names
+            f.CheckedListBox1.SetItemChecked(f.CheckedListBox1.Items.IndexOf(n), True)
+        Next
+        f.BeginInvoke(New MethodInvoker(Sub()
+                                            f.OK_Button.PerformClick()
+                                            f.Cancel_Button.PerformClick()
+                                        End Sub))
+    End Sub
+
+    Private Shared Function Marks(host As WordHost, doc As Object) As String
+        Return host.OnUi(Function()
+                             Dim names As String = ""
+                             For Each b In doc.Bookmarks
+                                 names &= CStr(b.Name) & " "
+                             Next
+                             Return names
+                         End Function)
+    End Function
+
+    Private Shared Function TableCells(host As WordHost, doc As Object) As List(Of String)
+        Return host.OnUi(Function()
+                             Dim l As New List(Of String)
+                             For Each t In doc.Tables
+                                 For Each c In t.Range.Cells
+                                     l.Add(CStr(c.Range.Paragraphs(1).Style.NameLocal) & "|" & CStr(c.Range.Text).TrimEnd(ChrW(13), ChrW(7)))
+                                 Next
+                             Next
+                             Return l
+                         End Function)
+    End Function
+
+    ' X7: a leader guide extracted to a participant guide keeps its module, lesson and ticked
+    ' blocks, and its Training at a Glance lists the module.
+    <Fact>
+    Public Sub LeaderGuideExtractsToAParticipantGuide()
+        Using host = StartHost()
+            Dim lg = OpenGuide(host, Guide(Block("zLGPIconKeyPoints", "Point") & Block("zLGPIconQA", "Question")),
+                               DocVar("LGProDoc", "1") & DocVar("docLayout", "2") & DocVar("docBlock", "2"))
+            host.WhenShown(Of frmExtract)(Sub(f) RunExtract(f, "Key Points"))
+            host.Click("ClkExtractLGtoPG")
+            Dim pg = host.Word.ActiveDocument
+            Assert.NotSame(lg, pg)
+            Assert.Equal("1", host.OnUi(Function() CStr(pg.Variables("PGProDoc").Value)))
+            Dim texts = Paras(host, pg)
+            Assert.Contains("LGP Module Name|Module A", texts)
+            Assert.Contains("LGP Lesson Name|Lesson 1", texts)
+            Dim cells = TableCells(host, pg)
+            Assert.Contains(cells, Function(c) c.StartsWith("zLGPIconKeyPoints|"))
+            Assert.Contains("LGP Text|Point", cells)
+            Assert.DoesNotContain(cells, Function(c) c.Contains("Question") OrElse c.Contains("Old"))
+            Assert.Equal("Module A", host.OnUi(Function() CStr(pg.Bookmarks("TrainingAtAGlance").Range.Tables(1).Rows(2).Cells(2).Range.Text).TrimEnd(ChrW(13), ChrW(7))))
+            Assert.DoesNotContain("LGProExtract", Marks(host, lg))
+        End Using
+    End Sub
+
+    ' X7: nothing ticked stops the extract; a participant guide's purpose comes along unticked.
+    <Fact>
+    Public Sub ExtractNeedsATickAndTakesAParticipantGuidesPurpose()
+        Using host = StartHost()
+            Dim pg = OpenGuide(host, Guide(Block("zLGPExtractPurpose", "Why") & Block("zLGPIconKeyPoints", "Point") & Block("zLGPIconQA", "Question")),
+                               DocVar("PGProDoc", "1") & DocVar("docLayout", "2") & DocVar("docBlock", "2"))
+            Dim noTick As String = Nothing
+            host.WhenShown(Of frmExtract)(Sub(f)
+                                              f.OK_Button.PerformClick()
+                                              noTick = f.MsgText.Text
+                                              RunExtract(f, "Key Points")
+                                          End Sub)
+            host.Click("ClkExtractGuide")
+            Assert.Equal("Nothing is selected.", noTick)
+            Dim cells = TableCells(host, host.Word.ActiveDocument)
+            Assert.Contains(cells, Function(c) c.EndsWith("|Why"))
+            Assert.Contains("LGP Text|Point", cells)
+            Assert.DoesNotContain(cells, Function(c) c.Contains("Question"))
+            Assert.Equal("1", host.OnUi(Function() CStr(host.Word.ActiveDocument.Variables("PGProDoc").Value)))
+        End Using
+    End Sub
+
 End Class
 
 ''' <summary>

@@ -42,7 +42,7 @@ Public Class SyncConvertTests
         Using host = StartHost()
             Dim lg = OpenGuide(host, Block("zLGPIconKeyPoints", "New point"), DocVar("LGProDoc", "1"))
             Dim pg = OpenGuide(host, Block("zLGPIconKeyPoints", "Old point") & Block("zLGPIconKeyPoints", "Other"), DocVar("PGProDoc", "1"))
-            Dim noTick, same As String
+            Dim noTick As String = Nothing, same As String = Nothing
             host.WhenShown(Of frmSync)(Sub(f)
                                            f.OK_Button.PerformClick()
                                            noTick = f.MsgText.Text
