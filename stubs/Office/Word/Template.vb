@@ -140,34 +140,49 @@ Namespace Microsoft.Office.Interop.Word
         End Function
     End Class
 
-    Public Class AutoTextEntries
-        Inherits WordCollection(Of AutoTextEntry)
+    ' The template's entries in name order, as AutoText entries or as building blocks.
+    Public MustInherit Class TemplateEntries(Of T As AutoTextEntry)
+        Inherits WordCollection(Of T)
 
         Private ReadOnly tpl As Template
+        Private ReadOnly make As Func(Of String, T)
 
-        Friend Sub New(t As Template)
+        Friend Sub New(t As Template, make As Func(Of String, T))
             tpl = t
+            Me.make = make
         End Sub
 
-        Friend Overrides Function Items() As List(Of AutoTextEntry)
-            Return tpl.Source.AutoText.Keys.OrderBy(Function(k) k, StringComparer.OrdinalIgnoreCase).Select(Function(k) New AutoTextEntry(tpl, k)).ToList()
+        Friend Overrides Function Items() As List(Of T)
+            Return tpl.Source.AutoText.Keys.OrderBy(Function(k) k, StringComparer.OrdinalIgnoreCase).Select(make).ToList()
         End Function
 
-        Friend Overrides Function ByName(name As String) As AutoTextEntry
+        Friend Overrides Function ByName(name As String) As T
             Dim key = tpl.Source.AutoText.Keys.FirstOrDefault(Function(k) String.Equals(k, name, StringComparison.OrdinalIgnoreCase))
             If key Is Nothing Then Throw NoMember()
-            Return New AutoTextEntry(tpl, key)
+            Return make(key)
         End Function
 
         ' Stores a copy of Range as a new entry (replacing one of the same name).
-        Public Function Add(Name As String, Range As Range) As AutoTextEntry
-            tpl.Source.AutoText(Name) = Range.St.Extract(Range.S, Range.E)
+        Protected Function Put(name As String, range As Range) As T
+            tpl.Source.AutoText(name) = range.St.Extract(range.S, range.E)
             tpl.Saved = False
-            Return New AutoTextEntry(tpl, Name)
+            Return make(name)
+        End Function
+    End Class
+
+    Public Class AutoTextEntries
+        Inherits TemplateEntries(Of AutoTextEntry)
+
+        Friend Sub New(t As Template)
+            MyBase.New(t, Function(n) New AutoTextEntry(t, n))
+        End Sub
+
+        Public Function Add(Name As String, Range As Range) As AutoTextEntry
+            Return Put(Name, Range)
         End Function
 
         Public Function AppendToSpike(Range As Range) As AutoTextEntry
-            Return Add("Spike", Range)
+            Return Put("Spike", Range)
         End Function
     End Class
 
@@ -192,28 +207,14 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class BuildingBlockEntries
-        Inherits WordCollection(Of BuildingBlock)
-
-        Private ReadOnly tpl As Template
+        Inherits TemplateEntries(Of BuildingBlock)
 
         Friend Sub New(t As Template)
-            tpl = t
+            MyBase.New(t, Function(n) New BuildingBlock(t, n))
         End Sub
 
-        Friend Overrides Function Items() As List(Of BuildingBlock)
-            Return tpl.Source.AutoText.Keys.OrderBy(Function(k) k, StringComparer.OrdinalIgnoreCase).Select(Function(k) New BuildingBlock(tpl, k)).ToList()
-        End Function
-
-        Friend Overrides Function ByName(name As String) As BuildingBlock
-            Dim key = tpl.Source.AutoText.Keys.FirstOrDefault(Function(k) String.Equals(k, name, StringComparison.OrdinalIgnoreCase))
-            If key Is Nothing Then Throw NoMember()
-            Return New BuildingBlock(tpl, key)
-        End Function
-
         Public Function Add(Name As String, Type As Integer, Category As String, Range As Range, Optional Description As Object = Nothing, Optional InsertOptions As Object = Nothing) As BuildingBlock
-            tpl.Source.AutoText(Name) = Range.St.Extract(Range.S, Range.E)
-            tpl.Saved = False
-            Return New BuildingBlock(tpl, Name)
+            Return Put(Name, Range)
         End Function
     End Class
 End Namespace
