@@ -25,7 +25,11 @@ Namespace Microsoft.Office.Core
         msoFileDialogFolderPicker = 4
     End Enum
     Public Enum MsoShapeType
-        msoTextBox = 0
+        msoAutoShape = 1
+        msoGroup = 6
+        msoLinkedPicture = 11
+        msoPicture = 13
+        msoTextBox = 17
     End Enum
     Public Enum MsoTriState
         msoTrue = -1
