@@ -24,6 +24,13 @@ Namespace Microsoft.Office.Core
         msoFileDialogFilePicker = 3
         msoFileDialogFolderPicker = 4
     End Enum
+    Public Enum MsoShapeType
+        msoAutoShape = 1
+        msoGroup = 6
+        msoLinkedPicture = 11
+        msoPicture = 13
+        msoTextBox = 17
+    End Enum
     Public Enum MsoTriState
         msoTrue = -1
         msoFalse = 0
