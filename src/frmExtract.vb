@@ -173,6 +173,14 @@ Partial Public Class frmExtract
     End Sub
 
     ''' <summary>
+    ''' OK stays enabled until an extraction has run, so a dialog closed before that leaves no
+    ''' empty new guide behind.
+    ''' </summary>
+    Private Sub frmExtract_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If OK_Button.Enabled AndAlso nDoc IsNot Nothing Then nDoc.Close(SaveChanges:=WdSaveOptions.wdDoNotSaveChanges)
+    End Sub
+
+    ''' <summary>
     ''' The ribbon's extract commands name both guide types; Extract Guide keeps the type of this
     ''' guide. The new guide starts as a copy of the front of this one (cover, contents, Training at
     ''' a Glance, introduction, up to the module section) with its variables, and the extracted
