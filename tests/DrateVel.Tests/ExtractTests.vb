@@ -41,8 +41,8 @@ Public Class ExtractTests
         End Using
     End Sub
 
-    ' A guide with a cover, a Training at a Glance table, one module with a lesson and two blocks.
-    Private Shared Function Guide(blocks As String) As String
+    ' The body of a guide: a cover, a Training at a Glance table, one module with a lesson and these blocks.
+    Private Shared Function GuideBody(blocks As String) As String
         Return "<section><p style=""LGP Program Name"">Course</p></section><section><bookmarkStart name=""TrainingAtAGlance""/><table>" &
                "<tr><tc><p>Time</p></tc><tc><p>Module</p></tc><tc><p>Lessons</p></tc></tr><tr><tc><p>9:99</p></tc><tc><p>Old</p></tc><tc/></tr>" &
                "</table><bookmarkEnd name=""TrainingAtAGlance""/><p/></section><section><bookmark name=""ModuleSection""/>" &
@@ -87,7 +87,7 @@ Public Class ExtractTests
     <Fact>
     Public Sub LeaderGuideExtractsToAParticipantGuide()
         Using host = StartHost()
-            Dim lg = OpenGuide(host, Guide(Block("zLGPIconKeyPoints", "Point") & Block("zLGPIconQA", "Question")),
+            Dim lg = OpenGuide(host, GuideBody(Block("zLGPIconKeyPoints", "Point") & Block("zLGPIconQA", "Question")),
                                DocVar("LGProDoc", "1") & DocVar("docLayout", "2") & DocVar("docBlock", "2"))
             host.WhenShown(Of frmExtract)(Sub(f) RunExtract(f, "Key Points"))
             host.Click("ClkExtractLGtoPG")
@@ -110,7 +110,7 @@ Public Class ExtractTests
     <Fact>
     Public Sub ExtractNeedsATickAndTakesAParticipantGuidesPurpose()
         Using host = StartHost()
-            Dim pg = OpenGuide(host, Guide(Block("zLGPExtractPurpose", "Why") & Block("zLGPIconKeyPoints", "Point") & Block("zLGPIconQA", "Question")),
+            Dim pg = OpenGuide(host, GuideBody(Block("zLGPExtractPurpose", "Why") & Block("zLGPIconKeyPoints", "Point") & Block("zLGPIconQA", "Question")),
                                DocVar("PGProDoc", "1") & DocVar("docLayout", "2") & DocVar("docBlock", "2"))
             Dim noTick As String = Nothing
             host.WhenShown(Of frmExtract)(Sub(f)
@@ -135,11 +135,11 @@ End Class
 ''' </summary>
 Public Module GuideDocs
 
-    ''' <summary>Writes a guide with this body and variables on the product template (or another) and opens it.</summary>
-    Public Function OpenGuide(host As WordHost, body As String, Optional vars As String = "", Optional template As String = "") As Object
+    ''' <summary>Writes a guide with this body and variables on the product template and opens it.</summary>
+    Public Function OpenGuide(host As WordHost, body As String, Optional vars As String = "") As Object
         Ribbon1.FirstTimeRibbonClick = False
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".docx")
-        IO.File.WriteAllText(path, "<document template=""" & If(template = "", ThisAddIn.UserTemplates & ThisAddIn.ProductTemplate, template) &
+        IO.File.WriteAllText(path, "<document template=""" & ThisAddIn.UserTemplates & ThisAddIn.ProductTemplate &
                              """><variables>" & vars & "</variables><body>" & body & "</body></document>")
         Dim doc = host.Open(path)
         ' A guide holds the styles of the template it was made on.
