@@ -13,6 +13,9 @@ Public Class WordHost
 
     Private Shared uiThread As Thread
     Private Shared marshal As Control
+    ' Word runs once in a process, as the add-in's modules expect (they keep the application they
+    ' first see): every host of the process starts the add-in on the same Word.
+    Private Shared processWord As Microsoft.Office.Interop.Word.Application
 
     Private wordApp As Object
     Private addInValue As ThisAddIn
@@ -91,7 +94,8 @@ Public Class WordHost
                  AddHandler window.FormClosed, Sub() closed.Set()
                  window.Show()
 
-                 wordApp = New Microsoft.Office.Interop.Word.Application()
+                 If processWord Is Nothing Then processWord = New Microsoft.Office.Interop.Word.Application()
+                 wordApp = processWord
                  Dim factory As New Microsoft.Office.Tools.Word.ApplicationFactory(wordApp)
                  addInValue = New ThisAddIn(factory, Nothing)
                  addInValue.RunInitialize()
@@ -119,6 +123,7 @@ Public Class WordHost
                  Try
                      If addInValue IsNot Nothing Then addInValue.RunShutdown()
                  Finally
+                     processWord.UnloadAddIns()
                      watcher.Stop()
                      watcher.Dispose()
                      If Not window.IsDisposed Then window.Close()

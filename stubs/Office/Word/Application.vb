@@ -46,6 +46,19 @@ Namespace Microsoft.Office.Interop.Word
         Public Event DocumentChange()
         Public Event DocumentOpen(Doc As Document)
 
+        ' What Word does when its add-ins unload and it stays open: their handlers go, and so do
+        ' the documents they left open and the log of macros they ran.
+        Public Sub UnloadAddIns()
+            DocumentBeforePrintEvent = Nothing
+            WindowActivateEvent = Nothing
+            DocumentChangeEvent = Nothing
+            DocumentOpenEvent = Nothing
+            RunLog.Clear()
+            While Documents.Count > 0
+                Documents(1).Close(SaveChanges:=WdSaveOptions.wdDoNotSaveChanges)
+            End While
+        End Sub
+
         Public Sub New()
             mBrowser = New Browser(Me)
         End Sub
