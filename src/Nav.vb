@@ -4,8 +4,7 @@ Module Nav
 
     Public CurGoToNextStyle As String
     ''' <summary>
-    ''' Captured once when the module is first used. GoToTAG reads PGProDoc from this document even
-    ''' if another is active later.
+    ''' Captured once when the module is first used.
     ''' </summary>
     Dim doc As Word.Document = wApp.ActiveDocument
 
@@ -51,7 +50,7 @@ Module Nav
             MsgBox(My.Resources.mod_GoTo_NoTAG, vbExclamation, ThisAddIn.LGPVersion)
             Exit Sub
         End If
-        If getDocVar("PGProDoc", doc) = "1" Then
+        If getDocVar("PGProDoc", wApp.ActiveDocument) = "1" Then
             MsgBox(My.Resources.mod_GoTo_NoTAG, vbExclamation, ThisAddIn.LGPVersion)
             Exit Sub
         End If
