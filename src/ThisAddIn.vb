@@ -1156,7 +1156,6 @@ Public NotInheritable Class ThisAddIn
                 CustomTaskPanes.Remove(ctp)
             End If
         Next
-        ScriptPaneOpen = False
     End Sub
 
 
