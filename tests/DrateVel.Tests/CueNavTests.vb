@@ -46,7 +46,8 @@ Public Class CueNavTests
     End Sub
 
     ' B10: Next Module selects the next module name, Repeat the one after; with none left the
-    ' selection stays and the user is told. A block's Next uses the style its INI names.
+    ' selection stays and the user is told. A block's Next uses the style its INI names; TAG
+    ' refuses the active participant guide.
     <Fact>
     Public Sub NextModuleAndRepeatMoveToTheNextName()
         Using host = StartHost()
@@ -68,17 +69,21 @@ Public Class CueNavTests
             host.Click("ClkNextQA")
             Assert.Equal("zLGPIconQA", StyleOf(host.Word.Selection.Range))
             Assert.Equal(2, host.Messages.Count)
+            NewGuide(host).Variables.Add("PGProDoc", "1")
+            host.Click("ClkNextTAG")
+            Assert.Equal("This guide has no Training at a Glance table.", host.Messages.Last())
         End Using
     End Sub
 
     ' B11: the navigation pane lists the collection's blocks that have an icon; picking one jumps to
-    ' the next block of its style.
+    ' the next block of its style. Closing it leaves the cues pane's toggle as it was.
     <Fact>
     Public Sub NavigationPaneListsTheBlocks()
         Using host = StartHost()
             Dim doc = NewGuide(host)
             host.Click("ClkKeyPoints")
             doc.Range(0, 0).Select()
+            host.Click("ClkICuesDialog")
             host.Click("ClkNavPane")
             Dim nav = Pane(Of NavPane)(host)
             Dim names = nav.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
@@ -92,6 +97,7 @@ Public Class CueNavTests
                       End Sub)
             Assert.Equal("zLGPIconKeyPoints", StyleOf(host.Word.Selection.Range))
             host.Click("ClkNavPane")
+            host.Click("ClkICuesDialog")
             Assert.Empty(host.Panes)
         End Using
     End Sub
