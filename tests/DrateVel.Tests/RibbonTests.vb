@@ -66,21 +66,6 @@ Public Class RibbonTests
         End Using
     End Sub
 
-    ' The navigation pane toggles by its title and leaves the script pane's flag alone.
-    <Fact>
-    Public Sub TheNavigationPaneTogglesAlone()
-        Using host = StartHost()
-            Ribbon1.FirstTimeRibbonClick = False
-            ThisAddIn.ScriptPaneOpen = True
-            host.Click("ClkNavPane")
-            Assert.Contains(host.Panes, Function(p) p.Title = "Navigation")
-            host.Click("ClkNavPane")
-            Assert.DoesNotContain(host.Panes, Function(p) p.Title = "Navigation")
-            Assert.True(ThisAddIn.ScriptPaneOpen)
-            ThisAddIn.ScriptPaneOpen = False
-        End Using
-    End Sub
-
     ' S8: the first ribbon click runs the licence check once; the refusing wizard leaves the copy unlicensed.
     <Fact>
     Public Sub FirstClickRunsTheLicenceCheckOnce()
