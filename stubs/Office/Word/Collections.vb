@@ -1,5 +1,6 @@
 ' Stands in for the common shape of Word's collections: Count, a 1-based default Item (by name
-' where Word allows one), First/Last and For Each. A missing item raises Word's error.
+' where Word allows one), First/Last and For Each, over a list or over what the document holds.
+' A missing item raises Word's error.
 Namespace Microsoft.Office.Interop.Word
 
     Public MustInherit Class WordCollection(Of T)
@@ -10,6 +11,12 @@ Namespace Microsoft.Office.Interop.Word
         ' Looks an item up by name; collections that have names override this.
         Friend Overridable Function ByName(name As String) As T
             Throw NoMember()
+        End Function
+
+        ' The item a look-up found; Word's error when it found none.
+        Protected Shared Function Found(item As T) As T
+            If item Is Nothing Then Throw NoMember()
+            Return item
         End Function
 
         Public ReadOnly Property Count As Integer
@@ -42,6 +49,33 @@ Namespace Microsoft.Office.Interop.Word
 
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return Items().GetEnumerator()
+        End Function
+
+        ' What the first item reads (dflt when there is none); what is set goes to every item.
+        Friend Function FirstOr(Of V)(read As Func(Of T, V), Optional dflt As V = Nothing) As V
+            Dim l = Items()
+            Return If(l.Count = 0, dflt, read(l(0)))
+        End Function
+
+        Friend Sub SetEach(act As Action(Of T))
+            For Each x In Items()
+                act(x)
+            Next
+        End Sub
+    End Class
+
+    ' A collection over a list of its own (or one it is given).
+    Public Class ListCollection(Of T)
+        Inherits WordCollection(Of T)
+
+        Friend ReadOnly List As List(Of T)
+
+        Friend Sub New(Optional l As List(Of T) = Nothing)
+            List = If(l, New List(Of T))
+        End Sub
+
+        Friend Overrides Function Items() As List(Of T)
+            Return List.ToList()
         End Function
     End Class
 
