@@ -78,7 +78,7 @@ Public Class frmMyIconsReorder
         Next
         ' Needs at least one loaded entry, or Items(0) has nothing to select.
         ListView1.Items(0).Selected = True ' First item is selected
-        firstTime = True ' Use only once
+        firstTime = (ImageList1.Images.Count = 0) ' Use only once, for a list that starts empty
     End Sub
 
     Private Sub ListView1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListView1.SelectedIndexChanged
