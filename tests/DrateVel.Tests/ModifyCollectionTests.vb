@@ -99,6 +99,80 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
+    ' C4, C5: a cue slot edited in the cues dialog, and a cue added to the personal list from it, are
+    ' stored in the collection's cue files.
+    <Fact>
+    Public Sub CueSlotAndPersonalCueAreStored()
+        Using host = StartHost()
+            Dim pane = ModifyPane(host)
+            host.WhenShown(Of frmMyIconsReorder)(Sub(f)
+                                                     f.AddICue.Checked = True
+                                                     f.LGProName.Text = "Stop"
+                                                     f.LGProFileName.Text = "LGP17_Important"
+                                                     f.ICueText.Text = "Stop here:"
+                                                     f.Button_AddOrUpdate.PerformClick()
+                                                     f.Save_Button.PerformClick()
+                                                     f.Close_Button.PerformClick()
+                                                 End Sub)
+            host.WhenShown(Of frmICues)(Sub(f)
+                                            ClickOn(host, f.Pic3)
+                                            f.LGProLabel.Text = "Talk"
+                                            f.LGProFileName.Text = "LGP17_Chat"
+                                            f.LGProICueText.Text = "Talk:"
+                                            f.UpdateIcon.PerformClick()
+                                            f.BeginInvoke(Sub()
+                                                              f.Modify_MyCustomCues_Yes.Checked = True
+                                                              f.OK_Button.PerformClick()
+                                                          End Sub)
+                                        End Sub)
+            host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 1)
+            Dim ini = host.Word.System
+            Assert.Equal("Talk", ini.PrivateProfileString(ThisAddIn.LGPUserInterface & ThisAddIn.LGPMYScriptIcons, "Facilitator Group", "Name3"))
+            Dim mine As String = ThisAddIn.LGPUserInterface & ThisAddIn.LGPMYIcons
+            Assert.Equal({"3", "Stop", "LGP17_Important", "Stop here:"}, {ini.PrivateProfileString(mine, "Master Controls", "Number"),
+                         ini.PrivateProfileString(mine, "Icon Names", "Name003"), ini.PrivateProfileString(mine, "Icon Files", "File003"),
+                         ini.PrivateProfileString(mine, "Icon Script", "Text003")})
+            Assert.Empty(host.Messages)
+        End Using
+    End Sub
+
+    ' C8: widths recorded in the TAG table dialog are stored in the collection's TAG table file.
+    <Fact>
+    Public Sub RecordedTagTableWidthsAreStored()
+        Using host = StartHost()
+            Dim pane = ModifyPane(host)
+            host.WhenShown(Of frmTAGtableFormat)(Sub(f)
+                                                     f.Cell1_Width.Value = 1.1D
+                                                     f.Record_Settings.PerformClick()
+                                                     f.Button_Close.PerformClick()
+                                                 End Sub)
+            host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 4)
+            Dim tag As String = ThisAddIn.LGPUserInterface & ThisAddIn.LGPTAGFormat
+            Assert.Equal("1.1", host.Word.System.PrivateProfileString(tag, "Column 1", "Width"))
+            Assert.Equal("2.6", host.Word.System.PrivateProfileString(tag, "Column 2", "3ColP"))
+        End Using
+    End Sub
+
+    ' C9: a naming term replaced in the naming dialog is replaced in the guide masters of its kind,
+    ' headers and footers included, and stored as the current term.
+    <Fact>
+    Public Sub NamingTermIsReplacedInTheMasters()
+        Using host = StartHost()
+            Dim pane = ModifyPane(host)
+            host.WhenShown(Of frmNamingConventions)(Sub(f)
+                                                        f.TextBox_Replace1.Text = "Trainer"
+                                                        f.Button_Update.PerformClick()
+                                                        f.Close()
+                                                    End Sub)
+            host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 9)
+            Dim folder As String = ThisAddIn.LGPMasters & "Modern\"
+            Assert.Equal("Trainer Guide", Txt(host.Open(folder & ThisAddIn.LGCover).Paragraphs(2).Range))
+            Assert.StartsWith("Trainer Guide", Txt(host.Open(folder & ThisAddIn.LGP_Portrait_HF).Sections(2).Headers(1).Range))
+            Assert.Equal("Participant Guide", Txt(host.Open(folder & ThisAddIn.PGCover).Paragraphs(2).Range))
+            Assert.Equal("Trainer", host.Word.System.PrivateProfileString(ThisAddIn.LGPUserInterface & ThisAddIn.LGPNamingConventions, "Names", "Current1"))
+        End Using
+    End Sub
+
     ''' <summary>A control the designer keeps private, by its name.</summary>
     Friend Shared Function Ctl(f As Control, name As String) As Object
         Return f.Controls.Find(name, True).Single()
