@@ -27,21 +27,30 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
-    ' C3: a block's ribbon label renamed in the icon dialog shows on the ribbon.
+    ' C3: a block's ribbon label renamed and its block icon changed in the icon dialog: the label
+    ' shows on the ribbon, and Done rebuilds the graphic cues page with a labelled icon per block.
     <Fact>
     Public Sub RenamedRibbonLabelShowsOnTheRibbon()
         Using host = StartHost()
             Dim pane = ModifyPane(host)
+            host.AnswerMessages(DialogResult.Yes, DialogResult.No)
             host.WhenShown(Of FrmRibbonIcons3)(Sub(f)
                                                    f.ComboBox1.SelectedIndex = f.ComboBox1.Items.IndexOf("Q & A")
                                                    f.RibbonIconLabel.Text = "Questions"
                                                    Ctl(f, "Button_Update_Labels").PerformClick()
-                                                   f.OK_Button.PerformClick()
+                                                   f.BlockIconChange.Checked = True
+                                                   f.LGProFileName.Text = "VC_Chat1"
+                                                   f.GetLGProIcon.PerformClick()
+                                                   Ctl(f, "Button_Update_Icons").PerformClick()
+                                                   f.BeginInvoke(Sub() f.OK_Button.PerformClick())
                                                End Sub)
             host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 0)
             host.Click("ClkRefresh")
             Assert.Equal("Questions", host.Label("ClkQA"))
-            Assert.Empty(host.Messages)
+            Assert.Equal(2, host.Messages.Count)
+            Dim cues = host.Open(ThisAddIn.LGPMasters & "Modern\" & ThisAddIn.LGGCueWide)
+            Assert.Contains("Q & A", Txt(cues.Tables(2).Range))
+            Assert.Contains(CType(cues.InlineShapes, IEnumerable).Cast(Of Object), Function(s) s.AlternativeText = "Q & A Content Block Icon")
         End Using
     End Sub
 
