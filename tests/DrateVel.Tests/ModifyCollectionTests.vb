@@ -182,6 +182,39 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
+    ' C10: Open opens the part master or style guide chosen by audience, orientation, margin and
+    ' part in a Modify pane of its own; Close stores the part's show/hide flag and, after a Yes, the
+    ' style guide as the audience's preferred one.
+    <Fact>
+    Public Sub OpenedMastersAndStyleGuidesKeepTheirSettings()
+        Using host = StartHost()
+            Dim pane = ModifyPane(host)
+            host.AnswerMessages(DialogResult.Yes)
+            host.OnUi(Sub()
+                          pane.PartsToModify.SelectedIndex = 5
+                          pane.ComboBox_Orientation.SelectedIndex = 0
+                          pane.ComboBox_Margin.SelectedIndex = 0
+                          pane.Button_Part_Acknowledgment.Checked = True
+                          pane.Button_Open.PerformClick()
+                      End Sub)
+            Assert.Equal(ThisAddIn.LGAckReg, host.Word.ActiveDocument.Name)
+            Dim part = DirectCast(host.Panes.Last().Control, CustomPartsModify)
+            host.OnUi(Sub()
+                          part.CheckBox_Acknowledgment.Checked = False
+                          part.Button_Close.PerformClick()
+                          pane.PartsToModify.SelectedIndex = 8
+                          pane.Button_Participant.Checked = True
+                          pane.Button_Open.PerformClick()
+                      End Sub)
+            Assert.Equal(DrateVel.My.Resources.Resources.fileName_Styles2_Participant_Guidebook, host.Word.ActiveDocument.Name)
+            host.OnUi(Sub() DirectCast(host.Panes.Last().Control, CustomPartsModify).Button_Close.PerformClick())
+            Dim folder As String = ThisAddIn.LGPMasters & "Modern\"
+            Assert.Equal("False", host.Word.System.PrivateProfileString(folder & "zLGP_SH_Ctrl.ini", "SH", "Ack"))
+            Assert.Equal(DrateVel.My.Resources.Resources.fileName_Styles2_Participant_Guidebook, host.Word.System.PrivateProfileString(folder & "zLGPstyle.ini", "Participant", "File"))
+            Assert.Same(pane, host.Panes.Single().Control)
+        End Using
+    End Sub
+
     ''' <summary>A control the designer keeps private, by its name.</summary>
     Friend Shared Function Ctl(f As Control, name As String) As Object
         Return f.Controls.Find(name, True).Single()

@@ -18,7 +18,7 @@ Public Class PreferenceTests
                                                       f.CheckBox_Borders.Checked = Not ThisAddIn.uPrefSlideFrame
                                                       f.Col3Heading.Text = "Trainer Notes"
                                                       f.BeginInvoke(Sub()
-                                                                        ClickOn(f.DesignerSettings)
+                                                                        ClickOn(host, f.DesignerSettings)
                                                                         f.OK_Button.PerformClick()
                                                                         f.Cancel_Button.PerformClick()
                                                                     End Sub)
@@ -101,10 +101,5 @@ Public Class PreferenceTests
             host.Click("ClkSepHelpLocal")
             Assert.Equal("False", host.Word.System.PrivateProfileString(prefFile, "Pref", "LocalHelp"))
         End Using
-    End Sub
-
-    ''' <summary>Clicks a control that has no PerformClick (a picture), as the mouse does.</summary>
-    Friend Shared Sub ClickOn(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 End Class
