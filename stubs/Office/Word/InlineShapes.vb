@@ -297,8 +297,13 @@ Namespace Microsoft.Office.Interop.Word
             Dim f = st.TextFmt(a)
             f.Shape = sh
             st.InsertRaw(a, ChrW(1), New List(Of CharFmt) From {f})
-            ' a picture that replaces a span takes its place in the range
-            If replacing Then r.S = a : r.E = a + 1
+            ' a picture that replaces a span takes its place in the range; a picture put at the
+            ' insertion point leaves the insertion point after it, as typing does
+            If replacing Then
+                r.S = a : r.E = a + 1
+            ElseIf TypeOf r Is Selection Then
+                r.S = a + 1 : r.E = a + 1
+            End If
             Return sh
         End Function
     End Class
