@@ -221,19 +221,19 @@ Public Class frmDesignGuide
                 Dim s() As String = Split(line, "|")
                 If IsNumeric(Strings.Left(s(0), 2)) Then
                     s(0) = Strings.Right(s(0), Len(s(0)) - 2)
-                    ' Only the very first module is appended without a leading vbCr. A lesson as
+                    ' Only the very first module is appended without a leading line break. A lesson as
                     ' the file's first line would leave an empty first row, which OK then cannot
                     ' pass.
                     If StructureBox.Text = Nothing Then
                         StructureBox.AppendText(s(0))
                         LO_Box.AppendText(s(1))
                     Else
-                        StructureBox.AppendText(vbCr & s(0))
-                        LO_Box.AppendText(vbCr & s(1))
+                        StructureBox.AppendText(vbCrLf & s(0))
+                        LO_Box.AppendText(vbCrLf & s(1))
                     End If
                 Else
-                    StructureBox.AppendText(vbCr & "    " & s(0))
-                    LO_Box.AppendText(vbCr & "    " & s(1))
+                    StructureBox.AppendText(vbCrLf & "    " & s(0))
+                    LO_Box.AppendText(vbCrLf & "    " & s(1))
                 End If
             Loop
             FileClose(FileNum)
@@ -263,12 +263,12 @@ Public Class frmDesignGuide
                         StructureBox.AppendText(s(0))
                         LO_Box.AppendText(s(1))
                     Else
-                        StructureBox.AppendText(vbCr & s(0))
-                        LO_Box.AppendText(vbCr & s(1))
+                        StructureBox.AppendText(vbCrLf & s(0))
+                        LO_Box.AppendText(vbCrLf & s(1))
                     End If
                 Else
-                    StructureBox.AppendText(vbCr & "    " & s(0))
-                    LO_Box.AppendText(vbCr & "    " & s(1))
+                    StructureBox.AppendText(vbCrLf & "    " & s(0))
+                    LO_Box.AppendText(vbCrLf & "    " & s(1))
                 End If
             Loop
             FileClose(FileNum)
@@ -298,12 +298,12 @@ Public Class frmDesignGuide
                         StructureBox.AppendText(s(0))
                         LO_Box.AppendText(s(1))
                     Else
-                        StructureBox.AppendText(vbCr & s(0))
-                        LO_Box.AppendText(vbCr & s(1))
+                        StructureBox.AppendText(vbCrLf & s(0))
+                        LO_Box.AppendText(vbCrLf & s(1))
                     End If
                 Else
-                    StructureBox.AppendText(vbCr & "    " & s(0))
-                    LO_Box.AppendText(vbCr & "    " & s(1))
+                    StructureBox.AppendText(vbCrLf & "    " & s(0))
+                    LO_Box.AppendText(vbCrLf & "    " & s(1))
                 End If
             Loop
             FileClose(FileNum)
@@ -333,12 +333,12 @@ Public Class frmDesignGuide
                         StructureBox.AppendText(s(0))
                         LO_Box.AppendText(s(1))
                     Else
-                        StructureBox.AppendText(vbCr & s(0))
-                        LO_Box.AppendText(vbCr & s(1))
+                        StructureBox.AppendText(vbCrLf & s(0))
+                        LO_Box.AppendText(vbCrLf & s(1))
                     End If
                 Else
-                    StructureBox.AppendText(vbCr & "    " & s(0))
-                    LO_Box.AppendText(vbCr & "    " & s(1))
+                    StructureBox.AppendText(vbCrLf & "    " & s(0))
+                    LO_Box.AppendText(vbCrLf & "    " & s(1))
                 End If
             Loop
             FileClose(FileNum)
@@ -368,12 +368,12 @@ Public Class frmDesignGuide
                         StructureBox.AppendText(s(0))
                         LO_Box.AppendText(s(1))
                     Else
-                        StructureBox.AppendText(vbCr & s(0))
-                        LO_Box.AppendText(vbCr & s(1))
+                        StructureBox.AppendText(vbCrLf & s(0))
+                        LO_Box.AppendText(vbCrLf & s(1))
                     End If
                 Else
-                    StructureBox.AppendText(vbCr & "    " & s(0))
-                    LO_Box.AppendText(vbCr & "    " & s(1))
+                    StructureBox.AppendText(vbCrLf & "    " & s(0))
+                    LO_Box.AppendText(vbCrLf & "    " & s(1))
                 End If
             Loop
             FileClose(FileNum)
@@ -427,12 +427,12 @@ Public Class frmDesignGuide
                         StructureBox.AppendText(s(0))
                         LO_Box.AppendText(s(1))
                     Else
-                        StructureBox.AppendText(vbCr & s(0))
-                        LO_Box.AppendText(vbCr & s(1))
+                        StructureBox.AppendText(vbCrLf & s(0))
+                        LO_Box.AppendText(vbCrLf & s(1))
                     End If
                 Else
-                    StructureBox.AppendText(vbCr & "    " & s(0))
-                    LO_Box.AppendText(vbCr & "    " & s(1))
+                    StructureBox.AppendText(vbCrLf & "    " & s(0))
+                    LO_Box.AppendText(vbCrLf & "    " & s(1))
                 End If
             Loop
             FileClose(FileNum)
