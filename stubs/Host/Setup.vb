@@ -5,9 +5,13 @@
 '
 ' src/Setup/ProgramFiles -> <Program Files (x86)>\CyvoZa\SyvaTec Pro\16.0\ (zPfMstr is its MASTER\),
 '                           replaced at every install.
+' src/Setup/ProgramFiles/Templates -> also the user's templates folder (zUserTemplates), where
+'                           the guides' attached template LGPro16.dotm is looked for.
 ' src/Setup/MasterPath   -> <UserProfile>\Documents\CyvoZa\SyvaTec Pro\16.0\ (DORLETOR_MasterPath:
 '                           LGPMasters is its MASTER\, LGPSupport its Support\), copied only where
 '                           a file is absent, so the user's own changes stay.
+' LGPro_QLM.exe (the licence wizard's stand-in, built beside this program) -> the Program Files
+'                           product folder, where GCL_OnlinePath points.
 Imports Microsoft.Win32
 Imports DrateVel
 
@@ -51,7 +55,11 @@ Public Module Setup
     Public Sub Install(setupFolder As String)
         CopyTree(IO.Path.Combine(setupFolder, "ProgramFiles"), ProgramFilesFolder, True)
         CopyTree(IO.Path.Combine(setupFolder, "MasterPath"), MasterPath, False)
+        ' The licence wizard's stand-in, built beside this program, goes where GCL_OnlinePath points.
+        Dim wizard As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LGPro_QLM.exe")
+        If IO.File.Exists(wizard) Then IO.File.Copy(wizard, Native(ProgramFilesFolder) & "LGPro_QLM.exe", True)
         IO.Directory.CreateDirectory(Native(UserTemplatesFolder))
+        CopyTree(IO.Path.Combine(setupFolder, "ProgramFiles", "Templates"), UserTemplatesFolder, True)
         IO.Directory.CreateDirectory(Native(GroupContentFolder))
 
         ' The default logo sits in Program Files, whose place only the installer knows.

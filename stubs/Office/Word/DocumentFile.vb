@@ -189,7 +189,12 @@ Namespace Microsoft.Office.Interop.Word
 
         Private Sub ReadSection(d As Document, sec As Section, e As XElement, folder As String)
             For Each a In e.Attributes()
-                sec.PageSetup.Assign(a.Name.LocalName, a.Value)
+                ' Borders.n.X are the section's page borders; every other attribute is page setup.
+                If a.Name.LocalName.StartsWith("Borders.") Then
+                    sec.Borders.Assign(a.Name.LocalName.Substring(8), a.Value)
+                Else
+                    sec.PageSetup.Assign(a.Name.LocalName, a.Value)
+                End If
             Next
             For Each hx In e.Elements("header").Concat(e.Elements("footer"))
                 Dim isH = hx.Name.LocalName = "header"
@@ -279,16 +284,10 @@ Namespace Microsoft.Office.Interop.Word
                 Add(vbCr(0), f)
                 For Each a In e.Attributes()
                     Dim k = a.Name.LocalName
-                    If k.StartsWith("Borders.") Then ParaChild(f, "#Borders", New Borders()).Assign(k.Substring(8), a.Value)
-                    If k.StartsWith("Shading.") Then ParaChild(f, "#Shading", New Shading()).Assign(k.Substring(8), a.Value)
+                    If k.StartsWith("Borders.") Then Story.ParaPart(f, "#Borders", Function() New Borders()).Assign(k.Substring(8), a.Value)
+                    If k.StartsWith("Shading.") Then Story.ParaPart(f, "#Shading", Function() New Shading()).Assign(k.Substring(8), a.Value)
                 Next
             End Sub
-
-            Private Shared Function ParaChild(f As CharFmt, key As String, make As PlainProps) As PlainProps
-                If f.Para Is Nothing Then f.Para = New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
-                If Not f.Para.ContainsKey(key) Then f.Para(key) = make
-                Return DirectCast(f.Para(key), PlainProps)
-            End Function
 
             ' Inline content of a paragraph (text, runs, pictures, fields, marks).
             Private Sub Inline(e As XElement, style As String, Optional font As Dictionary(Of String, Object) = Nothing, Optional cstyle As String = Nothing)
@@ -454,7 +453,7 @@ Namespace Microsoft.Office.Interop.Word
                 For Each f In fm
                     Dim t = If(f.RowEnd IsNot Nothing, f.RowEnd.Table, If(f.Cell IsNot Nothing, f.Cell.Row.Table, Nothing))
                     Do While t IsNot Nothing
-                        t.St = st
+                        t.Home = st
                         t = If(t.OuterCell IsNot Nothing, t.OuterCell.Row.Table, Nothing)
                     Loop
                 Next
@@ -557,6 +556,7 @@ Namespace Microsoft.Office.Interop.Word
                 Dim se As New XElement("section")
                 Dim kv As New List(Of KeyValuePair(Of String, String))
                 sec.PageSetup.Collect("", kv)
+                sec.Borders.Collect("Borders.", kv)
                 For Each p In kv
                     se.SetAttributeValue(p.Key, p.Value)
                 Next
