@@ -1,0 +1,215 @@
+' The librarian (L1-L5): archive, reorder, master records, associate and meta tags, checked in the
+' registry workbooks and the documents they change.
+Public Class LibrarianTests
+    ' The registries, where the started add-in keeps them.
+    Private Shared Function Local() As String
+        Return ThisAddIn.LGProLibLclz & ThisAddIn.LocalRegistry
+    End Function
+
+    Private Shared Function Master() As String
+        Return ThisAddIn.LGProLibMstz & ThisAddIn.MasterRegistry
+    End Function
+
+    ' A guide of one module with two lessons, each lesson with a line of text.
+    Private Shared Function GuideWithLessons(host As WordHost) As Object
+        Dim doc = NewGuide(host)
+        doc.Range(0, 0).InsertBefore("Module A" & vbCr & "Lesson One" & vbCr & "Text one" & vbCr & "Lesson Two" & vbCr & "Text two" & vbCr)
+        doc.Paragraphs(1).Style = "LGP Module Name"
+        doc.Paragraphs(2).Style = "LGP Lesson Name"
+        doc.Paragraphs(4).Style = "LGP Lesson Name"
+        Return doc
+    End Function
+
+    ' Cells of a registry sheet as saved.
+    Private Shared Function Cells(file As String, sheet As String, row As Integer, ParamArray cols As Integer()) As String()
+        Dim wb = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(file)
+        Try
+            Return cols.Select(Function(c) CStr(wb.Worksheets(sheet).Cells(row, c).Value)).ToArray()
+        Finally
+            wb.Close(False)
+        End Try
+    End Function
+
+    ' The registry selection (library, classroom-based) and then the master record form, on the
+    ' record's keys.
+    Private Shared Sub MasterRecord(host As WordHost, id As String, both As Boolean, act As Action(Of frmLibrarianMasterRecords))
+        host.WhenShown(Of frmLibrarianRegistrySelection)(Sub(f)
+                                                             If both Then f.ButLibBoth.Checked = True Else f.ButLibLocal.Checked = True
+                                                             f.ButTypeClass.Checked = True
+                                                             Later(f, AddressOf f.OK_Button.PerformClick)
+                                                         End Sub)
+        host.WhenShown(Of frmLibrarianMasterRecords)(Sub(f)
+                                                         f.NameBox.Text = "Safety Basics"
+                                                         f.CurriculumBox.Text = "Leadership"
+                                                         f.SubjectBox.Text = "Safety"
+                                                         f.AudienceBox.Text = "New Hire"
+                                                         act(f)
+                                                         f.Cancel_Button.PerformClick()
+                                                     End Sub)
+        host.Click(id)
+    End Sub
+
+    ' L1: archiving a lesson saves its part of the guide in the library and adds its registry row;
+    ' archiving it again finds the duplicate and replaces that row.
+    <Fact>
+    Public Sub ArchivingALessonAddsItsRowOnce()
+        Using host = StartHost()
+            GuideWithLessons(host)
+            host.AnswerMessages(DialogResult.Yes)
+            For pass = 1 To 2
+                host.WhenShown(Of frmLibrarianArchive)(Sub(f)
+                                                           f.ListBox1.SelectedIndex = 1
+                                                           Later(f, Sub()
+                                                                        f.OK_Button.PerformClick()
+                                                                        f.Cancel_Button.PerformClick()
+                                                                    End Sub)
+                                                       End Sub)
+                host.WhenShown(Of frmLibrarianRegistryArchive)(Sub(f)
+                                                                   f.SubjectBox.Text = "Safety"
+                                                                   Later(f, Sub()
+                                                                                f.OK_Button.PerformClick()
+                                                                                f.Cancel_Button.PerformClick()
+                                                                            End Sub)
+                                                               End Sub)
+                host.Click("ClkArchiveML")
+            Next
+            Dim archive = host.Word.Documents.Open(ThisAddIn.LGProLibLcl & "Facilitator Lessons\2-Column\Lesson One.docx")
+            Assert.Equal({"LGP Lesson Name|Lesson One", "Normal|Text one"}, Paras(host, archive).Take(2))
+            Assert.DoesNotContain("Lesson Two", archive.Content.Text)
+            Dim row = Cells(Local, "Facilitator Lessons", 2, 1, 2, 15)
+            Assert.Equal({"Safety", "Lesson One"}, row.Take(2))
+            Assert.EndsWith("Lesson One.docx", row(2))
+            Assert.Null(Cells(Local, "Facilitator Lessons", 3, 2)(0))
+            Assert.Contains(DrateVel.My.Resources.Resources.frmLibrarianReg_RegDuplicate & vbCr & DrateVel.My.Resources.Resources.frmLibrarianReg_RegDuplicateReplace, host.Messages)
+        End Using
+    End Sub
+
+    ' L2: the lessons taken into the new list in reverse order swap places; Add with nothing
+    ' selected says so.
+    <Fact>
+    Public Sub ReorderMovesALesson()
+        Using host = StartHost()
+            Dim doc = GuideWithLessons(host)
+            Dim unselected As String = Nothing
+            Dim reloaded As String() = Nothing
+            host.WhenShown(Of frmLibrarianReorder)(Sub(f)
+                                                       ClickOn(host, f.Button_Add)
+                                                       unselected = f.MsgText.Text
+                                                       f.ListBox1.SetSelected(2, True)
+                                                       ClickOn(host, f.Button_Add)
+                                                       f.ListBox1.SetSelected(1, True)
+                                                       ClickOn(host, f.Button_Add)
+                                                       Later(f, Sub()
+                                                                    f.OK_Button.PerformClick()
+                                                                    reloaded = f.ListBox1.Items.Cast(Of String)().ToArray()
+                                                                    f.Cancel_Button.PerformClick()
+                                                                End Sub)
+                                                   End Sub)
+            host.Click("ClkReorder")
+            Assert.Equal(DrateVel.My.Resources.Resources.frmLibrarianReorder_NothingSelected, unselected)
+            Assert.Equal({"LGP Module Name|Module A", "LGP Lesson Name|Lesson Two", "Normal|Text two", "LGP Lesson Name|Lesson One", "Normal|Text one"}, Paras(host, doc).Take(5))
+            Assert.Equal({"Module A", "    Lesson Two", "    Lesson One"}, reloaded)
+            Assert.Equal(0, doc.Bookmarks.Count)
+        End Using
+    End Sub
+
+    ' L3: a master record is added to both libraries, updated in the local one only (after a name
+    ' that has no record is not found) and removed from both.
+    <Fact>
+    Public Sub MasterRecordIsAddedUpdatedAndRemoved()
+        Using host = StartHost()
+            NewGuide(host)
+            MasterRecord(host, "ClkCreateMaster", True, Sub(f)
+                                                            f.TimeBox.Text = "60"
+                                                            f.Find_Button.PerformClick()
+                                                            f.OK_Button.PerformClick()
+                                                        End Sub)
+            Assert.Equal({"1", "Safety Basics", "60"}, Cells(Local, "Classroom-Based", 3, 1, 5, 13))
+            Assert.Equal({"1", "Safety Basics", "60"}, Cells(Master, "Classroom-Based", 3, 1, 5, 13))
+
+            Dim missing As String = Nothing
+            MasterRecord(host, "ClkUpdateMaster", False, Sub(f)
+                                                             f.NameBox.Text = "Unknown"
+                                                             f.Find_Button.PerformClick()
+                                                             missing = f.Label1.Text
+                                                             f.NameBox.Text = "Safety Basics"
+                                                             f.Find_Button.PerformClick()
+                                                             f.TimeBox.Text = "90"
+                                                             f.OK_Button.PerformClick()
+                                                         End Sub)
+            Assert.Equal(DrateVel.My.Resources.Resources.frmLibrarianAssoc_MatchNotFound, missing)
+            Assert.Equal("90", Cells(Local, "Classroom-Based", 3, 13)(0))
+            Assert.Equal("60", Cells(Master, "Classroom-Based", 3, 13)(0))
+
+            MasterRecord(host, "ClkRemoveMaster", True, Sub(f)
+                                                            f.Find_Button.PerformClick()
+                                                            f.OK_Button.PerformClick()
+                                                        End Sub)
+            Assert.Null(Cells(Local, "Classroom-Based", 3, 1)(0))
+            Assert.Null(Cells(Master, "Classroom-Based", 3, 1)(0))
+        End Using
+    End Sub
+
+    ' L4: the active document is associated with a master record found by its name: its row, with
+    ' flag "2", is sorted in among the rows of the (virtual classroom) sheet.
+    <Fact>
+    Public Sub AssociatingADocumentAddsASortedRow()
+        Using host = StartHost()
+            Dim doc = NewGuide(host)
+            Dim wb = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(Local)
+            Dim sheet = wb.Worksheets("Virtual Classroom")
+            For Each r In {New Object() {3, "1", "Leadership", "Safety", "Safety Basics", "New Hire"}, New Object() {4, "2", "Zeta", "Safety", "Other", "New Hire"}}
+                For c = 1 To 5
+                    sheet.Cells(r(0), If(c = 1, 1, c + 1)).Value = r(c)
+                Next
+            Next
+            wb.Save()
+            wb.Close()
+            host.WhenShown(Of frmLibrarianRegistrySelection)(Sub(f)
+                                                                 f.ButLibLocal.Checked = True
+                                                                 f.ButTypeVirtual.Checked = True
+                                                                 f.ButYes.Checked = True
+                                                                 Later(f, AddressOf f.OK_Button.PerformClick)
+                                                             End Sub)
+            host.WhenShown(Of frmLibrarianAssociate)(Sub(f)
+                                                         f.NameBox.Text = "Safety Basics"
+                                                         f.CurriculumBox.Text = DrateVel.My.Resources.Resources.frmLibrarianAssoc_SelectFromList
+                                                         f.SubjectBox.Text = DrateVel.My.Resources.Resources.frmLibrarianAssoc_SelectFromList
+                                                         f.AudienceBox.Text = DrateVel.My.Resources.Resources.frmLibrarianAssoc_SelectFromList
+                                                         f.Find_Button.PerformClick()
+                                                         f.OK_Button.PerformClick()
+                                                         f.Cancel_Button.PerformClick()
+                                                     End Sub)
+            host.Click("ClkAssocDoc")
+            Assert.Equal({"2", "Leadership", "Safety Basics", doc.FullName}, Cells(Local, "Virtual Classroom", 4, 1, 3, 5, 23))
+            Assert.Equal("Zeta", Cells(Local, "Virtual Classroom", 5, 3)(0))
+        End Using
+    End Sub
+
+    ' L5: tags picked from the lists and typed in are saved as the document's Keywords; Reload
+    ' offers a name added to the meta tags document since.
+    <Fact>
+    Public Sub ChosenMetaTagsLandInKeywords()
+        Using host = StartHost()
+            Dim doc = NewGuide(host)
+            doc.SaveAs2(IO.Path.Combine(IO.Path.GetTempPath(), "tagged.docx"))
+            Dim reloaded As List(Of String) = Nothing
+            host.WhenShown(Of frmMetaTags)(Sub(f)
+                                               f.Combo_Subject.SelectedItem = "Safety"
+                                               ClickOn(host, f.AddTag)
+                                               Dim tags = host.Word.Documents.Open(ThisAddIn.LGProLibLclz & ThisAddIn.MetaTagsDoc)
+                                               tags.Tables(2).Cell(1, 2).Range.Paragraphs.Last.Range.InsertBefore("Ethics" & vbCr)
+                                               tags.Save()
+                                               tags.Close()
+                                               f.Button_Reload.PerformClick()
+                                               reloaded = f.Combo_Subject.Items.Cast(Of String)().ToList()
+                                               f.TextBox_Tag.Text = "Custom"
+                                               ClickOn(host, f.AddTag)
+                                               f.Button_Done.PerformClick()
+                                           End Sub)
+            host.Click("ClkMetaTags")
+            Assert.Equal("Safety; Custom", doc.BuiltInDocumentProperties("Keywords").Value)
+            Assert.Contains("Ethics", reloaded)
+        End Using
+    End Sub
+End Class
