@@ -704,8 +704,8 @@ L11:
             Else
                 For Each Line In Extracts.StyleArray
                     ArrayInfo = Split(Line, ",")
-                    wApp.System.PrivateProfileString(ThisAddIn.LGPUserInterface & ThisAddIn.LGPBlockColumn3TitleStyle, "Content Blocks", lStr(1)) = ComboBox2_StyleTitle.SelectedItem
-                    wApp.System.PrivateProfileString(ThisAddIn.LGPUserInterface & ThisAddIn.LGPBlockColumn3TextStyle, "Content Blocks", lStr(1)) = ComboBox3_StyleText.SelectedItem
+                    wApp.System.PrivateProfileString(ThisAddIn.LGPUserInterface & ThisAddIn.LGPBlockColumn3TitleStyle, "Content Blocks", ArrayInfo(1)) = ComboBox2_StyleTitle.SelectedItem
+                    wApp.System.PrivateProfileString(ThisAddIn.LGPUserInterface & ThisAddIn.LGPBlockColumn3TextStyle, "Content Blocks", ArrayInfo(1)) = ComboBox3_StyleText.SelectedItem
                 Next
             End If
         End If
