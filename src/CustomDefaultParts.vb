@@ -249,7 +249,7 @@ Public Class CustomDefaultParts
     End Sub
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
         If ThisAddIn.uPrefLocalHelp Then
-            Process.Start(ThisAddIn.LGPSupport & "Modify a Collection")
+            Process.Start(ThisAddIn.LGPSupport & "Modify a Collection.mp4")
         Else : Process.Start("https://www.videos.example/video-modify-a-collection-how-to-syvatec-pro/")
         End If
     End Sub
