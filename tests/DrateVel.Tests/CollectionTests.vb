@@ -1,7 +1,8 @@
 Public Class CollectionTests
     ' C1: Go is refused to an unlicensed copy. Licensed, Create copies the selected collection under
-    ' the name given, an empty name is refused, Remove keeps the default collection, Restore puts
-    ' the Program Files default collection back.
+    ' the name given, an empty name is refused, Export copies it to the desktop, Import copies a
+    ' picked folder in, Remove keeps the default collection, Restore puts the Program Files default
+    ' collection back.
     <Fact>
     Public Sub CollectionManagerCreatesRemovesAndRestores()
         Using host = StartHost()
@@ -30,6 +31,13 @@ Public Class CollectionTests
                 go("Default", pane.ButtonCreate)
                 Assert.Equal(DrateVel.My.Resources.Resources.pane_Collection_CreateCancelled, pane.Label1.Text)
 
+                go("Default", pane.ButtonExport)
+                Assert.Equal(Files(masters & "Default"), Files(Setup.Native(ThisAddIn.UserDeskTop & "Default")))
+                IO.Directory.Move(Setup.Native(ThisAddIn.UserDeskTop & "Default"), Setup.Native(ThisAddIn.UserDeskTop & "Team"))
+                Microsoft.Office.Core.FileDialog.PresetAnswer = {ThisAddIn.UserDeskTop & "Team"}
+                go(DrateVel.My.Resources.Resources.cMsg_Other, pane.ButtonImport)
+                Assert.Equal(Files(masters & "Default"), Files(masters & "Team"))
+
                 go("Default", pane.ButtonRemove)
                 Assert.StartsWith(DrateVel.My.Resources.Resources.pane_Collection_CannotRemoveDefault, pane.Label1.Text)
                 Assert.True(IO.Directory.Exists(masters & "Default"))
@@ -39,7 +47,9 @@ Public Class CollectionTests
                 Assert.True(IO.File.Exists(masters & "Default/UI/" & ThisAddIn.LGPNamingConventions))
             Finally
                 ThisAddIn.ProductIsLicensed = False
-                If IO.Directory.Exists(masters & "Sales") Then IO.Directory.Delete(masters & "Sales", True)
+                For Each made In {"Sales", "Team"}
+                    If IO.Directory.Exists(masters & made) Then IO.Directory.Delete(masters & made, True)
+                Next
             End Try
         End Using
     End Sub

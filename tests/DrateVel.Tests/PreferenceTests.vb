@@ -1,7 +1,8 @@
 Imports Microsoft.Win32
 
 Public Class PreferenceTests
-    ' P1: Preferences and the designer settings are written to [Pref] and read back at the next start.
+    ' P1: Preferences, the collection picked through Word's folder picker and the designer settings
+    ' are written to [Pref] and read back at the next start, with the collection's UI folder.
     <Fact>
     Public Sub PreferencesAreWrittenAndReadBack()
         Dim prefFile As String = Nothing, saved As String = Nothing
@@ -17,6 +18,8 @@ Public Class PreferenceTests
                 host.WhenShown(Of frmPreferences)(Sub(f)
                                                       f.CheckBox_Borders.Checked = Not ThisAddIn.uPrefSlideFrame
                                                       f.Col3Heading.Text = "Trainer Notes"
+                                                      Microsoft.Office.Core.FileDialog.PresetAnswer = {ThisAddIn.LGPMasters & "Modern"}
+                                                      f.Button_Collection.PerformClick()
                                                       f.BeginInvoke(Sub()
                                                                         ClickOn(host, f.DesignerSettings)
                                                                         f.OK_Button.PerformClick()
@@ -32,6 +35,7 @@ Public Class PreferenceTests
                     Assert.Equal(borders, ThisAddIn.uPrefSlideFrame)
                     Assert.Equal("Trainer Notes", ThisAddIn.uPrefCol3Hding)
                     Assert.False(ThisAddIn.uPrefNavPane)
+                    Assert.Equal(ThisAddIn.LGPMasters & "Modern\UI\", ThisAddIn.LGPUserInterface)
                     Assert.Empty(again.Messages)
                 End Using
             End Using
