@@ -236,7 +236,11 @@ Public Class SlideTests
                                                    f.D2_Button.Checked = True
                                                    f.OK_Button.PerformClick()
                                                End Sub)
-            host.OnUi(Sub() Call New frmDesignGuide2().ShowDialog())
+            host.OnUi(Sub()
+                          Using dg As New frmDesignGuide2()
+                              dg.ShowDialog()
+                          End Using
+                      End Sub)
             Assert.Equal({"Introduction", "10", "L"}, host.OnUi(Function() {dtOutline(1, 0), dtObj(1, 0), dtObj(1, 1)}))
         End Using
     End Sub
