@@ -65,4 +65,59 @@ Module Utils
         wApp.Selection.GoTo(-1, , , str.ToString)
     End Sub
 
+    ''' <summary>
+    ''' For the librarian's forms: lists the modules and lessons of the guide in lst, lessons indented,
+    ''' and bookmarks the part of the guide each one covers: from its name (from the start of the name's
+    ''' table when the name is in one) to the next module for a module, to the next lesson or module for
+    ''' a lesson, or to the guide's last paragraph mark. items(i, 0) gets "M" or "L" and items(i, 1) the
+    ''' bookmark.
+    ''' </summary>
+    Public Sub ListLibrarianItems(ByRef d As Word.Document, lst As ListBox, items(,) As String)
+        Dim starts As New List(Of Integer)
+        Dim kinds As New List(Of String)
+        Dim names As New List(Of String)
+        Dim styName As String
+        Dim pRng As Word.Range
+        Dim endPos As Integer
+
+        ClearLibrarianBookmarks(d)
+        lst.Items.Clear()
+        For Each para As Word.Paragraph In d.Paragraphs
+            styName = CType(para.Style, Word.Style).NameLocal
+            If styName = "LGP Module Name" Or styName = "PGP Module Name" Or styName = "LGP Lesson Name" Or styName = "PGP Lesson Name" Then
+                pRng = para.Range
+                If CBool(pRng.Information(Word.WdInformation.wdWithInTable)) Then
+                    starts.Add(pRng.Tables(1).Range.Start)
+                Else
+                    starts.Add(pRng.Start)
+                End If
+                kinds.Add(If(styName.EndsWith("Module Name"), "M", "L"))
+                names.Add(Trim(pRng.Text.TrimEnd(Chr(13), Chr(7))))
+            End If
+        Next
+
+        For i As Integer = 0 To Math.Min(starts.Count, 1000) - 1
+            endPos = d.Content.End - 1
+            For j As Integer = i + 1 To starts.Count - 1
+                If kinds(i) = "L" Or kinds(j) = "M" Then
+                    endPos = starts(j)
+                    Exit For
+                End If
+            Next
+            items(i, 0) = kinds(i)
+            items(i, 1) = "LGProLibrary" & Format(i, "0000")
+            d.Bookmarks.Add(items(i, 1), d.Range(starts(i), endPos))
+            lst.Items.Add(If(kinds(i) = "M", names(i), "    " & names(i)))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the bookmarks ListLibrarianItems made.
+    ''' </summary>
+    Public Sub ClearLibrarianBookmarks(ByRef d As Word.Document)
+        For i As Integer = d.Bookmarks.Count To 1 Step -1
+            If d.Bookmarks(i).Name.StartsWith("LGProLibrary") Then d.Bookmarks(i).Delete()
+        Next
+    End Sub
+
 End Module

@@ -75,51 +75,13 @@ Partial Public Class frmLibrarianReorder
     End Sub
 
     ''' <summary>
-    ''' Lists the modules and lessons of the guide, lessons indented, and bookmarks the part of the
-    ''' guide each one covers: from its name (from the start of the name's table when the name is
-    ''' in one) to the next module for a module, to the next lesson or module for a lesson, or to
-    ''' the guide's last paragraph mark. ListArray(i, 0) holds "M" or "L", ListArray(i, 1) the bookmark and
+    ''' Lists the modules and lessons of the guide, each with a bookmark on its part of the guide
+    ''' (ListLibrarianItems). ListArray(i, 0) holds "M" or "L", ListArray(i, 1) the bookmark and
     ''' ListArray(i, 2), filled by Add, the item's place in the new list.
     ''' </summary>
     Private Function LoadListBox(ByRef d As Microsoft.Office.Interop.Word.Document) As Boolean
-        Dim starts As New List(Of Integer)
-        Dim kinds As New List(Of String)
-        Dim names As New List(Of String)
-        Dim styName As String
-        Dim pRng As Microsoft.Office.Interop.Word.Range
-        Dim endPos As Integer
-
         Try
-            ClearLibrarianBookmarks(d)
-            ListBox1.Items.Clear()
-            For Each para As Microsoft.Office.Interop.Word.Paragraph In d.Paragraphs
-                styName = CType(para.Style, Microsoft.Office.Interop.Word.Style).NameLocal
-                If styName = "LGP Module Name" Or styName = "PGP Module Name" Or styName = "LGP Lesson Name" Or styName = "PGP Lesson Name" Then
-                    pRng = para.Range
-                    If CBool(pRng.Information(Microsoft.Office.Interop.Word.WdInformation.wdWithInTable)) Then
-                        starts.Add(pRng.Tables(1).Range.Start)
-                    Else
-                        starts.Add(pRng.Start)
-                    End If
-                    kinds.Add(If(styName.EndsWith("Module Name"), "M", "L"))
-                    names.Add(Trim(pRng.Text.TrimEnd(Chr(13), Chr(7))))
-                End If
-            Next
-
-            For i As Integer = 0 To Math.Min(starts.Count, 1000) - 1
-                endPos = d.Content.End - 1
-                For j As Integer = i + 1 To starts.Count - 1
-                    If kinds(i) = "L" Or kinds(j) = "M" Then
-                        endPos = starts(j)
-                        Exit For
-                    End If
-                Next
-                ListArray(i, 0) = kinds(i)
-                ListArray(i, 1) = "LGProLibrary" & Format(i, "0000")
-                ListArray(i, 2) = ""
-                d.Bookmarks.Add(ListArray(i, 1), d.Range(starts(i), endPos))
-                ListBox1.Items.Add(If(kinds(i) = "M", names(i), "    " & names(i)))
-            Next
+            ListLibrarianItems(d, ListBox1, ListArray)
             If ListBox1.Items.Count = 0 Then
                 MsgText.Text = My.Resources.frmLibrarianReorder_EmptyList
                 MsgText.ForeColor = Color.Red
@@ -131,13 +93,4 @@ Partial Public Class frmLibrarianReorder
             Return False
         End Try
     End Function
-
-    ''' <summary>
-    ''' Deletes the bookmarks LoadListBox made.
-    ''' </summary>
-    Private Sub ClearLibrarianBookmarks(ByRef d As Microsoft.Office.Interop.Word.Document)
-        For i As Integer = d.Bookmarks.Count To 1 Step -1
-            If d.Bookmarks(i).Name.StartsWith("LGProLibrary") Then d.Bookmarks(i).Delete()
-        Next
-    End Sub
 End Class
