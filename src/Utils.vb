@@ -120,4 +120,23 @@ Module Utils
         Next
     End Sub
 
+    ''' <summary>
+    ''' For the librarian's forms: the choices a tag's range of the meta tags document offers, one a
+    ''' paragraph without its paragraph and cell marks; the instruction paragraphs are left out.
+    ''' </summary>
+    Public Function MetaTagValues(ByVal TagRange As Word.Range) As List(Of String)
+        Dim values As New List(Of String)
+        Dim metaValue As String
+
+        For Each tagParagraph As Word.Paragraph In TagRange.Paragraphs
+            metaValue = tagParagraph.Range.Text
+            If metaValue.StartsWith(My.Resources.frmLibrarianArchive_Leave) Or metaValue.StartsWith(My.Resources.frmLibrarianArchive_DoNotDelete) Or
+                metaValue.StartsWith(My.Resources.frmLibrarianArchive_EnterSpecific) Then
+                Continue For
+            End If
+            values.Add(metaValue.TrimEnd(Chr(13), Chr(7)))
+        Next
+        Return values
+    End Function
+
 End Module

@@ -13,9 +13,7 @@ Partial Public Class frmLibrarianArchive
         Dim regFrm As frmLibrarianRegistryArchive
         Dim mDoc As Microsoft.Office.Interop.Word.Document = Nothing
         Dim bmRng As Microsoft.Office.Interop.Word.Range
-        Dim TagRange As Microsoft.Office.Interop.Word.Range
         Dim sName As String
-        Dim metaValue As String
         Dim lessonNames As New List(Of String)
 
         MsgText.ForeColor = Drawing.Color.Blue
@@ -87,14 +85,7 @@ Partial Public Class frmLibrarianArchive
                 ' competencies fill all three KPI lists.
                 For tagsIdx As Integer = 1 To 7
                     If tagsIdx = 4 Then Continue For
-                    TagRange = FindTags(mDoc.Content, metaTagsTbl(tagsIdx))
-                    For Each tagParagraph As Microsoft.Office.Interop.Word.Paragraph In TagRange.Paragraphs
-                        metaValue = tagParagraph.Range.Text
-                        If metaValue.StartsWith(My.Resources.frmLibrarianArchive_Leave) Or metaValue.StartsWith(My.Resources.frmLibrarianArchive_DoNotDelete) Or
-                            metaValue.StartsWith(My.Resources.frmLibrarianArchive_EnterSpecific) Then
-                            Continue For
-                        End If
-                        metaValue = metaValue.TrimEnd(Chr(13), Chr(7))
+                    For Each metaValue As String In MetaTagValues(FindTags(mDoc.Content, metaTagsTbl(tagsIdx)))
                         Select Case tagsIdx
                             Case 1
                                 regFrm.SubjectBox.Items.Add(metaValue)

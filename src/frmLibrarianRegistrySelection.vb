@@ -371,8 +371,6 @@ Public Class frmLibrarianRegistrySelection
 
         Dim masterFrm As New frmLibrarianMasterRecords
         Dim DocLGMetaTags As Word.Document = Nothing
-        Dim TagRange As Word.Range
-        Dim EachParagraph As Word.Range
         Dim tagsIdx As Integer = 0
         Dim metaValue As String = Nothing
         Dim sheetName As String = Nothing
@@ -395,20 +393,7 @@ Public Class frmLibrarianRegistrySelection
 
             For tagsIdx = 0 To 7
 
-                TagRange = FindTags(DocLGMetaTags.Content, metaTagsTbl(tagsIdx))
-
-                For Each tagParagraph As Word.Paragraph In TagRange.Paragraphs
-
-                    EachParagraph = tagParagraph.Range
-
-                    If EachParagraph.Text.StartsWith(My.Resources.frmLibrarianArchive_Leave) = True Or EachParagraph.Text.StartsWith(My.Resources.frmLibrarianArchive_DoNotDelete) = True Or
-                        EachParagraph.Text.StartsWith(My.Resources.frmLibrarianArchive_EnterSpecific) = True Then
-
-                        Continue For
-
-                    End If
-
-                    metaValue = EachParagraph.Text.TrimEnd(Chr(13), Chr(7))
+                For Each metaValue In MetaTagValues(FindTags(DocLGMetaTags.Content, metaTagsTbl(tagsIdx)))
 
                     ' The order follows metaTagsTbl; the competencies fill all three KPI lists.
                     Select Case tagsIdx
