@@ -183,27 +183,7 @@ Module ImportSlides
     ''' Nothing is inserted when the picker is dismissed.
     ''' </summary>
     Sub InsertPics()
-        Dim iShp As Word.InlineShape
-        Dim rng As Word.Range
-        Dim fdial As Microsoft.Office.Core.FileDialog = wApp.Application.FileDialog(MsoFileDialogType.msoFileDialogFilePicker)
-        With fdial
-            .Title = My.Resources.mod_ImportSlide_InsertPic
-            .Filters.Clear()
-            .AllowMultiSelect = True
-            If .Show() = 0 Then Exit Sub
-        End With
-
-        ' InsertBlock leaves the insertion point in the block's content cell.
-        Blocks.InsertBlock("zLGPIconPicHolder", 1)
-        ' Each picture goes after the previous one and is titled with its file name.
-        For i As Integer = 1 To fdial.SelectedItems.Count
-            iShp = wApp.Selection.InlineShapes.AddPicture(fdial.SelectedItems.Item(i))
-            iShp.AlternativeText = Path.GetFileName(fdial.SelectedItems.Item(i)) & " "
-            iShp.Title = Path.GetFileName(fdial.SelectedItems.Item(i)) & " "
-            rng = iShp.Range
-            rng.Collapse(WdCollapseDirection.wdCollapseEnd)
-            rng.Select()
-        Next
+        InsertPictures(False)
     End Sub
 
     ''' <summary>
@@ -211,6 +191,14 @@ Module ImportSlides
     ''' selection; inside a table the current cell is the container.
     ''' </summary>
     Sub InsertPicsInContainer()
+        InsertPictures(True)
+    End Sub
+
+    ''' <summary>
+    ''' InsertPics and InsertPicsInContainer: the picked pictures go into a new picture block, or
+    ''' inContainer into the container table, each after the previous one and titled with its file name.
+    ''' </summary>
+    Private Sub InsertPictures(ByVal inContainer As Boolean)
         Dim tbl As Word.Table
         Dim iShp As Word.InlineShape
         Dim rng As Word.Range
@@ -222,12 +210,14 @@ Module ImportSlides
             If .Show() = 0 Then Exit Sub
         End With
 
-        If Not wApp.Selection.Information(WdInformation.wdWithInTable) Then
+        If Not inContainer Then
+            ' InsertBlock leaves the insertion point in the block's content cell.
+            Blocks.InsertBlock("zLGPIconPicHolder", 1)
+        ElseIf Not wApp.Selection.Information(WdInformation.wdWithInTable) Then
             tbl = wApp.Selection.Tables.Add(wApp.Selection.Range, 1, 1)
             tbl.Rows(1).Cells(1).Range.Select()
             wApp.Selection.Collapse(WdCollapseDirection.wdCollapseStart)
         End If
-        ' Each picture goes after the previous one and is titled with its file name.
         For i As Integer = 1 To fdial.SelectedItems.Count
             iShp = wApp.Selection.InlineShapes.AddPicture(fdial.SelectedItems.Item(i))
             iShp.AlternativeText = Path.GetFileName(fdial.SelectedItems.Item(i)) & " "
