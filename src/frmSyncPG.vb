@@ -51,27 +51,27 @@ Partial Public Class frmSyncPG
     End Sub
 
     Private Sub SelectSource_Click(sender As Object, e As EventArgs)
-        If ListBox1.SelectedIndex < 0 Then
-            Beep()
-            Exit Sub
-        End If
-        Dim sDoc As Document = ListedDocument(ListBox1.SelectedIndex)
-        Textbox_Source.Text = ListBox1.SelectedItem
-        CheckBox_SrceLG.Checked = (getDocVar("LGProDoc", sDoc) = "1")
-        CheckBox_SrcePG.Checked = (getDocVar("PGProDoc", sDoc) = "1")
-        OK_Button.Enabled = (TextBox_Destination.Text <> "")
+        SelectGuide(Textbox_Source, CheckBox_SrceLG, CheckBox_SrcePG, TextBox_Destination)
     End Sub
 
     Private Sub SelectDest_Click(sender As Object, e As EventArgs)
+        SelectGuide(TextBox_Destination, CheckBox_DestLG, CheckBox_DestPG, Textbox_Source)
+    End Sub
+
+    ''' <summary>
+    ''' The listed document chosen becomes the source or the destination (box), with its guide types
+    ''' in lgBox and pgBox; OK is enabled once otherBox is filled too.
+    ''' </summary>
+    Private Sub SelectGuide(box As System.Windows.Forms.TextBox, lgBox As System.Windows.Forms.CheckBox, pgBox As System.Windows.Forms.CheckBox, otherBox As System.Windows.Forms.TextBox)
         If ListBox1.SelectedIndex < 0 Then
             Beep()
             Exit Sub
         End If
-        Dim dDoc As Document = ListedDocument(ListBox1.SelectedIndex)
-        TextBox_Destination.Text = ListBox1.SelectedItem
-        CheckBox_DestLG.Checked = (getDocVar("LGProDoc", dDoc) = "1")
-        CheckBox_DestPG.Checked = (getDocVar("PGProDoc", dDoc) = "1")
-        OK_Button.Enabled = (Textbox_Source.Text <> "")
+        Dim lDoc As Document = ListedDocument(ListBox1.SelectedIndex)
+        box.Text = ListBox1.SelectedItem
+        lgBox.Checked = (getDocVar("LGProDoc", lDoc) = "1")
+        pgBox.Checked = (getDocVar("PGProDoc", lDoc) = "1")
+        OK_Button.Enabled = (otherBox.Text <> "")
     End Sub
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs)
