@@ -52,26 +52,26 @@ Public Class BlockTests
         End Using
     End Sub
 
+    ' The style of the block that a slot of the pane the ribbon button id opens inserts in a new guide.
+    Private Shared Function SlotBlock(id As String, slot As Func(Of WordHost, Control)) As String
+        Using host = StartHost()
+            Dim doc = NewGuide(host)
+            host.Click(id)
+            ClickOn(host, slot(host))
+            Return StyleOf(doc.Tables(1).Cell(1, 1).Range)
+        End Using
+    End Function
+
     ' B2: a VILT pane slot inserts its block.
     <Fact>
     Public Sub ViltPaneSlotInsertsItsBlock()
-        Using host = StartHost()
-            Dim doc = NewGuide(host)
-            host.Click("ClkGoToVILTBlock")
-            ClickOn(host, Pane(Of ContentVILTControl)(host).Pic02File)
-            Assert.Equal("zLGPIconChat", StyleOf(doc.Tables(1).Cell(1, 1).Range))
-        End Using
+        Assert.Equal("zLGPIconChat", SlotBlock("ClkGoToVILTBlock", Function(host) Pane(Of ContentVILTControl)(host).Pic02File))
     End Sub
 
     ' B3: a custom pane slot inserts its block.
     <Fact>
     Public Sub CustomPaneSlotInsertsItsBlock()
-        Using host = StartHost()
-            Dim doc = NewGuide(host)
-            host.Click("ClkGoToCustom")
-            ClickOn(host, Pane(Of CustomControl)(host).Pic01File)
-            Assert.Equal("zLGPIconC1", StyleOf(doc.Tables(1).Cell(1, 1).Range))
-        End Using
+        Assert.Equal("zLGPIconC1", SlotBlock("ClkGoToCustom", Function(host) Pane(Of CustomControl)(host).Pic01File))
     End Sub
 
     ' B4: a block button inserts the block its INIs name, with column 3's shading, title style and headline.

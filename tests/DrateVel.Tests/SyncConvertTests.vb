@@ -5,11 +5,6 @@ Public Class SyncConvertTests
         Return host.OnUi(Function() CStr(doc.Tables(t).Rows(1).Cells(2).Range.Text).TrimEnd(ChrW(13), ChrW(7)))
     End Function
 
-    ' Runs the click after the handler returns, so the host can answer the dialog it opens.
-    Private Shared Sub Later(f As Form, click As MethodInvoker)
-        f.BeginInvoke(click)
-    End Sub
-
     ' Picks the two guides in the source/destination dialog.
     Private Shared Sub PickGuides(f As frmSyncPG, source As String, dest As String)
         f.ListBox1.SelectedItem = source
