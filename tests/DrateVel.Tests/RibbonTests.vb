@@ -57,8 +57,7 @@ Public Class RibbonTests
     <Fact>
     Public Sub TheELGalleryInsertsItsEntry()
         Using host = StartHost()
-            Ribbon1.FirstTimeRibbonClick = False
-            host.Word.Documents.Add(ThisAddIn.UserTemplates & ThisAddIn.ProductTemplate)
+            NewGuide(host)
             Assert.Equal(4, host.ItemLabels("ClkEL").Count)
             host.ClickItem("ClkEL", 2)
             Assert.Contains("eLearning icon 2", host.DocumentText)
