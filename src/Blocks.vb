@@ -201,12 +201,15 @@ Module Blocks
 				tbl.Rows(1).Cells(1).Range.InlineShapes(1).AlternativeText = My.Resources.acc_Description1 & " " & My.Resources.ResourceManager.GetString(BlockStyle)
 			End If
 
-			Setting = Common.wApp.System(UI & ThisAddIn.LGPCBHeadlines, "Cell 2 Headline", BlockStyle)
-			If Setting <> "" Then
-				iRng = tbl.Rows(1).Cells(2).Range.Paragraphs(1).Range
-				iRng.MoveEnd(Word.WdUnits.wdCharacter, -1)
-				iRng.Text = Setting
-			End If
+			' Cells 2 and 3 take the headlines the collection gives the block.
+			For c As Integer = 2 To tbl.Rows(1).Cells.Count
+				Setting = Common.wApp.System(UI & ThisAddIn.LGPCBHeadlines, "Cell " & c & " Headline", BlockStyle)
+				If Setting <> "" Then
+					iRng = tbl.Rows(1).Cells(c).Range.Paragraphs(1).Range
+					iRng.MoveEnd(Word.WdUnits.wdCharacter, -1)
+					iRng.Text = Setting
+				End If
+			Next
 
 			If tbl.Rows(1).Cells.Count = 3 Then
 				' "Nothing" leaves column 3 unshaded; a colour is an OLE value.
@@ -224,12 +227,6 @@ Module Blocks
 					For p As Integer = 2 To tbl.Rows(1).Cells(3).Range.Paragraphs.Count
 						tbl.Rows(1).Cells(3).Range.Paragraphs(p).Style = Setting
 					Next
-				End If
-				Setting = Common.wApp.System(UI & ThisAddIn.LGPCBHeadlines, "Cell 3 Headline", BlockStyle)
-				If Setting <> "" Then
-					iRng = tbl.Rows(1).Cells(3).Range.Paragraphs(1).Range
-					iRng.MoveEnd(Word.WdUnits.wdCharacter, -1)
-					iRng.Text = Setting
 				End If
 			End If
 
