@@ -179,6 +179,17 @@ Module ImportSlides
     End Sub
 
     ''' <summary>
+    ''' Exports the presentation's slides again, in the format now set, over the pictures an earlier
+    ''' export left in the work folder; Add Slides and Replace Slides place them from there.
+    ''' </summary>
+    Public Sub ExportSlides()
+        For Each foundFile As String In Directory.GetFiles(wrkDir, "*." & strFormat, SearchOption.TopDirectoryOnly)
+            File.Delete(foundFile)
+        Next
+        ppt.Export(wrkDir, strFormat)
+    End Sub
+
+    ''' <summary>
     ''' Asks for one or more pictures and puts them into a new picture block at the selection.
     ''' Nothing is inserted when the picker is dismissed.
     ''' </summary>

@@ -288,10 +288,7 @@ Public Class frmPPTAdd
             If Not ImportSlides.NotesOnlyExtract Then
                 MsgText.Text = My.Resources.frmSlides_CreatingPictureFiles
                 Me.Refresh()
-                For Each foundFile As String In IO.Directory.GetFiles(wrkDir, "*." & ImportSlides.strFormat, IO.SearchOption.TopDirectoryOnly)
-                    IO.File.Delete(foundFile)
-                Next
-                ppt.Export(wrkDir, ImportSlides.strFormat)
+                ImportSlides.ExportSlides()
             End If
 
             For i As Integer = 1 To slideCount

@@ -80,10 +80,7 @@ Public Class frmPPTReplace
             Me.Cursor = Cursors.WaitCursor
             MsgText.Text = My.Resources.frmSlides_CreatingPictureFiles
             Me.Refresh()
-            For Each foundFile As String In IO.Directory.GetFiles(wrkDir, "*." & ImportSlides.strFormat, IO.SearchOption.TopDirectoryOnly)
-                IO.File.Delete(foundFile)
-            Next
-            ppt.Export(wrkDir, ImportSlides.strFormat)
+            ImportSlides.ExportSlides()
 
             ' Gathered first, because each replacement changes the document's pictures.
             For Each iShp As Word.InlineShape In doc.InlineShapes
