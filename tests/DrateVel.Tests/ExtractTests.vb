@@ -54,10 +54,10 @@ Public Class ExtractTests
         For Each n In names
             f.CheckedListBox1.SetItemChecked(f.CheckedListBox1.Items.IndexOf(n), True)
         Next
-        f.BeginInvoke(New MethodInvoker(Sub()
-                                            f.OK_Button.PerformClick()
-                                            f.Cancel_Button.PerformClick()
-                                        End Sub))
+        Later(f, Sub()
+                     f.OK_Button.PerformClick()
+                     f.Cancel_Button.PerformClick()
+                 End Sub)
     End Sub
 
     Private Shared Function Marks(host As WordHost, doc As Object) As String

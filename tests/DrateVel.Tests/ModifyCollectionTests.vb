@@ -42,7 +42,7 @@ Public Class ModifyCollectionTests
                                                    f.LGProFileName.Text = "VC_Chat1"
                                                    f.GetLGProIcon.PerformClick()
                                                    Ctl(f, "Button_Update_Icons").PerformClick()
-                                                   f.BeginInvoke(Sub() f.OK_Button.PerformClick())
+                                                   Later(f, AddressOf f.OK_Button.PerformClick)
                                                End Sub)
             host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 0)
             host.Click("ClkRefresh")
@@ -129,10 +129,10 @@ Public Class ModifyCollectionTests
                                             f.LGProFileName.Text = "LGP17_Chat"
                                             f.LGProICueText.Text = "Talk:"
                                             f.UpdateIcon.PerformClick()
-                                            f.BeginInvoke(Sub()
-                                                              f.Modify_MyCustomCues_Yes.Checked = True
-                                                              f.OK_Button.PerformClick()
-                                                          End Sub)
+                                            Later(f, Sub()
+                                                         f.Modify_MyCustomCues_Yes.Checked = True
+                                                         f.OK_Button.PerformClick()
+                                                     End Sub)
                                         End Sub)
             host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 1)
             Dim ini = host.Word.System

@@ -20,11 +20,11 @@ Public Class PreferenceTests
                                                       f.Col3Heading.Text = "Trainer Notes"
                                                       Microsoft.Office.Core.FileDialog.PresetAnswer = {ThisAddIn.LGPMasters & "Modern"}
                                                       f.Button_Collection.PerformClick()
-                                                      f.BeginInvoke(Sub()
-                                                                        ClickOn(host, f.DesignerSettings)
-                                                                        f.OK_Button.PerformClick()
-                                                                        f.Cancel_Button.PerformClick()
-                                                                    End Sub)
+                                                      Later(f, Sub()
+                                                                   ClickOn(host, f.DesignerSettings)
+                                                                   f.OK_Button.PerformClick()
+                                                                   f.Cancel_Button.PerformClick()
+                                                               End Sub)
                                                   End Sub)
                 Dim borders As Boolean = Not ThisAddIn.uPrefSlideFrame
                 host.Click("ClkPreferences")

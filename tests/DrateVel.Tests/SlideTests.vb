@@ -1,12 +1,3 @@
-' Dialog steps for the tests.
-Public Module Dialogs
-    ' Runs a dialog's next steps once its WhenShown handler has returned, so that the dialogs and
-    ' message boxes these steps open are answered as well.
-    Public Sub Later(f As Form, steps As Action)
-        f.BeginInvoke(steps)
-    End Sub
-End Module
-
 ' Slides, pictures, resizing and the design outline (PP1-PP6), on presentations the tests write.
 Public Class SlideTests
     Implements IDisposable

@@ -19,3 +19,12 @@ Public Module TestHost
         Return host
     End Function
 End Module
+
+' Dialog steps for the tests.
+Public Module Dialogs
+    ' Runs a dialog's next steps once its WhenShown handler has returned, so that the dialogs and
+    ' message boxes these steps open are answered as well.
+    Public Sub Later(f As Form, steps As Action)
+        f.BeginInvoke(steps)
+    End Sub
+End Module
