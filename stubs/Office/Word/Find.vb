@@ -9,6 +9,9 @@ Namespace Microsoft.Office.Interop.Word
         Private mFont As Font = Font.Plain()
         Private mPara As ParagraphFormat = ParagraphFormat.Plain()
         Private mFound As Boolean
+        ' The span the last successful Execute gave the range: executed again on that same span,
+        ' Word searches on from it (to the story's end, or its start backward), not within it.
+        Private lastS As Integer = -1, lastE As Integer = -1
 
         Public Property Text As String = ""
         Public Property Forward As Boolean = True
@@ -118,6 +121,8 @@ Namespace Microsoft.Office.Interop.Word
             Dim a = target.S, b = target.E
             If collapsed Then
                 If Forward Then b = st.Length Else a = 0
+            ElseIf target.S = lastS AndAlso target.E = lastE Then
+                If Forward Then a = target.E : b = st.Length Else a = 0 : b = target.S
             End If
             If mode = WdReplace.wdReplaceAll Then
                 Dim n = ReplaceAllIn(rx, a, b)
@@ -143,6 +148,7 @@ Namespace Microsoft.Office.Interop.Word
             Else
                 target.S = m.Item1 : target.E = m.Item2
             End If
+            lastS = target.S : lastE = target.E
             Return True
         End Function
 
