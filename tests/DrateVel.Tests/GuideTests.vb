@@ -1,7 +1,24 @@
 ' Guides on the product template built by the new-guide, attach, module, lesson and break jobs.
 Public Module Books
+    ' A host whose Word the Start module works on: Start keeps the Word it meets first (one per
+    ' process in Office), and every test brings its own.
+    Public Function StartGuideHost() As WordHost
+        Dim host = StartHost()
+        GetType(ThisAddIn).Assembly.GetType("DrateVel.Start").GetField("wApp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, host.Word)
+        Return host
+    End Function
+
     Public Function Var(doc As Object, name As String) As String
         Return getDocVar(name, doc)
+    End Function
+
+    ' A string of the add-in's resources.
+    Public Function Res(name As String) As String
+        Return New Resources.ResourceManager("DrateVel.Resources", GetType(ThisAddIn).Assembly).GetString(name)
+    End Function
+
+    Public Function Items(collection As Object) As IEnumerable(Of Object)
+        Return CType(collection, IEnumerable).Cast(Of Object)()
     End Function
 
     ' A guide of the given kind on the product template, as the attach job leaves one.
@@ -21,7 +38,7 @@ Public Class GuideTests
     ' it as a demonstration).
     <Fact>
     Public Sub NewLeaderGuideHasItsPartsSectionsVariablesAndBookmarks()
-        Using host = StartHost()
+        Using host = StartGuideHost()
             Ribbon1.FirstTimeRibbonClick = False
             host.WhenShown(Of frmStartNewBook)(Sub(f)
                                                    f.TextBox_ProgramName.Text = "Safety Basics"
@@ -43,7 +60,7 @@ Public Class GuideTests
             Assert.Equal("Training at a Glance", doc.Bookmarks("TrainingAtAGlance").Range.Tables(1).Title)
             Assert.True(IO.File.Exists(Setup.Native(ThisAddIn.LGProLibLcl & "Facilitator Guides\3-Column\Safety Basics.docx")))
             Assert.Equal(1, doc.Sections(1).Borders(-2).LineStyle)
-            Assert.Contains("demonstration", Assert.Single(host.Messages))
+            Assert.Equal(Res("frmStartNewBook_DemoMode"), Assert.Single(host.Messages))
         End Using
     End Sub
     ' N1 branches: a cancelled dialog builds nothing; a participant guide has no introduction or
@@ -51,7 +68,7 @@ Public Class GuideTests
     ' a guide of the same name as its copy.
     <Fact>
     Public Sub NewGuideCancelledParticipantAndReference()
-        Using host = StartHost()
+        Using host = StartGuideHost()
             Ribbon1.FirstTimeRibbonClick = False
             host.WhenShown(Of frmStartNewBook)(Sub(f) f.Cancel_Button.PerformClick())
             host.Click("ClkNewDoc")
@@ -87,7 +104,7 @@ Public Class GuideTests
     ' yes to the style and header updates, gives the landscape widths and headers.
     <Fact>
     Public Sub AttachWritesTheVariablesThenLandscape()
-        Using host = StartHost()
+        Using host = StartGuideHost()
             Ribbon1.FirstTimeRibbonClick = False
             Dim doc = host.Word.ActiveDocument
             doc.Content.Text = "Course text"
@@ -114,6 +131,151 @@ Public Class GuideTests
             Assert.Equal("5.9", Var(doc, "Cell2Width"))
             Assert.Contains("Leader Guide, landscape", CStr(doc.Sections(2).Headers(1).Range.Text))
             Assert.Equal(6, host.Messages.Count)
+        End Using
+    End Sub
+    ' N3 and N4: a new module page and its lesson land at the cursor with their names, objective and
+    ' time, and a new lesson after them; the timing job's counts and minutes are recorded.
+    <Fact>
+    Public Sub NewModuleAndNewLessonLandWithNamesAndTimes()
+        Using host = StartGuideHost()
+            Dim doc = Guide(host)
+            host.WhenShown(Of frmNewModule)(Sub(f)
+                                                f.Module_Name.Text = "Hazards"
+                                                f.Lesson_Name.Text = "Spotting Hazards"
+                                                f.Lesson_Objective.Text = "Name three hazards."
+                                                f.Lesson_Hour.Text = "1"
+                                                f.Lesson_Minute.Text = "30"
+                                                f.OK_Button.PerformClick()
+                                            End Sub)
+            host.Click("ClkNewModule")
+            host.WhenShown(Of frmNewLesson)(Sub(f)
+                                                f.Lesson_Name.Text = "Reporting"
+                                                f.Lesson_Minute.Text = "45"
+                                                f.AddLesson_Yes.Checked = True
+                                                f.Lesson_Name.Text = "Review"
+                                                f.OK_Button.PerformClick()
+                                            End Sub)
+            host.Click("ClkNewLesson")
+            Dim names = Items(doc.Paragraphs).Where(Function(p) CStr(p.Style.NameLocal).StartsWith("LGP Module Name") Or CStr(p.Style.NameLocal) = "LGP Lesson Name").Select(Function(p) CStr(p.Range.Text).Trim(ChrW(12), ChrW(13))).ToList()
+            Assert.Equal({"Hazards", "Spotting Hazards", "Reporting", "Review"}, names)
+            Dim times = Items(doc.ContentControls).Select(Function(c) c.Tag & ":" & CStr(c.Range.Text)).ToList()
+            Assert.Equal({"Lesson Objective:Name three hazards.", "Lesson Time:1 hour 30 minutes", "Lesson Objective:Lesson objective", "Lesson Time:45 minutes", "Lesson Objective:Lesson objective", "Lesson Time:Lesson time"}, times)
+            Assert.Equal("1", Var(doc, "ModuleCount"))
+            Assert.Equal("3", Var(doc, "Module1NumberOfLessons"))
+            Assert.Equal("135", ModLessonTimeArray(0, 0, 0))
+            Assert.Equal("Hazards Module", doc.Tables(1).Title)
+        End Using
+    End Sub
+    ' N5: a lesson break and a module break land with their names, lengths, types and the
+    ' collection's break icon; a participant guide refuses the break.
+    <Fact>
+    Public Sub BreakPagesLandAndParticipantGuidesRefuseThem()
+        Using host = StartGuideHost()
+            Dim doc = Guide(host)
+            host.AnswerMessages(DialogResult.No)
+            For Each kind In {"Lesson", "Module"}
+                host.WhenShown(Of frmInsertBreak)(Sub(f)
+                                                      f.Break_Name.Text = kind & " Lunch"
+                                                      f.Break_Length.Text = "45"
+                                                      f.Break_Type.Text = "Meal"
+                                                      If kind = "Module" Then f.Button_NewModule.Checked = True Else f.Button_NewLesson.Checked = True
+                                                      f.BeginInvoke(New MethodInvoker(AddressOf f.OK_Button.PerformClick))
+                                                  End Sub)
+                host.Click("ClkNewBreak")
+            Next
+            Assert.Equal(2, host.Messages.Count)
+            For Each t In {1, 2}
+                Dim row = doc.Tables(t).Rows(3)
+                Assert.Equal(If(t = 1, "Lesson Lunch", "Module Lunch"), doc.Tables(t).Title)
+                Assert.Equal("45 minutes, Meal", CStr(row.Cells(2).Range.Text).Trim(ChrW(13), ChrW(7)))
+                Assert.Equal(Res("zLGPIconBreak"), row.Cells(1).Range.InlineShapes(1).AlternativeText)
+            Next
+            Dim pg = Guide(host, "PGProDoc")
+            host.WhenShown(Of frmInsertBreak)(Sub(f)
+                                                  f.Break_Name.Text = "Lunch"
+                                                  f.BeginInvoke(New MethodInvoker(Sub()
+                                                                                      f.OK_Button.PerformClick()
+                                                                                      f.Cancel_Button.PerformClick()
+                                                                                  End Sub))
+                                              End Sub)
+            host.Click("ClkNewBreak")
+            Assert.Equal(0, pg.Tables.Count)
+            Assert.Equal(Res("mod_ModuleLesson_BreakNotForPGPro"), host.Messages.Last())
+        End Using
+    End Sub
+    ' N6: a table splits before the cursor's row once the user agrees.
+    <Fact>
+    Public Sub TableSplitsAtTheCursor()
+        Using host = StartGuideHost()
+            Dim doc = Guide(host)
+            host.OnUi(Sub() doc.Tables.Add(doc.Content, 3, 2).Cell(2, 1).Range.Select())
+            host.AnswerMessages(DialogResult.Yes)
+            host.Click("ClkBreakTable")
+            Assert.Equal(2, doc.Tables.Count)
+            Assert.Equal(1, doc.Tables(1).Rows.Count)
+            Assert.Equal(Res("mod_Common_BreakTable"), Assert.Single(host.Messages))
+        End Using
+    End Sub
+
+    ' N7 and N8: a guide opened from the library gets back a missing zLGPEndOfStory, and in another a
+    ' missing ModuleSection, with no formatting error.
+    <Fact>
+    Public Sub OpenedGuideMissingItsModuleBoundsIsRepaired()
+        Using host = StartGuideHost()
+            For Each missing In {"zLGPEndOfStory", "ModuleSection"}
+                Dim doc = Guide(host)
+                doc.Variables.Add("NoTag", "True")
+                doc.Variables.Add("docSections", "3")
+                doc.Content.Text = "Cover" & vbCr & "Introduction" & vbCr & "Modules"
+                doc.Paragraphs(3).Range.InsertBreak(2)
+                doc.Paragraphs(2).Range.InsertBreak(2)
+                doc.Bookmarks.Add("ModuleSection", doc.Sections(3).Range.Paragraphs(1).Range)
+                doc.Bookmarks.Add("zLGPEndOfStory", doc.Sections(3).Range.Paragraphs(1).Range)
+                doc.Bookmarks(missing).Delete()
+                Dim path = ThisAddIn.LGProLibLcl & "Facilitator Guides\3-Column\" & missing & ".docx"
+                doc.SaveAs(path)
+                doc.Close()
+                Microsoft.Office.Core.FileDialog.PresetAnswer = {path}
+                host.Click("ClkOpenLG")
+                Assert.EndsWith(missing & ".docx", CStr(host.Word.ActiveDocument.FullName))
+                Assert.True(host.Word.ActiveDocument.Bookmarks.Exists(missing))
+                Assert.Equal(host.Word.ActiveDocument.Sections(3).Range.Start, host.Word.ActiveDocument.Bookmarks("ModuleSection").Range.Start)
+            Next
+            Assert.Empty(host.Messages)
+        End Using
+    End Sub
+    ' N8: a one-section guide (its cover found by the program name) gets its introduction and module
+    ' sections before the names the user picks, with their bookmarks.
+    <Fact>
+    Public Sub SectionRepairStartsTheSectionsAtTheChosenNames()
+        Using host = StartGuideHost()
+            Dim doc = Guide(host)
+            doc.Variables.Add("NoTag", "True")
+            doc.Content.Text = "Safety" & vbCr & "Welcome" & vbCr & "Hazards"
+            doc.Paragraphs(1).Style = "LGP Program Name"
+            doc.Paragraphs(2).Style = "LGP Lesson Name"
+            doc.Paragraphs(3).Style = "LGP Module Name"
+            Dim path = ThisAddIn.LGProLibLcl & "Facilitator Guides\3-Column\One.docx"
+            doc.SaveAs(path)
+            doc.Close()
+            host.WhenShown(Of frmDocSectionRepair)(Sub(f)
+                                                       Assert.Equal(Res("frmDocSectionRepair_CoverPage"), f.TextBox_Section1.Text)
+                                                       f.TextBox_Sections.Text = "3"
+                                                       f.ListBox1.SelectedIndex = 0
+                                                       f.Button_Section2.PerformClick()
+                                                       f.ListBox1.SelectedIndex = 1
+                                                       f.Button_Section3.PerformClick()
+                                                       f.OK_Button.PerformClick()
+                                                   End Sub)
+            Microsoft.Office.Core.FileDialog.PresetAnswer = {path}
+            host.Click("ClkOpenDoc")
+            doc = host.Word.ActiveDocument
+            Assert.Equal({"Safety", "Welcome", "Hazards"}, Items(doc.Sections).Select(Function(x) CStr(x.Range.Text).Trim(ChrW(12), ChrW(13))))
+            Assert.Equal("3", Var(doc, "docSections"))
+            Assert.Equal(doc.Sections(2).Range.Start, doc.Bookmarks("IntroductionSection").Range.Start)
+            Assert.Equal(doc.Sections(3).Range.Start, doc.Bookmarks("ModuleSection").Range.Start)
+            Assert.False(Items(doc.Bookmarks).Any(Function(b) CStr(b.Name).StartsWith("LGProExtract")))
+            Assert.Empty(host.Messages)
         End Using
     End Sub
 End Class

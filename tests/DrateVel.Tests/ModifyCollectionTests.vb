@@ -27,21 +27,191 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
-    ' C3: a block's ribbon label renamed in the icon dialog shows on the ribbon.
+    ' C3: a block's ribbon label renamed and its block icon changed in the icon dialog: the label
+    ' shows on the ribbon, and Done rebuilds the graphic cues page with a labelled icon per block.
     <Fact>
     Public Sub RenamedRibbonLabelShowsOnTheRibbon()
         Using host = StartHost()
             Dim pane = ModifyPane(host)
+            host.AnswerMessages(DialogResult.Yes, DialogResult.No)
             host.WhenShown(Of FrmRibbonIcons3)(Sub(f)
                                                    f.ComboBox1.SelectedIndex = f.ComboBox1.Items.IndexOf("Q & A")
                                                    f.RibbonIconLabel.Text = "Questions"
                                                    Ctl(f, "Button_Update_Labels").PerformClick()
-                                                   f.OK_Button.PerformClick()
+                                                   f.BlockIconChange.Checked = True
+                                                   f.LGProFileName.Text = "VC_Chat1"
+                                                   f.GetLGProIcon.PerformClick()
+                                                   Ctl(f, "Button_Update_Icons").PerformClick()
+                                                   f.BeginInvoke(Sub() f.OK_Button.PerformClick())
                                                End Sub)
             host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 0)
             host.Click("ClkRefresh")
             Assert.Equal("Questions", host.Label("ClkQA"))
+            Assert.Equal(2, host.Messages.Count)
+            Dim cues = host.Open(ThisAddIn.LGPMasters & "Modern\" & ThisAddIn.LGGCueWide)
+            Assert.Contains("Q & A", Txt(cues.Tables(2).Range))
+            Assert.Contains(CType(cues.InlineShapes, IEnumerable).Cast(Of Object), Function(s) s.AlternativeText = "Q & A Content Block Icon")
+        End Using
+    End Sub
+
+    ' C6: a bundle edited in the bundles dialog is what its ribbon button then inserts; the button
+    ' shows the new label.
+    <Fact>
+    Public Sub EditedBundleIsWhatItsButtonInserts()
+        Using host = StartHost()
+            Dim pane = ModifyPane(host)
+            host.WhenShown(Of frmBundles)(Sub(f)
+                                              ClickOn(host, f.Bundle02)
+                                              For Each name In {"Objective", "Q & A"}
+                                                  f.ListView1.SelectedItems.Clear()
+                                                  f.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = name).Selected = True
+                                                  f.Add_Button.PerformClick()
+                                              Next
+                                              f.Update_Button.PerformClick()
+                                              f.Close_Button.PerformClick()
+                                          End Sub)
+            host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 2)
+            Assert.Equal("Sequence Assigned", host.Label("ClkBundle2"))
+            Dim doc = NewGuide(host)
+            host.Click("ClkBundle2")
+            Assert.Equal({"zLGPIconObjective", "zLGPIconQA"}, {StyleOf(doc.Tables(1).Cell(1, 1).Range), StyleOf(doc.Tables(2).Cell(1, 1).Range)})
             Assert.Empty(host.Messages)
+        End Using
+    End Sub
+
+    ' C7: widths recorded in the lesson blocks dialog are the widths InsertBlock gives a block in a
+    ' guide formatted afterwards.
+    <Fact>
+    Public Sub RecordedLessonWidthsAreReadBackByInsertBlock()
+        Using host = StartHost()
+            Dim pane = ModifyPane(host, "Default")
+            Dim table As String = Setup.Native(ThisAddIn.LGPUserInterface & ThisAddIn.LGPTableFormat)
+            Dim saved As String = IO.File.ReadAllText(table)
+            Try
+                host.WhenShown(Of frmLessonBlocks)(Sub(f)
+                                                       f.Cell2Portrait_Width.Value = 3.9D
+                                                       f.Record_Settings.PerformClick()
+                                                       f.Button_Close.PerformClick()
+                                                   End Sub)
+                host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 3)
+                host.NewDocument()
+                host.AnswerMessages(DialogResult.Yes)
+                host.WhenShown(Of frmAttachFormat)(Sub(f) f.OK_Button.PerformClick())
+                host.Click("ClkAttachDoc")
+                host.Click("ClkQA")
+                Dim row = host.Word.ActiveDocument.Tables(1).Rows(1)
+                Assert.Equal(3.9 * 72, CDbl(row.Cells(2).Width), 1)
+                Assert.Equal(2.2 * 72, CDbl(row.Cells(3).Width), 1)
+            Finally
+                IO.File.WriteAllText(table, saved)
+            End Try
+        End Using
+    End Sub
+
+    ' C4, C5: a cue slot edited in the cues dialog, and a cue added to the personal list from it, are
+    ' stored in the collection's cue files.
+    <Fact>
+    Public Sub CueSlotAndPersonalCueAreStored()
+        Using host = StartHost()
+            Dim pane = ModifyPane(host)
+            host.WhenShown(Of frmMyIconsReorder)(Sub(f)
+                                                     f.AddICue.Checked = True
+                                                     f.LGProName.Text = "Stop"
+                                                     f.LGProFileName.Text = "LGP17_Important"
+                                                     f.ICueText.Text = "Stop here:"
+                                                     f.Button_AddOrUpdate.PerformClick()
+                                                     f.Save_Button.PerformClick()
+                                                     f.Close_Button.PerformClick()
+                                                 End Sub)
+            host.WhenShown(Of frmICues)(Sub(f)
+                                            ClickOn(host, f.Pic3)
+                                            f.LGProLabel.Text = "Talk"
+                                            f.LGProFileName.Text = "LGP17_Chat"
+                                            f.LGProICueText.Text = "Talk:"
+                                            f.UpdateIcon.PerformClick()
+                                            f.BeginInvoke(Sub()
+                                                              f.Modify_MyCustomCues_Yes.Checked = True
+                                                              f.OK_Button.PerformClick()
+                                                          End Sub)
+                                        End Sub)
+            host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 1)
+            Dim ini = host.Word.System
+            Assert.Equal("Talk", ini.PrivateProfileString(ThisAddIn.LGPUserInterface & ThisAddIn.LGPMYScriptIcons, "Facilitator Group", "Name3"))
+            Dim mine As String = ThisAddIn.LGPUserInterface & ThisAddIn.LGPMYIcons
+            Assert.Equal({"3", "Stop", "LGP17_Important", "Stop here:"}, {ini.PrivateProfileString(mine, "Master Controls", "Number"),
+                         ini.PrivateProfileString(mine, "Icon Names", "Name003"), ini.PrivateProfileString(mine, "Icon Files", "File003"),
+                         ini.PrivateProfileString(mine, "Icon Script", "Text003")})
+            Assert.Empty(host.Messages)
+        End Using
+    End Sub
+
+    ' C8: widths recorded in the TAG table dialog are stored in the collection's TAG table file.
+    <Fact>
+    Public Sub RecordedTagTableWidthsAreStored()
+        Using host = StartHost()
+            Dim pane = ModifyPane(host)
+            host.WhenShown(Of frmTAGtableFormat)(Sub(f)
+                                                     f.Cell1_Width.Value = 1.1D
+                                                     f.Record_Settings.PerformClick()
+                                                     f.Button_Close.PerformClick()
+                                                 End Sub)
+            host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 4)
+            Dim tag As String = ThisAddIn.LGPUserInterface & ThisAddIn.LGPTAGFormat
+            Assert.Equal("1.1", host.Word.System.PrivateProfileString(tag, "Column 1", "Width"))
+            Assert.Equal("2.6", host.Word.System.PrivateProfileString(tag, "Column 2", "3ColP"))
+        End Using
+    End Sub
+
+    ' C9: a naming term replaced in the naming dialog is replaced in the guide masters of its kind,
+    ' headers and footers included, and stored as the current term.
+    <Fact>
+    Public Sub NamingTermIsReplacedInTheMasters()
+        Using host = StartHost()
+            Dim pane = ModifyPane(host)
+            host.WhenShown(Of frmNamingConventions)(Sub(f)
+                                                        f.TextBox_Replace1.Text = "Trainer"
+                                                        f.Button_Update.PerformClick()
+                                                        f.Close()
+                                                    End Sub)
+            host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 9)
+            Dim folder As String = ThisAddIn.LGPMasters & "Modern\"
+            Assert.Equal("Trainer Guide", Txt(host.Open(folder & ThisAddIn.LGCover).Paragraphs(2).Range))
+            Assert.StartsWith("Trainer Guide", Txt(host.Open(folder & ThisAddIn.LGP_Portrait_HF).Sections(2).Headers(1).Range))
+            Assert.Equal("Participant Guide", Txt(host.Open(folder & ThisAddIn.PGCover).Paragraphs(2).Range))
+            Assert.Equal("Trainer", host.Word.System.PrivateProfileString(ThisAddIn.LGPUserInterface & ThisAddIn.LGPNamingConventions, "Names", "Current1"))
+        End Using
+    End Sub
+
+    ' C10: Open opens the part master or style guide chosen by audience, orientation, margin and
+    ' part in a Modify pane of its own; Close stores the part's show/hide flag and, after a Yes, the
+    ' style guide as the audience's preferred one.
+    <Fact>
+    Public Sub OpenedMastersAndStyleGuidesKeepTheirSettings()
+        Using host = StartHost()
+            Dim pane = ModifyPane(host)
+            host.AnswerMessages(DialogResult.Yes)
+            host.OnUi(Sub()
+                          pane.PartsToModify.SelectedIndex = 5
+                          pane.ComboBox_Orientation.SelectedIndex = 0
+                          pane.ComboBox_Margin.SelectedIndex = 0
+                          pane.Button_Part_Acknowledgment.Checked = True
+                          pane.Button_Open.PerformClick()
+                      End Sub)
+            Assert.Equal(ThisAddIn.LGAckReg, host.Word.ActiveDocument.Name)
+            Dim part = DirectCast(host.Panes.Last().Control, CustomPartsModify)
+            host.OnUi(Sub()
+                          part.CheckBox_Acknowledgment.Checked = False
+                          part.Button_Close.PerformClick()
+                          pane.PartsToModify.SelectedIndex = 8
+                          pane.Button_Participant.Checked = True
+                          pane.Button_Open.PerformClick()
+                      End Sub)
+            Assert.Equal(DrateVel.My.Resources.Resources.fileName_Styles2_Participant_Guidebook, host.Word.ActiveDocument.Name)
+            host.OnUi(Sub() DirectCast(host.Panes.Last().Control, CustomPartsModify).Button_Close.PerformClick())
+            Dim folder As String = ThisAddIn.LGPMasters & "Modern\"
+            Assert.Equal("False", host.Word.System.PrivateProfileString(folder & "zLGP_SH_Ctrl.ini", "SH", "Ack"))
+            Assert.Equal(DrateVel.My.Resources.Resources.fileName_Styles2_Participant_Guidebook, host.Word.System.PrivateProfileString(folder & "zLGPstyle.ini", "Participant", "File"))
+            Assert.Same(pane, host.Panes.Single().Control)
         End Using
     End Sub
 
@@ -51,14 +221,14 @@ Public Class ModifyCollectionTests
     End Function
 
     ''' <summary>
-    ''' Opens the Modify pane on the second collection as the collection manager does: its zMod.docx,
-    ''' then ThisAddIn.CustomPartsModify.
+    ''' Opens the Modify pane on a collection (the second one unless named) as the collection manager
+    ''' does: its zMod.docx, then ThisAddIn.CustomPartsModify.
     ''' </summary>
-    Friend Shared Function ModifyPane(host As WordHost) As CustomPartsModify
+    Friend Shared Function ModifyPane(host As WordHost, Optional collection As String = "Modern") As CustomPartsModify
         Ribbon1.FirstTimeRibbonClick = False
         host.OnUi(Sub()
-                      host.Word.Documents.Open(ThisAddIn.LGPMasters & "Modern\zMod.docx")
-                      host.AddIn.CustomPartsModify("Modern", host.Word.ActiveDocument, -1, False, False, False, False, False, "", "", True)
+                      host.Word.Documents.Open(ThisAddIn.LGPMasters & collection & "\zMod.docx")
+                      host.AddIn.CustomPartsModify(collection, host.Word.ActiveDocument, -1, False, False, False, False, False, "", "", True)
                   End Sub)
         Return DirectCast(host.Panes.Last().Control, CustomPartsModify)
     End Function
