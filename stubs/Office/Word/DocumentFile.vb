@@ -107,6 +107,8 @@ Namespace Microsoft.Office.Interop.Word
             b.EndStory(True)
             d.Main.RemoveRaw(0, d.Main.Length)
             b.Fill(d.Main)
+            ' an opened (or new) document has the insertion point at its start
+            d.ActiveWindow.Selection.SetTo(d.Main, 0, 0)
             For Each sec In d.SectionList()
                 sec.Doc = d
             Next
