@@ -25,6 +25,9 @@ Public Class WordHost
     Private watcher As System.Windows.Forms.Timer
     Private ReadOnly handlers As New List(Of KeyValuePair(Of Type, Action(Of Form)))
     Private ReadOnly handled As New HashSet(Of Form)
+    ' Every dialog seen open, disposed on the UI thread at shutdown as Word's window would on
+    ' exit, so none is left to a finalizer (Mono's WinForms lays a finalized owned form out).
+    Private ReadOnly seen As New HashSet(Of Form)
     Private answers As DialogResult()
     Private answerIndex As Integer
     Private handlerFailure As ExceptionDispatchInfo
@@ -130,6 +133,9 @@ Public Class WordHost
                      window.Dispose()
                      For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                          f.Close()
+                     Next
+                     For Each f As Form In seen
+                         If Not f.IsDisposed Then f.Dispose()
                      Next
                  End Try
              End Sub)
@@ -289,6 +295,7 @@ Public Class WordHost
     Private Sub WatchForms(sender As Object, e As EventArgs)
         Dim open As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
         handled.RemoveWhere(Function(f) Not open.Contains(f))
+        seen.UnionWith(open)
         For Each f As Form In open
             If f Is window OrElse Not f.Visible OrElse handled.Contains(f) Then Continue For
             Dim text As String = MessageText(f)
