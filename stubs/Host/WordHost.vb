@@ -13,6 +13,9 @@ Public Class WordHost
 
     Private Shared uiThread As Thread
     Private Shared marshal As Control
+    ' Word runs once in a process, as the add-in's modules expect (they keep the application they
+    ' first see): every host of the process starts the add-in on the same Word.
+    Private Shared processWord As Microsoft.Office.Interop.Word.Application
 
     Private wordApp As Object
     Private addInValue As ThisAddIn
@@ -22,6 +25,9 @@ Public Class WordHost
     Private watcher As System.Windows.Forms.Timer
     Private ReadOnly handlers As New List(Of KeyValuePair(Of Type, Action(Of Form)))
     Private ReadOnly handled As New HashSet(Of Form)
+    ' Every dialog seen open, disposed on the UI thread at shutdown as Word's window would on
+    ' exit, so none is left to a finalizer (Mono's WinForms lays a finalized owned form out).
+    Private ReadOnly seen As New HashSet(Of Form)
     Private answers As DialogResult()
     Private answerIndex As Integer
     Private handlerFailure As ExceptionDispatchInfo
@@ -91,7 +97,8 @@ Public Class WordHost
                  AddHandler window.FormClosed, Sub() closed.Set()
                  window.Show()
 
-                 wordApp = New Microsoft.Office.Interop.Word.Application()
+                 If processWord Is Nothing Then processWord = New Microsoft.Office.Interop.Word.Application()
+                 wordApp = processWord
                  Dim factory As New Microsoft.Office.Tools.Word.ApplicationFactory(wordApp)
                  addInValue = New ThisAddIn(factory, Nothing)
                  addInValue.RunInitialize()
@@ -119,12 +126,16 @@ Public Class WordHost
                  Try
                      If addInValue IsNot Nothing Then addInValue.RunShutdown()
                  Finally
+                     processWord.UnloadAddIns()
                      watcher.Stop()
                      watcher.Dispose()
                      If Not window.IsDisposed Then window.Close()
                      window.Dispose()
                      For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                          f.Close()
+                     Next
+                     For Each f As Form In seen
+                         If Not f.IsDisposed Then f.Dispose()
                      Next
                  End Try
              End Sub)
@@ -284,6 +295,7 @@ Public Class WordHost
     Private Sub WatchForms(sender As Object, e As EventArgs)
         Dim open As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
         handled.RemoveWhere(Function(f) Not open.Contains(f))
+        seen.UnionWith(open)
         For Each f As Form In open
             If f Is window OrElse Not f.Visible OrElse handled.Contains(f) Then Continue For
             Dim text As String = MessageText(f)
