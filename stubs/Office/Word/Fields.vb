@@ -241,9 +241,14 @@ Namespace Microsoft.Office.Interop.Word
             Return 0
         End Function
 
+        ' Keeps each field's result; a linked picture (Word's INCLUDEPICTURE field) becomes a
+        ' picture stored in the document.
         Public Function Unlink() As Object
             For Each f In Items()
                 f.Unlink()
+            Next
+            For Each s As InlineShape In rng.InlineShapes
+                If s.Type = WdInlineShapeType.wdInlineShapeLinkedPicture Then s.LinkFormat.BreakLink()
             Next
             Return Nothing
         End Function
