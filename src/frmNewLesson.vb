@@ -79,7 +79,7 @@ Public Class frmNewLesson
     Private Sub AddLesson_Yes_CheckedChanged(sender As Object, e As EventArgs) Handles AddLesson_Yes.CheckedChanged
         If AddLesson_Yes.Checked = True Then
             MsgText.Text = My.Resources.cMsg_ForHelp
-            If Lesson_Name.Text = Nothing Then Lesson_Name.Text = "New Lesson"
+            If Lesson_Name.Text = Nothing Or Lesson_Name.Text.Contains("Name}") Then Lesson_Name.Text = "New Lesson"
             If Lesson_Objective.Text = "{Lesson Objective}" Then Lesson_Objective.Text = ""
             If Not IsNumeric(Lesson_Hour.Text) Then Lesson_Hour.Text = ""
             If Not IsNumeric(Lesson_Minute.Text) Then Lesson_Minute.Text = ""
@@ -104,7 +104,7 @@ Public Class frmNewLesson
         If AddLesson_No.Checked = True Then
             Dim msgLesson As String
             If Lesson_Name.Text = Nothing Or Lesson_Name.Text.Contains("Name}") Then
-                If lCnt - 1 = 0 Then msgLesson = "lesson" Else msgLesson = "lessons"
+                If lCnt = 0 Then msgLesson = "lesson" Else msgLesson = "lessons"
                 NbrAdding.Text = "Adding " + (lCnt + 1).ToString + " " + msgLesson
             End If
             If lCnt = 0 Then msgLesson = "lesson" Else msgLesson = "lessons"

@@ -134,7 +134,7 @@ Public Class GuideTests
         End Using
     End Sub
     ' N3 and N4: a new module page and its lesson land at the cursor with their names, objective and
-    ' time, and a new lesson after them; the timing job's counts and minutes are recorded.
+    ' time, then two new lessons (one left unnamed); the timing job's counts and minutes are recorded.
     <Fact>
     Public Sub NewModuleAndNewLessonLandWithNamesAndTimes()
         Using host = StartGuideHost()
@@ -149,7 +149,6 @@ Public Class GuideTests
                                             End Sub)
             host.Click("ClkNewModule")
             host.WhenShown(Of frmNewLesson)(Sub(f)
-                                                f.Lesson_Name.Text = "Reporting"
                                                 f.Lesson_Minute.Text = "45"
                                                 f.AddLesson_Yes.Checked = True
                                                 f.Lesson_Name.Text = "Review"
@@ -157,7 +156,7 @@ Public Class GuideTests
                                             End Sub)
             host.Click("ClkNewLesson")
             Dim names = Items(doc.Paragraphs).Where(Function(p) CStr(p.Style.NameLocal).StartsWith("LGP Module Name") Or CStr(p.Style.NameLocal) = "LGP Lesson Name").Select(Function(p) CStr(p.Range.Text).Trim(ChrW(12), ChrW(13))).ToList()
-            Assert.Equal({"Hazards", "Spotting Hazards", "Reporting", "Review"}, names)
+            Assert.Equal({"Hazards", "Spotting Hazards", "New Lesson", "Review"}, names)
             Dim times = Items(doc.ContentControls).Select(Function(c) c.Tag & ":" & CStr(c.Range.Text)).ToList()
             Assert.Equal({"Lesson Objective:Name three hazards.", "Lesson Time:1 hour 30 minutes", "Lesson Objective:Lesson objective", "Lesson Time:45 minutes", "Lesson Objective:Lesson objective", "Lesson Time:Lesson time"}, times)
             Assert.Equal("1", Var(doc, "ModuleCount"))
