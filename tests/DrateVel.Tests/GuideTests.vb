@@ -22,12 +22,9 @@ Public Module Books
     End Function
 
     ' A guide of the given kind on the product template, as the attach job leaves one.
-    Public Function Guide(host As WordHost, Optional kind As String = "LGProDoc", Optional layout As String = "2") As Object
-        Ribbon1.FirstTimeRibbonClick = False
-        Dim doc = host.Word.Documents.Add(Template:=ThisAddIn.UserTemplates & ThisAddIn.ProductTemplate)
+    Public Function Guide(host As WordHost, Optional kind As String = "LGProDoc") As Object
+        Dim doc = NewGuide(host)
         doc.Variables.Add(kind, "1")
-        doc.Variables.Add("docLayout", layout)
-        doc.Variables.Add("docBlock", "3")
         Return doc
     End Function
 End Module
@@ -124,7 +121,7 @@ Public Class GuideTests
                                                    Assert.True(f.Button_Column_Three.Checked)
                                                    f.Button_Orient_Landscape.Checked = True
                                                    ' Clicked once this handler returns, so the host answers its questions.
-                                                   f.BeginInvoke(New MethodInvoker(AddressOf f.OK_Button.PerformClick))
+                                                   Later(f, AddressOf f.OK_Button.PerformClick)
                                                End Sub)
             host.Click("ClkAttachDoc")
             Assert.Equal("3", Var(doc, "docLayout"))
@@ -178,7 +175,7 @@ Public Class GuideTests
                                                       f.Break_Length.Text = "45"
                                                       f.Break_Type.Text = "Meal"
                                                       If kind = "Module" Then f.Button_NewModule.Checked = True Else f.Button_NewLesson.Checked = True
-                                                      f.BeginInvoke(New MethodInvoker(AddressOf f.OK_Button.PerformClick))
+                                                      Later(f, AddressOf f.OK_Button.PerformClick)
                                                   End Sub)
                 host.Click("ClkNewBreak")
             Next
@@ -192,10 +189,10 @@ Public Class GuideTests
             Dim pg = Guide(host, "PGProDoc")
             host.WhenShown(Of frmInsertBreak)(Sub(f)
                                                   f.Break_Name.Text = "Lunch"
-                                                  f.BeginInvoke(New MethodInvoker(Sub()
+                                                  Later(f, Sub()
                                                                                       f.OK_Button.PerformClick()
                                                                                       f.Cancel_Button.PerformClick()
-                                                                                  End Sub))
+                                                                                  End Sub)
                                               End Sub)
             host.Click("ClkNewBreak")
             Assert.Equal(0, pg.Tables.Count)
