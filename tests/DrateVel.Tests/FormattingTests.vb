@@ -183,12 +183,12 @@ Public Class FormattingTests
             host.WhenShown(Of frmTiming)(Sub(f)
                                              Assert.Equal({"Hazards", "Spotting (90 minutes)", "Reporting (45 minutes)"}, {f.TreeView2.Nodes(0).Nodes(0).Text, f.TreeView2.Nodes(0).Nodes(0).Nodes(0).Text, f.TreeView2.Nodes(0).Nodes(0).Nodes(1).Text})
                                              Later(f, Sub()
-                                                                                 f.Button_Agenda.PerformClick()
-                                                                                 f.DateTimePicker2.Value = f.DateTimePicker1.Value
-                                                                                 f.Button_Refresh.PerformClick()
-                                                                                 Assert.Equal(Res("cMsg_InvalidSelection"), f.MsgText.Text)
-                                                                                 f.Close()
-                                                                             End Sub)
+                                                 f.Button_Agenda.PerformClick()
+                                                 f.DateTimePicker2.Value = f.DateTimePicker1.Value
+                                                 f.Button_Refresh.PerformClick()
+                                                 Assert.Equal(Res("cMsg_InvalidSelection"), f.MsgText.Text)
+                                                 f.Close()
+                                             End Sub)
                                          End Sub)
             host.Click("ClkAgendaTiming")
             Dim rows = Items(d.Tables(1).Rows).Select(Function(r) CStr(r.Range.Text).Replace(ChrW(13), "").Replace(ChrW(7), "|")).ToArray()

@@ -190,9 +190,9 @@ Public Class GuideTests
             host.WhenShown(Of frmInsertBreak)(Sub(f)
                                                   f.Break_Name.Text = "Lunch"
                                                   Later(f, Sub()
-                                                                                      f.OK_Button.PerformClick()
-                                                                                      f.Cancel_Button.PerformClick()
-                                                                                  End Sub)
+                                                      f.OK_Button.PerformClick()
+                                                      f.Cancel_Button.PerformClick()
+                                                  End Sub)
                                               End Sub)
             host.Click("ClkNewBreak")
             Assert.Equal(0, pg.Tables.Count)
