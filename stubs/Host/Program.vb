@@ -3,6 +3,9 @@
 Public Module Program
     <STAThread>
     Public Sub Main()
+        ' Started in its own folder, as Word is, where the system's programs it starts (the
+        ' notepad.exe stand-in) are found.
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         Setup.Install(Setup.FindSetupFolder())
         Dim host As New WordHost()
         host.Start()
