@@ -274,4 +274,31 @@ Public Class GuideTests
             Assert.Empty(host.Messages)
         End Using
     End Sub
+    ' N8: a leader guide missing its introduction and Training at a Glance bookmarks gets them back,
+    ' the introduction at the section the user picks.
+    <Fact>
+    Public Sub OpenedGuideGetsItsIntroductionAndTableBack()
+        Using host = StartGuideHost()
+            Dim doc = Guide(host)
+            doc.Variables.Add("docSections", "3")
+            doc.Content.Text = "Cover" & vbCr & "Introduction" & vbCr & "Modules"
+            doc.Paragraphs(3).Range.InsertBreak(2)
+            doc.Paragraphs(2).Range.InsertBreak(2)
+            Dim s2 = doc.Sections(2).Range.Start
+            doc.Tables.Add(doc.Range(s2, s2), 1, 2)
+            Dim path = ThisAddIn.LGProLibLcl & "Facilitator Guides\3-Column\Intro.docx"
+            doc.SaveAs(path)
+            doc.Close()
+            host.WhenShown(Of frmDocSectionRepairIntro)(Sub(f)
+                                                            Assert.Equal(1, f.ListBox1.SelectedIndex)
+                                                            f.OK_Button.PerformClick()
+                                                        End Sub)
+            Microsoft.Office.Core.FileDialog.PresetAnswer = {path}
+            host.Click("ClkOpenDoc")
+            doc = host.Word.ActiveDocument
+            Assert.Equal(doc.Sections(2).Range.Start, doc.Bookmarks("IntroductionSection").Range.Start)
+            Assert.Equal(doc.Tables(1).Range.Start, doc.Bookmarks("TrainingAtAGlance").Range.Start)
+            Assert.Empty(host.Messages)
+        End Using
+    End Sub
 End Class
