@@ -363,6 +363,18 @@ Public Class WordHost
         uiThread.IsBackground = True
         uiThread.Start()
         ready.WaitOne()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf StopUiThread
+    End Sub
+
+    ' Before the process's domain goes, the windows left to the garbage collector are finalized
+    ' while the display is still there, and the UI thread ends its message loop.
+    Private Shared Sub StopUiThread(sender As Object, e As EventArgs)
+        marshal.Invoke(New MethodInvoker(Sub()
+                                               GC.Collect()
+                                               GC.WaitForPendingFinalizers()
+                                               Application.ExitThread()
+                                           End Sub))
+        uiThread.Join(5000)
     End Sub
 
     Public Sub OnUi(action As Action)
