@@ -20,7 +20,7 @@ Public Class FormattingTests
     ' of a table each one; a picture in another style stays.
     <Fact>
     Public Sub IconsHideAndShowInTablesAndLooseParagraphs()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim d = Doc(host, "zLGPIconSay:", "LGP Text:", "LGP Text:end")
             Dim cell = d.Tables.Add(d.Paragraphs(3).Range, 1, 2).Cell(1, 1).Range
             cell.Style = "zLGPIconSay"
@@ -38,7 +38,7 @@ Public Class FormattingTests
     ' F2: a linked picture is stored in the document, with tracked changes paused and on again.
     <Fact>
     Public Sub UnlinkStoresLinkedPictures()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim d = Doc(host, "LGP Text:a")
             d.InlineShapes.AddPicture(Picture, LinkToFile:=True, Range:=d.Range(0, 0))
             d.TrackRevisions = True
@@ -52,7 +52,7 @@ Public Class FormattingTests
     ' clipboard's text in place of the selection.
     <Fact>
     Public Sub ShortcutsToggleAndPasteText()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim d = Doc(host, "LGP Text:old words", "LGP Text:next")
             Dim before As Boolean = host.Word.AutoCorrect.ReplaceText
             host.Click("ClkInstTerm")
@@ -69,7 +69,7 @@ Public Class FormattingTests
     ' F5: the document's variables are written to <document>.ini, which the editor is given.
     <Fact>
     Public Sub DocumentVariablesGoToAnIniFile()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim d = Doc(host, "LGP Text:a")
             d.SaveAs(ThisAddIn.LGProLibLcl & "Vars.docx")
             Dim here = Environment.CurrentDirectory
@@ -90,7 +90,7 @@ Public Class FormattingTests
     ' told to put the cursor in one.
     <Fact>
     Public Sub FlowTableLetsTheRowsBreak()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim d = Doc(host, "LGP Text:a", "LGP Text:b")
             Dim t = d.Tables.Add(d.Paragraphs(1).Range, 2, 2)
             t.Rows.AllowBreakAcrossPages = 0
@@ -107,7 +107,7 @@ Public Class FormattingTests
     ' scan (when agreed to) restarts every list that follows other text.
     <Fact>
     Public Sub RestartNumbersContinuesRestartsAndScans()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim d = Doc(host, "LGP Number 1:a", "LGP Number 1:b", "LGP Text:text", "LGP Number 1:c", "LGP Number 1:d")
             For Each i In {1, 2, 4, 5}
                 d.Paragraphs(i).Range.ListFormat.ApplyNumberDefault()
@@ -132,7 +132,7 @@ Public Class FormattingTests
     ' alone, with no error.
     <Fact>
     Public Sub StyleConversionChangesEveryUseOfTheStyle()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim plain = host.Word.ActiveDocument
             plain.Content.Text = "plain"
             Dim d = Doc(host, "PGP Text:one", "PGP Bullet 1:two", "LGP Text:three")
@@ -150,7 +150,7 @@ Public Class FormattingTests
     ' F9: the fields of the text and of the headers show the document's values again.
     <Fact>
     Public Sub UpdateFieldsReachesEveryStory()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim d = Doc(host, "LGP Text:a")
             d.Variables.Add("Course", "Safety")
             d.Fields.Add(d.Range(0, 0), -1, "DOCVARIABLE Course")
@@ -164,7 +164,7 @@ Public Class FormattingTests
     ' ends when it starts is refused without an error.
     <Fact>
     Public Sub AgendaWritesTheLessonTimesAndRefusesAnEmptyDay()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim d = Doc(host, "LGP Text:Agenda", "LGP Text:")
             d.Bookmarks.Add("TrainingAtAGlance", d.Tables.Add(d.Paragraphs(2).Range, 1, 2).Range)
             host.OnUi(Sub() d.Paragraphs(d.Paragraphs.Count).Range.Select())
@@ -201,7 +201,7 @@ Public Class FormattingTests
     ' F11: the checked block types' blocks (the table holding the icon) are hidden.
     <Fact>
     Public Sub ShowHideHidesTheBlocksOfATickedType()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim d = Doc(host, "LGP Text:", "LGP Text:after")
             Dim t = d.Tables.Add(d.Paragraphs(1).Range, 1, 2)
             t.Cell(1, 1).Range.Style = "zLGPIconObjective"
@@ -220,7 +220,7 @@ Public Class FormattingTests
     ' F12: the paragraphs in the ticked answer style are removed.
     <Fact>
     Public Sub RemoveAnswersRemovesTheAnswerParagraphs()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim d = Doc(host, "LGP Number 3:answer one", "LGP Text:question", "LGP Number 3:answer two")
             host.WhenShown(Of frmRemoveAnswers)(Sub(f)
                                                     f.Style1_Checked.Checked = True

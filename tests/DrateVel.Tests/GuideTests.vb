@@ -1,13 +1,5 @@
 ' Guides on the product template built by the new-guide, attach, module, lesson and break jobs.
 Public Module Books
-    ' A host whose Word the Start module works on: Start keeps the Word it meets first (one per
-    ' process in Office), and every test brings its own.
-    Public Function StartGuideHost() As WordHost
-        Dim host = StartHost()
-        GetType(ThisAddIn).Assembly.GetType("DrateVel.Start").GetField("wApp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, host.Word)
-        Return host
-    End Function
-
     Public Function Var(doc As Object, name As String) As String
         Return getDocVar(name, doc)
     End Function
@@ -35,7 +27,7 @@ Public Class GuideTests
     ' it as a demonstration).
     <Fact>
     Public Sub NewLeaderGuideHasItsPartsSectionsVariablesAndBookmarks()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Ribbon1.FirstTimeRibbonClick = False
             host.WhenShown(Of frmStartNewBook)(Sub(f)
                                                    f.TextBox_ProgramName.Text = "Safety Basics"
@@ -65,7 +57,7 @@ Public Class GuideTests
     ' a guide of the same name as its copy.
     <Fact>
     Public Sub NewGuideCancelledParticipantAndReference()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Ribbon1.FirstTimeRibbonClick = False
             host.WhenShown(Of frmStartNewBook)(Sub(f) f.Cancel_Button.PerformClick())
             host.Click("ClkNewDoc")
@@ -101,7 +93,7 @@ Public Class GuideTests
     ' yes to the style and header updates, gives the landscape widths and headers.
     <Fact>
     Public Sub AttachWritesTheVariablesThenLandscape()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Ribbon1.FirstTimeRibbonClick = False
             Dim doc = host.Word.ActiveDocument
             doc.Content.Text = "Course text"
@@ -134,7 +126,7 @@ Public Class GuideTests
     ' time, then two new lessons (one left unnamed); the timing job's counts and minutes are recorded.
     <Fact>
     Public Sub NewModuleAndNewLessonLandWithNamesAndTimes()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim doc = Guide(host)
             host.WhenShown(Of frmNewModule)(Sub(f)
                                                 f.Module_Name.Text = "Hazards"
@@ -166,7 +158,7 @@ Public Class GuideTests
     ' collection's break icon; a participant guide refuses the break.
     <Fact>
     Public Sub BreakPagesLandAndParticipantGuidesRefuseThem()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim doc = Guide(host)
             host.AnswerMessages(DialogResult.No)
             For Each kind In {"Lesson", "Module"}
@@ -202,7 +194,7 @@ Public Class GuideTests
     ' N6: a table splits before the cursor's row once the user agrees.
     <Fact>
     Public Sub TableSplitsAtTheCursor()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim doc = Guide(host)
             host.OnUi(Sub() doc.Tables.Add(doc.Content, 3, 2).Cell(2, 1).Range.Select())
             host.AnswerMessages(DialogResult.Yes)
@@ -217,7 +209,7 @@ Public Class GuideTests
     ' missing ModuleSection, with no formatting error.
     <Fact>
     Public Sub OpenedGuideMissingItsModuleBoundsIsRepaired()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             For Each missing In {"zLGPEndOfStory", "ModuleSection"}
                 Dim doc = Guide(host)
                 doc.Variables.Add("NoTag", "True")
@@ -244,7 +236,7 @@ Public Class GuideTests
     ' sections before the names the user picks, with their bookmarks.
     <Fact>
     Public Sub SectionRepairStartsTheSectionsAtTheChosenNames()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim doc = Guide(host)
             doc.Variables.Add("NoTag", "True")
             doc.Content.Text = "Safety" & vbCr & "Welcome" & vbCr & "Hazards"
@@ -278,7 +270,7 @@ Public Class GuideTests
     ' the introduction at the section the user picks.
     <Fact>
     Public Sub OpenedGuideGetsItsIntroductionAndTableBack()
-        Using host = StartGuideHost()
+        Using host = StartHost()
             Dim doc = Guide(host)
             doc.Variables.Add("docSections", "3")
             doc.Content.Text = "Cover" & vbCr & "Introduction" & vbCr & "Modules"
