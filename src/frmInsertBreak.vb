@@ -69,7 +69,7 @@ Public Class frmInsertBreak
         MsgText.Text = My.Resources.cMsg_ForHelp
     End Sub
 
-    Private Sub AddNewBreakLesson()
+    Private Sub AddNewBreakLesson(Optional ByVal entryName As String = "zLGP Break Lesson", Optional ByVal placeholder As String = Nothing)
         Dim IconVar As String = Nothing
         docLayout = getDocVar("docLayout", doc)
         docBlock = getDocVar("docBlock", doc)
@@ -77,13 +77,13 @@ Public Class frmInsertBreak
         ' Any docLayout other than 2 or 3 uses the Portrait entry.
         Select Case docLayout
             Case 1
-                xRng = doc.AttachedTemplate.AutoTextEntries("zLGP Break Lesson Portrait").Insert(Where:=wApp.Selection.Range, RichText:=True)
+                xRng = doc.AttachedTemplate.AutoTextEntries(entryName & " Portrait").Insert(Where:=wApp.Selection.Range, RichText:=True)
             Case 2
-                xRng = doc.AttachedTemplate.AutoTextEntries("zLGP Break Lesson PT Wide").Insert(Where:=wApp.Selection.Range, RichText:=True)
+                xRng = doc.AttachedTemplate.AutoTextEntries(entryName & " PT Wide").Insert(Where:=wApp.Selection.Range, RichText:=True)
             Case 3
-                xRng = doc.AttachedTemplate.AutoTextEntries("zLGP Break Lesson LS").Insert(Where:=wApp.Selection.Range, RichText:=True)
+                xRng = doc.AttachedTemplate.AutoTextEntries(entryName & " LS").Insert(Where:=wApp.Selection.Range, RichText:=True)
             Case Else
-                xRng = doc.AttachedTemplate.AutoTextEntries("zLGP Break Lesson Portrait").Insert(Where:=wApp.Selection.Range, RichText:=True)
+                xRng = doc.AttachedTemplate.AutoTextEntries(entryName & " Portrait").Insert(Where:=wApp.Selection.Range, RichText:=True)
         End Select
 
         ' The search runs backward and stops at the document start, so it finds the placeholder in
@@ -91,7 +91,7 @@ Public Class frmInsertBreak
         ' name.
         With wApp.Selection.Find
             .ClearFormatting()
-            .Text = My.Resources.mod_ModuleLesson_NewLesson 'String to find. 
+            .Text = If(placeholder, My.Resources.mod_ModuleLesson_NewLesson) 'String to find. 
             .Forward = False
             .Wrap = Word.WdFindWrap.wdFindStop
             .Format = False
@@ -150,7 +150,7 @@ Public Class frmInsertBreak
     ''' the place of the "New Module" placeholder.
     ''' </summary>
     Private Sub AddNewBreakModule()
-        AddBreakPage("zLGP Break Module", My.Resources.mod_ModuleLesson_NewModule)
+        AddNewBreakLesson("zLGP Break Module", My.Resources.mod_ModuleLesson_NewModule)
     End Sub
 
     ''' <summary>
@@ -158,76 +158,7 @@ Public Class frmInsertBreak
     ''' "zLGP Break Continue" entries.
     ''' </summary>
     Private Sub AddNewBreakContinued()
-        AddBreakPage("zLGP Break Continue", My.Resources.mod_ModuleLesson_NewLesson)
-    End Sub
-
-    ''' <summary>
-    ''' The steps of AddNewBreakLesson for the entry named entryName plus the layout ("Portrait",
-    ''' "PT Wide" or "LS"): page break, entry, name in place of the placeholder, table title, the
-    ''' collection's break icon, length and type in row 3, and the cursor after the table.
-    ''' </summary>
-    Private Sub AddBreakPage(ByVal entryName As String, ByVal placeholder As String)
-        Dim IconVar As String = Nothing
-        docLayout = getDocVar("docLayout", doc)
-        docBlock = getDocVar("docBlock", doc)
-        wApp.Selection.InsertBreak(Word.WdBreakType.wdPageBreak)
-        Select Case docLayout
-            Case "2"
-                xRng = doc.AttachedTemplate.AutoTextEntries(entryName & " PT Wide").Insert(Where:=wApp.Selection.Range, RichText:=True)
-            Case "3"
-                xRng = doc.AttachedTemplate.AutoTextEntries(entryName & " LS").Insert(Where:=wApp.Selection.Range, RichText:=True)
-            Case Else
-                xRng = doc.AttachedTemplate.AutoTextEntries(entryName & " Portrait").Insert(Where:=wApp.Selection.Range, RichText:=True)
-        End Select
-
-        With wApp.Selection.Find
-            .ClearFormatting()
-            .Text = placeholder
-            .Forward = False
-            .Wrap = Word.WdFindWrap.wdFindStop
-            .Format = False
-            .Execute()
-        End With
-
-        wApp.Selection.TypeText(BreakName)
-        wApp.Selection.Tables(1).Range.Select()
-        If wApp.Version >= "14.0" Then wApp.Selection.Tables(1).Title = BreakName
-        xRng = wApp.Selection.Range
-        LoadCellWidthVariables()
-
-        xRng = wApp.Selection.Tables(1).Rows(3).Range
-        xRng = xRng.Cells(1).Range
-        iRng = xRng.InlineShapes(1).Range
-        iRng.Delete()
-        iRng.InlineShapes.AddPicture(GetBlockIconFile("zLGPIconBreak", IconVar))
-        If IconVar <> "" Then
-            Kill(ThisAddIn.LGPUserTempDir & IconVar)
-        End If
-        iRng = xRng.Cells(1).Range
-        iRng.InlineShapes(1).AlternativeText = My.Resources.zLGPIconBreak
-        If wApp.Version >= "14.0" Then iRng.Cells(1).Range.InlineShapes(1).Title =
-            wApp.System.PrivateProfileString(ThisAddIn.LGPUserInterface & ThisAddIn.LGPRibbonIconName, "Content Blocks", "ClkModuleBreak")
-
-        xRng = wApp.Selection.Tables(1).Rows(3).Range
-        iRng = xRng.Cells(2).Range
-        For Each cc As Word.ContentControl In iRng.ContentControls
-            If cc.Tag = "Lesson Time" Then cc.Range.Text = Break_Length.Text
-        Next cc
-        If iRng.Fields.Count > 0 Then
-            iRng.Fields(1).Select()
-            wApp.Selection.Text = Break_Type.Text
-        End If
-
-        xRng = xRng.Rows(1).Range
-        xRng.Collapse(Word.WdCollapseDirection.wdCollapseEnd)
-        xRng.Select()
-
-        If wApp.Selection.Information(Word.WdInformation.wdWithInTable) Then
-            wApp.Selection.MoveDown(Word.WdUnits.wdLine, 1)
-        End If
-        If InTable And wApp.Selection.Information(Word.WdInformation.wdWithInTable) = False Then
-            wApp.Selection.Delete()
-        End If
+        AddNewBreakLesson("zLGP Break Continue")
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
