@@ -8,7 +8,8 @@
 '
 ' A workbook file, whatever its extension (.xlsx, .xlsm), is this XML. Rows and cells that are
 ' left out are empty; r is the row number, c the column number (or its letters: c="E"); t marks a
-' value that is not text: t="n" number, t="d" date (ISO), t="b" true/false.
+' value that is not text: t="n" number, t="d" date (ISO), t="b" true/false. Characters XML can't
+' hold are written _xHHHH_ (hex code), as in Excel's own format.
 '   <workbook>
 '     <sheet name="Classroom-Based">
 '       <row r="1"><c c="1">Flag</c><c c="5">Name</c></row>
@@ -361,9 +362,31 @@ Namespace Microsoft.Office.Interop.Excel
             ElseIf TypeOf v Is Boolean Then
                 e.Add(New XAttribute("t", "b"), If(CBool(v), "true", "false"))
             Else
-                e.Add(v.ToString())
+                e.Add(Escape(v.ToString()))
             End If
             Return e
+        End Function
+
+        ' Text keeps the characters XML can't hold (a page break's Chr(12) and other control
+        ' characters) as _xHHHH_, as Excel's own file format does; a literal "_x" that would read
+        ' as such a code gets its underscore escaped as _x005F_.
+        Private Shared ReadOnly CodeLike As New Text.RegularExpressions.Regex("_(?=x[0-9A-Fa-f]{4}_)")
+        Private Shared ReadOnly Code As New Text.RegularExpressions.Regex("_x([0-9A-Fa-f]{4})_")
+
+        Private Shared Function Escape(text As String) As String
+            Dim sb As New Text.StringBuilder()
+            For Each ch In CodeLike.Replace(text, "_x005F_")
+                If ch < ChrW(32) AndAlso ch <> vbTab AndAlso ch <> vbLf AndAlso ch <> vbCr OrElse ch = ChrW(&HFFFE) OrElse ch = ChrW(&HFFFF) Then
+                    sb.Append("_x").Append(AscW(ch).ToString("X4")).Append("_"c)
+                Else
+                    sb.Append(ch)
+                End If
+            Next
+            Return sb.ToString()
+        End Function
+
+        Private Shared Function Unescape(text As String) As String
+            Return Code.Replace(text, Function(m) ChrW(Convert.ToInt32(m.Groups(1).Value, 16)).ToString())
         End Function
 
         Friend Shared Function FromXml(book As Workbook, s As XElement) As Worksheet
@@ -378,7 +401,7 @@ Namespace Microsoft.Office.Interop.Excel
                         Case "n" : ws.Data((r, col)) = Double.Parse(text, CultureInfo.InvariantCulture)
                         Case "d" : ws.Data((r, col)) = Date.Parse(text, CultureInfo.InvariantCulture)
                         Case "b" : ws.Data((r, col)) = Boolean.Parse(text)
-                        Case Else : If text <> "" Then ws.Data((r, col)) = text
+                        Case Else : If text <> "" Then ws.Data((r, col)) = Unescape(text)
                     End Select
                 Next
             Next
