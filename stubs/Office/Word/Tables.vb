@@ -187,42 +187,6 @@ Namespace Microsoft.Office.Interop.Word
             End Set
         End Property
 
-        Public Property TopPadding As Single
-            Get
-                Return CSng(G("TopPadding", 0))
-            End Get
-            Set(value As Single)
-                P("TopPadding", value)
-            End Set
-        End Property
-
-        Public Property BottomPadding As Single
-            Get
-                Return CSng(G("BottomPadding", 0))
-            End Get
-            Set(value As Single)
-                P("BottomPadding", value)
-            End Set
-        End Property
-
-        Public Property LeftPadding As Single
-            Get
-                Return CSng(G("LeftPadding", 5.4F))
-            End Get
-            Set(value As Single)
-                P("LeftPadding", value)
-            End Set
-        End Property
-
-        Public Property RightPadding As Single
-            Get
-                Return CSng(G("RightPadding", 5.4F))
-            End Get
-            Set(value As Single)
-                P("RightPadding", value)
-            End Set
-        End Property
-
         Public Property ApplyStyleHeadingRows As Boolean
             Get
                 Return CBool(G("ApplyStyleHeadingRows", True))
