@@ -349,7 +349,7 @@ Module Common
                  "zLGPIconC12", "zLGPIconC13", "zLGPIconC14", "zLGPIconC15", "zLGPIconEmpty", "zLGPIconFlipchart", _
                  "zLGPIconGroupActivity", "zLGPIconHandouts", "zLGPIconInstGame", "zLGPIconKeyPoints", "zLGPIconLabExercise", "zLGPIconLCD", "zLGPIconOverhead", "zLGPIconParticipantWorkbook", "zLGPIconProcessSteps", "zLGPIconProgramPurpose", "zLGPIconQA", "zLGPIconRolePlay", "zLGPIconSay", _
                 "zLGPIconObjective", "zLGPIconLessonTime", "zLGPIconTool", "zLGPIconTrainerNote", "zLGPIconTransition", "zLGPIconVideo", "zLGPIconHighlight", _
-                "zLGPIconSpeakerNotes", "zLGPIconPictureImage", "zLGPIcon2ColumnTbl", "zLGPIcon3ColumTbl", "zLGPIcon4ColumnTbl", "zLGPIconCaseStudy", "zLGPIconEmptyBlock", _
+                "zLGPIconSpeakerNotes", "zLGPIconPictureImage", "zLGPIcon2ColumnTbl", "zLGPIcon3ColumnTbl", "zLGPIcon4ColumnTbl", "zLGPIconCaseStudy", "zLGPIconEmptyBlock", _
                 "zLGPExtractPurpose", "zLGPExtractLearningObjectives", "zLGPIconPurpose", "zLGPIconTime", "zLGPIconProcess", "zLGPIconMaterials"
                 Return True
             Case Else

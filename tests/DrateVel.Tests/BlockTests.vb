@@ -117,6 +117,12 @@ Public Class BlockTests
             Assert.True(CBool(inner.Rows(1).HeadingFormat))
             Assert.Equal("zLGPIcon3ColumnTbl", StyleOf(doc.Tables(1).Cell(1, 1).Range))
             Assert.Equal(36, doc.Tables(1).Cell(1, 1).Width)
+            ' B10 and F1: Next 3-Column Table goes to it, and Hide icons hides its icon.
+            doc.Range(0, 0).Select()
+            host.Click("ClkNext3Column")
+            Assert.Equal("zLGPIcon3ColumnTbl", StyleOf(host.Word.Selection.Range))
+            host.Click("ClkPGPHideIcons")
+            Assert.NotEqual(0, CInt(doc.InlineShapes(1).Range.Font.Hidden))
         End Using
     End Sub
 
