@@ -82,20 +82,29 @@ Public Class CueNavTests
         Using host = StartHost()
             Dim doc = NewGuide(host)
             host.Click("ClkKeyPoints")
-            doc.Range(0, 0).Select()
+            doc.Content.Paragraphs.Last.Range.Select()
+            Microsoft.Office.Core.FileDialog.PresetAnswer = {ThisAddIn.LGPUserMYIcons & "MyCue.png"}
+            host.Click("ClkPicBlock")
             host.Click("ClkICuesDialog")
             host.Click("ClkNavPane")
             Dim nav = Pane(Of NavPane)(host)
             Dim names = nav.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
-            Assert.Contains("Key Points", names)
             Assert.Contains("Chat", names)
             Assert.DoesNotContain("Nothing", names)
-            host.OnUi(Sub()
-                          Dim item = nav.ListView1.Items(names.IndexOf("Key Points"))
-                          item.Focused = True
-                          item.Selected = True
-                      End Sub)
-            Assert.Equal("zLGPIconKeyPoints", StyleOf(host.Word.Selection.Range))
+            Dim pick = Function(index As Integer)
+                           doc.Range(0, 0).Select()
+                           host.OnUi(Sub()
+                                         Dim item = nav.ListView1.Items(index)
+                                         item.Focused = True
+                                         item.Selected = True
+                                     End Sub)
+                           Return StyleOf(host.Word.Selection.Range)
+                       End Function
+            Assert.Equal("zLGPIconKeyPoints", pick(names.IndexOf("Key Points")))
+            ' Each picture entry, the ILT and VILT ones, goes to the picture block.
+            Dim pictures = Enumerable.Range(0, names.Count).Where(Function(i) names(i).EndsWith("Picture")).ToList()
+            Assert.Equal(4, pictures.Count)
+            Assert.All(pictures, Sub(i) Assert.Equal("zLGPIconPicHolder", pick(i)))
             host.Click("ClkNavPane")
             host.Click("ClkICuesDialog")
             Assert.Empty(host.Panes)
