@@ -37,7 +37,7 @@ Public Class BlockTests
             Dim doc = NewGuide(host)
             host.Click("ClkGoToILTBlocks")
             Dim cb = Pane(Of ContentBlockControl)(host)
-            ClickOn(host, cb.Pic09File)
+            ClickOn(host, cb.Pic26File)
             Assert.Equal(0, doc.Tables.Count)
             ClickOn(host, cb.Pic03File)
             Dim row = doc.Tables(1).Rows(1)
@@ -86,6 +86,16 @@ Public Class BlockTests
             Assert.Equal(14348258, row.Cells(3).Shading.BackgroundPatternColor)
             Assert.Equal("Notes", Txt(row.Cells(3).Range.Paragraphs(1).Range))
             Assert.Equal("LGP Title", StyleOf(row.Cells(3).Range))
+            ' Every block button the ribbon shows inserts a block of its own.
+            Dim xml = XDocument.Parse(New Ribbon1().GetCustomUI("Microsoft.Word.Document"))
+            Dim ids = xml.Descendants().Where(Function(e) CStr(e.Attribute("onAction")) = "ClkBlock").Select(Function(e) CStr(e.Attribute("id"))).Where(AddressOf host.IsVisible).ToList()
+            For Each id In ids
+                doc.Content.Paragraphs.Last.Range.Select()
+                host.Click(id)
+                Assert.True(ids.IndexOf(id) + 2 = doc.Tables.Count, id)
+                Assert.StartsWith("zLGPIcon", StyleOf(doc.Tables(doc.Tables.Count).Cell(1, 1).Range))
+            Next
+            Assert.Empty(host.Messages)
         End Using
     End Sub
 
