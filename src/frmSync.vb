@@ -194,13 +194,13 @@ Public Class frmSync
                 rng = CellText(destRows(k), 2)
                 rng.FormattedText = CellText(srceRows(k), 2).FormattedText
             End If
-            If SyncRef <> 1 And srceRows(k).Cells.Count > 2 And destRows(k).Cells.Count > 2 Then
-                srceModC3Rng = CellText(srceRows(k), 3)
+            If SyncRef <> 1 And destRows(k).Cells.Count > 2 Then
                 destModC3rng = CellText(destRows(k), 3)
                 If ThisAddIn.uPrefSyncPageCol3 Then
                     pgNbr = srceRows(k).Range.Information(WdInformation.wdActiveEndPageNumber)
                     destModC3rng.Text = My.Resources.cMsg_Page & " " & pgNbr.ToString
-                Else
+                ElseIf srceRows(k).Cells.Count > 2 Then
+                    srceModC3Rng = CellText(srceRows(k), 3)
                     destModC3rng.FormattedText = srceModC3Rng.FormattedText
                 End If
             End If

@@ -91,7 +91,7 @@ Namespace Microsoft.Office.Interop.Word
     Public Enum WdInformation
         wdWithInTable = 12
         wdAtEndOfRowMarker = 31
-        wdActiveEndPageNumber = 2
+        wdActiveEndPageNumber = 3
     End Enum
     Public Enum WdInlineShapeType
         wdInlineShapePicture = 3

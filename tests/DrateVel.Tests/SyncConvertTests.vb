@@ -31,6 +31,28 @@ Public Class SyncConvertTests
         End Using
     End Sub
 
+    ' X1: with the preference on, a block's page reference is the page its source block is on,
+    ' from a 2-column participant guide into a leader guide and from there into a 3-column one.
+    <Fact>
+    Public Sub SyncWritesTheSourcesPageNumbersBothWays()
+        Using host = StartHost()
+            ThisAddIn.uPrefSyncPageCol3 = True
+            Dim col3 = "<table><tr><tc><p style=""zLGPIconKeyPoints""/></tc><tc><p>Point</p></tc><tc><p>Old</p></tc></tr></table>"
+            Dim pg2 = OpenGuide(host, "<p><br/></p>" & Block("zLGPIconKeyPoints", "Point"), DocVar("PGProDoc", "1"))
+            Dim lg = OpenGuide(host, "<p><br/></p><p><br/></p>" & col3, DocVar("LGProDoc", "1"))
+            Dim pg3 = OpenGuide(host, col3, DocVar("PGProDoc", "1"))
+            For Each pair In {({pg2, lg}), ({lg, pg3})}
+                host.WhenShown(Of frmSync)(Sub(f)
+                                               f.SyncPageRefs.SetItemChecked(f.SyncPageRefs.Items.IndexOf("Key Points"), True)
+                                               Later(f, AddressOf f.OK_Button.PerformClick)
+                                           End Sub)
+                host.WhenShown(Of frmSyncPG)(Sub(f) PickGuides(f, pair(0).Name, pair(1).Name))
+                host.Click("ClkSync")
+            Next
+            Assert.Equal({"Page 2", "Page 3"}, host.OnUi(Function() {CStr(lg.Tables(1).Cell(1, 3).Range.Text), CStr(pg3.Tables(1).Cell(1, 3).Range.Text)}).Select(Function(t) t.TrimEnd(ChrW(13), ChrW(7))).ToArray())
+        End Using
+    End Sub
+
     ' X1: nothing ticked, the same guide twice, and block counts that differ each stop the sync.
     <Fact>
     Public Sub SyncStopsWithoutATickTheSameGuideOrCountsThatDiffer()
