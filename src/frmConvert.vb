@@ -18,23 +18,7 @@ Public Class frmConvert
         ' step fails.
         setDocVar("LGPconversion", True, doc)
 
-        If CheckBox_Cover.Checked Then RemoveCover()
-
-        RemoveHF()
-
-        RemoveBreaks()
-
-        ConvertTextBoxes()
-
-        RemoveTOC()
-
-        RemoveColumns()
-
-        ConvertShapes()
-
-        ConvertTables()
-
-        ConvertStyles()
+        RunSteps(doc)
 
         Beep()
 
@@ -52,6 +36,32 @@ Public Class frmConvert
 
         Me.Close()
     End Sub
+
+    ''' <summary>
+    ''' The listed steps, on target. The eLearning import runs them too, on its copy of the guide.
+    ''' </summary>
+    Friend Sub RunSteps(target As Document)
+        doc = target
+
+        If CheckBox_Cover.Checked Then RemoveCover()
+
+        RemoveHF()
+
+        RemoveBreaks()
+
+        ConvertTextBoxes()
+
+        RemoveTOC()
+
+        RemoveColumns()
+
+        ConvertShapes()
+
+        ConvertTables()
+
+        ConvertStyles()
+    End Sub
+
     ''' <summary>
     ''' The cover is the first section when there are several, otherwise the first page.
     ''' </summary>

@@ -115,17 +115,24 @@ Public Class SyncConvertTests
         End Using
     End Sub
 
-    ' X4: the import works on a copy, flattened, with the guide's names as Word headings.
+    ' X4: the import works on a copy without its cover, tables, text boxes and floating shapes,
+    ' captions keep their style when asked, and the guide's names become Word headings.
     <Fact>
     Public Sub ImportPreparesAFlatCopyWithHeadings()
         Using host = StartHost()
-            Dim doc = OpenGuide(host, "<p style=""LGP Module Name"">Module A<br/></p><p style=""LGP Lesson Name"">Lesson 1</p><p style=""LGP Title"">Steps</p>")
-            host.WhenShown(Of frmArticulate)(Sub(f) f.Button_Run.PerformClick())
+            Dim doc = OpenGuide(host, "<section><p style=""Title"">Cover</p></section><section><p style=""LGP Module Name"">Module A<br/></p><p style=""LGP Lesson Name"">Lesson 1</p>" &
+                                Block("zLGPIconKeyPoints", "Point") & "<shape kind=""textbox""><p>Boxed</p></shape><shape file=""a.png""/><p style=""Caption"">Figure 1</p><p style=""LGP Title"">Steps</p></section>")
+            host.WhenShown(Of frmArticulate)(Sub(f)
+                                                 f.CheckBox_Cover.Checked = True
+                                                 f.CheckBox_Caption.Checked = True
+                                                 f.Button_Run.PerformClick()
+                                             End Sub)
             host.Click("ClkArticulate")
             Dim copy = host.Word.ActiveDocument
             Assert.NotSame(doc, copy)
-            Assert.Equal({"Heading 1|Module A", "Heading 2|Lesson 1", "Heading 3|Steps"}, Paras(host, copy).Where(Function(p) Not p.EndsWith("|")).ToArray())
-            Assert.Equal("LGP Module Name", Paras(host, doc)(0).Split("|"c)(0))
+            Assert.Equal({"Heading 1|Module A", "Heading 2|Lesson 1", "LGP Text|Point", "LGP Text|Boxed", "Caption|" & ChrW(1) & "Figure 1", "Heading 3|Steps"}, Paras(host, copy).Where(Function(p) Not p.EndsWith("|")).ToArray())
+            Assert.Equal({0, 0, 1}, host.OnUi(Function() {CInt(copy.Tables.Count), CInt(copy.Shapes.Count), CInt(copy.InlineShapes.Count)}))
+            Assert.Equal("Title|Cover", Paras(host, doc)(0))
         End Using
     End Sub
 

@@ -439,6 +439,15 @@ Namespace Microsoft.Office.Interop.Word
             Return ish
         End Function
 
+        ' A copy of the shape, its text box text included, anchored at r.
+        Friend Function CopyTo(r As Range) As Shape
+            Dim s = r.St.Doc.Shapes.Make(r, Type)
+            s.FileName = FileName : s.Width = Width : s.Height = Height : s.Left = Left : s.Top = Top
+            s.AlternativeText = AlternativeText : s.Title = Title
+            s.TextFrame.St.InsertFragment(0, mFrame.St.Extract(0, mFrame.St.LastEditable()))
+            Return s
+        End Function
+
         Public Function ZOrder(ZOrderCmd As Integer) As Object
             Return Nothing
         End Function

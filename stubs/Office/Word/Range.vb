@@ -135,11 +135,16 @@ Namespace Microsoft.Office.Interop.Word
             End Get
             Set(value As Range)
                 Dim fr = value.St.Extract(value.S, value.E)
+                ' Floating shapes anchored in the copied text come with it, as in Word.
+                Dim shps = If(value.St.Doc Is Nothing, New List(Of Shape), value.St.Doc.Shapes.AnchoredIn(value))
                 Dim a = S
                 St.Delete(a, E)
                 Dim n = St.InsertFragment(a, fr)
                 a = St.LastInsertStart
                 S = a : E = a + n
+                For Each sh In shps
+                    sh.CopyTo(New Range(St, a + sh.Anchor0.S - value.S, a + sh.Anchor0.S - value.S))
+                Next
                 ' Text copied from another document brings the styles it uses that this one lacks.
                 If value.St.Doc IsNot St.Doc Then
                     For Each f In fr.Fmts
