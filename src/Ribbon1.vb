@@ -267,6 +267,10 @@ Public Class Ribbon1
         Return "SyvaTec Pro"
     End Function
 
+    Public Function GetShowHideLabel(control As IRibbonControl) As String
+        Return My.Resources.Resources.frmShowHide_ShowHide
+    End Function
+
     Public Function GetVisibleIcon(control As IRibbonControl) As String
         Dim output As String = "True"
         Dim scnt As String = ""
@@ -787,6 +791,12 @@ Public Class Ribbon1
     Public Sub ClkArticulate(control As IRibbonControl)
         CkFirstClick()
         Dim frm As New frmArticulate
+        frm.ShowDialog()
+    End Sub
+
+    Public Sub ClkShowHide(control As IRibbonControl)
+        CkFirstClick()
+        Dim frm As New frmShowHide
         frm.ShowDialog()
     End Sub
 

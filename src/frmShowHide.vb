@@ -75,7 +75,7 @@ Public Class frmShowHide
  End Sub
  ''' <summary>
  ''' Hides or shows, per block type, the icons (the pictures in the type's icon style) and the whole
- ''' blocks (the table holding the icon, or the icon's own paragraph outside a table), as the two
+ ''' blocks (the table row holding the icon, or the icon's own paragraph outside a table), as the two
  ''' lists are checked. A hidden block hides its icon too. The new state of each type is kept in its
  ''' StyleArray entry ("Block", "Icon" or "Show").
  ''' </summary>
@@ -98,7 +98,7 @@ Public Class frmShowHide
     HideBlock = HiddenBlocks.GetItemChecked(idx)
     HideIcon = HiddenIcons.GetItemChecked(idx) Or HideBlock
     If rng.Information(Word.WdInformation.wdWithInTable) Then
-     blkRng = rng.Tables(1).Range
+     blkRng = rng.Rows(1).Range
     Else
      blkRng = rng.Paragraphs(1).Range
     End If

@@ -198,22 +198,24 @@ Public Class FormattingTests
         End Using
     End Sub
 
-    ' F11: the checked block types' blocks (the table holding the icon) are hidden.
+    ' F11: from the ribbon, a ticked block type's rows (the row holding the icon) are hidden, and
+    ' shown again when it is unticked; the lesson's other rows stay.
     <Fact>
     Public Sub ShowHideHidesTheBlocksOfATickedType()
         Using host = StartHost()
-            Dim d = Doc(host, "LGP Text:", "LGP Text:after")
-            Dim t = d.Tables.Add(d.Paragraphs(1).Range, 1, 2)
-            t.Cell(1, 1).Range.Style = "zLGPIconObjective"
-            d.InlineShapes.AddPicture(Picture, Range:=d.Range(t.Range.Start, t.Range.Start))
-            t.Cell(1, 2).Range.Text = "Objective text"
-            host.WhenShown(Of frmShowHide)(Sub(f)
-                                               f.HiddenBlocks.SetItemChecked(f.HiddenBlocks.Items.IndexOf("Objective"), True)
-                                               f.OK_Button.PerformClick()
-                                           End Sub)
-            host.OnUi(Sub() Call New frmShowHide().ShowDialog())
-            Assert.Equal(-1, CInt(t.Range.Font.Hidden))
-            Assert.Equal(0, CInt(d.Paragraphs(d.Paragraphs.Count).Range.Font.Hidden))
+            Dim d = Guide(host)
+            host.WhenShown(Of frmNewLesson)(Sub(f) f.OK_Button.PerformClick())
+            host.Click("ClkNewLesson")
+            Assert.Equal("Show/Hide Blocks", host.Label("ClkShowHide"))
+            Dim hidden = Function() Items(d.InlineShapes).Select(Function(s) CStr(s.Range.Style.NameLocal) & ":" & CInt(s.Range.Rows(1).Range.Font.Hidden)).ToArray()
+            For Each hide In {True, False}
+                host.WhenShown(Of frmShowHide)(Sub(f)
+                                                   f.HiddenBlocks.SetItemChecked(f.HiddenBlocks.Items.IndexOf("Objective"), hide)
+                                                   f.OK_Button.PerformClick()
+                                               End Sub)
+                host.Click("ClkShowHide")
+                Assert.Equal({"zLGPIconObjective:" & If(hide, -1, 0), "zLGPIconLessonTime:0"}, hidden())
+            Next
         End Using
     End Sub
 
