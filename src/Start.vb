@@ -368,6 +368,8 @@ Module Start
                 wApp.Selection.InsertBreak(Word.WdBreakType.wdPageBreak)
                 InsertLessonPage(mDoc, My.Resources.cMsg_FirstLesson, "", "", "")
             End If
+            ' An empty last paragraph: the modules put on it go between ModuleSection and zLGPEndOfStory.
+            EndRange(mDoc).InsertParagraphAfter()
 
             ' Section 4: the closing part.
             EndRange(mDoc).InsertBreak(Word.WdBreakType.wdSectionBreakNextPage)

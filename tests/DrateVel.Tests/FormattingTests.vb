@@ -160,29 +160,19 @@ Public Class FormattingTests
             Assert.Equal("Safety", d.Sections(1).Headers(1).Range.Fields(1).Result.Text)
         End Using
     End Sub
-    ' F10: the lesson times spread over the day go into the Training at a Glance table; a day that
-    ' ends when it starts is refused without an error.
+    ' F10: the modules and lessons of a guide built from the ribbon, with their times spread over the
+    ' day, go into the audit data and the Training at a Glance table; a day that ends when it starts
+    ' is refused without an error.
     <Fact>
     Public Sub AgendaWritesTheLessonTimesAndRefusesAnEmptyDay()
         Using host = StartHost()
-            Dim d = Doc(host, "LGP Text:Agenda", "LGP Text:")
-            d.Bookmarks.Add("TrainingAtAGlance", d.Tables.Add(d.Paragraphs(2).Range, 1, 2).Range)
-            host.OnUi(Sub() d.Paragraphs(d.Paragraphs.Count).Range.Select())
-            host.WhenShown(Of frmNewModule)(Sub(f)
-                                                f.Module_Name.Text = "Hazards"
-                                                f.Lesson_Name.Text = "Spotting"
-                                                f.Lesson_Hour.Text = "1"
-                                                f.Lesson_Minute.Text = "30"
-                                                f.AddLesson_Yes.Checked = True
-                                                f.Lesson_Name.Text = "Reporting"
-                                                f.Lesson_Minute.Text = "45"
-                                                f.OK_Button.PerformClick()
-                                            End Sub)
-            host.Click("ClkNewModule")
+            Dim d = BuiltGuide(host)
             host.AnswerMessages(DialogResult.Yes)
             host.WhenShown(Of frmTiming)(Sub(f)
-                                             Assert.Equal({"Hazards", "Spotting (90 minutes)", "Reporting (45 minutes)"}, {f.TreeView2.Nodes(0).Nodes(0).Text, f.TreeView2.Nodes(0).Nodes(0).Nodes(0).Text, f.TreeView2.Nodes(0).Nodes(0).Nodes(1).Text})
+                                             Dim tree = f.TreeView2.Nodes(0).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text & ": " & String.Join(", ", n.Nodes.Cast(Of TreeNode).Select(Function(l) l.Text)))
+                                             Assert.Equal({"Hazards: Hazards 1 (90 minutes), Hazards 2 (45 minutes)", "Reporting: Reporting 1 (120 minutes), Reporting 2 (75 minutes)"}, tree)
                                              Later(f, Sub()
+                                                 f.Button_Audit.PerformClick()
                                                  f.Button_Agenda.PerformClick()
                                                  f.DateTimePicker2.Value = f.DateTimePicker1.Value
                                                  f.Button_Refresh.PerformClick()
@@ -191,10 +181,12 @@ Public Class FormattingTests
                                              End Sub)
                                          End Sub)
             host.Click("ClkAgendaTiming")
-            Dim rows = Items(d.Tables(1).Rows).Select(Function(r) CStr(r.Range.Text).Replace(ChrW(13), "").Replace(ChrW(7), "|")).ToArray()
+            Assert.Equal("330", Var(d, "AUDIT_Minutes"))
+            Dim rows = Items(d.Bookmarks("TrainingAtAGlance").Range.Tables(1).Rows).Select(Function(r) CStr(r.Range.Text).Replace(ChrW(13), "").Replace(ChrW(7), "|")).ToArray()
             Dim t = Function(h As Integer, m As Integer) New Date(2016, 3, 1, h, m, 0).ToShortTimeString()
-            Assert.Equal({"Hazards|||", "Spotting|" & t(8, 30) & " - " & t(10, 0) & "||", "Reporting|" & t(10, 0) & " - " & t(10, 45) & "||"}, rows.Skip(1))
-            Assert.Equal(Res("frmTiming_TAG_Message"), Assert.Single(host.Messages))
+            Assert.Equal({"Hazards|||", "Hazards 1|" & t(8, 30) & " - " & t(10, 0) & "||", "Hazards 2|" & t(10, 0) & " - " & t(10, 45) & "||",
+                          "Reporting|||", "Reporting 1|" & t(10, 45) & " - " & t(12, 45) & "||", "Reporting 2|" & t(12, 45) & " - " & t(14, 0) & "||"}, rows.Skip(1))
+            Assert.Equal(Res("frmTiming_TAG_Message"), host.Messages.Last())
         End Using
     End Sub
 

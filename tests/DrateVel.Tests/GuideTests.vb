@@ -19,6 +19,33 @@ Public Module Books
         doc.Variables.Add(kind, "1")
         Return doc
     End Function
+
+    ' A new leader guide from the ribbon with two modules of two lessons (90, 45, 120 and 75
+    ' minutes), put on its empty module page.
+    Public Function BuiltGuide(host As WordHost) As Object
+        Ribbon1.FirstTimeRibbonClick = False
+        host.WhenShown(Of frmStartNewBook)(Sub(f)
+                                               f.TextBox_ProgramName.Text = "Safety Basics"
+                                               f.OK_Button.PerformClick()
+                                           End Sub)
+        host.Click("ClkNewLG")
+        Dim doc = host.Word.ActiveDocument
+        host.OnUi(Sub() doc.Range(doc.Sections(3).Range.Start, doc.Sections(3).Range.Start).Select())
+        For Each m In {"Hazards 90 45", "Reporting 120 75"}
+            Dim v = m.Split(" "c)
+            host.WhenShown(Of frmNewModule)(Sub(f)
+                                                f.Module_Name.Text = v(0)
+                                                f.Lesson_Name.Text = v(0) & " 1"
+                                                f.Lesson_Minute.Text = v(1)
+                                                f.AddLesson_Yes.Checked = True
+                                                f.Lesson_Name.Text = v(0) & " 2"
+                                                f.Lesson_Minute.Text = v(2)
+                                                f.OK_Button.PerformClick()
+                                            End Sub)
+            host.Click("ClkNewModule")
+        Next
+        Return doc
+    End Function
 End Module
 
 Public Class GuideTests

@@ -115,13 +115,16 @@ Namespace Microsoft.Office.Interop.Word
         ' ---- low-level edits ----
 
         ' Inserts characters with their formats at p; live ranges after p (or starting at p) move on.
+        ' A bookmark that starts at p keeps its start, as in Word: text inserted there goes into it,
+        ' and a collapsed one stays before the text.
         Friend Sub InsertRaw(p As Integer, s As String, fl As List(Of CharFmt))
             If s.Length = 0 Then Return
             Dim n = s.Length
             Txt.Insert(p, s)
             Fm.InsertRange(p, fl)
+            Dim marks = If(Doc Is Nothing, New List(Of Range), Doc.Bookmarks.InStory(Me).Select(Function(b) b.Rng).ToList())
             For Each r In LiveRanges()
-                Dim ns = r.S + If(p <= r.S, n, 0)
+                Dim ns = r.S + If(p < r.S OrElse (p = r.S AndAlso Not marks.Contains(r)), n, 0)
                 Dim ne = r.E + If(p < r.E, n, 0)
                 r.S = ns : r.E = Math.Max(ne, ns)
             Next
