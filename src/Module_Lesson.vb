@@ -415,6 +415,31 @@ Module Module_Lesson
     End Function
 
     ''' <summary>
+    ''' Refills the Training at a Glance table of doc (bookmark TrainingAtAGlance) from the modCount
+    ''' modules of Common.ModLessonTimeArray, in the table's layout: the heading row stays, then a
+    ''' row per module with its name, and a row per lesson with its name and lessonTime(m, l). The
+    ''' bookmark is set again so that it covers the rows added.
+    ''' </summary>
+    Public Sub FillTrainingAtAGlance(ByRef doc As Word.Document, ByVal modCount As Integer, ByVal lessonTime As Func(Of Integer, Integer, String))
+        Dim tbl As Word.Table = doc.Bookmarks("TrainingAtAGlance").Range.Tables(1)
+        Dim tRow As Word.Row
+        Do While tbl.Rows.Count > 1
+            tbl.Rows(tbl.Rows.Count).Delete()
+        Loop
+        For A As Integer = 1 To modCount
+            tRow = tbl.Rows.Add()
+            tRow.Cells(1).Range.Text = ModLessonTimeArray(A, 0, 1)
+            tRow.Cells(2).Range.Text = ""
+            For B As Integer = 1 To CInt(getDocVar("Module" & A & "NumberOfLessons", doc))
+                tRow = tbl.Rows.Add()
+                tRow.Cells(1).Range.Text = ModLessonTimeArray(A, B, 1)
+                tRow.Cells(2).Range.Text = lessonTime(A, B)
+            Next B
+        Next A
+        doc.Bookmarks.Add("TrainingAtAGlance", tbl.Range)
+    End Sub
+
+    ''' <summary>
     ''' The text of a name paragraph without its paragraph or cell mark, or the page break that
     ''' starts a page before it.
     ''' </summary>

@@ -355,38 +355,12 @@ Partial Public Class frmExtract
 
     ''' <summary>
     ''' Refills the Training at a Glance table (bookmark TrainingAtAGlance) from the module and
-    ''' lesson names and times of tagDoc: the heading row stays, then one row per module with its
-    ''' time, its name, and its lessons with their times. A guide without the table is left as it
-    ''' is. With bShowMsg the message line reports the update.
+    ''' lesson names and times of tagDoc, as the agenda does, each lesson with its time. A guide
+    ''' without the table is left as it is. With bShowMsg the message line reports the update.
     ''' </summary>
     Private Sub GenerateTAG(ByRef tagDoc As Document, ByVal bShowMsg As Boolean)
         If Not tagDoc.Bookmarks.Exists("TrainingAtAGlance") Then Exit Sub
-        Dim tagTbl As Table = tagDoc.Bookmarks("TrainingAtAGlance").Range.Tables(1)
-        Dim tagRow As Row
-        Dim modMinutes As Integer
-        Dim lessons As String
-        Dim modCount As Integer = RecordModuleLessonTimes(tagDoc)
-
-        Do While tagTbl.Rows.Count > 1
-            tagTbl.Rows(tagTbl.Rows.Count).Delete()
-        Loop
-        For m As Integer = 1 To modCount
-            modMinutes = 0
-            lessons = ""
-            Dim l As Integer = 1
-            Do While ModLessonTimeArray(m, l, 1) <> ""
-                modMinutes += CInt(ModLessonTimeArray(m, l, 0))
-                If lessons <> "" Then lessons &= vbCr
-                lessons &= ModLessonTimeArray(m, l, 1) & " (" & TAGTime(CInt(ModLessonTimeArray(m, l, 0))) & ")"
-                l += 1
-            Loop
-            tagRow = tagTbl.Rows.Add()
-            tagRow.Cells(1).Range.Text = TAGTime(modMinutes)
-            tagRow.Cells(2).Range.Text = ModLessonTimeArray(m, 0, 1)
-            tagRow.Cells(3).Range.Text = lessons
-        Next
-        ' The bookmark is set again so that it covers the rows added.
-        tagDoc.Bookmarks.Add("TrainingAtAGlance", tagTbl.Range)
+        FillTrainingAtAGlance(tagDoc, RecordModuleLessonTimes(tagDoc), Function(m, l) TAGTime(CInt(ModLessonTimeArray(m, l, 0))))
 
         If bShowMsg Then
             MsgText.Text = My.Resources.TAG_Msg

@@ -81,8 +81,6 @@ Public Class frmTiming
     ''' variables.
     ''' </summary>
     Private Sub Button_Agenda_Click(sender As Object, e As EventArgs)
-        Dim tbl As Word.Table
-        Dim tRow As Word.Row
         Dim lesCount As Integer
 
         ' The times follow the day settings on screen.
@@ -117,22 +115,8 @@ Public Class frmTiming
         End If
 
         ' The heading row stays; a row per module and a row per lesson with its times follow it.
-        tbl = doc.Bookmarks("TrainingAtAGlance").Range.Tables(1)
-        Do While tbl.Rows.Count > 1
-            tbl.Rows(tbl.Rows.Count).Delete()
-        Loop
-        For A As Integer = 1 To ModNumber
-            tRow = tbl.Rows.Add()
-            tRow.Cells(1).Range.Text = ModLessonTimeArray(A, 0, 1)
-            tRow.Cells(2).Range.Text = ""
-            lesCount = CInt(getDocVar("Module" & A & "NumberOfLessons", doc))
-            For B As Integer = 1 To lesCount
-                tRow = tbl.Rows.Add()
-                tRow.Cells(1).Range.Text = ModLessonTimeArray(A, B, 1)
-                tRow.Cells(2).Range.Text = CDate(local_MLTimeArray(A, B, 0, 1, 0)).ToShortTimeString & " - " &
-                                           CDate(local_MLTimeArray(A, B, 0, 1, 1)).ToShortTimeString
-            Next B
-        Next A
+        FillTrainingAtAGlance(doc, ModNumber, Function(A, B) CDate(local_MLTimeArray(A, B, 0, 1, 0)).ToShortTimeString & " - " &
+                                                             CDate(local_MLTimeArray(A, B, 0, 1, 1)).ToShortTimeString)
         MsgText.Text = My.Resources.TAG_Msg
         MsgText.ForeColor = System.Drawing.Color.Blue
     End Sub

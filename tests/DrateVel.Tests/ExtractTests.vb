@@ -44,7 +44,7 @@ Public Class ExtractTests
     ' The body of a guide: a cover, a Training at a Glance table, one module with a lesson and these blocks.
     Private Shared Function GuideBody(blocks As String) As String
         Return "<section><p style=""LGP Program Name"">Course</p></section><section><bookmarkStart name=""TrainingAtAGlance""/><table>" &
-               "<tr><tc><p>Time</p></tc><tc><p>Module</p></tc><tc><p>Lessons</p></tc></tr><tr><tc><p>9:99</p></tc><tc><p>Old</p></tc><tc/></tr>" &
+               "<tr><tc><p>Module and Lesson</p></tc><tc><p>Time</p></tc></tr><tr><tc><p>Old</p></tc><tc><p>9:99</p></tc></tr>" &
                "</table><bookmarkEnd name=""TrainingAtAGlance""/><p/></section><section><bookmark name=""ModuleSection""/>" &
                "<p style=""LGP Module Name"">Module A</p><p style=""LGP Lesson Name"">Lesson 1</p>" & blocks & "</section>"
     End Function
@@ -101,8 +101,25 @@ Public Class ExtractTests
             Assert.Contains(cells, Function(c) c.StartsWith("zLGPIconKeyPoints|"))
             Assert.Contains("LGP Text|Point", cells)
             Assert.DoesNotContain(cells, Function(c) c.Contains("Question") OrElse c.Contains("Old"))
-            Assert.Equal("Module A", host.OnUi(Function() CStr(pg.Bookmarks("TrainingAtAGlance").Range.Tables(1).Rows(2).Cells(2).Range.Text).TrimEnd(ChrW(13), ChrW(7))))
             Assert.DoesNotContain("LGProExtract", Marks(host, lg))
+        End Using
+    End Sub
+
+    ' X7: a guide built from the ribbon gives a guide of its cover and introduction, then its modules
+    ' and lessons with their ticked blocks alone, and a Training at a Glance of them.
+    <Fact>
+    Public Sub BuiltGuideExtractsItsFrontAndModulesOnce()
+        Using host = StartHost()
+            Dim lg = BuiltGuide(host)
+            host.WhenShown(Of frmExtract)(Sub(f) RunExtract(f, "Objective"))
+            host.Click("ClkExtractGuide")
+            Dim texts = Paras(host, host.Word.ActiveDocument)
+            Dim names = texts.Where(Function(t) t.StartsWith("LGP Module Name") Or t.StartsWith("LGP Lesson Name")).Select(Function(t) t.Split("|"c)(1).Trim(ChrW(12)))
+            Assert.Equal({"Hazards", "Hazards 1", "Hazards 2", "Reporting", "Reporting 1", "Reporting 2"}, names)
+            Assert.True(texts.FindIndex(Function(t) t.Contains("Getting Started")) < texts.FindIndex(Function(t) t.StartsWith("LGP Module Name")))
+            Assert.Equal(Enumerable.Repeat("zLGPIconObjective", 4), texts.Where(Function(t) t.StartsWith("zLGPIcon")).Select(Function(t) t.Split("|"c)(0)))
+            Dim rows = host.OnUi(Function() Items(host.Word.ActiveDocument.Bookmarks("TrainingAtAGlance").Range.Tables(1).Rows).Select(Function(r) CStr(r.Range.Text).Replace(ChrW(13), "").Replace(ChrW(7), "|")).ToArray())
+            Assert.Equal({"Module and Lesson|Time||", "Hazards|||", "Hazards 1|0:00||", "Hazards 2|0:00||", "Reporting|||", "Reporting 1|0:00||", "Reporting 2|0:00||"}, rows)
         End Using
     End Sub
 
