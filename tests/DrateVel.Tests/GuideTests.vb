@@ -182,7 +182,8 @@ Public Class GuideTests
         End Using
     End Sub
     ' N5: a lesson break and a module break land with their names, lengths, types and the
-    ' collection's break icon; a participant guide refuses the break.
+    ' collection's break icon, and count as the module names they hold; a participant guide
+    ' refuses the break.
     <Fact>
     Public Sub BreakPagesLandAndParticipantGuidesRefuseThem()
         Using host = StartHost()
@@ -205,6 +206,10 @@ Public Class GuideTests
                 Assert.Equal("45 minutes, Meal", CStr(row.Cells(2).Range.Text).Trim(ChrW(13), ChrW(7)))
                 Assert.Equal(Res("zLGPIconBreak"), row.Cells(1).Range.InlineShapes(1).AlternativeText)
             Next
+            ' The timing records count the one module name, none for the break rows' ends.
+            host.WhenShown(Of frmTiming)(Sub(f) Later(f, AddressOf f.Close))
+            host.Click("ClkAgendaTiming")
+            Assert.Equal("1", Var(doc, "ModuleCount"))
             Dim pg = Guide(host, "PGProDoc")
             host.WhenShown(Of frmInsertBreak)(Sub(f)
                                                   f.Break_Name.Text = "Lunch"

@@ -397,7 +397,6 @@ Namespace Microsoft.Office.Interop.Word
                 For Each tr In e.Elements("tr")
                     Dim rw As New Row(t)
                     ReadProps(rw, tr)
-                    Dim lastStyle = "Normal"
                     For Each tc In tr.Elements("tc")
                         Dim c As New Cell(rw)
                         ReadProps(c, tc)
@@ -413,10 +412,10 @@ Namespace Microsoft.Office.Interop.Word
                         Else
                             Add(CellMark, Fmt(If(CStr(tc.Attribute("style")), "Normal")))
                         End If
-                        lastStyle = fm(fm.Count - 1).Style
                         cell = outer
                     Next
-                    Dim rf = Fmt(lastStyle)
+                    ' The row's end mark has no paragraph in the file (nor in Word's): it takes Normal.
+                    Dim rf = Fmt("Normal")
                     cell = outer
                     Add(CellMark, rf)
                     rf.Cell = Nothing
