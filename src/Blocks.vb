@@ -153,8 +153,8 @@ Module Blocks
 		Return True
 	End Function
 
-	Public Sub InsertBlock(ByVal name As String, ByVal val As Integer)
-		''Insert the content block "name" from the attached template at the selection
+	Public Function InsertBlock(ByVal name As String, ByVal val As Integer) As Boolean
+		''Insert the content block "name" from the attached template at the selection; False when it failed
 		' val 99 marks the table blocks, which are sized under their "Block," name and leave the
 		' insertion point below the block, as do the bundles (7). Any other val leaves it at the
 		' end of the block's content cell.
@@ -238,16 +238,17 @@ Module Blocks
 			End If
 			iRng.Collapse(Word.WdCollapseDirection.wdCollapseEnd)
 			iRng.Select()
+			Return True
 		Catch ex As Exception
 			MsgBox(My.Resources.mod_Blocks_InsertError & vbCr & ex.Message, vbExclamation + vbOKOnly, ThisAddIn.LGPVersion)
 		End Try
-	End Sub
+	End Function
 
 	Public Function TableTwoColumn() As Boolean
 		''Insert NEW 2 Column Table Block
 		Dim Success As Boolean = True
 
-		InsertBlock("2-Column Table", 99)
+		If Not InsertBlock("2-Column Table", 99) Then Return False
 
 		' The Title and HeadingFormat writes below act on Selection.Tables(1), so the selection
 		' must be inside the new table after moving up four lines.
@@ -267,7 +268,7 @@ Module Blocks
 
 		Dim Success As Boolean = True
 
-		InsertBlock("3-Column Table", 99)
+		If Not InsertBlock("3-Column Table", 99) Then Return False
 
 		Common.wApp.Selection.MoveUp(Unit:=Word.WdUnits.wdLine, Count:=4)
 
@@ -285,7 +286,7 @@ Module Blocks
 		''Insert NEW 4-Column Table Block
 		Dim Success As Boolean = True
 
-		InsertBlock("4-Column Table", 99)
+		If Not InsertBlock("4-Column Table", 99) Then Return False
 
 		Common.wApp.Selection.MoveUp(Unit:=Word.WdUnits.wdLine, Count:=4)
 

@@ -136,6 +136,26 @@ Public Class BlockTests
         End Using
     End Sub
 
+    ' B5: on a document that is not a guide, a table button shows its message and changes nothing
+    ' else: a table above the cursor keeps its title, and with no table there nothing fails.
+    <Fact>
+    Public Sub TableButtonOnAPlainDocumentOnlyReportsIt()
+        Using host = StartHost()
+            Dim guide = NewGuide(host)
+            host.Click("ClkQA")
+            Dim plain = host.NewDocument()
+            plain.Content.FormattedText = guide.Tables(1).Range.FormattedText
+            plain.Content.Paragraphs.Last.Range.Select()
+            host.Click("Clk2Column")
+            Assert.Equal(1, plain.Tables.Count)
+            Assert.Equal("", CStr(plain.Tables(1).Title))
+            host.NewDocument()
+            host.Click("Clk4Column")
+            Assert.Equal(2, host.Messages.Count)
+            Assert.All(host.Messages, Sub(m) Assert.StartsWith("The block could not be inserted.", m))
+        End Using
+    End Sub
+
     ' B6: a row is added below the current one and deleted again; outside a table nothing is deleted.
     <Fact>
     Public Sub TableRowsAreAddedAndDeletedOnlyInATable()
