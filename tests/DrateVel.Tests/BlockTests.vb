@@ -174,13 +174,16 @@ Public Class BlockTests
         End Using
     End Sub
 
-    ' B7: a bundle inserts its blocks in order; a bundle with empty keys inserts nothing.
+    ' B7: bundle 1's button reads as assigned and inserts its blocks in order; a bundle with empty
+    ' keys inserts nothing.
     <Fact>
     Public Sub BundleInsertsItsBlocksInOrder()
         Using host = StartHost()
             Dim doc = NewGuide(host)
             host.Click("ClkBundle2")
             Assert.Equal(0, doc.Tables.Count)
+            Assert.Equal("Sequence Assigned", host.Label("ClkBundle1"))
+            Assert.Equal("Inserts sequence: Objective|Key Points|Q & A", host.Tooltip("ClkBundle1"))
             host.Click("ClkBundle1")
             Dim styles = Enumerable.Range(1, doc.Tables.Count).Select(Function(i) StyleOf(doc.Tables(i).Cell(1, 1).Range))
             Assert.Equal({"zLGPIconObjective", "zLGPIconKeyPoints", "zLGPIconQA"}, styles)
