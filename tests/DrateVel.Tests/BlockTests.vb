@@ -115,7 +115,8 @@ Public Class BlockTests
         End Using
     End Sub
 
-    ' B5: a table block has its columns, its title and a heading row, inside a block row.
+    ' B5: a table block has its columns, its title and a heading row, inside a block row whose icon
+    ' names it.
     <Fact>
     Public Sub TableBlockHasItsColumnsAndTitle()
         Using host = StartHost()
@@ -127,6 +128,7 @@ Public Class BlockTests
             Assert.True(CBool(inner.Rows(1).HeadingFormat))
             Assert.Equal("zLGPIcon3ColumnTbl", StyleOf(doc.Tables(1).Cell(1, 1).Range))
             Assert.Equal(36, doc.Tables(1).Cell(1, 1).Width)
+            Assert.Equal("Icon for 3-Column Table", doc.Tables(1).Cell(1, 1).Range.InlineShapes(1).AlternativeText)
             ' B10 and F1: Next 3-Column Table goes to it, and Hide icons hides its icon.
             doc.Range(0, 0).Select()
             host.Click("ClkNext3Column")
