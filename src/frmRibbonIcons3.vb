@@ -643,6 +643,8 @@ L11:
             ' The label appears on the graphic cues page, so it counts toward the cue rebuild
             ' prompt. AChangeWasMade is not set here, and OK_Button_Click needs both flags.
             UpdatedAnImage = True
+            lStr(0) = RibbonIconLabel.Text
+            Extracts.StyleArray(ComboBox1.SelectedIndex) = Join(lStr, ",")
 
             Dim LimitInt As Integer, iCnt As Integer
             Dim iView As String

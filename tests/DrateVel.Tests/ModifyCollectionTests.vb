@@ -28,7 +28,8 @@ Public Class ModifyCollectionTests
     End Sub
 
     ' C3: a block's ribbon label renamed and its block icon changed in the icon dialog: the label
-    ' shows on the ribbon, and Done rebuilds the graphic cues page with a labelled icon per block.
+    ' shows on the ribbon, and Done rebuilds the graphic cues page with a labelled icon per block,
+    ' the renamed one under its new name.
     <Fact>
     Public Sub RenamedRibbonLabelShowsOnTheRibbon()
         Using host = StartHost()
@@ -49,8 +50,8 @@ Public Class ModifyCollectionTests
             Assert.Equal("Questions", host.Label("ClkQA"))
             Assert.Equal(2, host.Messages.Count)
             Dim cues = host.Open(ThisAddIn.LGPMasters & "Modern\" & ThisAddIn.LGGCueWide)
-            Assert.Contains("Q & A", Txt(cues.Tables(2).Range))
-            Assert.Contains(CType(cues.InlineShapes, IEnumerable).Cast(Of Object), Function(s) s.AlternativeText = "Q & A Content Block Icon")
+            Assert.Contains("Questions", Txt(cues.Tables(2).Range))
+            Assert.Contains(CType(cues.InlineShapes, IEnumerable).Cast(Of Object), Function(s) s.AlternativeText = "Questions Content Block Icon")
         End Using
     End Sub
 
