@@ -81,16 +81,19 @@ Public Class ModifyCollectionTests
     End Sub
 
     ' C7: widths recorded in the lesson blocks dialog are the widths InsertBlock gives a block in a
-    ' guide formatted afterwards.
+    ' guide formatted afterwards; the virtual-classroom widths recorded unchanged leave its file as it was.
     <Fact>
     Public Sub RecordedLessonWidthsAreReadBackByInsertBlock()
         Using host = StartHost()
             Dim pane = ModifyPane(host, "Default")
             Dim table As String = Setup.Native(ThisAddIn.LGPUserInterface & ThisAddIn.LGPTableFormat)
-            Dim saved As String = IO.File.ReadAllText(table)
+            Dim vc As String = Setup.Native(ThisAddIn.LGPUserInterface & ThisAddIn.LGPTableFormat_VC)
+            Dim saved As String = IO.File.ReadAllText(table), savedVc As String() = IO.File.ReadAllLines(vc)
             Try
                 host.WhenShown(Of frmLessonBlocks)(Sub(f)
                                                        f.Cell2Portrait_Width.Value = 3.9D
+                                                       f.Record_Settings.PerformClick()
+                                                       f.Button_Virtual.Checked = True
                                                        f.Record_Settings.PerformClick()
                                                        f.Button_Close.PerformClick()
                                                    End Sub)
@@ -103,8 +106,10 @@ Public Class ModifyCollectionTests
                 Dim row = host.Word.ActiveDocument.Tables(1).Rows(1)
                 Assert.Equal(3.9 * 72, CDbl(row.Cells(2).Width), 1)
                 Assert.Equal(2.2 * 72, CDbl(row.Cells(3).Width), 1)
+                Assert.Equal(savedVc, IO.File.ReadAllLines(vc))
             Finally
                 IO.File.WriteAllText(table, saved)
+                IO.File.WriteAllLines(vc, savedVc)
             End Try
         End Using
     End Sub
