@@ -443,7 +443,7 @@ Module Module_Lesson
     ''' The text of a name paragraph without its paragraph or cell mark, or the page break that
     ''' starts a page before it.
     ''' </summary>
-    Private Function NameText(ByVal rng As Word.Range) As String
+    Public Function NameText(ByVal rng As Word.Range) As String
         Return CStr(rng.Text).Trim(ChrW(13), ChrW(7), ChrW(12), " "c)
     End Function
 

@@ -69,8 +69,8 @@ Module Utils
     ''' For the librarian's forms: lists the modules and lessons of the guide in lst, lessons indented,
     ''' and bookmarks the part of the guide each one covers: from its name (from the start of the name's
     ''' table when the name is in one) to the next module for a module, to the next lesson or module for
-    ''' a lesson, or to the guide's last paragraph mark. items(i, 0) gets "M" or "L" and items(i, 1) the
-    ''' bookmark.
+    ''' a lesson, or to the end of the modules (zLGPEndOfStory; the guide's last paragraph mark in a
+    ''' guide without it). items(i, 0) gets "M" or "L" and items(i, 1) the bookmark.
     ''' </summary>
     Public Sub ListLibrarianItems(ByRef d As Word.Document, lst As ListBox, items(,) As String)
         Dim starts As New List(Of Integer)
@@ -92,12 +92,12 @@ Module Utils
                     starts.Add(pRng.Start)
                 End If
                 kinds.Add(If(styName.EndsWith("Module Name"), "M", "L"))
-                names.Add(Trim(pRng.Text.TrimEnd(Chr(13), Chr(7))))
+                names.Add(NameText(pRng))
             End If
         Next
 
         For i As Integer = 0 To Math.Min(starts.Count, 1000) - 1
-            endPos = d.Content.End - 1
+            endPos = If(d.Bookmarks.Exists("zLGPEndOfStory"), d.Bookmarks("zLGPEndOfStory").Range.Start, d.Content.End - 1)
             For j As Integer = i + 1 To starts.Count - 1
                 If kinds(i) = "L" Or kinds(j) = "M" Then
                     endPos = starts(j)

@@ -10,13 +10,25 @@ Public Class LibrarianTests
         Return ThisAddIn.LGProLibMstz & ThisAddIn.MasterRegistry
     End Function
 
-    ' A guide of one module with two lessons, each lesson with a line of text.
+    ' A new guide with one module of two lessons, made by New Module in the guide's module
+    ' section, so that the guide's back matter ("Resources") follows the module.
     Private Shared Function GuideWithLessons(host As WordHost) As Object
-        Dim doc = NewGuide(host)
-        doc.Range(0, 0).InsertBefore("Module A" & vbCr & "Lesson One" & vbCr & "Text one" & vbCr & "Lesson Two" & vbCr & "Text two" & vbCr)
-        doc.Paragraphs(1).Style = "LGP Module Name"
-        doc.Paragraphs(2).Style = "LGP Lesson Name"
-        doc.Paragraphs(4).Style = "LGP Lesson Name"
+        Ribbon1.FirstTimeRibbonClick = False
+        host.WhenShown(Of frmStartNewBook)(Sub(f)
+                                               f.TextBox_ProgramName.Text = "Safety Basics"
+                                               f.OK_Button.PerformClick()
+                                           End Sub)
+        host.Click("ClkNewDoc")
+        Dim doc = host.Word.ActiveDocument
+        doc.Bookmarks("ModuleSection").Range.Select()
+        host.WhenShown(Of frmNewModule)(Sub(f)
+                                            f.Module_Name.Text = "Module A"
+                                            f.Lesson_Name.Text = "Lesson One"
+                                            f.AddLesson_Yes.Checked = True
+                                            f.Lesson_Name.Text = "Lesson Two"
+                                            f.OK_Button.PerformClick()
+                                        End Sub)
+        host.Click("ClkNewModule")
         Return doc
     End Function
 
@@ -49,8 +61,9 @@ Public Class LibrarianTests
         host.Click(id)
     End Sub
 
-    ' L1: archiving a lesson saves its part of the guide in the library and adds its registry row;
-    ' archiving it again finds the duplicate and replaces that row.
+    ' L1: archiving the guide's last lesson saves its part of the guide, up to the back matter, in
+    ' the library under its name and adds its registry row; archiving it again finds the duplicate
+    ' and replaces that row.
     <Fact>
     Public Sub ArchivingALessonAddsItsRowOnce()
         Using host = StartHost()
@@ -58,7 +71,7 @@ Public Class LibrarianTests
             host.AnswerMessages(DialogResult.Yes)
             For pass = 1 To 2
                 host.WhenShown(Of frmLibrarianArchive)(Sub(f)
-                                                           f.ListBox1.SelectedIndex = 1
+                                                           f.ListBox1.SelectedIndex = 2
                                                            Later(f, Sub()
                                                                         f.OK_Button.PerformClick()
                                                                         f.Cancel_Button.PerformClick()
@@ -73,19 +86,21 @@ Public Class LibrarianTests
                                                                End Sub)
                 host.Click("ClkArchiveML")
             Next
-            Dim archive = host.Word.Documents.Open(ThisAddIn.LGProLibLcl & "Facilitator Lessons\2-Column\Lesson One.docx")
-            Assert.Equal({"LGP Lesson Name|Lesson One", "Normal|Text one"}, Paras(host, archive).Take(2))
-            Assert.DoesNotContain("Lesson Two", archive.Content.Text)
+            Dim archive = host.Word.Documents.Open(ThisAddIn.LGProLibLcl & "Facilitator Lessons\2-Column\Lesson Two.docx")
+            Assert.Equal("LGP Lesson Name|" & ChrW(12) & "Lesson Two", Paras(host, archive)(0))
+            Assert.DoesNotContain("Lesson One", archive.Content.Text)
+            Assert.DoesNotContain("Further reading", archive.Content.Text)
             Dim row = Cells(Local, "Facilitator Lessons", 2, 1, 2, 15)
-            Assert.Equal({"Safety", "Lesson One"}, row.Take(2))
-            Assert.EndsWith("Lesson One.docx", row(2))
+            Assert.Equal({"Safety", "Lesson Two"}, row.Take(2))
+            Assert.EndsWith("\Lesson Two.docx", row(2))
             Assert.Null(Cells(Local, "Facilitator Lessons", 3, 2)(0))
             Assert.Contains(DrateVel.My.Resources.Resources.frmLibrarianReg_RegDuplicate & vbCr & DrateVel.My.Resources.Resources.frmLibrarianReg_RegDuplicateReplace, host.Messages)
         End Using
     End Sub
 
-    ' L2: the lessons taken into the new list in reverse order swap places; Add with nothing
-    ' selected says so.
+    ' L2: the lessons taken into the new list in reverse order swap places, the last one without the
+    ' back matter, which stays after the module with zLGPEndOfStory; Add with nothing selected says
+    ' so.
     <Fact>
     Public Sub ReorderMovesALesson()
         Using host = StartHost()
@@ -107,9 +122,10 @@ Public Class LibrarianTests
                                                    End Sub)
             host.Click("ClkReorder")
             Assert.Equal(DrateVel.My.Resources.Resources.frmLibrarianReorder_NothingSelected, unselected)
-            Assert.Equal({"LGP Module Name|Module A", "LGP Lesson Name|Lesson Two", "Normal|Text two", "LGP Lesson Name|Lesson One", "Normal|Text one"}, Paras(host, doc).Take(5))
+            Dim heads = Paras(host, doc).Where(Function(p) p.Contains(" Name|") Or p.StartsWith("LGP Title|")).Select(Function(p) p.Replace(ChrW(12), ""))
+            Assert.Equal({"LGP Module Name|Module A", "LGP Lesson Name|Lesson Two", "LGP Lesson Name|Lesson One", "LGP Title|Resources"}, heads.SkipWhile(Function(p) Not p.EndsWith("Module A")))
             Assert.Equal({"Module A", "    Lesson Two", "    Lesson One"}, reloaded)
-            Assert.Equal(0, doc.Bookmarks.Count)
+            Assert.Equal({"IntroductionSection", "ModuleSection", "TrainingAtAGlance", "zLGPEndOfStory"}, Items(doc.Bookmarks).Select(Function(b) CStr(b.Name)).OrderBy(Function(n) n, StringComparer.Ordinal))
         End Using
     End Sub
 
