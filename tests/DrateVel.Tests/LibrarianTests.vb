@@ -43,7 +43,7 @@ Public Class LibrarianTests
     End Function
 
     ' The registry selection (library, classroom-based) and then the master record form, on the
-    ' record's keys.
+    ' record's name, and on its other keys when it is added.
     Private Shared Sub MasterRecord(host As WordHost, id As String, both As Boolean, act As Action(Of frmLibrarianMasterRecords))
         host.WhenShown(Of frmLibrarianRegistrySelection)(Sub(f)
                                                              If both Then f.ButLibBoth.Checked = True Else f.ButLibLocal.Checked = True
@@ -52,9 +52,11 @@ Public Class LibrarianTests
                                                          End Sub)
         host.WhenShown(Of frmLibrarianMasterRecords)(Sub(f)
                                                          f.NameBox.Text = "Safety Basics"
-                                                         f.CurriculumBox.Text = "Leadership"
-                                                         f.SubjectBox.Text = "Safety"
-                                                         f.AudienceBox.Text = "New Hire"
+                                                         If id = "ClkCreateMaster" Then
+                                                             f.CurriculumBox.Text = "Leadership"
+                                                             f.SubjectBox.Text = "Safety"
+                                                             f.AudienceBox.Text = "New Hire"
+                                                         End If
                                                          act(f)
                                                          f.Cancel_Button.PerformClick()
                                                      End Sub)
@@ -130,7 +132,7 @@ Public Class LibrarianTests
     End Sub
 
     ' L3: a master record is added to both libraries, updated in the local one only (after a name
-    ' that has no record is not found) and removed from both.
+    ' that has no record is not found) and removed from both; found by its name alone.
     <Fact>
     Public Sub MasterRecordIsAddedUpdatedAndRemoved()
         Using host = StartHost()
@@ -166,8 +168,8 @@ Public Class LibrarianTests
         End Using
     End Sub
 
-    ' L4: the active document is associated with a master record found by its name: its row, with
-    ' flag "2", is sorted in among the rows of the (virtual classroom) sheet.
+    ' L4: the active document is associated with a master record found by its name alone: its row,
+    ' with flag "2", is sorted in among the rows of the (virtual classroom) sheet.
     <Fact>
     Public Sub AssociatingADocumentAddsASortedRow()
         Using host = StartHost()
@@ -189,9 +191,6 @@ Public Class LibrarianTests
                                                              End Sub)
             host.WhenShown(Of frmLibrarianAssociate)(Sub(f)
                                                          f.NameBox.Text = "Safety Basics"
-                                                         f.CurriculumBox.Text = DrateVel.My.Resources.Resources.frmLibrarianAssoc_SelectFromList
-                                                         f.SubjectBox.Text = DrateVel.My.Resources.Resources.frmLibrarianAssoc_SelectFromList
-                                                         f.AudienceBox.Text = DrateVel.My.Resources.Resources.frmLibrarianAssoc_SelectFromList
                                                          f.Find_Button.PerformClick()
                                                          f.OK_Button.PerformClick()
                                                          f.Cancel_Button.PerformClick()
