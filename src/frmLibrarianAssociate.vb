@@ -17,9 +17,8 @@ Public Class frmLibrarianAssociate
     Dim xApp As Microsoft.Office.Interop.Excel.Application
     Dim xRng As Range
     ''' <summary>
-    ''' Shared, so they outlive the form and are set by the caller before it is shown; one of the
-    ''' three is expected to be True. A Find in both registries that misses the master switches
-    ''' these to local only, and the change persists.
+    ''' Shared, so they outlive the form; the caller sets all three before it is shown. A Find in
+    ''' both registries that misses the master switches these to local only for the rest of the run.
     ''' </summary>
     Public Shared localOnly As Boolean = False
     Public Shared masterOnly As Boolean = False

@@ -450,20 +450,7 @@ Public Class frmLibrarianRegistrySelection
 
             End If
 
-            ' The master first, so that the local registry, when searched, is the active one after.
-            If masterOnly = True Or bothLibs = True Then
-
-                masterReg.Activate()
-                xApp.ActiveWorkbook.Worksheets(sheetName).Activate
-
-            End If
-
-            If localOnly = True Or bothLibs = True Then
-
-                localReg.Activate()
-                xApp.ActiveWorkbook.Worksheets(sheetName).Activate
-
-            End If
+            ActivateTypeSheets(sheetName)
 
             Dim curRow As Integer
             Dim rngLastRow As Integer
@@ -540,6 +527,28 @@ Public Class frmLibrarianRegistrySelection
             Exit Sub
 
         End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Gives each registry the run opens the delivery type's sheet: the master first, so that the
+    ''' local registry, when opened, is the active one after (both libraries read names from it).
+    ''' </summary>
+    Private Sub ActivateTypeSheets(ByVal sheetName As String)
+
+        If masterOnly = True Or bothLibs = True Then
+
+            masterReg.Activate()
+            xApp.ActiveWorkbook.Worksheets(sheetName).Activate
+
+        End If
+
+        If localOnly = True Or bothLibs = True Then
+
+            localReg.Activate()
+            xApp.ActiveWorkbook.Worksheets(sheetName).Activate
+
+        End If
 
     End Sub
 #End Region
@@ -652,16 +661,6 @@ Public Class frmLibrarianRegistrySelection
             'Autochoose the document holding the course support material tags, that is currently being authored or added to SyvaTec Pro
             doc.Activate()
 
-            ' Both libraries and local-only read names from the local registry. Only master-only
-            ' reads from the master.
-            If masterOnly = True Then
-
-                masterReg.Activate()
-
-            Else
-                localReg.Activate()
-            End If
-
             'Set the default metadata search box on the associate form
             assocFrm.Label1.Text = My.Resources.frmLibrarianSel_Search
 
@@ -669,15 +668,15 @@ Public Class frmLibrarianRegistrySelection
             ' Selfpaced flags.
             If ButTypeClass.Checked = True Then
 
-                xApp.ActiveWorkbook.Worksheets(My.Resources.frmLibrarianRegistrySelection_ClassroomBased).Activate
+                ActivateTypeSheets(My.Resources.frmLibrarianRegistrySelection_ClassroomBased)
 
             ElseIf ButTypeVirtual.Checked = True Then
 
-                xApp.ActiveWorkbook.Worksheets(My.Resources.frmLibrarianRegistrySelection_VirtualClassroom).Activate
+                ActivateTypeSheets(My.Resources.frmLibrarianRegistrySelection_VirtualClassroom)
 
             ElseIf ButTypeSelfpaced.Checked = True Then
 
-                xApp.ActiveWorkbook.Worksheets(My.Resources.frmLibrarianRegistrySelection_SelfPacedLearning).Activate
+                ActivateTypeSheets(My.Resources.frmLibrarianRegistrySelection_SelfPacedLearning)
 
             End If
 
@@ -759,23 +758,9 @@ Public Class frmLibrarianRegistrySelection
 
             assocFrm.Label1.ForeColor = Drawing.Color.Blue
 
-            If localOnly = True Then
-
-                frmLibrarianAssociate.localOnly = True
-
-            End If
-
-            If masterOnly = True Then
-
-                frmLibrarianAssociate.masterOnly = True
-
-            End If
-
-            If bothLibs = True Then
-
-                frmLibrarianAssociate.bothLibs = True
-
-            End If
+            frmLibrarianAssociate.localOnly = localOnly
+            frmLibrarianAssociate.masterOnly = masterOnly
+            frmLibrarianAssociate.bothLibs = bothLibs
 
             ScreenOn()
             assocFrm.ShowDialog()

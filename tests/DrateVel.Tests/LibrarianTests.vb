@@ -169,35 +169,43 @@ Public Class LibrarianTests
     End Sub
 
     ' L4: the active document is associated with a master record found by its name alone: its row,
-    ' with flag "2", is sorted in among the rows of the (virtual classroom) sheet.
+    ' with flag "2", is sorted in among the rows of the (virtual classroom) sheet, first in both
+    ' libraries, then in the local one only.
     <Fact>
     Public Sub AssociatingADocumentAddsASortedRow()
         Using host = StartHost()
             Dim doc = NewGuide(host)
-            Dim wb = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(Local)
-            Dim sheet = wb.Worksheets("Virtual Classroom")
-            For Each r In {New Object() {3, "1", "Leadership", "Safety", "Safety Basics", "New Hire"}, New Object() {4, "2", "Zeta", "Safety", "Other", "New Hire"}}
-                For c = 1 To 5
-                    sheet.Cells(r(0), If(c = 1, 1, c + 1)).Value = r(c)
+            For Each file In {Local(), Master()}
+                Dim wb = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(file)
+                Dim sheet = wb.Worksheets("Virtual Classroom")
+                For Each r In {New Object() {3, "1", "Leadership", "Safety", "Safety Basics", "New Hire"}, New Object() {4, "2", "Zeta", "Safety", "Other", "New Hire"}}
+                    For c = 1 To 5
+                        sheet.Cells(r(0), If(c = 1, 1, c + 1)).Value = r(c)
+                    Next
                 Next
+                wb.Save()
+                wb.Close()
             Next
-            wb.Save()
-            wb.Close()
-            host.WhenShown(Of frmLibrarianRegistrySelection)(Sub(f)
-                                                                 f.ButLibLocal.Checked = True
-                                                                 f.ButTypeVirtual.Checked = True
-                                                                 f.ButYes.Checked = True
-                                                                 Later(f, AddressOf f.OK_Button.PerformClick)
-                                                             End Sub)
-            host.WhenShown(Of frmLibrarianAssociate)(Sub(f)
-                                                         f.NameBox.Text = "Safety Basics"
-                                                         f.Find_Button.PerformClick()
-                                                         f.OK_Button.PerformClick()
-                                                         f.Cancel_Button.PerformClick()
-                                                     End Sub)
-            host.Click("ClkAssocDoc")
-            Assert.Equal({"2", "Leadership", "Safety Basics", doc.FullName}, Cells(Local, "Virtual Classroom", 4, 1, 3, 5, 23))
-            Assert.Equal("Zeta", Cells(Local, "Virtual Classroom", 5, 3)(0))
+            For Each both In {True, False}
+                host.WhenShown(Of frmLibrarianRegistrySelection)(Sub(f)
+                                                                     If both Then f.ButLibBoth.Checked = True Else f.ButLibLocal.Checked = True
+                                                                     f.ButTypeVirtual.Checked = True
+                                                                     f.ButYes.Checked = True
+                                                                     Later(f, AddressOf f.OK_Button.PerformClick)
+                                                                 End Sub)
+                host.WhenShown(Of frmLibrarianAssociate)(Sub(f)
+                                                             f.NameBox.Text = "Safety Basics"
+                                                             f.Find_Button.PerformClick()
+                                                             f.OK_Button.PerformClick()
+                                                             f.Cancel_Button.PerformClick()
+                                                         End Sub)
+                host.Click("ClkAssocDoc")
+            Next
+            For Each file In {Local(), Master()}
+                Assert.Equal({"2", "Leadership", "Safety Basics", doc.FullName}, Cells(file, "Virtual Classroom", 4, 1, 3, 5, 23))
+            Next
+            Assert.Equal({"2", "Zeta"}, Cells(Local, "Virtual Classroom", 6, 1, 3))
+            Assert.Equal({"2", "Zeta"}, Cells(Master, "Virtual Classroom", 5, 1, 3))
         End Using
     End Sub
 
