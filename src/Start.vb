@@ -443,6 +443,8 @@ Module Start
             Loop
             mDoc.SaveAs(libFolder & fName)
 
+            ' The ribbon takes the labels of the guide's collection.
+            Ribbon1.MyRibbon.Invalidate()
             If wApp.Version <> "12.0" Then
                 Ribbon1.MyRibbon.ActivateTab("LGPTab")
             End If

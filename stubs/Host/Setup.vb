@@ -10,6 +10,8 @@
 ' src/Setup/MasterPath   -> <UserProfile>\Documents\CyvoZa\SyvaTec Pro\16.0\ (DORLETOR_MasterPath:
 '                           LGPMasters is its MASTER\, LGPSupport its Support\), copied only where
 '                           a file is absent, so the user's own changes stay.
+' A collection (a MASTER folder with a UI folder) holds only its own files, such as its labels;
+'                           Default's copy of every other file is laid under it.
 ' LGPro_QLM.exe (the licence wizard's stand-in, built beside this program) -> the Program Files
 '                           product folder, where GCL_OnlinePath points.
 Imports Microsoft.Win32
@@ -55,6 +57,8 @@ Public Module Setup
     Public Sub Install(setupFolder As String)
         CopyTree(IO.Path.Combine(setupFolder, "ProgramFiles"), ProgramFilesFolder, True)
         CopyTree(IO.Path.Combine(setupFolder, "MasterPath"), MasterPath, False)
+        LayDefaultUnder(setupFolder, "ProgramFiles", ProgramFilesFolder, True)
+        LayDefaultUnder(setupFolder, "MasterPath", MasterPath, False)
         ' The licence wizard's stand-in, built beside this program, goes where GCL_OnlinePath points.
         Dim wizard As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LGPro_QLM.exe")
         If IO.File.Exists(wizard) Then IO.File.Copy(wizard, Native(ProgramFilesFolder) & "LGPro_QLM.exe", True)
@@ -78,10 +82,22 @@ Public Module Setup
         Registry.SetValue(ThisAddIn.HKEY_CU_Path, "GCL_MasterPath", GroupContentFolder)
     End Sub
 
-    Private Sub CopyTree(source As String, target As String, overwrite As Boolean)
+    Private Sub LayDefaultUnder(setupFolder As String, part As String, target As String, overwrite As Boolean)
+        Dim defaultFolder As String = IO.Path.Combine(setupFolder, "ProgramFiles", "MASTER", "Default")
+        For Each collection As String In IO.Directory.GetDirectories(IO.Path.Combine(setupFolder, part, "MASTER"))
+            If IO.Directory.Exists(IO.Path.Combine(collection, "UI")) Then
+                CopyTree(defaultFolder, target & "MASTER\" & IO.Path.GetFileName(collection) & "\", overwrite, collection)
+            End If
+        Next
+    End Sub
+
+    ' Copies the files of source that own (where given) does not hold itself.
+    Private Sub CopyTree(source As String, target As String, overwrite As Boolean, Optional own As String = Nothing)
         If Not IO.Directory.Exists(source) Then Exit Sub
         For Each file As String In IO.Directory.GetFiles(source, "*", IO.SearchOption.AllDirectories)
-            Dim dest As String = Native(target) & file.Substring(source.Length + 1)
+            Dim rel As String = file.Substring(source.Length + 1)
+            If own IsNot Nothing AndAlso IO.File.Exists(IO.Path.Combine(own, rel)) Then Continue For
+            Dim dest As String = Native(target) & rel
             If overwrite OrElse Not IO.File.Exists(dest) Then
                 IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(dest))
                 IO.File.Copy(file, dest, True)

@@ -54,6 +54,36 @@ Public Class CollectionTests
         End Using
     End Sub
 
+    ' N1, N2: a new guide made, and a document attached, on the Cyan collection take its labels
+    ' and insert its blocks.
+    <Fact>
+    Public Sub NewGuideAndAttachOnAShippedCollection()
+        Using host = StartHost()
+            Ribbon1.FirstTimeRibbonClick = False
+            Dim plain = host.Word.ActiveDocument
+            Assert.Equal("Content Bundle", host.Label("ClkBundle1"))
+            Dim onCyan = Sub(f As Form, combo As ComboBox, custom As RadioButton, ok As Button)
+                             custom.Checked = True
+                             combo.Text = "Cyan Collection"
+                             Later(f, AddressOf ok.PerformClick)
+                         End Sub
+            host.WhenShown(Of frmStartNewBook)(Sub(f) onCyan(f, f.ComboBox_CollName, f.Button_Collection_Custom, f.OK_Button))
+            host.Click("ClkNewDoc")
+            Dim doc = host.Word.ActiveDocument
+            Assert.Equal("Cyan Collection", Var(doc, "CustomTemplate"))
+            Assert.Equal("Bundle 1", host.Label("ClkBundle1"))
+            Dim count = doc.Tables.Count
+            host.Click("ClkKeyPoints")
+            Assert.Equal(count + 1, doc.Tables.Count)
+            plain.Activate()
+            host.WhenShown(Of frmAttachFormat)(Sub(f) onCyan(f, f.ComboBox_CollName, f.Button_Collection_Custom, f.OK_Button))
+            host.Click("ClkAttachDoc")
+            host.Click("ClkKeyPoints")
+            Assert.Equal(1, plain.Tables.Count)
+            Assert.Equal("Cyan Collection", Var(plain, "CustomTemplate"))
+        End Using
+    End Sub
+
     ''' <summary>Types the answer into the next input box and presses OK.</summary>
     Friend Shared Sub AnswerInput(host As WordHost, answer As String)
         host.WhenShown(Of Form)(Sub(f)
