@@ -377,6 +377,8 @@ Module Start
 
             SB(My.Resources.frmStartNewBook_SetEnviron, False)
             If Not ReplaceHeadersAndFooters(mDoc, mRng, LGuide) Then Throw New FileNotFoundException(ThisAddIn.LGP_Portrait_HF)
+            ' A two-sided print shows the masters' even-page headers and footers on its even pages.
+            mDoc.PageSetup.OddAndEvenPagesHeaderFooter = Not btnOneSided
             SetCoverText(mDoc)
 
             ' The variables the other jobs read.

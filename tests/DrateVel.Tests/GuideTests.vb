@@ -73,15 +73,17 @@ Public Class GuideTests
             Assert.StartsWith("Safety Basics", CStr(doc.Sections(1).Range.Paragraphs(1).Range.Text))
             Assert.Contains("Getting Started", CStr(doc.Sections(2).Range.Text))
             Assert.Contains("Leader Guide, portrait", CStr(doc.Sections(2).Headers(1).Range.Text))
+            Assert.StartsWith("Safety Basics" & vbTab & "Leader Guide, portrait", CStr(doc.Sections(2).Headers(3).Range.Text))
+            Assert.Equal(-1, doc.Sections(2).PageSetup.OddAndEvenPagesHeaderFooter)
             Assert.Equal("Training at a Glance", doc.Bookmarks("TrainingAtAGlance").Range.Tables(1).Title)
             Assert.True(IO.File.Exists(Setup.Native(ThisAddIn.LGProLibLcl & "Facilitator Guides\3-Column\Safety Basics.docx")))
             Assert.Equal(1, doc.Sections(1).Borders(-2).LineStyle)
             Assert.Equal(Res("frmStartNewBook_DemoMode"), Assert.Single(host.Messages))
         End Using
     End Sub
-    ' N1 branches: a cancelled dialog builds nothing; a participant guide has no introduction or
-    ' Training at a Glance and its own headers; a reference guide is an Elements guide, saved beside
-    ' a guide of the same name as its copy.
+    ' N1 branches: a cancelled dialog builds nothing; a one-sided participant guide has no
+    ' introduction or Training at a Glance, its own headers and no even-page ones; a reference guide
+    ' is an Elements guide, saved beside a guide of the same name as its copy.
     <Fact>
     Public Sub NewGuideCancelledParticipantAndReference()
         Using host = StartHost()
@@ -91,6 +93,7 @@ Public Class GuideTests
             Assert.Equal(1, host.Word.Documents.Count)
             host.WhenShown(Of frmStartNewBook)(Sub(f)
                                                    f.Button_Type_Participant.Checked = True
+                                                   f.Button_Print_1Sided.Checked = True
                                                    f.TextBox_ProgramName.Text = "Safety Basics"
                                                    f.OK_Button.PerformClick()
                                                End Sub)
@@ -102,6 +105,7 @@ Public Class GuideTests
             Assert.False(pg.Bookmarks.Exists("IntroductionSection") Or pg.Bookmarks.Exists("TrainingAtAGlance"))
             Assert.True(pg.Bookmarks.Exists("ModuleSection") And pg.Bookmarks.Exists("zLGPEndOfStory"))
             Assert.Contains("Participant Guide, portrait", CStr(pg.Sections(2).Headers(1).Range.Text))
+            Assert.False(pg.Sections(2).Headers(3).Exists)
             Assert.True(IO.File.Exists(Setup.Native(ThisAddIn.LGProLibLcl & "Participant Guides\2-Column Wide\Safety Basics.docx")))
             host.WhenShown(Of frmStartNewBook)(Sub(f)
                                                    f.Button_Type_Reference.Checked = True
