@@ -160,6 +160,8 @@ Public Class frmAttachFormat
         End If
         setDocVar("docLayout", docLayout, doc)
         setDocVar("docBlock", docBlock, doc)
+        ' The pages take the orientation of the layout.
+        doc.PageSetup.Orientation = If(docLayout = "3", Word.WdOrientation.wdOrientLandscape, Word.WdOrientation.wdOrientPortrait)
         If CustomExisting Then
             setDocVar("CustomTemplate", CustomColName, doc)
         Else

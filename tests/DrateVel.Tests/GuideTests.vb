@@ -121,7 +121,7 @@ Public Class GuideTests
     End Sub
     ' N2: attaching writes the guide's variables, template, widths and headers to a plain document
     ' (an unlicensed copy warns first and marks it); attaching again in landscape, with the user's
-    ' yes to the style and header updates, gives the landscape widths and headers.
+    ' yes to the style and header updates, gives the landscape widths, headers and pages.
     <Fact>
     Public Sub AttachWritesTheVariablesThenLandscape()
         Using host = StartHost()
@@ -150,6 +150,7 @@ Public Class GuideTests
             Assert.Equal("3", Var(doc, "docLayout"))
             Assert.Equal("5.9", Var(doc, "Cell2Width"))
             Assert.Contains("Leader Guide, landscape", CStr(doc.Sections(2).Headers(1).Range.Text))
+            Assert.Equal(1, doc.PageSetup.Orientation)
             Assert.Equal(6, host.Messages.Count)
         End Using
     End Sub
