@@ -183,10 +183,11 @@ Module Extracts
     End Sub
 
     ''' <summary>
-    ''' Marks the module and lesson names of doc like blocks and lists them in document order in
-    ''' Module_Lesson's bMrkKey (bookmark), bMrkVal (name) and bMrkMLN ("M" module, "L" lesson).
+    ''' Marks the module and lesson names of doc (and withTitles the part titles) like blocks and
+    ''' lists them in document order in Module_Lesson's bMrkKey (bookmark), bMrkVal (name) and
+    ''' bMrkMLN ("M" module, "L" lesson, "T" title).
     ''' </summary>
-    Public Sub MarkNamesOnly(ByRef doc As Word.Document)
+    Public Sub MarkNamesOnly(ByRef doc As Word.Document, Optional ByVal withTitles As Boolean = False)
         Dim names As New List(Of String())
         For Each found As String() In MarkStyle(doc, "LGP Module Name")
             names.Add({found(0), found(1), "M"})
@@ -194,6 +195,11 @@ Module Extracts
         For Each found As String() In MarkStyle(doc, "LGP Lesson Name")
             names.Add({found(0), found(1), "L"})
         Next
+        If withTitles Then
+            For Each found As String() In MarkStyle(doc, "LGP Title")
+                names.Add({found(0), found(1), "T"})
+            Next
+        End If
         ' The bookmark names hold the padded start, so they sort in document order.
         names.Sort(Function(a, b) String.CompareOrdinal(a(0), b(0)))
 
@@ -243,7 +249,7 @@ Module Extracts
             End If
             bmName = "LGProExtract" & Format(mRng.Start, "000000000000")
             If Not doc.Bookmarks.Exists(bmName) Then doc.Bookmarks.Add(bmName, Range:=mRng)
-            marked.Add({bmName, Trim(Replace(Replace(fRng.Paragraphs(1).Range.Text, vbCr, ""), Chr(7), ""))})
+            marked.Add({bmName, Trim(Replace(Replace(Replace(fRng.Paragraphs(1).Range.Text, vbCr, ""), Chr(7), ""), Chr(12), ""))})
             ' The search goes on after the row or paragraph just marked.
             fRng.SetRange(mRng.End, doc.Content.End)
         Loop

@@ -81,9 +81,9 @@ Partial Public Class frmDocSectionRepair
             ' against the requested count.
             TextBox1.Text = doc.Sections.Count.ToString
 
-            MarkNamesOnly(doc)
-            ' The marked names are offered in document order; bMrkArray holds their bookmarks at
-            ' the same index.
+            MarkNamesOnly(doc, True)
+            ' The marked names, with the titles the parts start with, are offered in document order;
+            ' bMrkArray holds their bookmarks at the same index.
             ReDim bMrkArray(0, UBound(bMrkKey))
             For idx As Integer = 0 To UBound(bMrkKey)
                 bMrkArray(0, idx) = bMrkKey(idx)
@@ -149,7 +149,7 @@ Partial Public Class frmDocSectionRepair
             Me.TextBox_Section2.Text = ListBox1.SelectedItem
             sec2BkMark = bMrkArray(0, Me.ListBox1.SelectedIndex)
 
-            If Me.TextBox_Sections.Text = "2" And Me.TextBox_Section1.Text <> "" And Me.TextBox_Section2.Text <> "" Then
+            If SlotsFilled() Then
 				MsgText.Text = My.Resources.frmDocSectionRepair_ClickOk
                 OK_Button.Enabled = True
             End If
@@ -170,7 +170,7 @@ Partial Public Class frmDocSectionRepair
             Me.TextBox_Section3.Text = ListBox1.SelectedItem
             sec3BkMark = bMrkArray(0, Me.ListBox1.SelectedIndex)
 			
-			If Me.TextBox_Sections.Text = "3" And Me.TextBox_Section1.Text <> "" And Me.TextBox_Section2.Text <> "" And Me.TextBox_Section3.Text <> "" Then
+			If SlotsFilled() Then
 				MsgText.Text = My.Resources.frmDocSectionRepair_ClickOk
                 OK_Button.Enabled = True
             End If
@@ -191,7 +191,7 @@ Partial Public Class frmDocSectionRepair
             Me.TextBox_Section4.Text = ListBox1.SelectedItem
             sec4BkMark = bMrkArray(0, Me.ListBox1.SelectedIndex)
 
-            If Me.TextBox_Sections.Text = "4" And Me.TextBox_Section1.Text <> "" And Me.TextBox_Section2.Text <> "" And Me.TextBox_Section3.Text <> "" And Me.TextBox_Sections.Text <> "" Then
+            If SlotsFilled() Then
 				MsgText.Text = My.Resources.frmDocSectionRepair_ClickOk
                 OK_Button.Enabled = True
             End If
@@ -373,6 +373,17 @@ Partial Public Class frmDocSectionRepair
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
+
+    ''' <summary>
+    ''' True when every slot after the existing sections, up to the count asked for, has its name.
+    ''' </summary>
+    Private Function SlotsFilled() As Boolean
+        Dim slots() As TextBox = {TextBox_Section1, TextBox_Section2, TextBox_Section3, TextBox_Section4}
+        For slot As Integer = doc.Sections.Count + 1 To Math.Min(Val(TextBox_Sections.Text), 4)
+            If slots(slot - 1).Text = "" Then Return False
+        Next
+        Return True
+    End Function
 
     ''' <summary>
     ''' Section 1 is a cover page when it holds the guide's program name (styName).

@@ -283,23 +283,62 @@ Public Class GuideTests
             Dim path = ThisAddIn.LGProLibLcl & "Facilitator Guides\3-Column\One.docx"
             doc.SaveAs(path)
             doc.Close()
-            host.WhenShown(Of frmDocSectionRepair)(Sub(f)
-                                                       Assert.Equal(Res("frmDocSectionRepair_CoverPage"), f.TextBox_Section1.Text)
-                                                       f.TextBox_Sections.Text = "3"
-                                                       f.ListBox1.SelectedIndex = 0
-                                                       f.Button_Section2.PerformClick()
-                                                       f.ListBox1.SelectedIndex = 1
-                                                       f.Button_Section3.PerformClick()
-                                                       f.OK_Button.PerformClick()
-                                                   End Sub)
-            Microsoft.Office.Core.FileDialog.PresetAnswer = {path}
-            host.Click("ClkOpenDoc")
-            doc = host.Word.ActiveDocument
+            doc = OpenRepaired(host, path, Sub(f)
+                                               Assert.Equal(Res("frmDocSectionRepair_CoverPage"), f.TextBox_Section1.Text)
+                                               f.TextBox_Sections.Text = "3"
+                                               f.ListBox1.SelectedIndex = 0
+                                               f.Button_Section2.PerformClick()
+                                               f.ListBox1.SelectedIndex = 1
+                                               f.Button_Section3.PerformClick()
+                                           End Sub)
             Assert.Equal({"Safety", "Welcome", "Hazards"}, Items(doc.Sections).Select(Function(x) CStr(x.Range.Text).Trim(ChrW(12), ChrW(13))))
             Assert.Equal("3", Var(doc, "docSections"))
             Assert.Equal(doc.Sections(2).Range.Start, doc.Bookmarks("IntroductionSection").Range.Start)
             Assert.Equal(doc.Sections(3).Range.Start, doc.Bookmarks("ModuleSection").Range.Start)
             Assert.False(Items(doc.Bookmarks).Any(Function(b) CStr(b.Name).StartsWith("LGProExtract")))
+            Assert.Empty(host.Messages)
+        End Using
+    End Sub
+    ' Opens the guide at path from the library, filling the section repair with steps before OK.
+    Private Shared Function OpenRepaired(host As WordHost, path As String, steps As Action(Of frmDocSectionRepair)) As Object
+        host.WhenShown(Of frmDocSectionRepair)(Sub(f)
+                                                   steps(f)
+                                                   f.OK_Button.PerformClick()
+                                               End Sub)
+        Microsoft.Office.Core.FileDialog.PresetAnswer = {path}
+        host.Click("ClkOpenLG")
+        Return host.Word.ActiveDocument
+    End Function
+    ' N8: a new guide that lost the break before its closing part gets it back at the title the
+    ' user picks (the list names the parts and the modules without their page breaks), with its
+    ' bookmarks.
+    <Fact>
+    Public Sub GuideThatLostASectionBreakIsRepaired()
+        Using host = StartHost()
+            Ribbon1.FirstTimeRibbonClick = False
+            host.WhenShown(Of frmStartNewBook)(Sub(f)
+                                                   f.CheckBox_ContentPart.Checked = True
+                                                   f.OK_Button.PerformClick()
+                                               End Sub)
+            host.Click("ClkNewDoc")
+            Dim doc = host.Word.ActiveDocument
+            Dim path = CStr(doc.FullName)
+            doc.Range(doc.Sections(4).Range.Start - 1, doc.Sections(4).Range.Start).Delete()
+            doc.Save()
+            doc.Close()
+            host.Messages.Clear()
+            doc = OpenRepaired(host, path, Sub(f)
+                                               f.TextBox_Sections.Text = "4"
+                                               Assert.Contains("First Module", f.ListBox1.Items.Cast(Of String))
+                                               f.ListBox1.SelectedItem = "Resources"
+                                               f.Button_Section4.PerformClick()
+                                           End Sub)
+            Assert.Equal(4, doc.Sections.Count)
+            Assert.Contains("Resources", CStr(doc.Sections(4).Range.Text))
+            Assert.Equal("4", Var(doc, "docSections"))
+            For Each b In {"IntroductionSection", "TrainingAtAGlance", "ModuleSection", "zLGPEndOfStory"}
+                Assert.True(doc.Bookmarks.Exists(b), b)
+            Next
             Assert.Empty(host.Messages)
         End Using
     End Sub
