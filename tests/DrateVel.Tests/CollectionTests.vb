@@ -61,7 +61,7 @@ Public Class CollectionTests
         Using host = StartHost()
             Ribbon1.FirstTimeRibbonClick = False
             Dim plain = host.Word.ActiveDocument
-            Assert.Equal("Content Bundle", host.Label("ClkBundle1"))
+            Assert.Equal("Sequence Assigned", host.Label("ClkBundle1"))
             Dim onCyan = Sub(f As Form, combo As ComboBox, custom As RadioButton, ok As Button)
                              custom.Checked = True
                              combo.Text = "Cyan Collection"
