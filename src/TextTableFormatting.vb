@@ -310,8 +310,10 @@ Partial Module TextTableFormatting
                         fldMain.Code.Text = "STYLEREF ""LGP Lesson Name"""
                     End If
 
-                    ' No quotes here, so this also catches "Lesson Title Continued", which becomes
-                    ' LGP Lesson Name as well.
+                    If fldMain.Code.Text.Contains("Lesson Title Continued") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Lesson Name Continued"""
+                    End If
+
                     If fldMain.Code.Text.Contains("Lesson Title") Then
                         fldMain.Code.Text = "STYLEREF ""LGP Lesson Name"""
                     End If

@@ -129,7 +129,7 @@ Public Class FormattingTests
     End Sub
 
     ' F8: the participant styles take the leader guide's; a document that holds neither is left
-    ' alone, with no error.
+    ' alone, with no error. An old guide's continued-lesson field shows the continued text.
     <Fact>
     Public Sub StyleConversionChangesEveryUseOfTheStyle()
         Using host = StartHost()
@@ -144,6 +144,10 @@ Public Class FormattingTests
             host.Click("ClkLGPCustConvPG")
             Assert.Equal("Normal", plain.Paragraphs(1).Style.NameLocal)
             Assert.Empty(host.Messages)
+            Dim old = Doc(host, "Heading 2,Lesson Title:Safety", "Lesson Title Continued:Safety (cont.)", "LGP Text:")
+            old.Fields.Add(old.Paragraphs(3).Range, -1, "STYLEREF ""Lesson Title Continued""")
+            host.Click("ClkLGPCustConv")
+            Assert.Equal("Safety (cont.)", old.Fields(1).Result.Text)
         End Using
     End Sub
 
