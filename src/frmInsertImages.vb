@@ -315,7 +315,7 @@ ERR_Renamed:
         End If
 
         ' make a temp document.
-        trnsDoc = wApp.Documents.Add
+        trnsDoc = wApp.Documents.Add(Template:=doc.AttachedTemplate.FullName)
         ' The temporary document always uses the name Temp.docx in the user temp folder. The fifth
         ' argument keeps it off Word's recent files list.
         trnsDoc.SaveAs2(ThisAddIn.LGPUserTempDir & "Temp.docx", , , , False)
@@ -525,7 +525,7 @@ ERR_Renamed:
             ' Moves from the picture up to the caption paragraph so the file name is typed after
             ' the caption number.
             wApp.Selection.MoveUp(WdUnits.wdLine, 1)
-            wApp.Selection.Paragraphs(1).Range.Collapse(WdCollapseDirection.wdCollapseEnd)
+            wApp.Selection.EndKey(WdUnits.wdLine)
             If Caption_Title.Checked = True Then
                 wApp.Selection.TypeText(": " & FileName)
             End If
@@ -564,7 +564,7 @@ ERR_Renamed:
             wApp.Selection.Collapse(WdCollapseDirection.wdCollapseEnd)
 
             wApp.Selection.MoveDown(WdUnits.wdLine, 1)
-            wApp.Selection.Paragraphs(1).Range.Collapse(WdCollapseDirection.wdCollapseEnd)
+            wApp.Selection.EndKey(WdUnits.wdLine)
             If Caption_Title.Checked = True Then
                 wApp.Selection.TypeText(": " & FileName)
             End If

@@ -127,25 +127,30 @@ Public Class SlideTests
         End Using
     End Sub
 
-    ' PP4: pictures are inserted scaled to a width and captioned; content selected in another
-    ' document is copied in.
+    ' PP4: pictures are inserted scaled to a width and captioned below or above with their name;
+    ' content selected in a plain document is copied in, in the guide's styles.
     <Fact>
     Public Sub InsertPicturesScalesCaptionsAndCopiesFromADocument()
         Using host = StartHost()
             Dim doc = NewGuide(host)
             Dim src = IO.Path.Combine(IO.Path.GetTempPath(), "source.docx")
-            IO.File.WriteAllText(src, "<document><body><p>Copied text</p></body></document>")
-            host.WhenShown(Of frmInsertImages)(Sub(f)
-                                                   f.Scale_Width.Checked = True
-                                                   f.Scale_Amount.Text = "2"
-                                                   f.Caption_Insert.Checked = True
-                                                   f.Caption_Label.Text = "Figure"
-                                                   Microsoft.Office.Core.FileDialog.PresetAnswer = {Picture()}
-                                                   f.OK_Button.PerformClick()
-                                               End Sub)
-            host.Click("ClkInsertPics")
+            IO.File.WriteAllText(src, "<document><body><p style=""Heading 1"">Copied text</p></body></document>")
+            For Each position In {"Below Center", "Above Center"}
+                host.WhenShown(Of frmInsertImages)(Sub(f)
+                                                       f.Scale_Width.Checked = True
+                                                       f.Scale_Amount.Text = "2"
+                                                       f.Caption_Insert.Checked = True
+                                                       f.Caption_Label.Text = "Figure"
+                                                       f.Caption_Position.Text = position
+                                                       f.Caption_Title.Checked = True
+                                                       Microsoft.Office.Core.FileDialog.PresetAnswer = {Picture()}
+                                                       f.OK_Button.PerformClick()
+                                                   End Sub)
+                host.Click("ClkInsertPics")
+            Next
             Assert.Equal(144, doc.InlineShapes(1).Width)
-            Assert.Contains("Figure 1", doc.Content.Text)
+            Dim styled = Function(style As String) Items(doc.Paragraphs).Where(Function(p) p.Style.NameLocal = style).Select(Function(p) CStr(p.Range.Text).TrimEnd(ChrW(13))).ToArray()
+            Assert.Equal({"Figure 1: pic", "Figure 2: pic"}, styled("Caption").Where(Function(t) t.Contains("Figure")))
 
             host.WhenShown(Of frmInsertImages)(Sub(f)
                                                    f.Selected_Document.Checked = True
@@ -156,7 +161,7 @@ Public Class SlideTests
                                                    f.Cancel_Button.PerformClick()
                                                End Sub)
             host.Click("ClkInsertPics")
-            Assert.Contains("Copied text", doc.Content.Text)
+            Assert.Equal({"Copied text"}, styled("LGP Module Name"))
         End Using
     End Sub
 
