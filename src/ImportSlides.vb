@@ -231,6 +231,8 @@ Module ImportSlides
         End If
         For i As Integer = 1 To fdial.SelectedItems.Count
             iShp = wApp.Selection.InlineShapes.AddPicture(fdial.SelectedItems.Item(i))
+            ' The icon style marks the picture as a block picture for Resize.
+            iShp.Range.Style = "zLGPIconPicHolder"
             iShp.AlternativeText = Path.GetFileName(fdial.SelectedItems.Item(i)) & " "
             iShp.Title = Path.GetFileName(fdial.SelectedItems.Item(i)) & " "
             rng = iShp.Range

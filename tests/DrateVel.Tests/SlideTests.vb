@@ -165,8 +165,8 @@ Public Class SlideTests
         End Using
     End Sub
 
-    ' PP5: slide pictures are resized by percent; a marked run with nothing marked says so; a
-    ' picture is marked and the marks removed.
+    ' PP5: slide and picture-block pictures are resized by percent; a marked run with nothing
+    ' marked says so; a picture is marked and the marks removed.
     <Fact>
     Public Sub ResizeScalesSlidePicturesByPercent()
         Using host = StartHost()
@@ -174,6 +174,11 @@ Public Class SlideTests
             RunSlides(Of frmPPTAdd)(host, "ClkImportSlides", Presentation({"One"}), Sub(a) a.OK_Button.PerformClick())
             Dim pic = doc.Tables(1).Cell(1, 2).Range.InlineShapes(1)
             Dim scale As Single = pic.ScaleWidth
+            host.OnUi(Sub() doc.Content.Paragraphs.Last.Range.Select())
+            Microsoft.Office.Core.FileDialog.PresetAnswer = {Picture()}
+            host.Click("ClkPicBlock")
+            Dim blockPic = doc.Tables(2).Cell(1, 2).Range.InlineShapes(1)
+            Dim blockScale As Single = blockPic.ScaleWidth
             host.Click("ClkResizeSlides")
             Dim f = host.OnUi(Function() Application.OpenForms.OfType(Of frmResizeNew)().Single())
             host.OnUi(Sub()
@@ -183,10 +188,12 @@ Public Class SlideTests
             Assert.Equal(DrateVel.My.Resources.Resources.err_NoMarkedSelections, host.OnUi(Function() f.MsgText.Text))
             host.OnUi(Sub()
                           f.Adj_All.Checked = True
+                          f.bothImages.Checked = True
                           f.Percent_Amount.Text = "50"
                           f.OK_Button.PerformClick()
                       End Sub)
             Assert.Equal(scale / 2, pic.ScaleWidth, 2)
+            Assert.Equal(blockScale / 2, blockPic.ScaleWidth, 2)
             host.OnUi(Sub()
                           pic.Select()
                           f.Adj_Marked.Checked = True
