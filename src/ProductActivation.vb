@@ -17,6 +17,7 @@ Module ProductActivation
     ''' licensed. Any other value leaves the state unchanged.
     ''' </summary>
     Public Sub LaunchLicenseWizard()
+        ReadRegistryAfresh()
         If ThisAddIn.ProductName = "SyvaTec Pro" Then
             ' The wizard path is GCL_OnlinePath joined directly to the file name, so that
             ' value must end with a path separator.
@@ -25,6 +26,7 @@ Module ProductActivation
             Process.Start(My.Computer.Registry.GetValue(ThisAddIn.HKEY_CU_Path, "GCL_OnlinePath", Nothing) & "Elements_QLM.exe").WaitForExit()
         End If
 
+        ReadRegistryAfresh()
         ' A missing "Reg" value comes back as Nothing, and CInt turns that into 0, so it
         ' counts as unregistered.
         Select Case CInt(My.Computer.Registry.GetValue(ThisAddIn.HKEY_CU_Path, "Reg", Nothing))
@@ -42,6 +44,17 @@ Module ProductActivation
                 Ribbon1.addinRegisteredOk = True
         End Select
 
+    End Sub
+
+    ''' <summary>
+    ''' Mono holds the product key as this process last read or wrote it until its read and its
+    ''' write handle are closed, so the wizard's answer would go unseen. Closing both, before and
+    ''' after the wizard, writes this process's values out and reads the wizard's back, as on Windows.
+    ''' </summary>
+    Private Sub ReadRegistryAfresh()
+        For Each writable In {False, True}
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\" & ThisAddIn.Publisher & "\" & ThisAddIn.ProductName & "\" & ThisAddIn.ProductVersion, writable).Close()
+        Next
     End Sub
 
     ''' <summary>

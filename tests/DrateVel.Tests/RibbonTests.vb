@@ -65,10 +65,12 @@ Public Class RibbonTests
         End Using
     End Sub
 
-    ' S8: the first ribbon click runs the licence check once; the refusing wizard leaves the copy unlicensed.
+    ' S8: the first ribbon click runs the licence check once; the refusing wizard leaves the copy
+    ' unlicensed, whatever Reg held.
     <Fact>
     Public Sub FirstClickRunsTheLicenceCheckOnce()
         Using host = StartHost()
+            Registry.SetValue(ThisAddIn.HKEY_CU_Path, "Reg", 1)
             Registry.SetValue(ThisAddIn.HKEY_CU_Path, "RegFirst", 0)
             Registry.SetValue(ThisAddIn.HKEY_CU_Path, "Date", Date.Today.AddDays(-1).ToShortDateString())
             Dim welcomes As Integer = 0
@@ -81,7 +83,7 @@ Public Class RibbonTests
             host.Click("Register_Button")
             Assert.Equal(1, welcomes)
             Assert.Equal("1", CStr(Registry.GetValue(ThisAddIn.HKEY_CU_Path, "RegAct", Nothing)))
-            Assert.Null(Registry.GetValue(ThisAddIn.HKEY_CU_Path, "Reg", Nothing))
+            Assert.Equal(0, Registry.GetValue(ThisAddIn.HKEY_CU_Path, "Reg", Nothing))
             Assert.False(ThisAddIn.ProductIsLicensed)
             Assert.True(DemoMode)
             Assert.Empty(host.Messages)
