@@ -10,28 +10,6 @@ Public Class LibrarianTests
         Return ThisAddIn.LGProLibMstz & ThisAddIn.MasterRegistry
     End Function
 
-    ' A new guide with one module of two lessons, made by New Module in the guide's module
-    ' section, so that the guide's back matter ("Resources") follows the module.
-    Private Shared Function GuideWithLessons(host As WordHost) As Object
-        Ribbon1.FirstTimeRibbonClick = False
-        host.WhenShown(Of frmStartNewBook)(Sub(f)
-                                               f.TextBox_ProgramName.Text = "Safety Basics"
-                                               f.OK_Button.PerformClick()
-                                           End Sub)
-        host.Click("ClkNewDoc")
-        Dim doc = host.Word.ActiveDocument
-        doc.Bookmarks("ModuleSection").Range.Select()
-        host.WhenShown(Of frmNewModule)(Sub(f)
-                                            f.Module_Name.Text = "Module A"
-                                            f.Lesson_Name.Text = "Lesson One"
-                                            f.AddLesson_Yes.Checked = True
-                                            f.Lesson_Name.Text = "Lesson Two"
-                                            f.OK_Button.PerformClick()
-                                        End Sub)
-        host.Click("ClkNewModule")
-        Return doc
-    End Function
-
     ' Cells of a registry sheet as saved.
     Private Shared Function Cells(file As String, sheet As String, row As Integer, ParamArray cols As Integer()) As String()
         Dim wb = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(file)
@@ -69,11 +47,11 @@ Public Class LibrarianTests
     <Fact>
     Public Sub ArchivingALessonAddsItsRowOnce()
         Using host = StartHost()
-            GuideWithLessons(host)
+            BuiltGuide(host)
             host.AnswerMessages(DialogResult.Yes)
             For pass = 1 To 2
                 host.WhenShown(Of frmLibrarianArchive)(Sub(f)
-                                                           f.ListBox1.SelectedIndex = 2
+                                                           f.ListBox1.SelectedIndex = 5
                                                            Later(f, Sub()
                                                                         f.OK_Button.PerformClick()
                                                                         f.Cancel_Button.PerformClick()
@@ -88,13 +66,13 @@ Public Class LibrarianTests
                                                                End Sub)
                 host.Click("ClkArchiveML")
             Next
-            Dim archive = host.Word.Documents.Open(ThisAddIn.LGProLibLcl & "Facilitator Lessons\2-Column\Lesson Two.docx")
-            Assert.Equal("LGP Lesson Name|" & ChrW(12) & "Lesson Two", Paras(host, archive)(0))
-            Assert.DoesNotContain("Lesson One", archive.Content.Text)
+            Dim archive = host.Word.Documents.Open(ThisAddIn.LGProLibLcl & "Facilitator Lessons\2-Column\Reporting 2.docx")
+            Assert.Equal("LGP Lesson Name|" & ChrW(12) & "Reporting 2", Paras(host, archive)(0))
+            Assert.DoesNotContain("Reporting 1", archive.Content.Text)
             Assert.DoesNotContain("Further reading", archive.Content.Text)
             Dim row = Cells(Local, "Facilitator Lessons", 2, 1, 2, 15)
-            Assert.Equal({"Safety", "Lesson Two"}, row.Take(2))
-            Assert.EndsWith("\Lesson Two.docx", row(2))
+            Assert.Equal({"Safety", "Reporting 2"}, row.Take(2))
+            Assert.EndsWith("\Reporting 2.docx", row(2))
             Assert.Null(Cells(Local, "Facilitator Lessons", 3, 2)(0))
             Assert.Contains(DrateVel.My.Resources.Resources.frmLibrarianReg_RegDuplicate & vbCr & DrateVel.My.Resources.Resources.frmLibrarianReg_RegDuplicateReplace, host.Messages)
         End Using
@@ -106,15 +84,15 @@ Public Class LibrarianTests
     <Fact>
     Public Sub ReorderMovesALesson()
         Using host = StartHost()
-            Dim doc = GuideWithLessons(host)
+            Dim doc = BuiltGuide(host)
             Dim unselected As String = Nothing
             Dim reloaded As String() = Nothing
             host.WhenShown(Of frmLibrarianReorder)(Sub(f)
                                                        ClickOn(host, f.Button_Add)
                                                        unselected = f.MsgText.Text
-                                                       f.ListBox1.SetSelected(2, True)
+                                                       f.ListBox1.SetSelected(5, True)
                                                        ClickOn(host, f.Button_Add)
-                                                       f.ListBox1.SetSelected(1, True)
+                                                       f.ListBox1.SetSelected(4, True)
                                                        ClickOn(host, f.Button_Add)
                                                        Later(f, Sub()
                                                                     f.OK_Button.PerformClick()
@@ -125,8 +103,8 @@ Public Class LibrarianTests
             host.Click("ClkReorder")
             Assert.Equal(DrateVel.My.Resources.Resources.frmLibrarianReorder_NothingSelected, unselected)
             Dim heads = Paras(host, doc).Where(Function(p) p.Contains(" Name|") Or p.StartsWith("LGP Title|")).Select(Function(p) p.Replace(ChrW(12), ""))
-            Assert.Equal({"LGP Module Name|Module A", "LGP Lesson Name|Lesson Two", "LGP Lesson Name|Lesson One", "LGP Title|Resources"}, heads.SkipWhile(Function(p) Not p.EndsWith("Module A")))
-            Assert.Equal({"Module A", "    Lesson Two", "    Lesson One"}, reloaded)
+            Assert.Equal({"LGP Module Name|Reporting", "LGP Lesson Name|Reporting 2", "LGP Lesson Name|Reporting 1", "LGP Title|Resources"}, heads.SkipWhile(Function(p) Not p.EndsWith("|Reporting")))
+            Assert.Equal({"Hazards", "    Hazards 1", "    Hazards 2", "Reporting", "    Reporting 2", "    Reporting 1"}, reloaded)
             Assert.Equal({"IntroductionSection", "ModuleSection", "TrainingAtAGlance", "zLGPEndOfStory"}, Items(doc.Bookmarks).Select(Function(b) CStr(b.Name)).OrderBy(Function(n) n, StringComparer.Ordinal))
         End Using
     End Sub
