@@ -22,9 +22,9 @@ Public Class CustomDefaultParts
         ' List current Collections (after <Default>) -- Added 20190903 for 4.8 compatibility
         Dim Folder As String, LastBS As Integer
         For Each Collection As String In My.Computer.FileSystem.GetDirectories(ThisAddIn.LGPMasters, FileIO.SearchOption.SearchTopLevelOnly)
-            ' The folder name is the text after the last backslash, e.g. "C:\Masters\Sales" gives
+            ' The folder name is the text after the last separator, e.g. "C:\Masters\Sales" gives
             ' "Sales". The default folder is skipped because it was already added at the top.
-            LastBS = InStrRev(Collection, "\")
+            LastBS = InStrRev(Collection, IO.Path.DirectorySeparatorChar)
             Folder = Mid(Collection, LastBS + 1)
             If Folder <> defaultName Then ListBox1.Items.Add(Folder)
         Next
@@ -142,7 +142,7 @@ Public Class CustomDefaultParts
         ' List current Collections (after <Default>) -- Added 20190903 for 4.8 compatibility
         Dim Folder As String, LastBS As Integer
         For Each Collection As String In My.Computer.FileSystem.GetDirectories(ThisAddIn.LGPMasters, FileIO.SearchOption.SearchTopLevelOnly)
-            LastBS = InStrRev(Collection, "\")
+            LastBS = InStrRev(Collection, IO.Path.DirectorySeparatorChar)
             Folder = Mid(Collection, LastBS + 1)
             If Folder <> defaultName Then ListBox1.Items.Add(Folder)
         Next
@@ -183,7 +183,7 @@ Public Class CustomDefaultParts
         ' List current Collections (after <Default>) -- Added 20190903 for 4.8 compatibility
         Dim Folder As String, LastBS As Integer
         For Each Collection As String In My.Computer.FileSystem.GetDirectories(ThisAddIn.LGPMasters, FileIO.SearchOption.SearchTopLevelOnly)
-            LastBS = InStrRev(Collection, "\")
+            LastBS = InStrRev(Collection, IO.Path.DirectorySeparatorChar)
             Folder = Mid(Collection, LastBS + 1)
             If Folder <> defaultName Then ListBox1.Items.Add(Folder)
         Next
@@ -205,7 +205,7 @@ Public Class CustomDefaultParts
         ' List current Collections (after <Default>) -- Added 20190903 for 4.8 compatibility
         Dim Folder As String, LastBS As Integer
         For Each Collection As String In My.Computer.FileSystem.GetDirectories(ThisAddIn.LGPMasters, FileIO.SearchOption.SearchTopLevelOnly)
-            LastBS = InStrRev(Collection, "\")
+            LastBS = InStrRev(Collection, IO.Path.DirectorySeparatorChar)
             Folder = Mid(Collection, LastBS + 1)
             If Folder <> defaultName Then ListBox1.Items.Add(Folder)
         Next

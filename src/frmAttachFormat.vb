@@ -28,7 +28,7 @@ Public Class frmAttachFormat
         ' The collections are listed as in frmStartNewBook: the top-level folders of the masters,
         ' without the default collection, which has its own button.
         For Each vDir In My.Computer.FileSystem.GetDirectories(LGPMasters, FileIO.SearchOption.SearchTopLevelOnly)
-            counter = InStrRev(vDir, "\", , CompareMethod.Binary)
+            counter = InStrRev(vDir, IO.Path.DirectorySeparatorChar, , CompareMethod.Binary)
             Dim dirPart As String = Mid(vDir, counter + 1)
             If dirPart <> uPrefCollectionFile Then
                 ComboBox_CollName.Items.Add(dirPart)

@@ -283,8 +283,8 @@ ErrHandler:
         ' Only top-level folders are listed, and the default collection is left out because it has
         ' its own radio button.
         For Each vDir In My.Computer.FileSystem.GetDirectories(LGPMasters, FileIO.SearchOption.SearchTopLevelOnly)
-            counter = InStrRev(vDir, "\", , CompareMethod.Binary)
-            ' The name is everything after the last backslash, for example "C:\Masters\Blue" gives
+            counter = InStrRev(vDir, IO.Path.DirectorySeparatorChar, , CompareMethod.Binary)
+            ' The name is everything after the last separator, for example "C:\Masters\Blue" gives
             ' "Blue".
             Dim dirPart As String = Mid(vDir, counter + 1)
             If dirPart <> defaultCollection Then

@@ -1,8 +1,8 @@
 Public Class CollectionTests
-    ' C1: Go is refused to an unlicensed copy. Licensed, Create copies the selected collection under
-    ' the name given, an empty name is refused, Export copies it to the desktop, Import copies a
-    ' picked folder in, Remove keeps the default collection, Restore puts the Program Files default
-    ' collection back.
+    ' C1: the collections are listed by name. Go is refused to an unlicensed copy. Licensed, Create
+    ' copies the selected collection under the name given, an empty name is refused, Export copies it
+    ' to the desktop, Import copies a picked folder in, Remove deletes a collection but keeps the
+    ' default one, Restore puts the Program Files default collection back.
     <Fact>
     Public Sub CollectionManagerCreatesRemovesAndRestores()
         Using host = StartHost()
@@ -10,6 +10,7 @@ Public Class CollectionTests
             host.AnswerMessages(DialogResult.Yes)
             host.Click("ClkCustParts")
             Dim pane = DirectCast(host.Panes.Last().Control, CustomDefaultParts)
+            Assert.Contains("Modern", pane.ListBox1.Items.Cast(Of String)())
             Dim go = Sub(collection As String, action As RadioButton)
                          host.OnUi(Sub()
                                        pane.ListBox1.SelectedItem = collection
@@ -24,19 +25,22 @@ Public Class CollectionTests
             Try
                 ThisAddIn.ProductIsLicensed = True
                 AnswerInput(host, "Sales")
-                go("Default", pane.ButtonCreate)
-                Assert.Equal(Files(masters & "Default"), Files(masters & "Sales"))
+                go("Modern", pane.ButtonCreate)
+                Assert.Equal(Files(masters & "Modern"), Files(masters & "Sales"))
 
                 AnswerInput(host, "")
                 go("Default", pane.ButtonCreate)
                 Assert.Equal(DrateVel.My.Resources.Resources.pane_Collection_CreateCancelled, pane.Label1.Text)
 
-                go("Default", pane.ButtonExport)
-                Assert.Equal(Files(masters & "Default"), Files(Setup.Native(ThisAddIn.UserDeskTop & "Default")))
-                IO.Directory.Move(Setup.Native(ThisAddIn.UserDeskTop & "Default"), Setup.Native(ThisAddIn.UserDeskTop & "Team"))
+                go("Sales", pane.ButtonExport)
+                Assert.Equal(Files(masters & "Modern"), Files(Setup.Native(ThisAddIn.UserDeskTop & "Sales")))
+                IO.Directory.Move(Setup.Native(ThisAddIn.UserDeskTop & "Sales"), Setup.Native(ThisAddIn.UserDeskTop & "Team"))
                 Microsoft.Office.Core.FileDialog.PresetAnswer = {ThisAddIn.UserDeskTop & "Team"}
                 go(DrateVel.My.Resources.Resources.cMsg_Other, pane.ButtonImport)
-                Assert.Equal(Files(masters & "Default"), Files(masters & "Team"))
+                Assert.Equal(Files(masters & "Modern"), Files(masters & "Team"))
+
+                go("Sales", pane.ButtonRemove)
+                Assert.False(IO.Directory.Exists(masters & "Sales"))
 
                 go("Default", pane.ButtonRemove)
                 Assert.StartsWith(DrateVel.My.Resources.Resources.pane_Collection_CannotRemoveDefault, pane.Label1.Text)

@@ -81,9 +81,9 @@ Public Class GuideTests
             Assert.Equal(Res("frmStartNewBook_DemoMode"), Assert.Single(host.Messages))
         End Using
     End Sub
-    ' N1 branches: a cancelled dialog builds nothing; a one-sided participant guide has no
-    ' introduction or Training at a Glance, its own headers and no even-page ones; a reference guide
-    ' is an Elements guide, saved beside a guide of the same name as its copy.
+    ' N1 branches: a cancelled dialog builds nothing; a one-sided participant guide on another
+    ' collection has no introduction or Training at a Glance, its own headers and no even-page ones;
+    ' a reference guide is an Elements guide, saved beside a guide of the same name as its copy.
     <Fact>
     Public Sub NewGuideCancelledParticipantAndReference()
         Using host = StartHost()
@@ -94,12 +94,15 @@ Public Class GuideTests
             host.WhenShown(Of frmStartNewBook)(Sub(f)
                                                    f.Button_Type_Participant.Checked = True
                                                    f.Button_Print_1Sided.Checked = True
+                                                   f.Button_Collection_Custom.Checked = True
+                                                   f.ComboBox_CollName.SelectedItem = "Modern"
                                                    f.TextBox_ProgramName.Text = "Safety Basics"
                                                    f.OK_Button.PerformClick()
                                                End Sub)
             host.Click("ClkNewDoc")
             Dim pg = host.Word.ActiveDocument
             Assert.Equal("1", Var(pg, "PGProDoc"))
+            Assert.Equal("Modern", Var(pg, "CustomTemplate"))
             Assert.Equal("2", Var(pg, "docBlock"))
             Assert.Equal(4, pg.Sections.Count)
             Assert.False(pg.Bookmarks.Exists("IntroductionSection") Or pg.Bookmarks.Exists("TrainingAtAGlance"))
@@ -120,8 +123,9 @@ Public Class GuideTests
         End Using
     End Sub
     ' N2: attaching writes the guide's variables, template, widths and headers to a plain document
-    ' (an unlicensed copy warns first and marks it); attaching again in landscape, with the user's
-    ' yes to the style and header updates, gives the landscape widths, headers and pages.
+    ' (an unlicensed copy warns first and marks it); attaching again in landscape on another
+    ' collection, with the user's yes to the style and header updates, gives the landscape widths,
+    ' headers and pages.
     <Fact>
     Public Sub AttachWritesTheVariablesThenLandscape()
         Using host = StartHost()
@@ -143,11 +147,14 @@ Public Class GuideTests
             host.WhenShown(Of frmAttachFormat)(Sub(f)
                                                    Assert.True(f.Button_Column_Three.Checked)
                                                    f.Button_Orient_Landscape.Checked = True
+                                                   f.Button_Collection_Custom.Checked = True
+                                                   f.ComboBox_CollName.SelectedItem = "Cyan Collection"
                                                    ' Clicked once this handler returns, so the host answers its questions.
                                                    Later(f, AddressOf f.OK_Button.PerformClick)
                                                End Sub)
             host.Click("ClkAttachDoc")
             Assert.Equal("3", Var(doc, "docLayout"))
+            Assert.Equal("Cyan Collection", Var(doc, "CustomTemplate"))
             Assert.Equal("5.9", Var(doc, "Cell2Width"))
             Assert.Contains("Leader Guide, landscape", CStr(doc.Sections(2).Headers(1).Range.Text))
             Assert.Equal(1, doc.PageSetup.Orientation)

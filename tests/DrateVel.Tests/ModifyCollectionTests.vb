@@ -10,7 +10,7 @@ Public Class ModifyCollectionTests
             Try
                 ThisAddIn.ProductIsLicensed = True
                 host.OnUi(Sub()
-                              manager.ListBox1.SelectedItem = "Default"
+                              manager.ListBox1.SelectedItem = "Modern"
                               manager.ButtonModify.Checked = True
                               manager.Button1.PerformClick()
                           End Sub)
@@ -18,9 +18,9 @@ Public Class ModifyCollectionTests
                 ThisAddIn.ProductIsLicensed = False
             End Try
             Dim pane = DirectCast(host.Panes.Single().Control, CustomPartsModify)
-            Assert.Equal("Default", pane.TextBox_CollectionName.Text)
+            Assert.Equal("Modern", pane.TextBox_CollectionName.Text)
             Assert.Equal("zMod.docx", host.Word.ActiveDocument.Name)
-            Assert.Equal(ThisAddIn.LGPMasters & "Default\UI\", ThisAddIn.LGPUserInterface)
+            Assert.Equal(ThisAddIn.LGPMasters & "Modern\UI\", ThisAddIn.LGPUserInterface)
             host.OnUi(Sub() pane.Button_Close.PerformClick())
             Assert.Empty(host.Panes)
             Assert.Equal(1, host.Word.Documents.Count)
