@@ -325,7 +325,6 @@ Partial Public Class ICues
     ''' </summary>
     Private Sub ICue_Close(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
         If Not Visible Then
-            Dispose()
             Globals.ThisAddIn.RemoveICuePane()
             Globals.ThisAddIn.RemoveOrphanedTaskPanes()
         End If

@@ -27,7 +27,8 @@ Public Class CueNavTests
         End Using
     End Sub
 
-    ' B9: the time marker writes "Time: n" into cell 1 of the slide block, over an earlier one.
+    ' B9: the time marker writes "Time: n" into cell 1 of the slide block, over an earlier one; the
+    ' pane's Close closes it.
     <Fact>
     Public Sub TimeMarkerGoesIntoTheSlideBlock()
         Using host = StartHost()
@@ -42,6 +43,8 @@ Public Class CueNavTests
             Dim cell = doc.Tables(1).Cell(1, 1).Range
             Assert.Equal(2, cell.Paragraphs.Count)
             Assert.Equal("Time: 10", Txt(cell.Paragraphs(2).Range))
+            host.OnUi(Sub() cues.Close_Button.PerformClick())
+            Assert.Empty(host.Panes)
         End Using
     End Sub
 
