@@ -417,7 +417,7 @@ Module Common
         For Each myVar In doc.Variables
             wApp.System(FileName:=outFile, Section:="Variables", Key:=myVar.Name) = myVar.Value
         Next
-        System.Diagnostics.Process.Start("notepad.exe", outFile)
+        System.Diagnostics.Process.Start("notepad.exe", """" & outFile & """")
     End Sub
 #End Region
 

@@ -66,7 +66,7 @@ Public Class FormattingTests
         End Using
     End Sub
 
-    ' F5: the document's variables are written to <document>.ini, which the editor is given.
+    ' F5: the document's variables are written to <document>.ini, which the editor opens.
     <Fact>
     Public Sub DocumentVariablesGoToAnIniFile()
         Using host = StartHost()
@@ -83,6 +83,11 @@ Public Class FormattingTests
             Dim ini = IO.File.ReadAllText(Setup.Native(ThisAddIn.LGProLibLcl & "Vars.ini"))
             Assert.Contains("[Variables]", ini)
             Assert.Contains("docLayout=2", ini)
+            ' The editor, started by this process, is given the file's path as it is.
+            Dim ps = Process.Start(New ProcessStartInfo("ps", "-o pid=,args= --ppid " & Process.GetCurrentProcess().Id) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim editor = ps.StandardOutput.ReadToEnd().Split(ChrW(10)).Single(Function(l) l.Contains("notepad.exe")).Trim()
+            Process.GetProcessById(CInt(editor.Split(" "c)(0))).Kill()
+            Assert.EndsWith("notepad.exe " & ThisAddIn.LGProLibLcl & "Vars.ini", editor)
         End Using
     End Sub
 
