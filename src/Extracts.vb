@@ -315,21 +315,21 @@ Module Extracts
                 ' The extension test is case sensitive. Any other value is looked up as an
                 ' embedded resource name, not as a file in LGPUserMYIcons.
                 If iconFile.EndsWith(".png") Or iconFile.EndsWith(".tif") Then
-                    .PicCase.Image = Image.FromFile(ThisAddIn.LGPUserMYIcons & iconFile)
+                    .PicCase.Image = LoadPicture(ThisAddIn.LGPUserMYIcons & iconFile)
                 Else
                     .PicCase.Image = My.Resources.ResourceManager.GetObject(iconFile)
                 End If
 
                 iconFile = wApp.System(iconFolder, "Content Blocks", "ClkAssessment")
                 If iconFile.EndsWith(".png") Or iconFile.EndsWith(".tif") Then
-                    .PicEval.Image = Image.FromFile(ThisAddIn.LGPUserMYIcons & iconFile)
+                    .PicEval.Image = LoadPicture(ThisAddIn.LGPUserMYIcons & iconFile)
                 Else
                     .PicEval.Image = My.Resources.ResourceManager.GetObject(iconFile)
                 End If
 
                 iconFile = wApp.System(iconFolder, "Content Blocks", "ClkHandouts")
                 If iconFile.EndsWith(".png") Or iconFile.EndsWith(".tif") Then
-                    .PicHand.Image = Image.FromFile(ThisAddIn.LGPUserMYIcons & iconFile)
+                    .PicHand.Image = LoadPicture(ThisAddIn.LGPUserMYIcons & iconFile)
                 Else
                     .PicHand.Image = My.Resources.ResourceManager.GetObject(iconFile)
                 End If

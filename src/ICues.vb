@@ -281,7 +281,7 @@ Partial Public Class ICues
             itemPic = wApp.System(CurrentCollection, "Icon Files", "File" & itemIndex)
             If itemPic.EndsWith(".png") Or itemPic.EndsWith(".tif") Then
                 ' Unlike the PictureBoxes above, this loads the file straight away.
-                scriptIconImage = Drawing.Image.FromFile(ThisAddIn.LGPUserMYIcons & itemPic)
+                scriptIconImage = LoadPicture(ThisAddIn.LGPUserMYIcons & itemPic)
             Else
                 scriptIconImage = My.Resources.ResourceManager.GetObject(itemPic)
             End If

@@ -73,7 +73,7 @@ Partial Public Class NavPane
                 If blockInfo(2).EndsWith(".tif") Or blockInfo(2).EndsWith(".png") Then
 
                     'image stored as PNG in File System
-                    icon = System.Drawing.Image.FromFile(ThisAddIn.LGPUserInterface & "CB\" & blockInfo(2))
+                    icon = LoadPicture(ThisAddIn.LGPUserInterface & "CB\" & blockInfo(2))
                     ImageList1.Images.Add(icon)
                     ' Keying by countNum keeps three indices equal: the image position in
                     ' ImageList1, the ListView item index and the CBlocks key. countNum only rises

@@ -130,8 +130,8 @@ Public Class Ribbon1
         ' as a resource name.
         If imagename.EndsWith(".png") Then
             If System.IO.File.Exists(ThisAddIn.LGPUserInterface & "CR\" & imagename) Then
-                ' A Bitmap built from a path keeps that file open until the bitmap is disposed.
-                Dim i As New System.Drawing.Bitmap(ThisAddIn.LGPUserInterface & "CR\" & imagename)
+                ' The bitmap keeps that file open.
+                Dim i As System.Drawing.Bitmap = LoadPicture(ThisAddIn.LGPUserInterface & "CR\" & imagename)
                 Return i
             End If
         End If
@@ -149,7 +149,7 @@ Public Class Ribbon1
 
         If imagename.EndsWith(".png") Then
             If System.IO.File.Exists(ThisAddIn.LGPUserInterface & "CR\" & imagename) Then
-                Dim i As New System.Drawing.Bitmap(ThisAddIn.LGPUserInterface & "CR\" & imagename)
+                Dim i As System.Drawing.Bitmap = LoadPicture(ThisAddIn.LGPUserInterface & "CR\" & imagename)
                 Return i
             End If
         End If

@@ -37,6 +37,15 @@ Module Utils
         wApp.ScreenUpdating = True
     End Sub
 
+    ''' <summary>
+    ''' A picture file, read through a file stream so that its path goes through the same file calls
+    ''' as the add-in's other files (the picture loader, given a path, opens it on its own). The
+    ''' stream stays open, as Image.FromFile keeps its file open.
+    ''' </summary>
+    Public Function LoadPicture(ByVal path As String) As Image
+        Return Image.FromStream(IO.File.OpenRead(path))
+    End Function
+
     Public Sub TrkChgOff(ByRef doc As Word.Document)
 
         If doc.TrackRevisions Then

@@ -227,8 +227,8 @@ Public Class frmBundles
                     fName = wApp.System(CBColl, "ILT Blocks", "Pic" & CB & "File")
                     ' Only names ending in ".png" or ".tif" are loaded from the CB folder, and
                     ' that test is case-sensitive. Any other name is looked up as a resource.
-                    ' Image.FromFile keeps the file open while the image exists.
-                    If fName.EndsWith(".png") Or fName.EndsWith(".tif") Then YourPix = Image.FromFile(ThisAddIn.LGPUserInterface & "CB\" & fName) _
+                    ' LoadPicture keeps the file open while the image exists.
+                    If fName.EndsWith(".png") Or fName.EndsWith(".tif") Then YourPix = LoadPicture(ThisAddIn.LGPUserInterface & "CB\" & fName) _
                         Else YourPix = My.Resources.ResourceManager.GetObject(fName)
                     ImageList1.Images.Add(YourPix)
                     ' SetKeyName(i) must name the image just added, which holds only while i
@@ -262,7 +262,7 @@ Public Class frmBundles
         For x As Integer = 1 To Count
             numPx = Format(x, "00")
             fName = wApp.System(CBColl, "VILT Blocks", "Pic" & numPx & "File")
-            If fName.EndsWith(".png") Or fName.EndsWith(".tif") Then YourPix = Image.FromFile(ThisAddIn.LGPUserInterface & "CB\" & fName) _
+            If fName.EndsWith(".png") Or fName.EndsWith(".tif") Then YourPix = LoadPicture(ThisAddIn.LGPUserInterface & "CB\" & fName) _
                 Else YourPix = My.Resources.ResourceManager.GetObject(fName)
             ImageList1.Images.Add(YourPix)
             ImageList1.Images.SetKeyName(i, fName)
@@ -293,7 +293,7 @@ Public Class frmBundles
             If NamePic = "zLGPIconAssessment" OrElse NamePic = "zLGPIconCaseStudy" _
                     OrElse NamePic = "zLGPIconHandouts" OrElse NamePic = "zLGPIconCapture" Then
                 fName = wApp.System(CBColl, "Other Blocks", "Pic" & numPx & "File")
-                If fName.EndsWith(".png") Or fName.EndsWith(".tif") Then YourPix = Image.FromFile(ThisAddIn.LGPUserInterface & "CB\" & fName) _
+                If fName.EndsWith(".png") Or fName.EndsWith(".tif") Then YourPix = LoadPicture(ThisAddIn.LGPUserInterface & "CB\" & fName) _
                     Else YourPix = My.Resources.ResourceManager.GetObject(fName)
                 ImageList1.Images.Add(YourPix)
                 ImageList1.Images.SetKeyName(i, fName)
@@ -322,7 +322,7 @@ Public Class frmBundles
             numPx = Format(x, "00")
             fName = wApp.System(CBColl, "Numbered Blocks", "Pic" & numPx & "File")
 
-            If fName.EndsWith(".png") Or fName.EndsWith(".tif") Then YourPix = Image.FromFile(ThisAddIn.LGPUserInterface & "CB\" & fName) _
+            If fName.EndsWith(".png") Or fName.EndsWith(".tif") Then YourPix = LoadPicture(ThisAddIn.LGPUserInterface & "CB\" & fName) _
                 Else YourPix = My.Resources.ResourceManager.GetObject(fName)
             ImageList1.Images.Add(YourPix)
             ImageList1.Images.SetKeyName(i, fName)
@@ -347,7 +347,7 @@ Public Class frmBundles
             numPx = Format(x, "00")
             fName = wApp.System(CBColl, "Numbered Blocks", "Pic" & numPx & "File")
 
-            If fName.EndsWith(".png") Or fName.EndsWith(".tif") Then YourPix = Image.FromFile(ThisAddIn.LGPUserInterface & "CB\" & fName) _
+            If fName.EndsWith(".png") Or fName.EndsWith(".tif") Then YourPix = LoadPicture(ThisAddIn.LGPUserInterface & "CB\" & fName) _
                 Else YourPix = My.Resources.ResourceManager.GetObject(fName)
             ImageList1.Images.Add(YourPix)
             ImageList1.Images.SetKeyName(i, fName)
@@ -371,7 +371,7 @@ Public Class frmBundles
             numPx = Format(x, "00")
             fName = wApp.System(CBColl, "Numbered Blocks", "Pic" & numPx & "File")
 
-            If fName.EndsWith(".png") Or fName.EndsWith(".tif") Then YourPix = Image.FromFile(ThisAddIn.LGPUserInterface & "CB\" & fName) _
+            If fName.EndsWith(".png") Or fName.EndsWith(".tif") Then YourPix = LoadPicture(ThisAddIn.LGPUserInterface & "CB\" & fName) _
                 Else YourPix = My.Resources.ResourceManager.GetObject(fName)
             ImageList1.Images.Add(YourPix)
             ImageList1.Images.SetKeyName(i, fName)

@@ -68,7 +68,7 @@ Public Class frmICues
             ' read from the user MY icons folder. Every other name is looked up as a built-in
             ' resource.
             If fName.EndsWith(".png") Or fName.EndsWith(".tif") Then ' those icons indicated by a png file extension are links in the ..MY\ directory, and not in  ..\GraphicsLib\ directory
-                iconImage = Drawing.Image.FromFile(ThisAddIn.LGPUserMYIcons & fName)
+                iconImage = LoadPicture(ThisAddIn.LGPUserMYIcons & fName)
             Else
                 iconImage = My.Resources.ResourceManager.GetObject(fName)
             End If

@@ -58,7 +58,7 @@ Public Class frmMyIconsReorder
             ' Names ending in .png or .tif are read from the user icon folder. Any other name is
             ' looked up as an embedded resource. EndsWith here is case-sensitive.
             If (fName.EndsWith(".png") = True) Or (fName.EndsWith(".tif") = True) Then ' Pick source based on file type
-                img = Image.FromFile(ThisAddIn.LGPUserMYIcons + fName)
+                img = LoadPicture(ThisAddIn.LGPUserMYIcons + fName)
             Else
                 img = DirectCast(My.Resources.ResourceManager.GetObject(fName), Image)
             End If
@@ -280,7 +280,7 @@ Public Class frmMyIconsReorder
                 fName = CustomFileName.Text
             End If
             If (fName.EndsWith(".png") = True) Or (fName.EndsWith(".tif") = True) Then ' Pick source based on file type
-                img = Image.FromFile(ThisAddIn.LGPUserMYIcons + fName)
+                img = LoadPicture(ThisAddIn.LGPUserMYIcons + fName)
             Else
                 img = DirectCast(My.Resources.ResourceManager.GetObject(fName), Image)
             End If
@@ -338,7 +338,7 @@ Public Class frmMyIconsReorder
                     '   Load file name
                     fName = NameArray(x, 2)
                     If (fName.EndsWith(".png") = True) Or (fName.EndsWith(".tif") = True) Then ' Pick source based on file type
-                        img = Image.FromFile(ThisAddIn.LGPUserMYIcons + fName)
+                        img = LoadPicture(ThisAddIn.LGPUserMYIcons + fName)
                     Else
                         img = DirectCast(My.Resources.ResourceManager.GetObject(fName), Image)
                     End If

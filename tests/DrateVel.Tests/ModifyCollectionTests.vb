@@ -114,8 +114,8 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
-    ' C4, C5: a cue slot edited in the cues dialog, and a cue added to the personal list from it, are
-    ' stored in the collection's cue files.
+    ' C4, C5: a cue slot edited in the cues dialog, and a cue with the user's picture added to the
+    ' personal list from it, are stored in the collection's cue files; the cues pane shows the cue.
     <Fact>
     Public Sub CueSlotAndPersonalCueAreStored()
         Using host = StartHost()
@@ -123,7 +123,8 @@ Public Class ModifyCollectionTests
             host.WhenShown(Of frmMyIconsReorder)(Sub(f)
                                                      f.AddICue.Checked = True
                                                      f.LGProName.Text = "Stop"
-                                                     f.LGProFileName.Text = "LGP17_Important"
+                                                     Microsoft.Office.Core.FileDialog.PresetAnswer = {UserPicture()}
+                                                     f.ButtonBrowse.PerformClick()
                                                      f.ICueText.Text = "Stop here:"
                                                      f.Button_AddOrUpdate.PerformClick()
                                                      f.Save_Button.PerformClick()
@@ -144,10 +145,12 @@ Public Class ModifyCollectionTests
             Dim ini = host.Word.System
             Assert.Equal("Talk", ini.PrivateProfileString(ThisAddIn.LGPUserInterface & ThisAddIn.LGPMYScriptIcons, "Facilitator Group", "Name3"))
             Dim mine As String = ThisAddIn.LGPUserInterface & ThisAddIn.LGPMYIcons
-            Assert.Equal({"3", "Stop", "LGP17_Important", "Stop here:"}, {ini.PrivateProfileString(mine, "Master Controls", "Number"),
+            Assert.Equal({"3", "Stop", "flag.png", "Stop here:"}, {ini.PrivateProfileString(mine, "Master Controls", "Number"),
                          ini.PrivateProfileString(mine, "Icon Names", "Name003"), ini.PrivateProfileString(mine, "Icon Files", "File003"),
                          ini.PrivateProfileString(mine, "Icon Script", "Text003")})
             Assert.Empty(host.Messages)
+            host.Click("ClkICuesDialog")
+            Assert.Equal("flag.png", Guides.Pane(Of ICues)(host).ImageList1.Images.Keys(2))
         End Using
     End Sub
 
@@ -220,6 +223,15 @@ Public Class ModifyCollectionTests
             Assert.Same(pane, host.Panes.Single().Control)
         End Using
     End Sub
+
+    ''' <summary>A picture of the user's own, 5 by 3 pixels.</summary>
+    Friend Shared Function UserPicture() As String
+        Dim file As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "flag.png")
+        Using picture As New Drawing.Bitmap(5, 3)
+            picture.Save(file, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Return file
+    End Function
 
     ''' <summary>A control the designer keeps private, by its name.</summary>
     Friend Shared Function Ctl(f As Control, name As String) As Object

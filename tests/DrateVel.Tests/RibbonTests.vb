@@ -14,19 +14,26 @@ Public Class RibbonTests
         Assert.Contains(xml.Descendants(), Function(e) CStr(e.Attribute("id")) = "LGPTab")
     End Sub
 
-    ' S2: labels and visibility come from the collection's UI INIs; an empty key falls back to the resource.
+    ' S2: labels, visibility and pictures come from the collection's UI INIs (a picture of its own
+    ' from its CR folder); an empty key falls back to the resource.
     <Fact>
     Public Sub LabelsAndVisibilityComeFromTheCollectionINIs()
         Using host = StartHost()
             Ribbon1.FirstTimeRibbonClick = False
             Dim names As String = ThisAddIn.LGPUserInterface & ThisAddIn.LGPRibbonIconName
+            Dim images As String = ThisAddIn.LGPUserInterface & ThisAddIn.LGPRibbonIconImage
+            Dim image As String = host.Word.System.PrivateProfileString(images, "Content Blocks", "ClkObjective")
+            IO.File.Copy(ModifyCollectionTests.UserPicture(), Setup.Native(ThisAddIn.LGPUserInterface & "CR\flag.png"), True)
             Assert.True(host.IsVisible("ClkObjective"))
             Assert.False(host.IsVisible("ClkModuleGoal"))
             host.Word.System.PrivateProfileString(names, "Content Blocks", "ClkObjective") = "Aim"
+            host.Word.System.PrivateProfileString(images, "Content Blocks", "ClkObjective") = "flag.png"
             host.Click("ClkRefresh")
             Assert.Equal("Aim", host.Label("ClkObjective"))
+            Assert.Equal(New Drawing.Size(5, 3), host.Image("ClkObjective").Size)
             Assert.Equal("Next Aim", host.Label("ClkNextObjective"))
             host.Word.System.PrivateProfileString(names, "Content Blocks", "ClkObjective") = ""
+            host.Word.System.PrivateProfileString(images, "Content Blocks", "ClkObjective") = image
             host.Click("ClkRefresh")
             Assert.Equal("Objective", host.Label("ClkObjective"))
             Assert.Equal("Next Objective", host.Label("ClkNextObjective"))
