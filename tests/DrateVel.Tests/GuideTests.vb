@@ -83,7 +83,8 @@ Public Class GuideTests
     End Sub
     ' N1 branches: a cancelled dialog builds nothing; a one-sided participant guide on another
     ' collection has no introduction or Training at a Glance, its own headers and no even-page ones;
-    ' a reference guide is an Elements guide, saved beside a guide of the same name as its copy.
+    ' a reference guide is an Elements guide on its own collection, saved beside a guide of the same
+    ' name as its copy.
     <Fact>
     Public Sub NewGuideCancelledParticipantAndReference()
         Using host = StartHost()
@@ -112,13 +113,13 @@ Public Class GuideTests
             Assert.True(IO.File.Exists(Setup.Native(ThisAddIn.LGProLibLcl & "Participant Guides\2-Column Wide\Safety Basics.docx")))
             host.WhenShown(Of frmStartNewBook)(Sub(f)
                                                    f.Button_Type_Reference.Checked = True
-                                                   f.Button_Collection_Default.Checked = True
                                                    f.Button_Column_Two.Checked = True
                                                    f.TextBox_ProgramName.Text = "Safety Basics"
                                                    f.OK_Button.PerformClick()
                                                End Sub)
             host.Click("ClkNewDoc")
             Assert.Equal("1", Var(host.Word.ActiveDocument, "EGProDoc"))
+            Assert.Equal("Office365 Reference Collection", Var(host.Word.ActiveDocument, "CustomTemplate"))
             Assert.EndsWith("Guides\2-Column Wide\Copy of Safety Basics.docx", CStr(host.Word.ActiveDocument.FullName))
         End Using
     End Sub
