@@ -445,6 +445,10 @@ Module Start
             Loop
             mDoc.SaveAs(libFolder & fName)
 
+            ' The user goes on from the module section's empty last paragraph, where New Module
+            ' puts the modules.
+            Dim modulesEnd As Integer = mDoc.Bookmarks("zLGPEndOfStory").Range.Start - 1
+            mDoc.Range(modulesEnd, modulesEnd).Select()
             ' The ribbon takes the labels of the guide's collection.
             Ribbon1.MyRibbon.Invalidate()
             If wApp.Version <> "12.0" Then

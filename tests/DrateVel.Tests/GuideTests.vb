@@ -21,7 +21,7 @@ Public Module Books
     End Function
 
     ' A new leader guide from the ribbon with two modules of two lessons (90, 45, 120 and 75
-    ' minutes), put on its empty module page.
+    ' minutes), added by New Module where the new guide leaves the cursor.
     Public Function BuiltGuide(host As WordHost) As Object
         Ribbon1.FirstTimeRibbonClick = False
         host.WhenShown(Of frmStartNewBook)(Sub(f)
@@ -30,7 +30,6 @@ Public Module Books
                                            End Sub)
         host.Click("ClkNewLG")
         Dim doc = host.Word.ActiveDocument
-        host.OnUi(Sub() doc.Range(doc.Sections(3).Range.Start, doc.Sections(3).Range.Start).Select())
         For Each m In {"Hazards 90 45", "Reporting 120 75"}
             Dim v = m.Split(" "c)
             host.WhenShown(Of frmNewModule)(Sub(f)
