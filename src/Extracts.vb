@@ -249,7 +249,7 @@ Module Extracts
             End If
             bmName = "LGProExtract" & Format(mRng.Start, "000000000000")
             If Not doc.Bookmarks.Exists(bmName) Then doc.Bookmarks.Add(bmName, Range:=mRng)
-            marked.Add({bmName, Trim(Replace(Replace(Replace(fRng.Paragraphs(1).Range.Text, vbCr, ""), Chr(7), ""), Chr(12), ""))})
+            marked.Add({bmName, NameText(fRng.Paragraphs(1).Range)})
             ' The search goes on after the row or paragraph just marked.
             fRng.SetRange(mRng.End, doc.Content.End)
         Loop
