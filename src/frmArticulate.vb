@@ -9,6 +9,10 @@ Imports sw = System.Windows
 
 Public Class frmArticulate
 
+    ''' <summary>
+    ''' iDoc must be set before any Remove routine runs, because they use it without checking for
+    ''' Nothing.
+    ''' </summary>
     Private doc, iDoc As Word.Document
     Private rng, iRng, sRng As Word.Range
     Private strLGPTitle, strHeading3, strModuleName, strLessonName As String
@@ -66,6 +70,96 @@ Public Class frmArticulate
 
 
 #Region "Routines"
+
+#Region "Remove routines"
+
+    Private Sub RemoveTOC()
+
+        MsgText.Text = Label_TOC.Text
+        Me.Refresh()
+        ' Refresh and DoEvents let the progress label repaint before the Word call blocks the UI
+        ' thread.
+        Application.DoEvents()
+
+        ' From here to the end of the routine any error is skipped and execution continues.
+        On Error Resume Next
+        If iDoc.TablesOfContents.Count > 0 Then
+            For Each iToc As Word.TableOfContents In iDoc.TablesOfContents
+                iToc.Range.Delete()
+            Next
+        End If
+
+    End Sub
+
+    Private Sub RemoveHF()
+
+        MsgText.Text = Label_HF.Text
+        Me.Refresh()
+        Application.DoEvents()
+
+        For Each iSect As Word.Section In iDoc.Sections
+            For Each iHeader As Word.HeaderFooter In iSect.Headers
+                iHeader.Range.Delete()
+            Next
+            For Each iFooter As Word.HeaderFooter In iSect.Footers
+                iFooter.Range.Delete()
+            Next
+        Next
+    End Sub
+
+    Private Sub RemoveBreaks()
+
+        MsgText.Text = Label_Breaks.Text
+        Me.Refresh()
+        Application.DoEvents()
+
+        wApp.Selection.Find.ClearFormatting()
+        wApp.Selection.Find.Replacement.ClearFormatting()
+
+        ' These are Word's find codes for section breaks, manual page breaks and column breaks.
+        Dim Replies() As String = Split("^b,^m,^n", ",")
+
+        For i As Byte = LBound(Replies) To UBound(Replies)
+            With wApp.Selection.Find
+                .Text = Replies(i)
+                .Replacement.Text = ""
+                .Execute(Replace:=Word.WdReplace.wdReplaceAll)
+            End With
+        Next i
+
+    End Sub
+
+    Private Sub RemoveColumns()
+
+        MsgText.Text = Label_Columns.Text
+        Me.Refresh()
+        Application.DoEvents()
+
+        If wApp.ActiveWindow.View.SplitSpecial Then
+            wApp.ActiveWindow.Panes(2).Close()
+        End If
+
+        If wApp.ActiveWindow.ActivePane.View.Type <> Word.WdViewType.wdPrintView Then
+            wApp.ActiveWindow.ActivePane.View.Type = Word.WdViewType.wdPrintView
+        End If
+
+        ' Selecting the whole content makes the column count apply to every section, not just the
+        ' one at the cursor.
+        iDoc.Content.Select()
+
+        With wApp.Selection.PageSetup.TextColumns
+
+            .SetCount(1)
+            .EvenlySpaced = True
+            .LineBetween = False
+
+        End With
+
+        wApp.Selection.Collapse(Word.WdCollapseDirection.wdCollapseStart)
+
+    End Sub
+
+#End Region
 
     ''' <summary>
     ''' An authoring tool builds its outline from Word's headings, so the program name becomes the
