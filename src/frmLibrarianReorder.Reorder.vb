@@ -47,6 +47,8 @@ Partial Public Class frmLibrarianReorder
 
             tRng = doc.Range(insertAt, insertAt)
             tRng.FormattedText = tmpDoc.Range(0, tmpDoc.Content.End - 1).FormattedText
+            ' Items that ran to the end of the modules leave zLGPEndOfStory at their place: it goes after them again.
+            If doc.Bookmarks.Exists("zLGPEndOfStory") AndAlso doc.Bookmarks("zLGPEndOfStory").Range.Start = insertAt Then doc.Bookmarks.Add("zLGPEndOfStory", doc.Range(tRng.End, tRng.End))
             tmpDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
             tmpDoc = Nothing
             doc.Activate()

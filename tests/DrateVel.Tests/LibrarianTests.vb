@@ -78,11 +78,12 @@ Public Class LibrarianTests
         End Using
     End Sub
 
-    ' L2: the lessons taken into the new list in reverse order swap places, the last one without the
-    ' back matter, which stays after the module with zLGPEndOfStory; Add with nothing selected says
-    ' so.
+    ' L2: the two modules taken into the new list in reverse order swap places, both between
+    ' ModuleSection and zLGPEndOfStory with the back matter after them, so the timing records find
+    ' both; in the same dialog the last module's lessons then swap too. Add with nothing selected
+    ' says so.
     <Fact>
-    Public Sub ReorderMovesALesson()
+    Public Sub ReorderMovesModulesThenLessons()
         Using host = StartHost()
             Dim doc = BuiltGuide(host)
             Dim unselected As String = Nothing
@@ -90,21 +91,27 @@ Public Class LibrarianTests
             host.WhenShown(Of frmLibrarianReorder)(Sub(f)
                                                        ClickOn(host, f.Button_Add)
                                                        unselected = f.MsgText.Text
-                                                       f.ListBox1.SetSelected(5, True)
-                                                       ClickOn(host, f.Button_Add)
-                                                       f.ListBox1.SetSelected(4, True)
-                                                       ClickOn(host, f.Button_Add)
                                                        Later(f, Sub()
-                                                                    f.OK_Button.PerformClick()
+                                                                    For Each pair In {({3, 0}), ({5, 4})}
+                                                                        For Each k In pair
+                                                                            f.ListBox1.SetSelected(k, True)
+                                                                            ClickOn(host, f.Button_Add)
+                                                                        Next
+                                                                        f.OK_Button.PerformClick()
+                                                                    Next
                                                                     reloaded = f.ListBox1.Items.Cast(Of String)().ToArray()
                                                                     f.Cancel_Button.PerformClick()
                                                                 End Sub)
                                                    End Sub)
             host.Click("ClkReorder")
             Assert.Equal(DrateVel.My.Resources.Resources.frmLibrarianReorder_NothingSelected, unselected)
+            Dim eos = doc.Bookmarks("zLGPEndOfStory").Range.Start
+            Assert.Matches("^\fReporting.*Hazards 1", CStr(doc.Range(doc.Bookmarks("ModuleSection").Range.Start, eos).Text))
+            Assert.DoesNotMatch("Hazards|Reporting", CStr(doc.Range(eos, doc.Content.End).Text))
+            Assert.Equal(2, Module_Lesson.RecordModuleLessonTimes(doc))
             Dim heads = Paras(host, doc).Where(Function(p) p.Contains(" Name|") Or p.StartsWith("LGP Title|")).Select(Function(p) p.Replace(ChrW(12), ""))
-            Assert.Equal({"LGP Module Name|Reporting", "LGP Lesson Name|Reporting 2", "LGP Lesson Name|Reporting 1", "LGP Title|Resources"}, heads.SkipWhile(Function(p) Not p.EndsWith("|Reporting")))
-            Assert.Equal({"Hazards", "    Hazards 1", "    Hazards 2", "Reporting", "    Reporting 2", "    Reporting 1"}, reloaded)
+            Assert.Equal({"LGP Module Name|Reporting", "LGP Lesson Name|Reporting 1", "LGP Lesson Name|Reporting 2", "LGP Module Name|Hazards", "LGP Lesson Name|Hazards 2", "LGP Lesson Name|Hazards 1", "LGP Title|Resources"}, heads.SkipWhile(Function(p) Not p.EndsWith("|Reporting")))
+            Assert.Equal({"Reporting", "    Reporting 1", "    Reporting 2", "Hazards", "    Hazards 2", "    Hazards 1"}, reloaded)
             Assert.Equal({"IntroductionSection", "ModuleSection", "TrainingAtAGlance", "zLGPEndOfStory"}, Items(doc.Bookmarks).Select(Function(b) CStr(b.Name)).OrderBy(Function(n) n, StringComparer.Ordinal))
         End Using
     End Sub
