@@ -45,7 +45,7 @@ Public Class frmArticulate
         doc = wApp.ActiveDocument
 
         ' The guide itself is left as it is: a new document takes a copy of its content and
-        ' becomes the active one, so the routines below, which also work through the Selection,
+        ' becomes the active one, so the conversion's steps, which also work through the Selection,
         ' all act on the copy.
         iDoc = wApp.Documents.Add()
         iDoc.Content.FormattedText = doc.Content.FormattedText
