@@ -243,14 +243,13 @@ Public Class ContentBlockControl
     End Sub
 
     ''' <summary>
-    ''' Dispatches a click on slot val, a two-digit string such as "05". Always returns True, even
-    ''' when nothing was inserted.
+    ''' Dispatches a click on slot val, a two-digit string such as "05". Returns False when an
+    ''' error stopped the insert.
     ''' </summary>
     Private Function InsertContentBlock(val As String) As Boolean
-        ' Any failing statement is skipped and the next one runs, so no error ever leaves this
-        ' function. PicClik and PicStyle are fields, so a failed read keeps the value from the
-        ' previous click.
-        On Error Resume Next
+        ' An error in the lookup or the insert is shown to the user, and the function then
+        ' returns False.
+        On Error GoTo InsertFailed
 
         ' The Clik setting picks the action. The Style setting is read only later, for the default
         ' branch.
@@ -279,9 +278,11 @@ Public Class ContentBlockControl
             End Select
         End If
 
-        ' Turns normal error handling back on. Errors raised above were already skipped.
         On Error GoTo 0
         Return True
+InsertFailed:
+        MsgBox(Err.Description)
+        Return False
     End Function
 
     ''' <summary>
