@@ -158,9 +158,9 @@ Public Class ContentVILTControl
     End Sub
 
     Private Function InsertContentBlock(val As String) As Boolean
-        ' Every error in the lookup or the insert is swallowed. The function then returns True
-        ' whatever happened, so a click that fails shows nothing to the user.
-        On Error Resume Next
+        ' An error in the lookup or the insert is shown to the user, and the function then
+        ' returns False.
+        On Error GoTo InsertFailed
         ' CurrentCollection is set only in Load, so this lookup relies on Load having run first.
         PicClik = Common.wApp.System(CurrentCollection, BlkType, "Pic" & val & "Clik")
         Select Case PicClik
@@ -182,6 +182,9 @@ Public Class ContentVILTControl
         End Select
         On Error GoTo 0
         Return True
+InsertFailed:
+        MsgBox(Err.Description)
+        Return False
     End Function
 
     Private Sub Pic01File_Click(sender As Object, e As EventArgs) Handles Pic01File.Click
