@@ -161,9 +161,8 @@ Public Class CustomControl
     ''' for that slot.
     ''' </summary>
     Private Function InsertContentBlock(ByVal val As String) As Boolean
-        ' Errors from the ini read or the insert are suppressed, so True means an action was
-        ' configured, not that the insert succeeded.
-        On Error Resume Next
+        ' Errors from the ini read or the insert are reported to the user and False is returned.
+        On Error GoTo InsertFailed
         ' The action is read from the ini file on every click, so a changed action takes effect
         ' without reloading the panel; icons and captions are read only at load.
         PicClik = Common.wApp.System.PrivateProfileString(CurrentCollection, BlkType, "Pic" & val & "Clik")
@@ -188,6 +187,9 @@ Public Class CustomControl
         End Select 'PicClik
         On Error GoTo 0
         Return True
+InsertFailed:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        Return False
 
     End Function
 
