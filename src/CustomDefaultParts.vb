@@ -60,10 +60,11 @@ Public Class CustomDefaultParts
                     ' e.g. LGPMasters & "Sales" & "\zMod.docx". The document opens with the
                     ' password from GetLGPword.
                     wApp.Documents.Open(ThisAddIn.LGPMasters & ColName & "\zMod.docx", PasswordDocument:=GetLGPword())
+                    If Err.Number <> 0 Then MsgBox(Err.Description, vbExclamation, ThisAddIn.LGPVersion) : Err.Clear() : Beep() : Exit Sub
                     ' IRibbonUI.ActivateTab is not available in Word version 12.0, so the tab is
                     ' activated only on later versions.
                     If wApp.Version <> "12.0" Then Ribbon1.MyRibbon.ActivateTab("LGPTab")
-                    ' This clears any error left by the open or tab calls before the product check
+                    ' This clears any error left by the tab call before the product check
                     ' runs.
                     If Err.Number <> 0 Then Err.Clear()
                     If ThisAddIn.ProductName = "SyvaTec Pro" Then
