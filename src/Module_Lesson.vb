@@ -27,8 +27,8 @@ Module Module_Lesson
         Dim r1 As Microsoft.Office.Interop.Word.Find
 
         Dim sNewName As String
-        ' Errors from any step are skipped and execution moves to the next statement, so the
-        ' function reaches Return True even when a step fails.
+        ' Errors from any step are skipped and execution moves to the next statement; the
+        ' function returns False when any step has failed.
         On Error Resume Next
 
         ' mName is ByRef, so the caller's empty name also becomes "New Module"; this default is
@@ -41,18 +41,17 @@ Module Module_Lesson
             .ClearFormatting()
             .Text = My.Resources.mod_ModuleLesson_NewModule
             ' Searches backward from the selection without wrapping, so the placeholder must sit
-            ' before the insertion point; Execute moves the selection onto the match, which the
-            ' next line overwrites.
+            ' before the insertion point; Execute moves the selection onto the match, which is
+            ' overwritten only when the placeholder is found.
             .Forward = False
             .Wrap = Word.WdFindWrap.wdFindStop
             .Format = False
-            .Execute()
-            wApp.Selection.Text = mName
+            If .Execute() Then wApp.Selection.Text = mName
         End With
         r1 = Nothing
 
         ' Exit now as it is not SyvaTec
-        If Not TypeLeader Then Return True
+        If Not TypeLeader Then Return (Err.Number = 0)
 
         ' Move into the table
         wApp.Selection.Move(Unit:=Word.WdUnits.wdTable, Count:=1)
@@ -171,7 +170,7 @@ Module Module_Lesson
                 End Select
             Next rRow
         End With
-        Return True
+        Return (Err.Number = 0)
     End Function
 
     Public Sub NewBreak()
