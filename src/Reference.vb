@@ -30,9 +30,10 @@ Module Reference
 
         Dim myTOC As TableOfContents
         If iDoc.TablesOfContents.Count > 0 Then
-            For Each myTOC In iDoc.TablesOfContents
+            For tocIndex As Integer = iDoc.TablesOfContents.Count To 1 Step -1
+                myTOC = iDoc.TablesOfContents(tocIndex)
                 myTOC.Range.Delete()
-            Next myTOC
+            Next tocIndex
         End If
     End Sub
 
