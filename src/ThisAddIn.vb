@@ -409,8 +409,8 @@ Public NotInheritable Class ThisAddIn
             LGPOffice365LtBlue = My.Resources.pane_Collection_Office365_LtBlue & "\"
             LGPOffice365Mono = My.Resources.pane_Collection_Office365_Mono & "\"
             UserDeskTop = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\"
-            UserTemplates = CStr(My.Computer.Registry.GetValue(HKEY_CU, "zUserTemplates", Nothing))
-            If Not UserTemplates.EndsWith("\") Then
+            UserTemplates = If(CStr(My.Computer.Registry.GetValue(HKEY_CU, "zUserTemplates", Nothing)), String.Empty)
+            If UserTemplates <> String.Empty AndAlso Not UserTemplates.EndsWith("\") Then
                 UserTemplates = UserTemplates & "\"
             End If
             zPfResources = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86) & CommonSubPath & "DOC\Resources\"
