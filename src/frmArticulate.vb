@@ -84,8 +84,8 @@ Public Class frmArticulate
         ' From here to the end of the routine any error is skipped and execution continues.
         On Error Resume Next
         If iDoc.TablesOfContents.Count > 0 Then
-            For Each iToc As Word.TableOfContents In iDoc.TablesOfContents
-                iToc.Range.Delete()
+            For j As Integer = iDoc.TablesOfContents.Count To 1 Step -1
+                iDoc.TablesOfContents(j).Range.Delete()
             Next
         End If
 
