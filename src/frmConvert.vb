@@ -161,8 +161,8 @@ Public Class frmConvert
         On Error Resume Next
 
         If doc.TablesOfContents.Count > 0 Then
-            For Each toc As TableOfContents In doc.TablesOfContents
-                toc.Range.Delete()
+            For i As Integer = doc.TablesOfContents.Count To 1 Step -1
+                doc.TablesOfContents.Item(i).Range.Delete()
             Next
         End If
 
@@ -239,8 +239,8 @@ Public Class frmConvert
         On Error Resume Next
 
         ' A table that fails to convert is skipped without a message.
-        For Each cTable As Table In rng.Tables
-            cTable.ConvertToText(WdTableFieldSeparator.wdSeparateByParagraphs)
+        For i As Integer = rng.Tables.Count To 1 Step -1
+            rng.Tables.Item(i).ConvertToText(WdTableFieldSeparator.wdSeparateByParagraphs)
         Next
     End Sub
 
