@@ -58,7 +58,7 @@ Public Class frmDirectoryLocations
         If ThisAddIn.ProductName = "Elements Pro" Then
             PictureBox1.Image = My.Resources.LGP_Elements_Small
             ' The third tab holds the group content path.
-            TabControl1.TabPages(2).Hide()
+            TabControl1.TabPages.Remove(TabPage3)
         End If
 
         MsgText.Text = ""
@@ -191,7 +191,7 @@ Public Class frmDirectoryLocations
         MsgText.Text = ""
 
         Try
-            If System.IO.Directory.Exists(NewLocal.Text + My.Resources.folder_LGPro_Library_Local) Then
+            If System.IO.Directory.Exists(NewLocal.Text) Then
                 MsgText.Text = My.Resources.cMsg_ActionFailed + " - " + My.Resources.cMsg_DirectoryExists
                 Beep()
                 Exit Sub
@@ -225,7 +225,7 @@ Public Class frmDirectoryLocations
         MsgText.Text = ""
 
         Try
-            If System.IO.Directory.Exists(NewMaster.Text + My.Resources.folder_LGPro_Library_Master) Then
+            If System.IO.Directory.Exists(NewMaster.Text) Then
                 MsgText.Text = My.Resources.cMsg_ActionFailed + " - " + My.Resources.cMsg_DirectoryExists
                 Beep()
                 Exit Sub
