@@ -44,7 +44,7 @@ Partial Public Class frmExtract
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OK_Button.Click
-        On Error Resume Next
+        On Error GoTo ExtractFailed
         Dim OK As Boolean
         If ManualSelect.Checked Then
             ' chkCustomSelect is set here so that a manual selection passes the empty-list check
@@ -165,6 +165,11 @@ Partial Public Class frmExtract
             Cancel_Button.Focus()
 
         End If
+        Exit Sub
+ExtractFailed:
+        MsgText.ForeColor = Color.Red
+        MsgText.Text = Err.Description
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, ThisAddIn.LGPVersion)
     End Sub
 
     Private Sub Cancel_Button_Click(ByVal sender As Object,
@@ -725,7 +730,9 @@ Partial Public Class frmExtract
     ''' tab-separated text.
     ''' </summary>
     Private Sub stripFormating(ByRef newRng As Range)
-        For Each cellRow As Row In newRng.Tables.Item(1).Rows
+        Dim tbl As Table = newRng.Tables.Item(1)
+        For r As Integer = tbl.Rows.Count To 1 Step -1
+            Dim cellRow As Row = tbl.Rows(r)
             If CType(cellRow.Cells.Item(1).Range.Style, Word.Style).NameLocal.StartsWith("zLGPIcon") Then cellRow.Cells(1).Delete()
             cellRow.ConvertToText(WdTableFieldSeparator.wdSeparateByTabs)
         Next
