@@ -56,6 +56,9 @@ Public Class frmInsertBreak
             If trkchgSet = True Then doc.TrackRevisions = True
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
+        Else
+            RestoreBrowser()
+            If trkchgSet = True Then doc.TrackRevisions = True
         End If
 
     End Sub
