@@ -30,6 +30,7 @@ Public Class frmLibrarianAssociate
     Dim rSaved As Integer
     Dim done As Boolean
     Dim newXL As Boolean = False
+    Dim registerFailed As Boolean = False
 
 
     Private Sub Find_Button_Click(sender As Object, e As EventArgs) Handles Find_Button.Click
@@ -103,11 +104,13 @@ Public Class frmLibrarianAssociate
 
             ' Writes to whichever workbook is active, so activation must come first.
             RegisterSourceDoc()
+            If registerFailed Then Exit Sub
             xApp.ActiveWorkbook.Save()
 
             If bothLibs = True Then
                 masterReg.Activate()
                 RegisterSourceDoc()
+                If registerFailed Then Exit Sub
                 xApp.ActiveWorkbook.Save()
             End If
 
@@ -193,7 +196,7 @@ Public Class frmLibrarianAssociate
             done = False
             While done = False
                 xRng = xApp.Cells(r, 1)
-                If r = EndRow Then
+                If r >= EndRow Then
                     done = True
                 ElseIf xRng.Value2 = "1" Then
                     xRng = xApp.Cells(r, 3)
@@ -250,6 +253,7 @@ Public Class frmLibrarianAssociate
 
         Dim Doctype As String = Nothing
         Dim csRange As String = Nothing
+        registerFailed = False
 
         Try
             Label1.Text = Nothing
@@ -312,6 +316,7 @@ Public Class frmLibrarianAssociate
 
             xApp.ActiveWorkbook.Save()
         Catch ex As Exception
+            registerFailed = True
             MsgBox("frmLibrarianAssociate_RegisterSourceDoc" & vbCr & ex.Message, MsgBoxStyle.Critical, ThisAddIn.LGPVersion)
         End Try
     End Sub
