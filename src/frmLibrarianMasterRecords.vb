@@ -145,31 +145,33 @@ Public Class frmLibrarianMasterRecords
                     End If
                 ElseIf bothLibs = True Then
                     duplicate = False
+                    masterReg.Activate()
                     If DuplicateStillExists() = True Then
                         duplicate = True
-                        masterReg.Activate()
-                        If DuplicateStillExists() = True Then
-                            duplicate = False
-                        End If
-                        localReg.Activate()
                     End If
-                    If duplicate = True Then                        '20220307 bug
-                        Label1.Text = My.Resources.frmLibrarianMaster_DuplicateExists
-                        Label2.Text = My.Resources.frmLibrarianMaster_StartOver
-                        Label1.ForeColor = Color.Red
-                        Label2.ForeColor = Color.Red
-                        Refresh()
-                        OK_Button.Enabled = False
-                        Find_Button.Enabled = False
-                        Beep()
-                        Exit Sub
+                    masterRow = EndRow
+                    localReg.Activate()
+                    If DuplicateStillExists() = True Then
+                        duplicate = True
                     End If
+                End If
+                If duplicate = True Then                        '20220307 bug
+                    Label1.Text = My.Resources.frmLibrarianMaster_DuplicateExists
+                    Label2.Text = My.Resources.frmLibrarianMaster_StartOver
+                    Label1.ForeColor = Color.Red
+                    Label2.ForeColor = Color.Red
+                    Refresh()
+                    OK_Button.Enabled = False
+                    Find_Button.Enabled = False
+                    Beep()
+                    Exit Sub
                 End If
                 ' Writes to whichever workbook is active. With both libraries the local one is
                 ' written first, then the master.
                 AddOrUpdateMaster()                                  '20220317 bug.
                 xApp.ActiveWorkbook.Save()
                 If bothLibs = True Then
+                    EndRow = masterRow
                     masterReg.Activate()
                     AddOrUpdateMaster()
                     xApp.ActiveWorkbook.Save()
@@ -326,7 +328,7 @@ Public Class frmLibrarianMasterRecords
             done = False
             While done = False
                 xRng = xApp.Cells(r, 1)
-                If r = EndRow Then
+                If r >= EndRow Then
                     done = True
                     If addRecord = True Then
                         found = True
@@ -406,7 +408,7 @@ Public Class frmLibrarianMasterRecords
     End Function
     Private Sub AddOrUpdateMaster()
         Try
-            ' Writes over row EndRow. For an add it is the first empty row found by the last scan;
+            ' Writes over row EndRow. For an add it is the first empty row found by that sheet's scan;
             ' for an update it is the matched row set in Ok_Button_Click.
             r = EndRow
             ' Marking column 1 with "1" is what makes the searches treat this row as a record.
@@ -436,6 +438,7 @@ Public Class frmLibrarianMasterRecords
             xApp.ActiveWorkbook.Save()
         Catch ex As Exception
             MsgBox("frmLibrarianMasterRecords_AddOrUpdateMaster" & ex.Message, vbCritical, ThisAddIn.LGPVersion)
+            Throw
         End Try
     End Sub
     Private Sub RemoveMaster()
@@ -463,6 +466,7 @@ Public Class frmLibrarianMasterRecords
             xApp.ActiveWorkbook.Save()
         Catch ex As Exception
             MsgBox("frmLibrarianMasterRecords_RemoveMaster" & vbCr & ex.Message, vbCritical, ThisAddIn.LGPVersion)
+            Throw
         End Try
     End Sub
     ''' <summary>
