@@ -35,9 +35,9 @@ Public Class frmLibrarianRegistryArchive
                 Label1.Text = My.Resources.frmLibrarianReg_AddedToLocal
             ElseIf masterOnly Then
                 Label1.Text = My.Resources.frmLibrarianReg_AddedToMaster
+            Else
+                Label1.Text = My.Resources.frmLibrarianReg_RegUpdateComplete
             End If
-
-            Label1.Text = My.Resources.frmLibrarianReg_RegUpdateComplete
 
             Cancel_Button.Text = My.Resources.cMsg_Close
             ' OK is disabled after writing so the same record cannot be added twice.
@@ -224,6 +224,7 @@ Public Class frmLibrarianRegistryArchive
 
         Catch ex As Exception
             MsgBox("frmLibrarianRegistryArchive_AddRecords" & vbCr & ex.Message, MsgBoxStyle.Critical, ThisAddIn.LGPVersion)
+            Throw
         End Try
     End Sub
     ''' <summary>
