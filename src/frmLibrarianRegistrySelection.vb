@@ -19,6 +19,8 @@ Public Class frmLibrarianRegistrySelection
     Dim Virtual As Boolean
     Dim Selfpaced As Boolean
     Dim RegError As Boolean
+    Dim localOpened As Boolean
+    Dim masterOpened As Boolean
     Dim AddRecord As Boolean
     Dim UpdateRecord As Boolean
     Dim RemoveRecord As Boolean
@@ -42,6 +44,7 @@ Public Class frmLibrarianRegistrySelection
 
                 ' Opened only when Load did not find it already open in the running Excel.
                 localReg = xApp.Workbooks.Open(ThisAddIn.LGProLibLclz & ThisAddIn.LocalRegistry)
+                localOpened = True
 
             End If
 
@@ -52,6 +55,7 @@ Public Class frmLibrarianRegistrySelection
             If masterReg Is Nothing Then
 
                 masterReg = xApp.Workbooks.Open(ThisAddIn.LGProLibMstz & ThisAddIn.MasterRegistry)
+                masterOpened = True
 
             End If
 
@@ -129,6 +133,34 @@ Public Class frmLibrarianRegistrySelection
 
     Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
 
+        ' Closes only the registries that this form opened.
+        If localOpened = True Then
+
+            localReg.Close()
+            localOpened = False
+
+        End If
+
+        If masterOpened = True Then
+
+            masterReg.Close()
+            masterOpened = False
+
+        End If
+
+        ' An Excel started by this form is quit when empty and its COM reference released.
+        If newXL = True AndAlso xApp IsNot Nothing Then
+
+            If xApp.Workbooks.Count = 0 Then
+
+                xApp.Quit()
+
+            End If
+
+            releaseObject(xApp)
+
+        End If
+
         Me.DialogResult = DialogResult.Cancel
         Me.Close()
 
@@ -143,6 +175,8 @@ Public Class frmLibrarianRegistrySelection
         ' Resets the mode flags so that the mode depends only on the current title.
         localReg = Nothing
         masterReg = Nothing
+        localOpened = False
+        masterOpened = False
         newXL = False
         AddRecord = False
         UpdateRecord = False
@@ -769,6 +803,8 @@ Public Class frmLibrarianRegistrySelection
         Catch ex As Exception
 
             ScreenOn()
+
+            RegError = True
 
             MsgBox("frmLibrarianSelection_AssociateToMasterRec" & vbCr & ex.Message, MsgBoxStyle.Critical, ThisAddIn.LGPVersion)
 
