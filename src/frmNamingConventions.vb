@@ -56,7 +56,14 @@ Public Class frmNamingConventions
 
 		' Settings are written only after every template pass returns True. On failure the stored
 		' terms stay old, but templates saved in earlier passes keep the new text.
-		If Not UpdateMasters() Then
+		Button_Update.Enabled = False
+		Dim updated As Boolean
+		Try
+			updated = UpdateMasters()
+		Finally
+			Button_Update.Enabled = True
+		End Try
+		If Not updated Then
 			MsgText.Text = My.Resources.cMsg_ActionFailed
 			Beep()
 			Exit Sub
@@ -89,6 +96,7 @@ Public Class frmNamingConventions
 
 	Private Function UpdateMasters() As Boolean
 		Dim wDoc As Document = Nothing
+		Dim tmpName As String = Guid.NewGuid().ToString("N")
 
 		' Errors from LoadFileNameTable or from building the path are not trapped here and reach
 		' the caller.
@@ -103,8 +111,7 @@ Public Class frmNamingConventions
 
 		' Process Naming Table files from table
 		For ndx As Integer = 0 To 6
-			' A template that fails to open is skipped without being reported, and the loop moves
-			' on to the next file.
+			' A template that fails to open is reported and the update ends with False.
 			On Error Resume Next
 			With Common.wApp.Documents
 				wDoc = .Open(filePath & fileNameArray(ndx), ConfirmConversions:=Missing.Value, ReadOnly:=Missing.Value,
@@ -117,19 +124,25 @@ Public Class frmNamingConventions
 			End With
 
 			If Err.Number <> 0 Then
+				wDoc = Nothing : GoTo Err1
 			Else
 				On Error GoTo Err1
 
-				' Passes run one after another on the same document. If the new text for term 3
-				' equals the current text of term 2, the term-2 pass then renames those words too.
+				' Terms 3 and 2 are first renamed to temporary words and given their new text after
+				' the term-1 pass, so no pass renames text inserted by another pass.
 				' When either term changed, both passes run.
 				If TextBox_Replace3.Text <> TextBox_Current3.Text _
 				  Or TextBox_Replace2.Text <> TextBox_Current2.Text Then _
-					ReplaceName(wDoc, TextBox_Current3.Text, TextBox_Replace3.Text, False) : _
-					ReplaceName(wDoc, TextBox_Current2.Text, TextBox_Replace2.Text, False)
+					ReplaceName(wDoc, TextBox_Current3.Text, tmpName & "3", False) : _
+					ReplaceName(wDoc, TextBox_Current2.Text, tmpName & "2", False)
 
 				If TextBox_Replace1.Text <> TextBox_Current1.Text _
 				  Then ReplaceName(wDoc, TextBox_Current1.Text, TextBox_Replace1.Text, False)
+
+				If TextBox_Replace3.Text <> TextBox_Current3.Text _
+				  Or TextBox_Replace2.Text <> TextBox_Current2.Text Then _
+					ReplaceName(wDoc, tmpName & "3", TextBox_Replace3.Text, False) : _
+					ReplaceName(wDoc, tmpName & "2", TextBox_Replace2.Text, False)
 
 				' Saved stays True when no replacement matched, so unchanged templates are not
 				' rewritten.
@@ -157,16 +170,22 @@ Public Class frmNamingConventions
 			End With
 
 			If Err.Number <> 0 Then
+				wDoc = Nothing : GoTo Err1
 			Else
 				On Error GoTo Err1
 
 				If TextBox_Replace6.Text <> TextBox_Current6.Text _
 				  Or TextBox_Replace5.Text <> TextBox_Current5.Text _
-				  Then ReplaceName(wDoc, TextBox_Current6.Text, TextBox_Replace6.Text, False) : _
-					   ReplaceName(wDoc, TextBox_Current5.Text, TextBox_Replace5.Text, False)
+				  Then ReplaceName(wDoc, TextBox_Current6.Text, tmpName & "6", False) : _
+					   ReplaceName(wDoc, TextBox_Current5.Text, tmpName & "5", False)
 
 				If TextBox_Replace4.Text <> TextBox_Current4.Text _
 				  Then ReplaceName(wDoc, TextBox_Current4.Text, TextBox_Replace4.Text, False)
+
+				If TextBox_Replace6.Text <> TextBox_Current6.Text _
+				  Or TextBox_Replace5.Text <> TextBox_Current5.Text _
+				  Then ReplaceName(wDoc, tmpName & "6", TextBox_Replace6.Text, False) : _
+					   ReplaceName(wDoc, tmpName & "5", TextBox_Replace5.Text, False)
 
 				If Not wDoc.Saved Then wDoc.Save()
 
@@ -190,6 +209,7 @@ Public Class frmNamingConventions
 			End With
 
 			If Err.Number <> 0 Then
+				wDoc = Nothing : GoTo Err1
 			Else
 				On Error GoTo Err1
 
@@ -197,11 +217,16 @@ Public Class frmNamingConventions
 				' templates need.
 				If TextBox_Replace3.Text <> TextBox_Current3.Text _
 				  Or TextBox_Replace2.Text <> TextBox_Current2.Text _
-				  Then ReplaceName(wDoc, TextBox_Current3.Text, TextBox_Replace3.Text, True) : _
-					   ReplaceName(wDoc, TextBox_Current2.Text, TextBox_Replace2.Text, True)
+				  Then ReplaceName(wDoc, TextBox_Current3.Text, tmpName & "3", True) : _
+					   ReplaceName(wDoc, TextBox_Current2.Text, tmpName & "2", True)
 
 				If TextBox_Replace1.Text <> TextBox_Current1.Text _
 				  Then ReplaceName(wDoc, TextBox_Current1.Text, TextBox_Replace1.Text, True)
+
+				If TextBox_Replace3.Text <> TextBox_Current3.Text _
+				  Or TextBox_Replace2.Text <> TextBox_Current2.Text _
+				  Then ReplaceName(wDoc, tmpName & "3", TextBox_Replace3.Text, True) : _
+					   ReplaceName(wDoc, tmpName & "2", TextBox_Replace2.Text, True)
 
 				If Not wDoc.Saved Then wDoc.Save()
 
@@ -225,16 +250,22 @@ Public Class frmNamingConventions
 			End With
 
 			If Err.Number <> 0 Then
+				wDoc = Nothing : GoTo Err1
 			Else
 				On Error GoTo Err1
 
 				If TextBox_Replace6.Text <> TextBox_Current6.Text _
 				  Or TextBox_Replace5.Text <> TextBox_Current5.Text _
-				  Then ReplaceName(wDoc, TextBox_Current6.Text, TextBox_Replace6.Text, True) : _
-					   ReplaceName(wDoc, TextBox_Current5.Text, TextBox_Replace5.Text, True)
+				  Then ReplaceName(wDoc, TextBox_Current6.Text, tmpName & "6", True) : _
+					   ReplaceName(wDoc, TextBox_Current5.Text, tmpName & "5", True)
 
 				If TextBox_Replace4.Text <> TextBox_Current4.Text _
 				  Then ReplaceName(wDoc, TextBox_Current4.Text, TextBox_Replace4.Text, True)
+
+				If TextBox_Replace6.Text <> TextBox_Current6.Text _
+				  Or TextBox_Replace5.Text <> TextBox_Current5.Text _
+				  Then ReplaceName(wDoc, tmpName & "6", TextBox_Replace6.Text, True) : _
+					   ReplaceName(wDoc, tmpName & "5", TextBox_Replace5.Text, True)
 
 				If Not wDoc.Saved Then wDoc.Save()
 
@@ -260,8 +291,8 @@ Err1:
 
 	End Function
 	''' <summary>
-	''' Replaces whole-word, case-sensitive matches of findName with newName. Callers ignore the
-	''' result, so a failed replacement still lets the document be saved.
+	''' Replaces whole-word, case-sensitive matches of findName with newName. A failed replacement
+	''' passes its error on to the caller.
 	''' </summary>
 	Private Function ReplaceName(ByRef doc As Document, ByRef findName As String, ByRef newName As String, ByRef bHF As Boolean) As Boolean
 		' Content covers only the main text story; headers and footers are searched separately
@@ -325,10 +356,10 @@ Err1:
 			Return True
 
 		Catch ex As Exception
-			' Any Word error during the passes ends the method with False; replacements already
+			' Any Word error during the passes is passed on to the caller; replacements already
 			' made stay in the document.
 			Err.Clear()               ' Clear the error.
-			Return False
+			Throw
 		End Try
 
 	End Function
