@@ -78,6 +78,8 @@ Public Class frmPPTAddAdvanced
         If SlidesOnly.Checked Then
             ImportOptions = True
             SlideOnlyExtract = True
+        Else
+            SlideOnlyExtract = False
         End If
 
         If NotesOnly.Checked Then
