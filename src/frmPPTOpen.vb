@@ -116,6 +116,7 @@ Public Class frmPPTOpen
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
         ' The list holds presentation names, and this looks the presentation up by name; OK
         ' exports whichever one this sets.
+        If ListBox1.SelectedIndex = -1 Then Exit Sub
         ppt = pApp.Presentations.Item(ListBox1.SelectedItem)
     End Sub
 
