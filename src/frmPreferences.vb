@@ -14,6 +14,9 @@ Public Class frmPreferences
     ''' </summary>
     Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs) Handles OK_Button.Click
         Try
+            ' CSng follows the current culture. Empty or non-numeric text throws into the Catch
+            ' before any field is set or key is written.
+            Dim IconHeight As Single = CSng(Scale_Amount.Text)
             ThisAddIn.uPrefSlideFrame = CheckBox_Borders.Checked
             ThisAddIn.uPrefObjBlock = CheckBox_ObjectiveBlock.Checked
             ThisAddIn.uPrefObjFGonly = CheckBox_objFGOnly.Checked
@@ -34,9 +37,7 @@ Public Class frmPreferences
             ThisAddIn.uPrefRevision = RevisionDate_Text.Text
             ThisAddIn.uPrefLabelBorder = CheckBox_LessonColumnBorders.Checked
             ThisAddIn.uPrefSyncPageCol3 = CheckBox_SyncPageRefs.Checked
-            ' CSng follows the current culture. Empty or non-numeric text throws into the Catch
-            ' after the fields above are already set and before any key is written.
-            ThisAddIn.uPrefScriptIconHeight = CSng(Scale_Amount.Text)
+            ThisAddIn.uPrefScriptIconHeight = IconHeight
 
             ' Parts are joined with no separator added, so each must carry its own trailing
             ' backslash. The path must match the one built in Load.
@@ -365,6 +366,7 @@ Public Class frmPreferences
         Me.TopMost = False
         frmPrefDesigner.TopMost = True
         frmPrefDesigner.ShowDialog()
+        frmPrefDesigner.Dispose()
         Me.TopMost = True
     End Sub
 End Class
