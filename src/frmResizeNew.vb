@@ -464,23 +464,23 @@ Partial Public Class frmResizeNew
     End Sub
 
     Private Sub Border_Color_R_TextChanged(sender As Object, e As EventArgs) Handles Border_Color_R.TextChanged
-        ' Non-numeric text keeps the previous component value. Each value has to be 0 to 255,
+        ' Non-numeric or out-of-range text keeps the previous component value. Each value has to be 0 to 255,
         ' because Color.FromArgb throws outside that range.
-        If IsNumeric(Border_Color_R.Text) Then
+        If IsNumeric(Border_Color_R.Text) AndAlso CDbl(Border_Color_R.Text) >= 0 AndAlso CDbl(Border_Color_R.Text) <= 255 Then
             Rcolor = CInt(Border_Color_R.Text)
             Border_Color_Sample.BackColor = Color.FromArgb(Rcolor, Gcolor, Bcolor)
         End If
     End Sub
 
     Private Sub Border_Color_G_TextChanged(sender As Object, e As EventArgs) Handles Border_Color_G.TextChanged
-        If IsNumeric(Border_Color_G.Text) Then
+        If IsNumeric(Border_Color_G.Text) AndAlso CDbl(Border_Color_G.Text) >= 0 AndAlso CDbl(Border_Color_G.Text) <= 255 Then
             Gcolor = CInt(Border_Color_G.Text)
             Border_Color_Sample.BackColor = Color.FromArgb(Rcolor, Gcolor, Bcolor)
         End If
     End Sub
 
     Private Sub Border_Color_B_TextChanged(sender As Object, e As EventArgs) Handles Border_Color_B.TextChanged
-        If IsNumeric(Border_Color_B.Text) Then
+        If IsNumeric(Border_Color_B.Text) AndAlso CDbl(Border_Color_B.Text) >= 0 AndAlso CDbl(Border_Color_B.Text) <= 255 Then
             Bcolor = CInt(Border_Color_B.Text)
             Border_Color_Sample.BackColor = Color.FromArgb(Rcolor, Gcolor, Bcolor)
         End If
