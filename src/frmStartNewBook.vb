@@ -121,6 +121,10 @@ Public Class frmStartNewBook
         LGPUserMYIcons = LGPUserInterface & "MY\"
         LGPUserTempDir = LGPUserInterface & "Temp\"
 
+        If Not IO.Directory.Exists(LGPUserInterface) Then
+            IO.Directory.CreateDirectory(LGPUserInterface)
+        End If
+
         ' Each default file is copied only when it is missing, so files the user edited in the
         ' collection are kept. File.Copy without overwrite would throw if the target already
         ' existed.
