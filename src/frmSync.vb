@@ -75,6 +75,7 @@ Public Class frmSync
                     ' 2 is Cancel and stops before any block is synced. 7 is No and unticks both
                     ' boxes, so the second pass skips this block. Yes keeps it ticked.
                     If Rspns = 2 Then
+                        TrkChgReset(wApp.ActiveDocument)
                         Exit Sub
                     ElseIf Rspns = 7 Then
                         SyncContent.SetItemCheckState(i, CheckState.Unchecked)
