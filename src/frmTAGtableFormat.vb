@@ -264,6 +264,8 @@ Public Class frmTAGtableFormat
             Cell2Portrait_Width.Maximum = 2.13
             Cell3Portrait_Width.Maximum = 3
         End If
+        Cell2Landscape_Width.Maximum = 3
+        Cell3Landscape_Width.Maximum = 5.6
         Cell2Portrait_Width.Minimum = 1
         Cell3Portrait_Width.Minimum = 1
         Cell2Landscape_Width.Minimum = 1
