@@ -850,9 +850,9 @@ ERR_Renamed:
     End Sub
 
     Private Sub Border_Color_R_TextChanged(sender As Object, e As EventArgs) Handles Border_Color_R.TextChanged
-        ' Non-numeric text leaves the stored component unchanged. Color.FromArgb accepts only
+        ' Non-numeric or out-of-range text leaves the stored component unchanged. Color.FromArgb accepts only
         ' 0–255 per component.
-        If IsNumeric(Border_Color_R.Text) Then
+        If IsNumeric(Border_Color_R.Text) AndAlso CDbl(Border_Color_R.Text) >= 0 AndAlso CDbl(Border_Color_R.Text) <= 255 Then
             ' Set the red, green and blue components for RGB colors
             Rcolor = CLng(Border_Color_R.Text)
             Border_Color_Sample.BackColor = System.Drawing.Color.FromArgb(CInt(Rcolor), CInt(Gcolor), CInt(Bcolor))
@@ -860,14 +860,14 @@ ERR_Renamed:
     End Sub
 
     Private Sub Border_Color_G_TextChanged(sender As Object, e As EventArgs) Handles Border_Color_G.TextChanged
-        If IsNumeric(Border_Color_G.Text) Then
+        If IsNumeric(Border_Color_G.Text) AndAlso CDbl(Border_Color_G.Text) >= 0 AndAlso CDbl(Border_Color_G.Text) <= 255 Then
             Gcolor = CLng(Border_Color_G.Text)
             Border_Color_Sample.BackColor = System.Drawing.Color.FromArgb(CInt(Rcolor), CInt(Gcolor), CInt(Bcolor))
         End If
     End Sub
 
     Private Sub Border_Color_B_TextChanged(sender As Object, e As EventArgs) Handles Border_Color_B.TextChanged
-        If IsNumeric(Border_Color_B.Text) Then
+        If IsNumeric(Border_Color_B.Text) AndAlso CDbl(Border_Color_B.Text) >= 0 AndAlso CDbl(Border_Color_B.Text) <= 255 Then
             Bcolor = CLng(Border_Color_B.Text)
             Border_Color_Sample.BackColor = System.Drawing.Color.FromArgb(CInt(Rcolor), CInt(Gcolor), CInt(Bcolor))
         End If
