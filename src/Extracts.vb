@@ -443,7 +443,10 @@ Module Extracts
             For t As Integer = rng.Tables.Count To 1 Step -1
                 Dim tableRow As Word.Row
                 Dim tableTref As String
-                For Each tableRow In rng.Tables.Item(t).Rows
+                ' Rows go from the last one back too, so a row turned into text does not move
+                ' those still to do.
+                For r As Integer = rng.Tables.Item(t).Rows.Count To 1 Step -1
+                    tableRow = rng.Tables.Item(t).Rows(r)
                     tableTref = CType(tableRow.Cells.Item(1).Range.Style, Word.Style).NameLocal
                     Select Case tableTref
                         Case "zLGPIconHandouts", "zLGPIconAssessment", "zLGPIconCaseStudy",
