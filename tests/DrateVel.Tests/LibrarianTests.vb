@@ -117,7 +117,8 @@ Public Class LibrarianTests
     End Sub
 
     ' L3: a master record is added to both libraries, updated in the local one only (after a name
-    ' that has no record is not found) and removed from both; found by its name alone.
+    ' that has no record is not found) and removed from both; found by its name alone. Added again
+    ' when only the local library holds another record, it takes each library's first free row.
     <Fact>
     Public Sub MasterRecordIsAddedUpdatedAndRemoved()
         Using host = StartHost()
@@ -150,6 +151,18 @@ Public Class LibrarianTests
                                                         End Sub)
             Assert.Null(Cells(Local, "Classroom-Based", 3, 1)(0))
             Assert.Null(Cells(Master, "Classroom-Based", 3, 1)(0))
+
+            Dim wb = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(Local)
+            wb.Worksheets("Classroom-Based").Cells(3, 1).Value = "1"
+            wb.Worksheets("Classroom-Based").Cells(3, 5).Value = "Other"
+            wb.Save()
+            wb.Close()
+            MasterRecord(host, "ClkCreateMaster", True, Sub(f)
+                                                            f.Find_Button.PerformClick()
+                                                            f.OK_Button.PerformClick()
+                                                        End Sub)
+            Assert.Equal("Safety Basics", Cells(Local, "Classroom-Based", 4, 5)(0))
+            Assert.Equal("Safety Basics", Cells(Master, "Classroom-Based", 3, 5)(0))
         End Using
     End Sub
 
