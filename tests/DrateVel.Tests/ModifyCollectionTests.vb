@@ -172,13 +172,15 @@ Public Class ModifyCollectionTests
     End Sub
 
     ' C9: a naming term replaced in the naming dialog is replaced in the guide masters of its kind,
-    ' headers and footers included, and stored as the current term.
+    ' headers and footers included, and stored as the current term; two terms swapped trade places.
     <Fact>
     Public Sub NamingTermIsReplacedInTheMasters()
         Using host = StartHost()
             Dim pane = ModifyPane(host)
             host.WhenShown(Of frmNamingConventions)(Sub(f)
                                                         f.TextBox_Replace1.Text = "Trainer"
+                                                        f.TextBox_Replace2.Text = f.TextBox_Current3.Text
+                                                        f.TextBox_Replace3.Text = f.TextBox_Current2.Text
                                                         f.Button_Update.PerformClick()
                                                         f.Close()
                                                     End Sub)
@@ -187,6 +189,7 @@ Public Class ModifyCollectionTests
             Assert.Equal("Trainer Guide", Txt(host.Open(folder & ThisAddIn.LGCover).Paragraphs(2).Range))
             Assert.StartsWith("Trainer Guide", Txt(host.Open(folder & ThisAddIn.LGP_Portrait_HF).Sections(2).Headers(1).Range))
             Assert.Equal("Participant Guide", Txt(host.Open(folder & ThisAddIn.PGCover).Paragraphs(2).Range))
+            Assert.Contains("Lesson and Module", Txt(host.Open(folder & ThisAddIn.LGGSReg).Content))
             Assert.Equal("Trainer", host.Word.System.PrivateProfileString(ThisAddIn.LGPUserInterface & ThisAddIn.LGPNamingConventions, "Names", "Current1"))
         End Using
     End Sub
