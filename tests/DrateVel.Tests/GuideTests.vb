@@ -194,8 +194,8 @@ Public Class GuideTests
         End Using
     End Sub
     ' N5: a lesson break and a module break land with their names, lengths, types and the
-    ' collection's break icon, and count as the module names they hold; a participant guide
-    ' refuses the break.
+    ' collection's break icon, and count as the module names they hold; one without a name leaves
+    ' revision tracking on; a participant guide refuses the break.
     <Fact>
     Public Sub BreakPagesLandAndParticipantGuidesRefuseThem()
         Using host = StartHost()
@@ -222,6 +222,13 @@ Public Class GuideTests
             host.WhenShown(Of frmTiming)(Sub(f) Later(f, AddressOf f.Close))
             host.Click("ClkAgendaTiming")
             Assert.Equal("1", Var(doc, "ModuleCount"))
+            host.OnUi(Sub() doc.TrackRevisions = True)
+            host.WhenShown(Of frmInsertBreak)(Sub(f) Later(f, Sub()
+                                                               f.OK_Button.PerformClick()
+                                                               f.Cancel_Button.PerformClick()
+                                                           End Sub))
+            host.Click("ClkNewBreak")
+            Assert.True(doc.TrackRevisions)
             Dim pg = Guide(host, "PGProDoc")
             host.WhenShown(Of frmInsertBreak)(Sub(f)
                                                   f.Break_Name.Text = "Lunch"
