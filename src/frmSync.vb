@@ -72,12 +72,12 @@ Public Class frmSync
                                     & vbCr & vbCr & My.Resources.cMsg_Continue _
                                     , MsgBoxStyle.Critical + MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question _
                                     , My.Resources.frmSync_BlocksMismatch)
-                    ' 2 is Cancel and stops before any block is synced. 7 is No and unticks both
-                    ' boxes, so the second pass skips this block. Yes keeps it ticked.
-                    If Rspns = 2 Then
+                    ' Cancel stops before any block is synced. No unticks both boxes, so the
+                    ' second pass skips this block. Yes keeps it ticked.
+                    If Rspns = vbCancel Then
                         TrkChgReset(wApp.ActiveDocument)
                         Exit Sub
-                    ElseIf Rspns = 7 Then
+                    ElseIf Rspns = vbNo Then
                         SyncContent.SetItemCheckState(i, CheckState.Unchecked)
                         SyncPageRefs.SetItemCheckState(i, CheckState.Unchecked)
                     End If
