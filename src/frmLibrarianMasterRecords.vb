@@ -28,7 +28,6 @@ Public Class frmLibrarianMasterRecords
     Dim removeString As String = My.Resources.frmLibrarianMaster_Removed
 
     Private Sub Find_Button_Click(sender As Object, e As EventArgs) Handles Find_Button.Click
-        '20220317 bug
         Try
             ' Cells are read through the active workbook, so the registry to search has to be
             ' activated first.
@@ -127,7 +126,6 @@ Public Class frmLibrarianMasterRecords
 
     End Sub
     Private Sub Ok_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        '20220317 bug
         Try
             If localOnly = True Or bothLibs = True Then
                 localReg.Activate()
@@ -155,7 +153,7 @@ Public Class frmLibrarianMasterRecords
                         duplicate = True
                     End If
                 End If
-                If duplicate = True Then                        '20220307 bug
+                If duplicate = True Then
                     Label1.Text = My.Resources.frmLibrarianMaster_DuplicateExists
                     Label2.Text = My.Resources.frmLibrarianMaster_StartOver
                     Label1.ForeColor = Color.Red
@@ -168,7 +166,7 @@ Public Class frmLibrarianMasterRecords
                 End If
                 ' Writes to whichever workbook is active. With both libraries the local one is
                 ' written first, then the master.
-                AddOrUpdateMaster()                                  '20220317 bug.
+                AddOrUpdateMaster()
                 xApp.ActiveWorkbook.Save()
                 If bothLibs = True Then
                     EndRow = masterRow
@@ -176,7 +174,7 @@ Public Class frmLibrarianMasterRecords
                     AddOrUpdateMaster()
                     xApp.ActiveWorkbook.Save()
                 End If
-            ElseIf updateRecord = True Then                          '20220307 bug
+            ElseIf updateRecord = True Then
                 ' EndRow must point at the matched row before AddOrUpdateMaster, which writes at
                 ' EndRow.
                 If masterOnly = True Then
@@ -184,7 +182,7 @@ Public Class frmLibrarianMasterRecords
                 Else
                     EndRow = localRow
                 End If
-                AddOrUpdateMaster()                                  '20220317 bug.
+                AddOrUpdateMaster()
                 xApp.ActiveWorkbook.Save()
                 If bothLibs = True Then
                     ' Switches to the master row found by Find_Button_Click before writing the
@@ -195,7 +193,7 @@ Public Class frmLibrarianMasterRecords
                     xApp.ActiveWorkbook.Save()
                 End If
             ElseIf removeRecord = True Then
-                If masterOnly = True Then                            '20220307 bug
+                If masterOnly = True Then
                     EndRow = masterRow
                 Else
                     EndRow = localRow
@@ -235,12 +233,10 @@ Public Class frmLibrarianMasterRecords
         End Try
     End Sub
     Private Sub Cancel_Button_Click(sender As Object, e As EventArgs)
-        '20220317 bug
         DialogResult = DialogResult.Cancel
         Me.Close()
     End Sub
     Private Sub frmLibrarianCreateMaster_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        '20220317 Bug
         addRecord = False                  '20170623
         updateRecord = False               '20170623
         removeRecord = False               '20170623
@@ -254,12 +250,12 @@ Public Class frmLibrarianMasterRecords
             Else
                 xApp = New Excel.Application
                 xApp.Visible = True
-                newXL = True                                       '20220317 bug
+                newXL = True
             End If
             OK_Button.Enabled = False
             Label2.Text = My.Resources.frmLibrarianMaster_MasterName
             Label2.ForeColor = Color.Blue
-            If localOnly = True Or bothLibs = True Then                       '20220317 bug
+            If localOnly = True Or bothLibs = True Then
                 ' The registry workbook must already be open in this Excel instance; if it is not,
                 ' the lookup throws and the message box below is shown.
                 localReg = xApp.Workbooks(ThisAddIn.LocalRegistry)
@@ -282,7 +278,7 @@ Public Class frmLibrarianMasterRecords
                 OK_Button.Text = My.Resources.frmLibrarianMaster_Remove
             End If
 
-            If Globals.ThisAddIn.GetDocVar2(Globals.ThisAddIn.Application.ActiveDocument, "PGProDoc") = 1 Then           '20210629 bug2
+            If Globals.ThisAddIn.GetDocVar2(Globals.ThisAddIn.Application.ActiveDocument, "PGProDoc") = 1 Then
                 Icon = My.Resources.PROTurquoise1
                 PictureBox1.Image = My.Resources.LGP_PGPTurquoise
             ElseIf Globals.ThisAddIn.GetDocVar2(Globals.ThisAddIn.Application.ActiveDocument, "EGProDoc") = 1 Then
@@ -304,7 +300,6 @@ Public Class frmLibrarianMasterRecords
     ''' remove mode True means a match was found and its row is in rSaved.
     ''' </summary>
     Private Function FindMasterOk() As Boolean
-        '20220307 bug
         Dim found As Boolean = False
         Try
             Label1.Text = vbNullString
@@ -475,7 +470,6 @@ Public Class frmLibrarianMasterRecords
     ''' a possible duplicate.
     ''' </summary>
     Private Function DuplicateStillExists() As Boolean
-        '20220510 bug
         Dim stillExists As Boolean = True
         Try
             Label1.Text = vbNullString
