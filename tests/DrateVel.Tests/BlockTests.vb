@@ -29,7 +29,7 @@ Public Module Guides
 End Module
 
 Public Class BlockTests
-    ' B1: the ILT pane toggles from the ribbon; a slot inserts its block (icon, headlines, selection in
+    ' The ILT pane toggles from the ribbon; a slot inserts its block (icon, headlines, selection in
     ' the content cell), an unused slot inserts nothing.
     <Fact>
     Public Sub IltPaneSlotInsertsItsBlock()
@@ -62,19 +62,19 @@ Public Class BlockTests
         End Using
     End Function
 
-    ' B2: a VILT pane slot inserts its block.
+    ' A VILT pane slot inserts its block.
     <Fact>
     Public Sub ViltPaneSlotInsertsItsBlock()
         Assert.Equal("zLGPIconChat", SlotBlock("ClkGoToVILTBlock", Function(host) Pane(Of ContentVILTControl)(host).Pic02File))
     End Sub
 
-    ' B3: a custom pane slot inserts its block.
+    ' A custom pane slot inserts its block.
     <Fact>
     Public Sub CustomPaneSlotInsertsItsBlock()
         Assert.Equal("zLGPIconC1", SlotBlock("ClkGoToCustom", Function(host) Pane(Of CustomControl)(host).Pic01File))
     End Sub
 
-    ' B4: a block button inserts the block its INIs name, with column 3's shading, title style and headline.
+    ' A block button inserts the block its INIs name, with column 3's shading, title style and headline.
     <Fact>
     Public Sub BlockButtonInsertsItsBlock()
         Using host = StartHost()
@@ -115,7 +115,7 @@ Public Class BlockTests
         End Using
     End Sub
 
-    ' B5: a table block has its columns, its title and a heading row, inside a block row whose icon
+    ' A table block has its columns, its title and a heading row, inside a block row whose icon
     ' names it.
     <Fact>
     Public Sub TableBlockHasItsColumnsAndTitle()
@@ -129,7 +129,7 @@ Public Class BlockTests
             Assert.Equal("zLGPIcon3ColumnTbl", StyleOf(doc.Tables(1).Cell(1, 1).Range))
             Assert.Equal(36, doc.Tables(1).Cell(1, 1).Width)
             Assert.Equal("Icon for 3-Column Table", doc.Tables(1).Cell(1, 1).Range.InlineShapes(1).AlternativeText)
-            ' B10 and F1: Next 3-Column Table goes to it, and Hide icons hides its icon.
+            ' Next 3-Column Table goes to it, and Hide icons hides its icon.
             doc.Range(0, 0).Select()
             host.Click("ClkNext3Column")
             Assert.Equal("zLGPIcon3ColumnTbl", StyleOf(host.Word.Selection.Range))
@@ -138,7 +138,7 @@ Public Class BlockTests
         End Using
     End Sub
 
-    ' B5: on a document that is not a guide, a table button shows its message and changes nothing
+    ' On a document that is not a guide, a table button shows its message and changes nothing
     ' else: a table above the cursor keeps its title, and with no table there nothing fails.
     <Fact>
     Public Sub TableButtonOnAPlainDocumentOnlyReportsIt()
@@ -158,7 +158,7 @@ Public Class BlockTests
         End Using
     End Sub
 
-    ' B6: a row is added below the current one and deleted again; outside a table nothing is deleted.
+    ' A row is added below the current one and deleted again; outside a table nothing is deleted.
     <Fact>
     Public Sub TableRowsAreAddedAndDeletedOnlyInATable()
         Using host = StartHost()
@@ -176,7 +176,7 @@ Public Class BlockTests
         End Using
     End Sub
 
-    ' B7: bundle 1's button reads as assigned and inserts its blocks in order; a bundle with empty
+    ' Bundle 1's button reads as assigned and inserts its blocks in order; a bundle with empty
     ' keys inserts nothing.
     <Fact>
     Public Sub BundleInsertsItsBlocksInOrder()
@@ -192,7 +192,7 @@ Public Class BlockTests
         End Using
     End Sub
 
-    ' B8: the chosen pictures go into a new picture block, or into a one-cell container.
+    ' The chosen pictures go into a new picture block, or into a one-cell container.
     <Fact>
     Public Sub PicturesGoIntoABlockOrAContainer()
         Using host = StartHost()

@@ -1,5 +1,5 @@
 Public Class CollectionTests
-    ' C1: the collections are listed by name. Go is refused to an unlicensed copy. Licensed, Create
+    ' The collections are listed by name. Go is refused to an unlicensed copy. Licensed, Create
     ' copies the selected collection under the name given, an empty name is refused, Export copies it
     ' to the desktop, Import copies a picked folder in, Remove deletes a collection but keeps the
     ' default one, Restore puts the Program Files default collection back.
@@ -58,7 +58,7 @@ Public Class CollectionTests
         End Using
     End Sub
 
-    ' N1, N2: a new guide made, and a document attached, on the Cyan collection take its labels
+    ' A new guide made, and a document attached, on the Cyan collection take its labels
     ' and insert its blocks.
     <Fact>
     Public Sub NewGuideAndAttachOnAShippedCollection()

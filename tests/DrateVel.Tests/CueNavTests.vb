@@ -1,5 +1,5 @@
 Public Class CueNavTests
-    ' B9: a cue lands as its picture and text, without icons as text only, and a personal cue too; a
+    ' A cue lands as its picture and text, without icons as text only, and a personal cue too; a
     ' bundle inserts its cues in order, an empty bundle nothing.
     <Fact>
     Public Sub CuesAndCueBundlesLandAtTheSelection()
@@ -27,7 +27,7 @@ Public Class CueNavTests
         End Using
     End Sub
 
-    ' B9: the time marker writes "Time: n" into cell 1 of the slide block, over an earlier one; the
+    ' The time marker writes "Time: n" into cell 1 of the slide block, over an earlier one; the
     ' pane's Close closes it.
     <Fact>
     Public Sub TimeMarkerGoesIntoTheSlideBlock()
@@ -48,7 +48,7 @@ Public Class CueNavTests
         End Using
     End Sub
 
-    ' B10: Next Module selects the next module name, Repeat the one after; with none left the
+    ' Next Module selects the next module name, Repeat the one after; with none left the
     ' selection stays and the user is told. A block's Next uses the style its INI names; TAG
     ' refuses the active participant guide.
     <Fact>
@@ -78,7 +78,7 @@ Public Class CueNavTests
         End Using
     End Sub
 
-    ' B11: the navigation pane lists the collection's blocks that have an icon; picking one jumps to
+    ' The navigation pane lists the collection's blocks that have an icon; picking one jumps to
     ' the next block of its style. Closing it leaves the cues pane's toggle as it was.
     <Fact>
     Public Sub NavigationPaneListsTheBlocks()
@@ -114,7 +114,7 @@ Public Class CueNavTests
         End Using
     End Sub
 
-    ' B12: a user-style button applies the style its label names; the dialog names a free slot and
+    ' A user-style button applies the style its label names; the dialog names a free slot and
     ' the ribbon shows it.
     <Fact>
     Public Sub UserStylesApplyAndAreNamed()

@@ -1,7 +1,7 @@
-' X5-X7: marking blocks, extracting cases and handouts, extracting a guide.
+' Marking blocks, extracting cases and handouts, extracting a guide.
 Public Class ExtractTests
 
-    ' X5: a block mark covers the row at the cursor, a bracket mark the selected text; unmark
+    ' A block mark covers the row at the cursor, a bracket mark the selected text; unmark
     ' takes both off.
     <Fact>
     Public Sub MarkBlocksAndBracketsThenUnmark()
@@ -22,7 +22,7 @@ Public Class ExtractTests
         End Using
     End Sub
 
-    ' X6: the ticked cases and handouts, and nothing else, go into a new document.
+    ' The ticked cases and handouts, and nothing else, go into a new document.
     <Fact>
     Public Sub CasesAndHandoutsGoToANewDocument()
         Using host = StartHost()
@@ -82,7 +82,7 @@ Public Class ExtractTests
                          End Function)
     End Function
 
-    ' X7: a leader guide extracted to a participant guide keeps its module, lesson and ticked
+    ' A leader guide extracted to a participant guide keeps its module, lesson and ticked
     ' blocks, and its Training at a Glance lists the module.
     <Fact>
     Public Sub LeaderGuideExtractsToAParticipantGuide()
@@ -105,7 +105,7 @@ Public Class ExtractTests
         End Using
     End Sub
 
-    ' X7: a guide built from the ribbon gives a guide of its cover and introduction, then its modules
+    ' A guide built from the ribbon gives a guide of its cover and introduction, then its modules
     ' and lessons with their ticked blocks alone, and a Training at a Glance of them.
     <Fact>
     Public Sub BuiltGuideExtractsItsFrontAndModulesOnce()
@@ -123,7 +123,7 @@ Public Class ExtractTests
         End Using
     End Sub
 
-    ' X7: nothing ticked stops the extract; a participant guide's purpose comes along unticked.
+    ' Nothing ticked stops the extract; a participant guide's purpose comes along unticked.
     <Fact>
     Public Sub ExtractNeedsATickAndTakesAParticipantGuidesPurpose()
         Using host = StartHost()

@@ -1,4 +1,4 @@
-' The formatting and document utilities (jobs F1-F12), each from its control.
+' The formatting and document utilities, each from its control.
 Public Class FormattingTests
     Private Shared ReadOnly Property Picture As String
         Get
@@ -16,7 +16,7 @@ Public Class FormattingTests
         Return d
     End Function
 
-    ' F1: the icons (pictures in an icon style) hide and show: in a table only the first of a row, out
+    ' The icons (pictures in an icon style) hide and show: in a table only the first of a row, out
     ' of a table each one; a picture in another style stays.
     <Fact>
     Public Sub IconsHideAndShowInTablesAndLooseParagraphs()
@@ -35,7 +35,7 @@ Public Class FormattingTests
             Assert.Equal(2, host.Messages.Count)
         End Using
     End Sub
-    ' F2: a linked picture is stored in the document, with tracked changes paused and on again.
+    ' A linked picture is stored in the document, with tracked changes paused and on again.
     <Fact>
     Public Sub UnlinkStoresLinkedPictures()
         Using host = StartHost()
@@ -48,7 +48,7 @@ Public Class FormattingTests
         End Using
     End Sub
 
-    ' F3 and F4: the shortcuts switch flips Word's AutoCorrect replacement; Paste Text puts the
+    ' The shortcuts switch flips Word's AutoCorrect replacement; Paste Text puts the
     ' clipboard's text in place of the selection.
     <Fact>
     Public Sub ShortcutsToggleAndPasteText()
@@ -66,7 +66,7 @@ Public Class FormattingTests
         End Using
     End Sub
 
-    ' F5: the document's variables are written to <document>.ini, which the editor opens.
+    ' The document's variables are written to <document>.ini, which the editor opens.
     <Fact>
     Public Sub DocumentVariablesGoToAnIniFile()
         Using host = StartHost()
@@ -91,7 +91,7 @@ Public Class FormattingTests
         End Using
     End Sub
 
-    ' F6: the rows of the table at the cursor may break across pages; out of a table, the user is
+    ' The rows of the table at the cursor may break across pages; out of a table, the user is
     ' told to put the cursor in one.
     <Fact>
     Public Sub FlowTableLetsTheRowsBreak()
@@ -108,7 +108,7 @@ Public Class FormattingTests
         End Using
     End Sub
 
-    ' F7: No continues the list at the cursor from the list before it, Yes restarts it at 1; the
+    ' No continues the list at the cursor from the list before it, Yes restarts it at 1; the
     ' scan (when agreed to) restarts every list that follows other text.
     <Fact>
     Public Sub RestartNumbersContinuesRestartsAndScans()
@@ -133,7 +133,7 @@ Public Class FormattingTests
         End Using
     End Sub
 
-    ' F8: the participant styles take the leader guide's; a document that holds neither is left
+    ' The participant styles take the leader guide's; a document that holds neither is left
     ' alone, with no error. An old guide's continued-lesson field shows the continued text.
     <Fact>
     Public Sub StyleConversionChangesEveryUseOfTheStyle()
@@ -156,7 +156,7 @@ Public Class FormattingTests
         End Using
     End Sub
 
-    ' F9: the fields of the text and of the headers show the document's values again.
+    ' The fields of the text and of the headers show the document's values again.
     <Fact>
     Public Sub UpdateFieldsReachesEveryStory()
         Using host = StartHost()
@@ -169,7 +169,7 @@ Public Class FormattingTests
             Assert.Equal("Safety", d.Sections(1).Headers(1).Range.Fields(1).Result.Text)
         End Using
     End Sub
-    ' F10: the modules and lessons of a guide built from the ribbon, with their times spread over the
+    ' The modules and lessons of a guide built from the ribbon, with their times spread over the
     ' day, go into the audit data and the Training at a Glance table; a day that ends when it starts
     ' is refused without an error.
     <Fact>
@@ -199,7 +199,7 @@ Public Class FormattingTests
         End Using
     End Sub
 
-    ' F11: from the ribbon, a ticked block type's rows (the row holding the icon) are hidden, and
+    ' From the ribbon, a ticked block type's rows (the row holding the icon) are hidden, and
     ' shown again when it is unticked; the lesson's other rows stay.
     <Fact>
     Public Sub ShowHideHidesTheBlocksOfATickedType()
@@ -220,7 +220,7 @@ Public Class FormattingTests
         End Using
     End Sub
 
-    ' F12: the paragraphs in the ticked answer style are removed.
+    ' The paragraphs in the ticked answer style are removed.
     <Fact>
     Public Sub RemoveAnswersRemovesTheAnswerParagraphs()
         Using host = StartHost()

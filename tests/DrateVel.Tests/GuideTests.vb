@@ -48,7 +48,7 @@ Public Module Books
 End Module
 
 Public Class GuideTests
-    ' N1: a new leader guide holds its parts in four sections, the variables and bookmarks the other
+    ' A new leader guide holds its parts in four sections, the variables and bookmarks the other
     ' jobs read, the course name on its cover, and is saved into the library (an unlicensed copy marks
     ' it as a demonstration).
     <Fact>
@@ -80,7 +80,7 @@ Public Class GuideTests
             Assert.Equal(Res("frmStartNewBook_DemoMode"), Assert.Single(host.Messages))
         End Using
     End Sub
-    ' N1 branches: a cancelled dialog builds nothing; a one-sided participant guide on another
+    ' A cancelled dialog builds nothing; a one-sided participant guide on another
     ' collection has no introduction or Training at a Glance, its own headers and no even-page ones;
     ' a reference guide is an Elements guide on its own collection, saved beside a guide of the same
     ' name as its copy.
@@ -122,7 +122,7 @@ Public Class GuideTests
             Assert.EndsWith("Guides\2-Column Wide\Copy of Safety Basics.docx", CStr(host.Word.ActiveDocument.FullName))
         End Using
     End Sub
-    ' N2: attaching writes the guide's variables, template, widths and headers to a plain document
+    ' Attaching writes the guide's variables, template, widths and headers to a plain document
     ' (an unlicensed copy warns first and marks it); attaching again in landscape on another
     ' collection, with the user's yes to the style and header updates, gives the landscape widths,
     ' headers and pages.
@@ -161,7 +161,7 @@ Public Class GuideTests
             Assert.Equal(6, host.Messages.Count)
         End Using
     End Sub
-    ' N3 and N4: a new module page and its lesson land at the cursor with their names, objective and
+    ' A new module page and its lesson land at the cursor with their names, objective and
     ' time, then two new lessons (one left unnamed); the timing job's counts and minutes are recorded.
     <Fact>
     Public Sub NewModuleAndNewLessonLandWithNamesAndTimes()
@@ -193,7 +193,7 @@ Public Class GuideTests
             Assert.Equal("Hazards Module", doc.Tables(1).Title)
         End Using
     End Sub
-    ' N5: a lesson break and a module break land with their names, lengths, types and the
+    ' A lesson break and a module break land with their names, lengths, types and the
     ' collection's break icon, and count as the module names they hold; one without a name leaves
     ' revision tracking on; a participant guide refuses the break.
     <Fact>
@@ -242,7 +242,7 @@ Public Class GuideTests
             Assert.Equal(Res("mod_ModuleLesson_BreakNotForPGPro"), host.Messages.Last())
         End Using
     End Sub
-    ' N6: a table splits before the cursor's row once the user agrees.
+    ' A table splits before the cursor's row once the user agrees.
     <Fact>
     Public Sub TableSplitsAtTheCursor()
         Using host = StartHost()
@@ -256,7 +256,7 @@ Public Class GuideTests
         End Using
     End Sub
 
-    ' N7 and N8: a guide opened from the library gets back a missing zLGPEndOfStory, and in another a
+    ' A guide opened from the library gets back a missing zLGPEndOfStory, and in another a
     ' missing ModuleSection, with no formatting error.
     <Fact>
     Public Sub OpenedGuideMissingItsModuleBoundsIsRepaired()
@@ -283,7 +283,7 @@ Public Class GuideTests
             Assert.Empty(host.Messages)
         End Using
     End Sub
-    ' N8: a one-section guide (its cover found by the program name) gets its introduction and module
+    ' A one-section guide (its cover found by the program name) gets its introduction and module
     ' sections before the names the user picks, with their bookmarks.
     <Fact>
     Public Sub SectionRepairStartsTheSectionsAtTheChosenNames()
@@ -323,7 +323,7 @@ Public Class GuideTests
         host.Click("ClkOpenLG")
         Return host.Word.ActiveDocument
     End Function
-    ' N8: a new guide that lost the break before its closing part gets it back at the title the
+    ' A new guide that lost the break before its closing part gets it back at the title the
     ' user picks (the list names the parts and the modules without their page breaks), with its
     ' bookmarks.
     <Fact>
@@ -356,7 +356,7 @@ Public Class GuideTests
             Assert.Empty(host.Messages)
         End Using
     End Sub
-    ' N8: a leader guide missing its introduction and Training at a Glance bookmarks gets them back,
+    ' A leader guide missing its introduction and Training at a Glance bookmarks gets them back,
     ' the introduction at the section the user picks.
     <Fact>
     Public Sub OpenedGuideGetsItsIntroductionAndTableBack()

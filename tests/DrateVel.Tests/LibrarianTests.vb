@@ -1,4 +1,4 @@
-' The librarian (L1-L5): archive, reorder, master records, associate and meta tags, checked in the
+' The librarian: archive, reorder, master records, associate and meta tags, checked in the
 ' registry workbooks and the documents they change.
 Public Class LibrarianTests
     ' The registries, where the started add-in keeps them.
@@ -41,7 +41,7 @@ Public Class LibrarianTests
         host.Click(id)
     End Sub
 
-    ' L1: archiving the guide's last lesson saves its part of the guide, up to the back matter, in
+    ' Archiving the guide's last lesson saves its part of the guide, up to the back matter, in
     ' the library under its name and adds its registry row; archiving it again finds the duplicate
     ' and replaces that row.
     <Fact>
@@ -78,7 +78,7 @@ Public Class LibrarianTests
         End Using
     End Sub
 
-    ' L2: the two modules taken into the new list in reverse order swap places, both between
+    ' The two modules taken into the new list in reverse order swap places, both between
     ' ModuleSection and zLGPEndOfStory with the back matter after them, so the timing records find
     ' both; in the same dialog the last module's lessons then swap too. Add with nothing selected
     ' says so.
@@ -116,7 +116,7 @@ Public Class LibrarianTests
         End Using
     End Sub
 
-    ' L3: a master record is added to both libraries, updated in the local one only (after a name
+    ' A master record is added to both libraries, updated in the local one only (after a name
     ' that has no record is not found) and removed from both; found by its name alone. Added again
     ' when only the local library holds another record, it takes each library's first free row.
     <Fact>
@@ -166,7 +166,7 @@ Public Class LibrarianTests
         End Using
     End Sub
 
-    ' L4: the active document is associated with a master record found by its name alone: its row,
+    ' The active document is associated with a master record found by its name alone: its row,
     ' with flag "2", is sorted in among the rows of the (virtual classroom) sheet, first in both
     ' libraries, then in the local one only.
     <Fact>
@@ -207,7 +207,7 @@ Public Class LibrarianTests
         End Using
     End Sub
 
-    ' L5: tags picked from the lists and typed in are saved as the document's Keywords; Reload
+    ' Tags picked from the lists and typed in are saved as the document's Keywords; Reload
     ' offers a name added to the meta tags document since.
     <Fact>
     Public Sub ChosenMetaTagsLandInKeywords()

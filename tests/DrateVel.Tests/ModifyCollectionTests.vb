@@ -1,5 +1,5 @@
 Public Class ModifyCollectionTests
-    ' C2: Modify in the collection manager opens the collection's zMod.docx with the Modify pane in
+    ' Modify in the collection manager opens the collection's zMod.docx with the Modify pane in
     ' place of the manager; Close closes it and removes the pane.
     <Fact>
     Public Sub ModifyOpensTheModifyPaneFromTheManager()
@@ -27,7 +27,7 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
-    ' C3: a block's ribbon label renamed and its block icon changed in the icon dialog: the label
+    ' A block's ribbon label renamed and its block icon changed in the icon dialog: the label
     ' shows on the ribbon, and Done rebuilds the graphic cues page with a labelled icon per block,
     ' the renamed one under its new name.
     <Fact>
@@ -55,7 +55,7 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
-    ' C6: a bundle edited in the bundles dialog is what its ribbon button then inserts; the button
+    ' A bundle edited in the bundles dialog is what its ribbon button then inserts; the button
     ' shows the new label.
     <Fact>
     Public Sub EditedBundleIsWhatItsButtonInserts()
@@ -80,7 +80,7 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
-    ' C7: widths recorded in the lesson blocks dialog are the widths InsertBlock gives a block in a
+    ' Widths recorded in the lesson blocks dialog are the widths InsertBlock gives a block in a
     ' guide formatted afterwards; the virtual-classroom widths recorded unchanged leave its file as it was.
     <Fact>
     Public Sub RecordedLessonWidthsAreReadBackByInsertBlock()
@@ -114,7 +114,7 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
-    ' C4, C5: a cue slot edited in the cues dialog, and a cue with the user's picture added to the
+    ' A cue slot edited in the cues dialog, and a cue with the user's picture added to the
     ' personal list from it, are stored in the collection's cue files; the cues pane shows the cue.
     <Fact>
     Public Sub CueSlotAndPersonalCueAreStored()
@@ -154,7 +154,7 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
-    ' C8: widths recorded in the TAG table dialog are stored in the collection's TAG table file.
+    ' Widths recorded in the TAG table dialog are stored in the collection's TAG table file.
     <Fact>
     Public Sub RecordedTagTableWidthsAreStored()
         Using host = StartHost()
@@ -171,7 +171,7 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
-    ' C9: a naming term replaced in the naming dialog is replaced in the guide masters of its kind,
+    ' A naming term replaced in the naming dialog is replaced in the guide masters of its kind,
     ' headers and footers included, and stored as the current term; two terms swapped trade places.
     <Fact>
     Public Sub NamingTermIsReplacedInTheMasters()
@@ -194,7 +194,7 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
-    ' C10: Open opens the part master or style guide chosen by audience, orientation, margin and
+    ' Open opens the part master or style guide chosen by audience, orientation, margin and
     ' part in a Modify pane of its own; Close stores the part's show/hide flag and, after a Yes, the
     ' style guide as the audience's preferred one.
     <Fact>

@@ -1,7 +1,7 @@
 Imports Microsoft.Win32
 
 Public Class PreferenceTests
-    ' P1: Preferences, the collection picked through Word's folder picker and the designer settings
+    ' Preferences, the collection picked through Word's folder picker and the designer settings
     ' are written to [Pref] and read back at the next start, with the collection's UI folder.
     <Fact>
     Public Sub PreferencesAreWrittenAndReadBack()
@@ -44,7 +44,7 @@ Public Class PreferenceTests
         End Try
     End Sub
 
-    ' P2: an unlicensed copy only gets the message; a licensed one refuses Set on a folder that is
+    ' An unlicensed copy only gets the message; a licensed one refuses Set on a folder that is
     ' not there yet, and Move carries the library there, removes the old one and sets the registry.
     <Fact>
     Public Sub LibraryLocationsAreSetOrMovedInLicensedCopies()
@@ -80,7 +80,7 @@ Public Class PreferenceTests
         End Using
     End Sub
 
-    ' P3: without the downloaded zip local help stays off; with it the videos are unpacked, the zip
+    ' Without the downloaded zip local help stays off; with it the videos are unpacked, the zip
     ' removed and local help turned on; the next click offers to turn it off again.
     <Fact>
     Public Sub LocalHelpVideosComeFromTheDownloadedZip()

@@ -14,7 +14,7 @@ Public Class RibbonTests
         Assert.Contains(xml.Descendants(), Function(e) CStr(e.Attribute("id")) = "LGPTab")
     End Sub
 
-    ' S2: labels, visibility and pictures come from the collection's UI INIs (a picture of its own
+    ' Labels, visibility and pictures come from the collection's UI INIs (a picture of its own
     ' from its CR folder); an empty key falls back to the resource.
     <Fact>
     Public Sub LabelsAndVisibilityComeFromTheCollectionINIs()
@@ -40,7 +40,7 @@ Public Class RibbonTests
         End Using
     End Sub
 
-    ' S3: a demo document blocks Word's template command, a plain one lets it run; demo mode blocks the header.
+    ' A demo document blocks Word's template command, a plain one lets it run; demo mode blocks the header.
     <Fact>
     Public Sub DemoDocumentsBlockTheRepurposedCommands()
         Using host = StartHost()
@@ -60,7 +60,7 @@ Public Class RibbonTests
         End Using
     End Sub
 
-    ' S4: the eL gallery inserts the picked item's AutoText entry from the attached template.
+    ' The eL gallery inserts the picked item's AutoText entry from the attached template.
     <Fact>
     Public Sub TheELGalleryInsertsItsEntry()
         Using host = StartHost()
@@ -72,7 +72,7 @@ Public Class RibbonTests
         End Using
     End Sub
 
-    ' S8: the first ribbon click runs the licence check once; the refusing wizard leaves the copy
+    ' The first ribbon click runs the licence check once; the refusing wizard leaves the copy
     ' unlicensed, whatever Reg held.
     <Fact>
     Public Sub FirstClickRunsTheLicenceCheckOnce()

@@ -1,4 +1,4 @@
-' Slides, pictures, resizing and the design outline (PP1-PP6), on presentations the tests write.
+' Slides, pictures, resizing and the design outline, on presentations the tests write.
 Public Class SlideTests
     Implements IDisposable
 
@@ -39,7 +39,7 @@ Public Class SlideTests
         Call New Microsoft.Office.Interop.PowerPoint.Application().Quit()
     End Sub
 
-    ' PP1: each slide becomes a slide block with its picture in column 2 and its notes, formatted,
+    ' Each slide becomes a slide block with its picture in column 2 and its notes, formatted,
     ' in a new row beneath or in column 3; the choices are kept in the document.
     <Fact>
     Public Sub AddSlidesPutsPicturesAndNotesInSlideBlocks()
@@ -80,7 +80,7 @@ Public Class SlideTests
         End Using
     End Sub
 
-    ' PP2: the chosen slides' pictures are replaced by the new export (here 4:3 instead of 16:9),
+    ' The chosen slides' pictures are replaced by the new export (here 4:3 instead of 16:9),
     ' at their width; with Selected slides and none ticked nothing is replaced.
     <Fact>
     Public Sub ReplaceSlidesReplacesTheChosenPictures()
@@ -112,7 +112,7 @@ Public Class SlideTests
         End Using
     End Sub
 
-    ' PP3: one picture at the cursor, titled with its file name; a cancelled picker inserts none.
+    ' One picture at the cursor, titled with its file name; a cancelled picker inserts none.
     <Fact>
     Public Sub InsertPicPutsAPictureAtTheCursor()
         Using host = StartHost()
@@ -127,7 +127,7 @@ Public Class SlideTests
         End Using
     End Sub
 
-    ' PP4: pictures are inserted scaled to a width and captioned below or above with their name;
+    ' Pictures are inserted scaled to a width and captioned below or above with their name;
     ' content selected in a plain document is copied in, in the guide's styles.
     <Fact>
     Public Sub InsertPicturesScalesCaptionsAndCopiesFromADocument()
@@ -165,7 +165,7 @@ Public Class SlideTests
         End Using
     End Sub
 
-    ' PP5: slide and picture-block pictures are resized by percent; a marked run with nothing
+    ' Slide and picture-block pictures are resized by percent; a marked run with nothing
     ' marked says so; a picture is marked and the marks removed.
     <Fact>
     Public Sub ResizeScalesSlidePicturesByPercent()
@@ -208,7 +208,7 @@ Public Class SlideTests
         End Using
     End Sub
 
-    ' PP6: an outline from a template is saved as a custom one and read back; OK hands it over
+    ' An outline from a template is saved as a custom one and read back; OK hands it over
     ' with its module and lesson flags. The grid form hands over the same outline.
     <Fact>
     Public Sub DesignOutlineIsSavedAndReadBack()

@@ -1,7 +1,7 @@
-' Jobs S1, S5, S6 and S7: start-up, demo print protection, the collection following the active
+' Start-up, demo print protection, the collection following the active
 ' document, and About, each through the host as Word runs them.
 Public Class StartTests
-    ' S1: start-up lays out both libraries with their registry files, reads the preferences and
+    ' Start-up lays out both libraries with their registry files, reads the preferences and
     ' adds the instructional-term shortcuts.
     <Fact>
     Public Sub StartUpCreatesTheLibrariesAndReadsThePreferences()
@@ -22,7 +22,7 @@ Public Class StartTests
         End Try
     End Sub
 
-    ' S5: printing a demo document re-watermarks it and saves it; a plain document just prints.
+    ' Printing a demo document re-watermarks it and saves it; a plain document just prints.
     <Fact>
     Public Sub PrintProtectsOnlyDemoDocuments()
         Using host = StartHost()
@@ -40,7 +40,7 @@ Public Class StartTests
         End Using
     End Sub
 
-    ' S6: switching to a guide whose CustomTemplate names a collection points the UI there.
+    ' Switching to a guide whose CustomTemplate names a collection points the UI there.
     <Fact>
     Public Sub SwitchingToAGuideFollowsItsCollection()
         Using host = StartHost()
@@ -56,7 +56,7 @@ Public Class StartTests
         End Using
     End Sub
 
-    ' S7: About opens the About box with the product's name.
+    ' About opens the About box with the product's name.
     <Fact>
     Public Sub AboutShowsTheProduct()
         Using host = StartHost()

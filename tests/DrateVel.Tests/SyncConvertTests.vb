@@ -1,4 +1,4 @@
-' X1-X4: syncing guides, converting a document, swapping block types, the eLearning import.
+' Syncing guides, converting a document, swapping block types, the eLearning import.
 Public Class SyncConvertTests
 
     Private Shared Function CellText(host As WordHost, doc As Object, t As Integer) As String
@@ -14,7 +14,7 @@ Public Class SyncConvertTests
         f.OK_Button.PerformClick()
     End Sub
 
-    ' X1: the ticked block's content goes from the leader guide to the participant guide.
+    ' The ticked block's content goes from the leader guide to the participant guide.
     <Fact>
     Public Sub SyncCopiesABlockFromTheLeaderToTheParticipantGuide()
         Using host = StartHost()
@@ -31,7 +31,7 @@ Public Class SyncConvertTests
         End Using
     End Sub
 
-    ' X1: with the preference on, a block's page reference is the page its source block is on,
+    ' With the preference on, a block's page reference is the page its source block is on,
     ' from a 2-column participant guide into a leader guide and from there into a 3-column one.
     <Fact>
     Public Sub SyncWritesTheSourcesPageNumbersBothWays()
@@ -53,7 +53,7 @@ Public Class SyncConvertTests
         End Using
     End Sub
 
-    ' X1: nothing ticked, the same guide twice, and block counts that differ each stop the sync.
+    ' Nothing ticked, the same guide twice, and block counts that differ each stop the sync.
     <Fact>
     Public Sub SyncStopsWithoutATickTheSameGuideOrCountsThatDiffer()
         Using host = StartHost()
@@ -80,7 +80,7 @@ Public Class SyncConvertTests
         End Using
     End Sub
 
-    ' X2: a foreign document loses its cover, headers, breaks and text box, and its Word styles
+    ' A foreign document loses its cover, headers, breaks and text box, and its Word styles
     ' become the product's.
     <Fact>
     Public Sub ConvertGivesAForeignDocumentTheProductStyles()
@@ -99,7 +99,7 @@ Public Class SyncConvertTests
         End Using
     End Sub
 
-    ' X3: with the cursor in a block's icon cell, the swap restyles that block alone.
+    ' With the cursor in a block's icon cell, the swap restyles that block alone.
     <Fact>
     Public Sub SwapRestylesTheChosenBlock()
         Using host = StartHost()
@@ -115,7 +115,7 @@ Public Class SyncConvertTests
         End Using
     End Sub
 
-    ' X4: the import works on a copy without its cover, tables, text boxes and floating shapes,
+    ' The import works on a copy without its cover, tables, text boxes and floating shapes,
     ' captions keep their style when asked, and the guide's names become Word headings.
     <Fact>
     Public Sub ImportPreparesAFlatCopyWithHeadings()
