@@ -406,7 +406,8 @@ Partial Public Class frmDocSectionRepair
         Dim [char] As Char
 
         'Work through characters from the Start of the Range till we reach a valid location to insert the section break
-        Do Until rng.Information(WdInformation.wdAtEndOfRowMarker)
+        ' The walk also ends at the start of the document, where nothing lies before.
+        Do Until rng.Information(WdInformation.wdAtEndOfRowMarker) Or rng.Start = 0
             rng.Move(WdUnits.wdCharacter, -1)
             ' After the backward move the insertion point sits before the previous character, so
             ' First returns that character.

@@ -283,34 +283,37 @@ Public Class GuideTests
             Assert.Empty(host.Messages)
         End Using
     End Sub
-    ' A one-section guide (its cover found by the program name) gets its introduction and module
-    ' sections before the names the user picks, with their bookmarks.
+    ' A one-section guide (its cover found by the program name, which may be an empty paragraph)
+    ' gets its introduction and module sections before the names the user picks, with their
+    ' bookmarks.
     <Fact>
     Public Sub SectionRepairStartsTheSectionsAtTheChosenNames()
         Using host = StartHost()
-            Dim doc = Guide(host)
-            doc.Variables.Add("NoTag", "True")
-            doc.Content.Text = "Safety" & vbCr & "Welcome" & vbCr & "Hazards"
-            doc.Paragraphs(1).Style = "LGP Program Name"
-            doc.Paragraphs(2).Style = "LGP Lesson Name"
-            doc.Paragraphs(3).Style = "LGP Module Name"
-            Dim path = ThisAddIn.LGProLibLcl & "Facilitator Guides\3-Column\One.docx"
-            doc.SaveAs(path)
-            doc.Close()
-            doc = OpenRepaired(host, path, Sub(f)
-                                               Assert.Equal(Res("frmDocSectionRepair_CoverPage"), f.TextBox_Section1.Text)
-                                               f.TextBox_Sections.Text = "3"
-                                               f.ListBox1.SelectedIndex = 0
-                                               f.Button_Section2.PerformClick()
-                                               f.ListBox1.SelectedIndex = 1
-                                               f.Button_Section3.PerformClick()
-                                           End Sub)
-            Assert.Equal({"Safety", "Welcome", "Hazards"}, Items(doc.Sections).Select(Function(x) CStr(x.Range.Text).Trim(ChrW(12), ChrW(13))))
-            Assert.Equal("3", Var(doc, "docSections"))
-            Assert.Equal(doc.Sections(2).Range.Start, doc.Bookmarks("IntroductionSection").Range.Start)
-            Assert.Equal(doc.Sections(3).Range.Start, doc.Bookmarks("ModuleSection").Range.Start)
-            Assert.False(Items(doc.Bookmarks).Any(Function(b) CStr(b.Name).StartsWith("LGProExtract")))
-            Assert.Empty(host.Messages)
+            For Each cover In {"Safety", ""}
+                Dim doc = Guide(host)
+                doc.Variables.Add("NoTag", "True")
+                doc.Content.Text = cover & vbCr & "Welcome" & vbCr & "Hazards"
+                doc.Paragraphs(1).Style = "LGP Program Name"
+                doc.Paragraphs(2).Style = "LGP Lesson Name"
+                doc.Paragraphs(3).Style = "LGP Module Name"
+                Dim path = ThisAddIn.LGProLibLcl & "Facilitator Guides\3-Column\One" & cover & ".docx"
+                doc.SaveAs(path)
+                doc.Close()
+                doc = OpenRepaired(host, path, Sub(f)
+                                                   Assert.Equal(Res("frmDocSectionRepair_CoverPage"), f.TextBox_Section1.Text)
+                                                   f.TextBox_Sections.Text = "3"
+                                                   f.ListBox1.SelectedIndex = 0
+                                                   f.Button_Section2.PerformClick()
+                                                   f.ListBox1.SelectedIndex = 1
+                                                   f.Button_Section3.PerformClick()
+                                               End Sub)
+                Assert.Equal({cover, "Welcome", "Hazards"}, Items(doc.Sections).Select(Function(x) CStr(x.Range.Text).Trim(ChrW(12), ChrW(13))))
+                Assert.Equal("3", Var(doc, "docSections"))
+                Assert.Equal(doc.Sections(2).Range.Start, doc.Bookmarks("IntroductionSection").Range.Start)
+                Assert.Equal(doc.Sections(3).Range.Start, doc.Bookmarks("ModuleSection").Range.Start)
+                Assert.False(Items(doc.Bookmarks).Any(Function(b) CStr(b.Name).StartsWith("LGProExtract")))
+                Assert.Empty(host.Messages)
+            Next
         End Using
     End Sub
     ' Opens the guide at path from the library, filling the section repair with steps before OK.
