@@ -72,6 +72,8 @@ Public Class frmICues
             Else
                 iconImage = My.Resources.ResourceManager.GetObject(fName)
             End If
+            ' A name that finds no picture is shown with a blank image.
+            If iconImage Is Nothing Then iconImage = New Bitmap(ImageList1.ImageSize.Width, ImageList1.ImageSize.Height)
 
             ImageList1.Images.Add(iconImage)
             ' i counts the images added so far, so image i, key i and ElementText(i) stay aligned.

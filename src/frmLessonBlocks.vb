@@ -217,13 +217,15 @@ Public Class frmLessonBlocks
         Cell1_Width.Minimum = 0.5
         Cell2Portrait_Width.Maximum = 4
         Cell3Portrait_Width.Maximum = 2.1
+        Cell2Landscape_Width.Maximum = 5.9
+        Cell3Landscape_Width.Maximum = 2.7
         Cell2Portrait_Width.Minimum = 1
         Cell3Portrait_Width.Minimum = 1
         Cell2Landscape_Width.Minimum = 1
         Cell3Landscape_Width.Minimum = 1
 
         ' Fields are filled from the new limits before the Values are set, so the handlers see no
-        ' change; landscape takes its current Maximum, as only portrait limits are reset here.
+        ' change.
         Cell1Width = Cell1_Width.Maximum
         Cell2Width = Cell2Portrait_Width.Maximum
         Cell3Width = Cell3Portrait_Width.Maximum

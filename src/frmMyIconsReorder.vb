@@ -62,8 +62,9 @@ Public Class frmMyIconsReorder
             Else
                 img = DirectCast(My.Resources.ResourceManager.GetObject(fName), Image)
             End If
-            ' Entries with no image are skipped, so i counts only loaded images and can fall
-            ' behind x.
+            ' An entry whose image can't be found keeps its row with a blank image, so list
+            ' positions stay those of NameArray.
+            If img Is Nothing Then img = New Bitmap(ImageList1.ImageSize.Width, ImageList1.ImageSize.Height)
             If Not img Is Nothing Then
                 ImageList1.Images.Add(img) ' * ********Store string and variable contains image ********
                 ' The key is the file name. The selection handler reads it back to fill the file
@@ -342,6 +343,7 @@ Public Class frmMyIconsReorder
                     Else
                         img = DirectCast(My.Resources.ResourceManager.GetObject(fName), Image)
                     End If
+                    If img Is Nothing Then img = New Bitmap(ImageList1.ImageSize.Width, ImageList1.ImageSize.Height)
                     ImageList1.Images.Add(img) ' * ********Store string and variable contains image ********
                     ImageList1.Images.SetKeyName(i, fName) ' * *************Set key with image
                     ElementText(i) = NameArray(x, 3) ' *****Store string and variable contains text
@@ -460,6 +462,9 @@ Public Class frmMyIconsReorder
             NameArray(i, 3) = ts(3)
             ListView1.Items(i).Text = ts(3)
             ImageList1.Images(i) = Img0 '          Store string and variable contains image
+            ' The keys hold the file names and move with their images.
+            ImageList1.Images.SetKeyName(j, ts1(2))
+            ImageList1.Images.SetKeyName(i, ts(2))
             ' Moves the highlight with the entry. MultiSelect is off, so the old item is
             ' deselected.
             ListView1.Items(j).Selected = True
@@ -502,6 +507,8 @@ Public Class frmMyIconsReorder
             NameArray(i, 3) = ts(3)
             ListView1.Items(i).Text = ts(3)
             ImageList1.Images(i) = Img0 ' *** Store string and variable contains image
+            ImageList1.Images.SetKeyName(j, ts1(2))
+            ImageList1.Images.SetKeyName(i, ts(2))
             ListView1.Items(j).Selected = True
             MsgText.Text = My.Resources.frmMyIconsReorder_Apply
             ChgsMade = True

@@ -90,7 +90,11 @@ Public Class ModifyCollectionTests
             Dim vc As String = Setup.Native(ThisAddIn.LGPUserInterface & ThisAddIn.LGPTableFormat_VC)
             Dim saved As String = IO.File.ReadAllText(table), savedVc As String() = IO.File.ReadAllLines(vc)
             Try
+                Dim landscape As Decimal() = Nothing
                 host.WhenShown(Of frmLessonBlocks)(Sub(f)
+                                                       f.Cell2Landscape_Width.Value -= 0.1D
+                                                       f.Restore_Default_Settings.PerformClick()
+                                                       landscape = {f.Cell2Landscape_Width.Value, f.Cell3Landscape_Width.Value}
                                                        f.Cell2Portrait_Width.Value = 3.9D
                                                        f.Record_Settings.PerformClick()
                                                        f.Button_Virtual.Checked = True
@@ -107,6 +111,7 @@ Public Class ModifyCollectionTests
                 Assert.Equal(3.9 * 72, CDbl(row.Cells(2).Width), 1)
                 Assert.Equal(2.2 * 72, CDbl(row.Cells(3).Width), 1)
                 Assert.Equal(savedVc, IO.File.ReadAllLines(vc))
+                Assert.Equal({5.9D, 2.7D}, landscape)
             Finally
                 IO.File.WriteAllText(table, saved)
                 IO.File.WriteAllLines(vc, savedVc)
@@ -136,10 +141,7 @@ Public Class ModifyCollectionTests
                                             f.LGProFileName.Text = "LGP17_Chat"
                                             f.LGProICueText.Text = "Talk:"
                                             f.UpdateIcon.PerformClick()
-                                            Later(f, Sub()
-                                                         f.Modify_MyCustomCues_Yes.Checked = True
-                                                         f.OK_Button.PerformClick()
-                                                     End Sub)
+                                            OpenPersonalList(f)
                                         End Sub)
             host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 1)
             Dim ini = host.Word.System
@@ -152,6 +154,53 @@ Public Class ModifyCollectionTests
             host.Click("ClkICuesDialog")
             Assert.Equal("flag.png", Guides.Pane(Of ICues)(host).ImageList1.Images.Keys(2))
         End Using
+    End Sub
+
+    ' A personal cue whose picture can't be found keeps its place in both dialogs; moved up and
+    ' updated, it keeps its own file.
+    <Fact>
+    Public Sub PersonalCueWithoutAPictureKeepsItsPlace()
+        Using host = StartHost()
+            Dim pane = ModifyPane(host)
+            Dim ini = host.Word.System
+            Dim mine As String = ThisAddIn.LGPUserInterface & ThisAddIn.LGPMYIcons
+            Dim saved As String = IO.File.ReadAllText(Setup.Native(mine))
+            Try
+                Dim n As Integer = CInt(ini.PrivateProfileString(mine, "Master Controls", "Number"))
+                Dim last As String = ini.PrivateProfileString(mine, "Icon Files", "File" & n.ToString("000"))
+                Dim lost As String = (n + 1).ToString("000")
+                ini.PrivateProfileString(mine, "Master Controls", "Number") = CStr(n + 1)
+                ini.PrivateProfileString(mine, "Icon Names", "Name" & lost) = "Lost"
+                ini.PrivateProfileString(mine, "Icon Files", "File" & lost) = "Lost.PNG"
+                ini.PrivateProfileString(mine, "Icon Script", "Text" & lost) = "Lost:"
+                Dim listed As Integer
+                host.WhenShown(Of frmMyIconsReorder)(Sub(f)
+                                                         listed = f.ListView1.Items.Count
+                                                         f.ListView1.Items(n).Selected = True
+                                                         f.ButtonMoveUp.PerformClick()
+                                                         f.ListView1.SelectedItems.Clear()
+                                                         f.ListView1.Items(n - 1).Selected = True
+                                                         f.Button_AddOrUpdate.PerformClick()
+                                                         f.Save_Button.PerformClick()
+                                                         f.Close_Button.PerformClick()
+                                                     End Sub)
+                host.WhenShown(Of frmICues)(AddressOf OpenPersonalList)
+                host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 1)
+                Assert.Equal(n + 1, listed)
+                Assert.Equal({"Lost", "Lost.PNG", last}, {ini.PrivateProfileString(mine, "Icon Names", "Name" & n.ToString("000")),
+                             ini.PrivateProfileString(mine, "Icon Files", "File" & n.ToString("000")), ini.PrivateProfileString(mine, "Icon Files", "File" & lost)})
+            Finally
+                IO.File.WriteAllText(Setup.Native(mine), saved)
+            End Try
+        End Using
+    End Sub
+
+    ' Once the cues dialog is up, opens the personal cue list's dialog from it, then closes it.
+    Private Shared Sub OpenPersonalList(f As frmICues)
+        Later(f, Sub()
+                     f.Modify_MyCustomCues_Yes.Checked = True
+                     f.OK_Button.PerformClick()
+                 End Sub)
     End Sub
 
     ' Widths recorded in the TAG table dialog are stored in the collection's TAG table file.
