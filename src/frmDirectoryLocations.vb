@@ -169,15 +169,15 @@ Public Class frmDirectoryLocations
                 '----------
                 If NewGCL.Text.Contains(ThisAddIn.Publisher + "\" + ThisAddIn.ProductName + "\" + ThisAddIn.ProductVersion) Then
                     ' The same-path check runs only when the pick contains
-                    ' Publisher\ProductName\ProductVersion. Other picks are kept as chosen, with
-                    ' no folder appended.
+                    ' Publisher\ProductName\ProductVersion. Other picks get those folders
+                    ' appended.
                     If CurrentGCL.Text = NewGCL.Text Then
                         Beep()
                         MsgText.Text = My.Resources.cMsg_ActionFailed + " - " + My.Resources.cMsg_DirectoryExists
                         NewGCL.Text = ""
                     End If
                 Else
-                    NewGCL.Text = NewGCL.Text
+                    NewGCL.Text = NewGCL.Text + ThisAddIn.Publisher + "\" + ThisAddIn.ProductName + "\" + ThisAddIn.ProductVersion + "\"
                 End If
 
                 If NewGCL.Text <> Nothing Then OK_Button.Enabled = True : nGCL = True

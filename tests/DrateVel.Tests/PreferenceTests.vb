@@ -55,6 +55,8 @@ Public Class PreferenceTests
             Dim oldPlace As String = ThisAddIn.LGProLibMst
             Dim parent As String = Setup.MasterPath & "Moved"
             IO.Directory.CreateDirectory(Setup.Native(parent))
+            Dim groupParent As String = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & "\Documents\Shared"
+            IO.Directory.CreateDirectory(Setup.Native(groupParent))
             Dim setFailed As String = Nothing
             host.WhenShown(Of frmDirectoryLocations)(Sub(f)
                                                          f.TabControl1.SelectedTab = f.TabPage2
@@ -63,6 +65,10 @@ Public Class PreferenceTests
                                                          f.NewMasterSet.PerformClick()
                                                          setFailed = f.MsgText.Text
                                                          f.NewMasterMove.PerformClick()
+                                                         f.TabControl1.SelectedTab = f.TabPage3
+                                                         Microsoft.Office.Core.FileDialog.PresetAnswer = {groupParent}
+                                                         f.NewGCLBrowse.PerformClick()
+                                                         f.NewGCLMove.PerformClick()
                                                          f.OK_Button.PerformClick()
                                                      End Sub)
             Try
@@ -77,6 +83,10 @@ Public Class PreferenceTests
             Assert.Equal(newPlace, ThisAddIn.LGProLibMst)
             Assert.True(IO.Directory.Exists(Setup.Native(newPlace & "Participant Modules\3-Column")))
             Assert.False(IO.Directory.Exists(Setup.Native(oldPlace)))
+            ' The group content goes under the product's folders in the picked one.
+            Dim groupPlace As String = groupParent & "\" & ThisAddIn.Publisher & "\" & ThisAddIn.ProductName & "\" & ThisAddIn.ProductVersion & "\"
+            Assert.Equal(groupPlace, Registry.GetValue(ThisAddIn.HKEY_CU_Path, "GCL_MasterPath", Nothing))
+            Assert.True(IO.Directory.Exists(Setup.Native(groupPlace)))
         End Using
     End Sub
 
