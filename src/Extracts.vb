@@ -258,8 +258,8 @@ Module Extracts
 
     Public Sub CleanupDocument(ByRef doc As Word.Document)
         ' Contains, not StartsWith, so any bookmark with LGProExtract anywhere in its name is
-        ' removed.
-        For Each bm As Word.Bookmark In doc.Bookmarks
+        ' removed. The loop runs over a copy of the list, as deleting shifts the collection.
+        For Each bm As Word.Bookmark In doc.Bookmarks.Cast(Of Word.Bookmark)().ToList()
             If bm.Name.Contains("LGProExtract") Then
                 bm.Delete()
             End If
@@ -465,9 +465,9 @@ Module Extracts
 
             ' Delete hidden paragraphs
             For Each par As Word.Paragraph In rng.Paragraphs
-                ' Font.Hidden is -1 when all the text is hidden and wdUndefined when it is mixed.
-                ' Either nonzero value counts as true here.
-                If par.Range.Font.Hidden Then
+                ' Font.Hidden is -1 when all the text is hidden and wdUndefined when it is mixed, so
+                ' only -1 (True) deletes the paragraph.
+                If par.Range.Font.Hidden = True Then
                     par.Range.Delete()
                 End If
             Next

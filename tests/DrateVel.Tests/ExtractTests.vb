@@ -22,11 +22,13 @@ Public Class ExtractTests
         End Using
     End Sub
 
-    ' The ticked cases and handouts, and nothing else, go into a new document.
+    ' The ticked cases and handouts, and nothing else, go into a new document; a paragraph that is
+    ' only partly hidden stays.
     <Fact>
     Public Sub CasesAndHandoutsGoToANewDocument()
         Using host = StartHost()
             Dim doc = OpenGuide(host, Block("zLGPIconCaseStudy", "The case") & Block("zLGPIconKeyPoints", "Point") & Block("zLGPIconHandouts", "The handout"))
+            host.OnUi(Sub() doc.Tables(3).Cell(1, 2).Range.Characters(1).Font.Hidden = True)
             host.WhenShown(Of frmCSExtract)(Sub(f)
                                                 f.extCase.Checked = True
                                                 f.extHandouts.Checked = True
