@@ -93,9 +93,7 @@ Module ImportSlides
             Kill(foundFile)
         Next
 
-        ' Re-read the active document so tracking is reset on the one active after the dialog
-        ' closes, which need not be the one switched off above.
-        doc = wApp.ActiveDocument
+        ' Tracking is reset on the document it was switched off on, whichever is active now.
         TrkChgReset(doc)
     End Sub
 
@@ -126,7 +124,6 @@ Module ImportSlides
             Kill(foundFile)
         Next
 
-        doc = wApp.ActiveDocument
         TrkChgReset(doc)
 
     End Sub

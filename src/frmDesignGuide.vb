@@ -103,9 +103,9 @@ Public Class frmDesignGuide
         Do Until x > StructureBox.Lines.Count - 1
             ' Each row must be a lesson in both boxes (leading space) or a module in both (first
             ' character above space). For example, "    Welcome" beside "15" is rejected because
-            ' the time lacks the lesson indent.
-            If Not (Asc(StructureBox.Lines(x)(0)) = 32 And Asc(LO_Box.Lines(x)(0)) = 32) Then
-                If Not (Asc(StructureBox.Lines(x)(0)) > 32 And Asc(LO_Box.Lines(x)(0)) > 32) Then
+            ' the time lacks the lesson indent, and an empty row is neither.
+            If Not (Strings.Left(StructureBox.Lines(x), 1) = " " And Strings.Left(LO_Box.Lines(x), 1) = " ") Then
+                If Not (Strings.Left(StructureBox.Lines(x), 1) > " " And Strings.Left(LO_Box.Lines(x), 1) > " ") Then
                     MsgText.Text = "Module and Lesson formatting does not match between outlines. Problem is at line: " & x + 1
                     MsgText.ForeColor = Color.Red
                     Beep()
@@ -420,7 +420,10 @@ Public Class frmDesignGuide
             FileOpen(FileNum, myFileDialog.SelectedItems(1), OpenMode.Input)
             Do Until EOF(FileNum)
                 Dim line As String = LineInput(FileNum)
+                ' A blank line is skipped, and a line without a "|" gets an empty second field.
+                If line = "" Then Continue Do
                 s = Split(line, "|")
+                If UBound(s) < 1 Then s = Split(line & "|", "|")
                 If IsNumeric(Strings.Left(s(0), 2)) Then
                     s(0) = Strings.Right(s(0), Len(s(0)) - 2)
                     If StructureBox.Text = Nothing Then
@@ -503,6 +506,9 @@ Public Class frmDesignGuide
         Dim FileName As String
         Dim FinalFileName As String
         Dim writer As StreamWriter
+        ' Each outline row is written with its goal, so both boxes need the same number of lines.
+        ' OK's checks report boxes that differ and stop there, before OK takes the outline.
+        If StructureBox.Lines.Count <> LO_Box.Lines.Count Then OK_Button.PerformClick() : Exit Sub
         validFileName = False
         FileName = Nothing
         MsgText.Text = "Saving a Customized Templated"
@@ -540,13 +546,13 @@ Public Class frmDesignGuide
             ' Module rows get their one-based row number as a two-digit prefix, which the loader
             ' treats as the module marker. For example, row 0 "Intro" with goal "Goal A" is
             ' written as "01Intro|Goal A".
-            If Asc(sText(0)) > 32 Then
+            If Strings.Left(sText, 1) > " " Then
                 lText = Format(x + 1, "00")
                 writer.WriteLine(lText & sText & "|" & oText)
-            Else
+            ElseIf sText <> "" Then
                 ' Lesson rows are written trimmed and without a prefix; the loader adds the
                 ' four-space indent back. For example, "    Welcome" with "    15" is written as
-                ' "Welcome|15".
+                ' "Welcome|15". An empty row is not written.
                 sText = Trim(sText)
                 oText = Trim(oText)
                 writer.WriteLine(sText & "|" & oText)

@@ -208,7 +208,10 @@ Public Class frmDesignGuide2
 
         Do Until EOF(FileNum)
             strOneLine = LineInput(FileNum)
+            ' A blank line is skipped, and a line without a "|" gets an empty second field.
+            If strOneLine = "" Then Continue Do
             arr = Split(strOneLine, "|")
+            If UBound(arr) < 1 Then arr = Split(strOneLine & "|", "|")
             If IsNumeric(vb.Left(arr(0), 2)) = True Then
                 arr(0) = vb.Right(arr(0), Len(arr(0)) - 2)
                 If Grid1.Rows.Count = 0 Then

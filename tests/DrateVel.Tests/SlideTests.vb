@@ -59,13 +59,17 @@ Public Class SlideTests
 
             Dim more = Presentation({"SAY: More."})
             Call New Microsoft.Office.Interop.PowerPoint.Application().Quit()
+            doc.TrackRevisions = True
             RunSlides(Of frmPPTAdd)(host, "ClkImportSlides", more, Sub(f)
                                                                          f.NotesInCol3.Checked = True
                                                                          f.OK_Button.PerformClick()
+                                                                         host.Word.Documents.Add()
                                                                      End Sub)
             Assert.Equal(1, doc.Tables(4).Rows.Count)
             Assert.Equal("SAY: More.", Txt(doc.Tables(4).Cell(1, 3).Range.Paragraphs.Last.Range))
             Assert.Equal("3", getDocVar("noteLocation", doc))
+            ' Tracking comes back on the guide, though another document is active by then.
+            Assert.True(doc.TrackRevisions)
         End Using
     End Sub
 
@@ -96,13 +100,18 @@ Public Class SlideTests
             IO.File.WriteAllText(ppt, IO.File.ReadAllText(ppt).Replace("960", "720"))
             Dim unticked As String = Nothing
             host.AnswerMessages(DialogResult.Yes)
+            doc.TrackRevisions = True
             RunSlides(Of frmPPTReplace)(host, "ClkReplaceSlides", ppt, Sub(f)
                                                                              f.SelectedSlides.Checked = True
                                                                              f.OK_Button.PerformClick()
                                                                              unticked = f.MsgText.Text
                                                                              f.SlideList.SetItemChecked(1, True)
-                                                                             Later(f, AddressOf f.OK_Button.PerformClick)
+                                                                             Later(f, Sub()
+                                                                                          f.OK_Button.PerformClick()
+                                                                                          host.Word.Documents.Add()
+                                                                                      End Sub)
                                                                          End Sub)
+            Assert.True(doc.TrackRevisions)
             Assert.Equal(DrateVel.My.Resources.Resources.frmSync_NothingSelected, unticked)
             Assert.Equal(0.5625, Ratio(doc.Tables(1).Cell(1, 2).Range.InlineShapes(1)))
             Dim replaced = doc.Tables(2).Cell(1, 2).Range.InlineShapes(1)
@@ -218,15 +227,9 @@ Public Class SlideTests
             host.WhenShown(Of frmDesignGuide)(Sub(f)
                                                   f.D2_Button.Checked = True
                                                   saved = f.StructureBox.Text
-                                                  host.WhenShown(Of Form)(Sub(box)
-                                                                              box.Controls.OfType(Of TextBox)().Single().Text = "Mine"
-                                                                              box.AcceptButton.PerformClick()
-                                                                          End Sub)
                                                   Later(f, Sub()
-                                                               ClickOn(host, f.LGProSave)
-                                                               Microsoft.Office.Core.FileDialog.PresetAnswer = {ThisAddIn.LGPUserInterface & "MY\Mine.txt"}
-                                                               f.D6_Button.Checked = True
-                                                               readBack = f.StructureBox.Text
+                                                               SaveOutline(host, f, "Mine")
+                                                               readBack = ReadOutline(f, ThisAddIn.LGPUserInterface & "MY\Mine.txt")
                                                                f.OK_Button.PerformClick()
                                                            End Sub)
                                               End Sub)
@@ -235,16 +238,79 @@ Public Class SlideTests
             ' Start's fields are read on the UI thread: Mono may set up the module when a method naming them is compiled.
             Assert.Equal({"5", "Module 1", "M", "Introduction", "", "10"}, host.OnUi(Function() {CStr(dtMLCnt), dtOutline(0, 0), dtOutline(0, 1), dtOutline(1, 0), dtOutline(1, 1), dtObj(1, 0)}))
 
-            host.WhenShown(Of frmDesignGuide2)(Sub(f)
-                                                   f.D2_Button.Checked = True
-                                                   f.OK_Button.PerformClick()
-                                               End Sub)
-            host.OnUi(Sub()
-                          Using dg As New frmDesignGuide2()
-                              dg.ShowDialog()
-                          End Using
-                      End Sub)
+            ShowGridOutline(host, Sub(f)
+                                      f.D2_Button.Checked = True
+                                      f.OK_Button.PerformClick()
+                                  End Sub)
             Assert.Equal({"Introduction", "10", "L"}, host.OnUi(Function() {dtOutline(1, 0), dtObj(1, 0), dtObj(1, 1)}))
+        End Using
+    End Sub
+
+    ' Shows the grid outline form (nothing on the ribbon opens it) and runs steps in it.
+    Private Shared Sub ShowGridOutline(host As WordHost, steps As Action(Of frmDesignGuide2))
+        host.WhenShown(Of frmDesignGuide2)(steps)
+        host.OnUi(Sub()
+                      Using dg As New frmDesignGuide2()
+                          dg.ShowDialog()
+                      End Using
+                  End Sub)
+    End Sub
+
+    ' Saves the outline as a custom template, answering the name box with name.
+    Private Shared Sub SaveOutline(host As WordHost, f As frmDesignGuide, name As String)
+        host.WhenShown(Of Form)(Sub(box)
+                                    box.Controls.OfType(Of TextBox)().Single().Text = name
+                                    box.AcceptButton.PerformClick()
+                                End Sub)
+        ClickOn(host, f.LGProSave)
+    End Sub
+
+    ' Reads the custom template at path into the outline boxes and returns the outline.
+    Private Shared Function ReadOutline(f As frmDesignGuide, path As String) As String
+        Microsoft.Office.Core.FileDialog.PresetAnswer = {path}
+        f.D6_Button.Checked = True
+        Return f.StructureBox.Text
+    End Function
+
+    ' An empty row is reported by OK and left out by Save, a goal box of fewer lines stops Save,
+    ' and a custom file's blank lines and rows without a "|" are read by both outline forms.
+    <Fact>
+    Public Sub DesignOutlineChecksItsRowsAndReadsLooseFiles()
+        Using host = StartHost()
+            NewGuide(host)
+            Dim loose = ThisAddIn.LGPUserInterface & "MY\Loose.txt", blank = ThisAddIn.LGPUserInterface & "MY\Blank.txt"
+            IO.File.WriteAllText(Setup.Native(loose), "01Intro|Goal" & vbCrLf & vbCrLf & "Welcome" & vbCrLf)
+            Dim rows As Integer, okMsg As String = Nothing, saveMsg As String = Nothing, loaded As String = Nothing
+            host.WhenShown(Of frmDesignGuide)(Sub(f)
+                                                  f.D2_Button.Checked = True
+                                                  rows = f.StructureBox.Lines.Count
+                                                  f.StructureBox.Text &= vbCrLf
+                                                  f.LO_Box.Text &= vbCrLf
+                                                  f.OK_Button.PerformClick()
+                                                  okMsg = f.MsgText.Text
+                                                  Later(f, Sub()
+                                                               SaveOutline(host, f, "Blank")
+                                                               f.LO_Box.Text = "Goal"
+                                                               ClickOn(host, f.LGProSave)
+                                                               saveMsg = f.MsgText.Text
+                                                               loaded = ReadOutline(f, loose)
+                                                               f.Cancel_Button.PerformClick()
+                                                           End Sub)
+                                              End Sub)
+            host.Click("ClkDesign")
+            Assert.StartsWith("Module and Lesson formatting does not match", okMsg)
+            Assert.Equal(rows, IO.File.ReadAllLines(Setup.Native(blank)).Length)
+            Assert.StartsWith("The outlines do to not match", saveMsg)
+            Assert.Equal("Intro" & vbCrLf & "    Welcome", loaded)
+
+            Dim gridRows As List(Of String) = Nothing
+            ShowGridOutline(host, Sub(f)
+                                      Microsoft.Office.Core.FileDialog.PresetAnswer = {loose}
+                                      f.D6_Button.Checked = True
+                                      gridRows = f.Grid1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToList()
+                                      f.Cancel_Button.PerformClick()
+                                  End Sub)
+            Assert.Equal({"Intro", "    Welcome"}, gridRows.Skip(gridRows.Count - 2))
         End Using
     End Sub
 End Class
