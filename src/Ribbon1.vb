@@ -369,7 +369,7 @@ Public Class Ribbon1
             MsgBox("Clicked SAVE")
         End If
 
-        MyRibbon.Invalidate()
+        Ribbon_Reload()
         ' False lets Word run its own command after this handler.
         cancelDefault = False
     End Sub
@@ -393,7 +393,7 @@ Public Class Ribbon1
         End If
 
 
-        MyRibbon.Invalidate()
+        Ribbon_Reload()
         cancelDefault = False
     End Sub
 
@@ -403,7 +403,7 @@ Public Class Ribbon1
             MsgBox("Not Allowed")
             Exit Sub
         End If
-        MyRibbon.Invalidate()
+        Ribbon_Reload()
         cancelDefault = False
     End Sub
 
@@ -417,7 +417,7 @@ Public Class Ribbon1
                 Exit Sub
             End If
         End If
-        MyRibbon.Invalidate()
+        Ribbon_Reload()
         cancelDefault = False
     End Sub
 
@@ -440,7 +440,7 @@ Public Class Ribbon1
     Public Sub Register_Button(control As IRibbonControl)
         CkFirstClick()
         LaunchLicenseWizard()
-        MyRibbon.Invalidate()
+        Ribbon_Reload()
     End Sub
 
     Public Sub About(control As IRibbonControl)
@@ -652,7 +652,7 @@ Public Class Ribbon1
         CkFirstClick()
         Dim frm As New frmUStyles
         frm.ShowDialog()
-        MyRibbon.Invalidate()
+        Ribbon_Reload()
     End Sub
 
     Public Sub ClkCustParts(control As IRibbonControl)

@@ -40,14 +40,19 @@ Public Class RibbonTests
         End Using
     End Sub
 
-    ' A demo document blocks Word's template command, a plain one lets it run; demo mode blocks the header.
+    ' A demo document blocks Word's template command, a plain one lets it run and refreshes the
+    ' ribbon, which lists each Next control once; demo mode blocks the header.
     <Fact>
     Public Sub DemoDocumentsBlockTheRepurposedCommands()
         Using host = StartHost()
             Ribbon1.FirstTimeRibbonClick = False
             host.NewDocument()
+            host.Click("ClkRefresh")
             host.Command("DocumentTemplate")
             Assert.Contains("DocumentTemplate", host.CommandsRun)
+            Dim nextIds = GoToArray.Split(","c)
+            Assert.Contains("ClkNextObjective", nextIds)
+            Assert.Equal(nextIds.Distinct().Count(), nextIds.Length)
             host.NewDocument().Variables.Add("LGPDemo", "1")
             host.CommandsRun.Clear()
             host.Command("DocumentTemplate")
