@@ -176,26 +176,31 @@ Partial Module TextTableFormatting
         ChangeStyleGlobal(doc, "SGP Number 8", "LGP Number 8")
         ChangeStyleGlobal(doc, "SGP Number 9", "LGP Number 9")
 
-        With ranMain
-            ' doc.Content covers the main text story only, so fields in headers, footers and text
-            ' boxes are not visited here.
-            For Each fldMain In .Fields
-                If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
+        ' Every story is visited (main text, headers, footers, text boxes), as ChangeStyleGlobal
+        ' visits them.
+        For Each ranMain In doc.StoryRanges
+            Do Until ranMain Is Nothing
+                With ranMain
+                    For Each fldMain In .Fields
+                        If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
 
-                    ' The quotes are part of the match, so a longer name sharing the prefix does
-                    ' not match. The whole code is replaced, which drops any switches the field
-                    ' had.
-                    If fldMain.Code.Text.Contains("""SGP Presentation Name""") Then
-                        fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
-                    ElseIf fldMain.Code.Text.Contains("""SGP Copyright""") Then
-                        fldMain.Code.Text = "STYLEREF ""LGP Copyright"""
-                    ElseIf fldMain.Code.Text.Contains("""SGP Revision Date""") Then
-                        fldMain.Code.Text = "STYLEREF ""LGP Revision Date"""
-                    End If
+                            ' The quotes are part of the match, so a longer name sharing the
+                            ' prefix does not match. The whole code is replaced, which drops any
+                            ' switches the field had.
+                            If fldMain.Code.Text.Contains("""SGP Presentation Name""") Then
+                                fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
+                            ElseIf fldMain.Code.Text.Contains("""SGP Copyright""") Then
+                                fldMain.Code.Text = "STYLEREF ""LGP Copyright"""
+                            ElseIf fldMain.Code.Text.Contains("""SGP Revision Date""") Then
+                                fldMain.Code.Text = "STYLEREF ""LGP Revision Date"""
+                            End If
 
-                End If
-            Next
-        End With
+                        End If
+                    Next
+                End With
+                ranMain = ranMain.NextStoryRange
+            Loop
+        Next
 
         ' Runs after the style renames and code rewrites so that field results show the LGP text.
         Update_AllFields()
@@ -249,21 +254,26 @@ Partial Module TextTableFormatting
         ChangeStyleGlobal(doc, "PGP Number 9", "LGP Number 9")
 
         ' Update "StyleRef" fields
-        With ranMain
-            For Each fldMain In .Fields
-                If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
+        For Each ranMain In doc.StoryRanges
+            Do Until ranMain Is Nothing
+                With ranMain
+                    For Each fldMain In .Fields
+                        If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
 
-                    If fldMain.Code.Text.Contains("""PGP Program Name""") Then
-                        fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
-                    ElseIf fldMain.Code.Text.Contains("""PGP Copyright""") Then
-                        fldMain.Code.Text = "STYLEREF ""LGP Copyright"""
-                    ElseIf fldMain.Code.Text.Contains("""PGP Revision Date""") Then
-                        fldMain.Code.Text = "STYLEREF ""LGP Revision Date"""
-                    End If
+                            If fldMain.Code.Text.Contains("""PGP Program Name""") Then
+                                fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
+                            ElseIf fldMain.Code.Text.Contains("""PGP Copyright""") Then
+                                fldMain.Code.Text = "STYLEREF ""LGP Copyright"""
+                            ElseIf fldMain.Code.Text.Contains("""PGP Revision Date""") Then
+                                fldMain.Code.Text = "STYLEREF ""LGP Revision Date"""
+                            End If
 
-                End If
-            Next
-        End With
+                        End If
+                    Next
+                End With
+                ranMain = ranMain.NextStoryRange
+            Loop
+        Next
 
         Update_AllFields()
 
@@ -292,35 +302,40 @@ Partial Module TextTableFormatting
         ChangeStyleGlobal(doc, "LGP Bullet List 3", "LGP Bullet 3")
 
         ' Update "StyleRef" fields
-        With ranMain
-            For Each fldMain In .Fields
-                If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
+        For Each ranMain In doc.StoryRanges
+            Do Until ranMain Is Nothing
+                With ranMain
+                    For Each fldMain In .Fields
+                        If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
 
-                    ' These are separate Ifs, not ElseIf. No rewritten code contains a later
-                    ' search string, so at most one rewrite applies.
-                    If fldMain.Code.Text.Contains("""Program Name""") Then
-                        fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
-                    End If
+                            ' These are separate Ifs, not ElseIf. No rewritten code contains a
+                            ' later search string, so at most one rewrite applies.
+                            If fldMain.Code.Text.Contains("""Program Name""") Then
+                                fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
+                            End If
 
-                    If fldMain.Code.Text.Contains("Heading 1,Module Title") Then
-                        fldMain.Code.Text = "STYLEREF ""LGP Module Name"""
-                    End If
+                            If fldMain.Code.Text.Contains("Heading 1,Module Title") Then
+                                fldMain.Code.Text = "STYLEREF ""LGP Module Name"""
+                            End If
 
-                    If fldMain.Code.Text.Contains("Heading 2,Lesson Title") Then
-                        fldMain.Code.Text = "STYLEREF ""LGP Lesson Name"""
-                    End If
+                            If fldMain.Code.Text.Contains("Heading 2,Lesson Title") Then
+                                fldMain.Code.Text = "STYLEREF ""LGP Lesson Name"""
+                            End If
 
-                    If fldMain.Code.Text.Contains("Lesson Title Continued") Then
-                        fldMain.Code.Text = "STYLEREF ""LGP Lesson Name Continued"""
-                    End If
+                            If fldMain.Code.Text.Contains("Lesson Title Continued") Then
+                                fldMain.Code.Text = "STYLEREF ""LGP Lesson Name Continued"""
+                            End If
 
-                    If fldMain.Code.Text.Contains("Lesson Title") Then
-                        fldMain.Code.Text = "STYLEREF ""LGP Lesson Name"""
-                    End If
+                            If fldMain.Code.Text.Contains("Lesson Title") Then
+                                fldMain.Code.Text = "STYLEREF ""LGP Lesson Name"""
+                            End If
 
-                End If
-            Next
-        End With
+                        End If
+                    Next
+                End With
+                ranMain = ranMain.NextStoryRange
+            Loop
+        Next
 
         Update_AllFields()
 

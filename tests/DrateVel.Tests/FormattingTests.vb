@@ -153,6 +153,11 @@ Public Class FormattingTests
             old.Fields.Add(old.Paragraphs(3).Range, -1, "STYLEREF ""Lesson Title Continued""")
             host.Click("ClkLGPCustConv")
             Assert.Equal("Safety (cont.)", old.Fields(1).Result.Text)
+            ' A field in the footer is pointed at the new name as well.
+            Dim footer = old.Sections(1).Footers(1).Range
+            footer.Fields.Add(footer, -1, "STYLEREF ""SGP Copyright""")
+            host.Click("ClkSepConversion")
+            Assert.Equal("STYLEREF ""LGP Copyright""", CStr(old.Sections(1).Footers(1).Range.Fields(1).Code.Text).Trim())
         End Using
     End Sub
 
