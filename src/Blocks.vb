@@ -27,6 +27,8 @@ Module Blocks
 								rng.Rows(1).Cells(2).Width = Common.wApp.InchesToPoints(9.3)
 							Case Else
 								rng.Rows(1).Cells(1).Width = Common.wApp.InchesToPoints(Start.Cell1Width)
+								' A row of two cells has no third cell to size or separate.
+								If rng.Rows(1).Cells.Count < 3 Then Exit Select
 								rng.Rows(1).Cells(3).Width = Common.wApp.InchesToPoints(Start.Cell3Width)
 								If rng.Rows(1).Cells.Count = 3 Then
 									' When the row has three cells, cell 2 is set to

@@ -112,6 +112,8 @@ Public Class BlockTests
             Assert.Equal("86.4 252", widths("1", "2"))
             Assert.Equal("86.4 252 151.2", widths("2", "3"))
             Assert.Equal("86.4 252 194.4", widths("3", "3"))
+            Assert.Equal("86.4 288", widths("3", "2"))
+            Assert.Empty(host.Messages)
         End Using
     End Sub
 
