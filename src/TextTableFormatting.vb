@@ -140,8 +140,6 @@ Partial Module TextTableFormatting
         Dim ranMain As Word.Range
         Dim fldMain As Word.Field
 
-        ranMain = doc.Content
-
         ChangeStyleGlobal(doc, "SGP Text", "LGP Text")
         ChangeStyleGlobal(doc, "SGP Title", "LGP Title")
         ChangeStyleGlobal(doc, "SGP Topic Name", "LGP Module Name")
@@ -178,28 +176,23 @@ Partial Module TextTableFormatting
 
         ' Every story is visited (main text, headers, footers, text boxes), as ChangeStyleGlobal
         ' visits them.
-        For Each ranMain In doc.StoryRanges
-            Do Until ranMain Is Nothing
-                With ranMain
-                    For Each fldMain In .Fields
-                        If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
+        For Each ranMain In AllStories(doc)
+            For Each fldMain In ranMain.Fields
+                If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
 
-                            ' The quotes are part of the match, so a longer name sharing the
-                            ' prefix does not match. The whole code is replaced, which drops any
-                            ' switches the field had.
-                            If fldMain.Code.Text.Contains("""SGP Presentation Name""") Then
-                                fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
-                            ElseIf fldMain.Code.Text.Contains("""SGP Copyright""") Then
-                                fldMain.Code.Text = "STYLEREF ""LGP Copyright"""
-                            ElseIf fldMain.Code.Text.Contains("""SGP Revision Date""") Then
-                                fldMain.Code.Text = "STYLEREF ""LGP Revision Date"""
-                            End If
+                    ' The quotes are part of the match, so a longer name sharing the prefix does
+                    ' not match. The whole code is replaced, which drops any switches the field
+                    ' had.
+                    If fldMain.Code.Text.Contains("""SGP Presentation Name""") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
+                    ElseIf fldMain.Code.Text.Contains("""SGP Copyright""") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Copyright"""
+                    ElseIf fldMain.Code.Text.Contains("""SGP Revision Date""") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Revision Date"""
+                    End If
 
-                        End If
-                    Next
-                End With
-                ranMain = ranMain.NextStoryRange
-            Loop
+                End If
+            Next
         Next
 
         ' Runs after the style renames and code rewrites so that field results show the LGP text.
@@ -217,8 +210,6 @@ Partial Module TextTableFormatting
 
         Dim ranMain As Word.Range
         Dim fldMain As Word.Field
-
-        ranMain = doc.Content
 
         ChangeStyleGlobal(doc, "PGP Text", "LGP Text")
         ChangeStyleGlobal(doc, "PGP Title", "LGP Title")
@@ -254,25 +245,20 @@ Partial Module TextTableFormatting
         ChangeStyleGlobal(doc, "PGP Number 9", "LGP Number 9")
 
         ' Update "StyleRef" fields
-        For Each ranMain In doc.StoryRanges
-            Do Until ranMain Is Nothing
-                With ranMain
-                    For Each fldMain In .Fields
-                        If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
+        For Each ranMain In AllStories(doc)
+            For Each fldMain In ranMain.Fields
+                If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
 
-                            If fldMain.Code.Text.Contains("""PGP Program Name""") Then
-                                fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
-                            ElseIf fldMain.Code.Text.Contains("""PGP Copyright""") Then
-                                fldMain.Code.Text = "STYLEREF ""LGP Copyright"""
-                            ElseIf fldMain.Code.Text.Contains("""PGP Revision Date""") Then
-                                fldMain.Code.Text = "STYLEREF ""LGP Revision Date"""
-                            End If
+                    If fldMain.Code.Text.Contains("""PGP Program Name""") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
+                    ElseIf fldMain.Code.Text.Contains("""PGP Copyright""") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Copyright"""
+                    ElseIf fldMain.Code.Text.Contains("""PGP Revision Date""") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Revision Date"""
+                    End If
 
-                        End If
-                    Next
-                End With
-                ranMain = ranMain.NextStoryRange
-            Loop
+                End If
+            Next
         Next
 
         Update_AllFields()
@@ -287,8 +273,6 @@ Partial Module TextTableFormatting
         Dim ranMain As Word.Range
         Dim fldMain As Word.Field
 
-        ranMain = doc.Content
-
         ' The aliased and plain heading names map to the same target.
         ChangeStyleGlobal(doc, "Heading 1,Module Title", "LGP Module Name")
         ChangeStyleGlobal(doc, "Heading 1", "LGP Module Name")
@@ -302,39 +286,34 @@ Partial Module TextTableFormatting
         ChangeStyleGlobal(doc, "LGP Bullet List 3", "LGP Bullet 3")
 
         ' Update "StyleRef" fields
-        For Each ranMain In doc.StoryRanges
-            Do Until ranMain Is Nothing
-                With ranMain
-                    For Each fldMain In .Fields
-                        If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
+        For Each ranMain In AllStories(doc)
+            For Each fldMain In ranMain.Fields
+                If fldMain.Type = Word.WdFieldType.wdFieldStyleRef Then
 
-                            ' These are separate Ifs, not ElseIf. No rewritten code contains a
-                            ' later search string, so at most one rewrite applies.
-                            If fldMain.Code.Text.Contains("""Program Name""") Then
-                                fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
-                            End If
+                    ' These are separate Ifs, not ElseIf. No rewritten code contains a later
+                    ' search string, so at most one rewrite applies.
+                    If fldMain.Code.Text.Contains("""Program Name""") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Program Name"""
+                    End If
 
-                            If fldMain.Code.Text.Contains("Heading 1,Module Title") Then
-                                fldMain.Code.Text = "STYLEREF ""LGP Module Name"""
-                            End If
+                    If fldMain.Code.Text.Contains("Heading 1,Module Title") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Module Name"""
+                    End If
 
-                            If fldMain.Code.Text.Contains("Heading 2,Lesson Title") Then
-                                fldMain.Code.Text = "STYLEREF ""LGP Lesson Name"""
-                            End If
+                    If fldMain.Code.Text.Contains("Heading 2,Lesson Title") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Lesson Name"""
+                    End If
 
-                            If fldMain.Code.Text.Contains("Lesson Title Continued") Then
-                                fldMain.Code.Text = "STYLEREF ""LGP Lesson Name Continued"""
-                            End If
+                    If fldMain.Code.Text.Contains("Lesson Title Continued") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Lesson Name Continued"""
+                    End If
 
-                            If fldMain.Code.Text.Contains("Lesson Title") Then
-                                fldMain.Code.Text = "STYLEREF ""LGP Lesson Name"""
-                            End If
+                    If fldMain.Code.Text.Contains("Lesson Title") Then
+                        fldMain.Code.Text = "STYLEREF ""LGP Lesson Name"""
+                    End If
 
-                        End If
-                    Next
-                End With
-                ranMain = ranMain.NextStoryRange
-            Loop
+                End If
+            Next
         Next
 
         Update_AllFields()
@@ -363,27 +342,35 @@ Partial Module TextTableFormatting
             Exit Sub
         End Try
 
-        For Each rng In doc.StoryRanges
-            ' Later stories of the same type (the headers of later sections) follow through
-            ' NextStoryRange.
-            Do Until rng Is Nothing
-                With rng.Find
-                    .ClearFormatting()
-                    .Replacement.ClearFormatting()
-                    .Text = ""
-                    .Replacement.Text = ""
-                    .Style = oldSty
-                    .Replacement.Style = newSty
-                    .Format = True
-                    .Forward = True
-                    .Wrap = Word.WdFindWrap.wdFindStop
-                    .Execute(Replace:=Word.WdReplace.wdReplaceAll)
-                End With
-                rng = rng.NextStoryRange
-            Loop
+        For Each rng In AllStories(doc)
+            With rng.Find
+                .ClearFormatting()
+                .Replacement.ClearFormatting()
+                .Text = ""
+                .Replacement.Text = ""
+                .Style = oldSty
+                .Replacement.Style = newSty
+                .Format = True
+                .Forward = True
+                .Wrap = Word.WdFindWrap.wdFindStop
+                .Execute(Replace:=Word.WdReplace.wdReplaceAll)
+            End With
         Next
 
     End Sub
+
+    ''' <summary>
+    ''' Every story of doc: main text, headers, footers and text boxes. Later stories of the same
+    ''' type, such as the headers of later sections, follow through NextStoryRange.
+    ''' </summary>
+    Private Iterator Function AllStories(ByVal doc As Word.Document) As IEnumerable(Of Word.Range)
+        For Each rng As Word.Range In doc.StoryRanges
+            Do Until rng Is Nothing
+                Yield rng
+                rng = rng.NextStoryRange
+            Loop
+        Next
+    End Function
 
     ''' <summary>
     ''' Updates the fields of every story of the active document, then its tables of contents.
@@ -401,11 +388,8 @@ Partial Module TextTableFormatting
         Dim rng As Word.Range
         Dim toc As Word.TableOfContents
 
-        For Each rng In doc.StoryRanges
-            Do Until rng Is Nothing
-                rng.Fields.Update()
-                rng = rng.NextStoryRange
-            Loop
+        For Each rng In AllStories(doc)
+            rng.Fields.Update()
         Next
         For Each toc In doc.TablesOfContents
             toc.Update()
