@@ -65,14 +65,12 @@ Public Class frmMyIconsReorder
             ' An entry whose image can't be found keeps its row with a blank image, so list
             ' positions stay those of NameArray.
             If img Is Nothing Then img = New Bitmap(ImageList1.ImageSize.Width, ImageList1.ImageSize.Height)
-            If Not img Is Nothing Then
-                ImageList1.Images.Add(img) ' * ********Store string and variable contains image ********
-                ' The key is the file name. The selection handler reads it back to fill the file
-                ' name boxes.
-                ImageList1.Images.SetKeyName(i, fName) ' * *************Set key with image
-                ElementText(i) = wApp.System(MyIconsCollection, "Icon Script", "Text" + Str) ' *****Store string and variable contains text
-                i += 1
-            End If
+            ImageList1.Images.Add(img) ' * ********Store string and variable contains image ********
+            ' The key is the file name. The selection handler reads it back to fill the file
+            ' name boxes.
+            ImageList1.Images.SetKeyName(i, fName) ' * *************Set key with image
+            ElementText(i) = wApp.System(MyIconsCollection, "Icon Script", "Text" + Str) ' *****Store string and variable contains text
+            i += 1
         Next
         For x As Integer = 0 To ImageList1.Images.Count - 1
             ListView1.Items.Add(ElementText(x), x) ' * *************Add text script then image to the listview
