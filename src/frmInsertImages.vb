@@ -443,14 +443,14 @@ ERR_Renamed:
         Dim tbl As Table = wApp.Selection.Tables.Add(wApp.Selection.Range, 1, 1)
         tbl.AutoFitBehavior(WdAutoFitBehavior.wdAutoFitFixed)
         If Scale_Width.Checked = True Then
-            ' Scale_Amount is read as inches here whatever unit button is set. 2 gives 144 + 10 =
-            ' 154 points of column width.
-            tbl.Columns(1).Width = wApp.InchesToPoints(CSng(Scale_Amount.Text)) + 10
+            ' Scale_Amount is read as pixels when Scale_Pixels is set, else as inches. 2 inches
+            ' give 144 + 10 = 154 points of column width.
+            tbl.Columns(1).Width = If(Scale_Pixels.Checked, wApp.PixelsToPoints(CSng(Scale_Amount.Text)), wApp.InchesToPoints(CSng(Scale_Amount.Text))) + 10
         ElseIf Scale_Height.Checked = True Then
             tbl.Rows(1).HeightRule = WdRowHeightRule.wdRowHeightExactly
             tbl.AutoFitBehavior(WdAutoFitBehavior.wdAutoFitContent)
-            ' Same reading as inches: 2 gives 144 + 20 = 164 points of cell height.
-            tbl.Rows(1).Cells(1).Height = wApp.InchesToPoints(CSng(Scale_Amount.Text)) + 20
+            ' Same reading: 2 inches give 144 + 20 = 164 points of cell height.
+            tbl.Rows(1).Cells(1).Height = If(Scale_Pixels.Checked, wApp.PixelsToPoints(CSng(Scale_Amount.Text)), wApp.InchesToPoints(CSng(Scale_Amount.Text))) + 20
         End If
 
 

@@ -160,6 +160,19 @@ Public Class SlideTests
             Assert.Equal(144, doc.InlineShapes(1).Width)
             Dim styled = Function(style As String) Items(doc.Paragraphs).Where(Function(p) p.Style.NameLocal = style).Select(Function(p) CStr(p.Range.Text).TrimEnd(ChrW(13))).ToArray()
             Assert.Equal({"Figure 1: pic", "Figure 2: pic"}, styled("Caption").Where(Function(t) t.Contains("Figure")))
+            ' With a wrapping default, a captioned picture's table is as wide as the pixels asked for.
+            host.Word.Options.PictureWrapType = 0
+            host.WhenShown(Of frmInsertImages)(Sub(f)
+                                                   f.Scale_Width.Checked = True
+                                                   f.Scale_Pixels.Checked = True
+                                                   f.Scale_Amount.Text = "300"
+                                                   f.Caption_Insert.Checked = True
+                                                   Microsoft.Office.Core.FileDialog.PresetAnswer = {Picture()}
+                                                   f.OK_Button.PerformClick()
+                                               End Sub)
+            host.Click("ClkInsertPics")
+            host.Word.Options.PictureWrapType = 7
+            Assert.Equal(host.Word.PixelsToPoints(300) + 10, CSng(doc.InlineShapes(3).Range.Tables(1).Columns(1).Width))
 
             host.WhenShown(Of frmInsertImages)(Sub(f)
                                                    f.Selected_Document.Checked = True
