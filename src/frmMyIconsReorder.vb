@@ -58,7 +58,7 @@ Public Class frmMyIconsReorder
             ' Names ending in .png or .tif are read from the user icon folder. Any other name is
             ' looked up as an embedded resource. EndsWith here is case-sensitive.
             If (fName.EndsWith(".png") = True) Or (fName.EndsWith(".tif") = True) Then ' Pick source based on file type
-                img = LoadPicture(ThisAddIn.LGPUserMYIcons + fName)
+                img = If(File.Exists(ThisAddIn.LGPUserMYIcons + fName), LoadPicture(ThisAddIn.LGPUserMYIcons + fName), Nothing)
             Else
                 img = DirectCast(My.Resources.ResourceManager.GetObject(fName), Image)
             End If
@@ -279,9 +279,14 @@ Public Class frmMyIconsReorder
                 fName = CustomFileName.Text
             End If
             If (fName.EndsWith(".png") = True) Or (fName.EndsWith(".tif") = True) Then ' Pick source based on file type
-                img = LoadPicture(ThisAddIn.LGPUserMYIcons + fName)
+                img = If(File.Exists(ThisAddIn.LGPUserMYIcons + fName), LoadPicture(ThisAddIn.LGPUserMYIcons + fName), Nothing)
             Else
                 img = DirectCast(My.Resources.ResourceManager.GetObject(fName), Image)
+            End If
+            If img Is Nothing Then
+                Beep()
+                MsgText.Text = My.Resources.cMsg_MissingFile + ": " + fName
+                Exit Sub
             End If
             ImageList1.Images.Add(img) ' *** Store string and variable contains image
             x = ImageList1.Images.Count - 1 '          Calculate position
@@ -327,7 +332,7 @@ Public Class frmMyIconsReorder
                 'CHANGE NAME then load icon image
                 NameArray(ElementList(0), 2) = fName
                 '   Refresh imagelist
-                tot = wApp.System(MyIconsCollection, "Master Controls", "Number") ' Maximum used
+                tot = ListView1.Items.Count ' Entries in the list, saved or not
                 ' Both are cleared so image indexes restart at 0 and match list positions.
                 ListView1.Items.Clear()
                 ImageList1.Images.Clear()
@@ -337,7 +342,7 @@ Public Class frmMyIconsReorder
                     '   Load file name
                     fName = NameArray(x, 2)
                     If (fName.EndsWith(".png") = True) Or (fName.EndsWith(".tif") = True) Then ' Pick source based on file type
-                        img = LoadPicture(ThisAddIn.LGPUserMYIcons + fName)
+                        img = If(File.Exists(ThisAddIn.LGPUserMYIcons + fName), LoadPicture(ThisAddIn.LGPUserMYIcons + fName), Nothing)
                     Else
                         img = DirectCast(My.Resources.ResourceManager.GetObject(fName), Image)
                     End If
@@ -377,8 +382,12 @@ Public Class frmMyIconsReorder
         ' tot is the count before removal, so the shift reaches the old last row and blanks it.
         ' With 5 entries, removing index 1 moves rows 2 to 4 into 1 to 3 and clears row 4.
         tot = ListView1.Items.Count
-        ' ImageList1 keeps the removed image. The remaining items keep their own image index.
+        ' The removed image goes too, and the items after it point at their images' new places.
         ListView1.Items.Item(ElementList(0)).Remove()
+        ImageList1.Images.RemoveAt(theIndex)
+        For x = theIndex To ListView1.Items.Count - 1
+            ListView1.Items(x).ImageIndex = x
+        Next
         ListView1.Refresh()
         For x = theIndex To tot - 1
             If x = tot - 1 Then ' If last entry in list

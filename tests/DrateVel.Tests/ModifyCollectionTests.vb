@@ -160,35 +160,79 @@ Public Class ModifyCollectionTests
     ' updated, it keeps its own file.
     <Fact>
     Public Sub PersonalCueWithoutAPictureKeepsItsPlace()
+        WithPersonalList(Sub(host, pane, mine, n)
+                             Dim ini = host.Word.System
+                             Dim last As String = ini.PrivateProfileString(mine, "Icon Files", "File" & n.ToString("000"))
+                             Dim lost As String = (n + 1).ToString("000")
+                             ini.PrivateProfileString(mine, "Master Controls", "Number") = CStr(n + 1)
+                             ini.PrivateProfileString(mine, "Icon Names", "Name" & lost) = "Lost"
+                             ini.PrivateProfileString(mine, "Icon Files", "File" & lost) = "Lost.PNG"
+                             ini.PrivateProfileString(mine, "Icon Script", "Text" & lost) = "Lost:"
+                             Dim listed, added As Integer
+                             host.WhenShown(Of frmMyIconsReorder)(Sub(f)
+                                                                      listed = f.ListView1.Items.Count
+                                                                      f.AddICue.Checked = True
+                                                                      For Each name In {"NoSuchPicture", "gone.png"}
+                                                                          f.LGProName.Text = "Gone"
+                                                                          f.LGProFileName.Text = name
+                                                                          f.Button_AddOrUpdate.PerformClick()
+                                                                      Next
+                                                                      added = f.ListView1.Items.Count - listed
+                                                                      f.ListView1.Items(n).Selected = True
+                                                                      f.ButtonMoveUp.PerformClick()
+                                                                      f.ListView1.SelectedItems.Clear()
+                                                                      f.ListView1.Items(n - 1).Selected = True
+                                                                      f.Button_AddOrUpdate.PerformClick()
+                                                                      f.Save_Button.PerformClick()
+                                                                      f.Close_Button.PerformClick()
+                                                                  End Sub)
+                             host.WhenShown(Of frmICues)(AddressOf OpenPersonalList)
+                             host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 1)
+                             Assert.Equal({n + 1, 0}, {listed, added})
+                             Assert.Equal({"Lost", "Lost.PNG", last}, {ini.PrivateProfileString(mine, "Icon Names", "Name" & n.ToString("000")),
+                                          ini.PrivateProfileString(mine, "Icon Files", "File" & n.ToString("000")), ini.PrivateProfileString(mine, "Icon Files", "File" & lost)})
+                         End Sub)
+    End Sub
+
+    ' A personal cue added and not yet saved stays listed when another entry's file is changed,
+    ' even to a missing one; after a removal the entry that moves up shows its own file.
+    <Fact>
+    Public Sub PersonalListEntriesKeepTheirFilesThroughEdits()
+        WithPersonalList(Sub(host, pane, mine, n)
+                             Dim second As String = host.Word.System.PrivateProfileString(mine, "Icon Files", "File002")
+                             Dim seen As New List(Of Object)
+                             host.AnswerMessages(DialogResult.No)
+                             host.WhenShown(Of frmMyIconsReorder)(Sub(f)
+                                                                      f.AddICue.Checked = True
+                                                                      f.LGProName.Text = "Chat"
+                                                                      f.LGProFileName.Text = "VC_Chat1"
+                                                                      f.Button_AddOrUpdate.PerformClick()
+                                                                      f.ListView1.SelectedItems.Clear()
+                                                                      f.ListView1.Items(0).Selected = True
+                                                                      f.CustomFileName.Text = "gone.png"
+                                                                      f.Button_AddOrUpdate.PerformClick()
+                                                                      seen.Add(f.ListView1.Items.Count)
+                                                                      f.ListView1.Items(0).Selected = True
+                                                                      f.ButtonRemove.PerformClick()
+                                                                      f.ListView1.Items(0).Selected = True
+                                                                      seen.Add(f.LGProFileName.Text & f.CustomFileName.Text)
+                                                                      Later(f, AddressOf f.Close_Button.PerformClick)
+                                                                  End Sub)
+                             host.WhenShown(Of frmICues)(AddressOf OpenPersonalList)
+                             host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 1)
+                             Assert.Equal(New Object() {n + 1, second}, seen.ToArray())
+                         End Sub)
+    End Sub
+
+    ' Runs a test on the Modify pane with the personal cue list's file and its number of entries,
+    ' and puts that file back afterwards.
+    Private Shared Sub WithPersonalList(test As Action(Of WordHost, CustomPartsModify, String, Integer))
         Using host = StartHost()
             Dim pane = ModifyPane(host)
-            Dim ini = host.Word.System
             Dim mine As String = ThisAddIn.LGPUserInterface & ThisAddIn.LGPMYIcons
             Dim saved As String = IO.File.ReadAllText(Setup.Native(mine))
             Try
-                Dim n As Integer = CInt(ini.PrivateProfileString(mine, "Master Controls", "Number"))
-                Dim last As String = ini.PrivateProfileString(mine, "Icon Files", "File" & n.ToString("000"))
-                Dim lost As String = (n + 1).ToString("000")
-                ini.PrivateProfileString(mine, "Master Controls", "Number") = CStr(n + 1)
-                ini.PrivateProfileString(mine, "Icon Names", "Name" & lost) = "Lost"
-                ini.PrivateProfileString(mine, "Icon Files", "File" & lost) = "Lost.PNG"
-                ini.PrivateProfileString(mine, "Icon Script", "Text" & lost) = "Lost:"
-                Dim listed As Integer
-                host.WhenShown(Of frmMyIconsReorder)(Sub(f)
-                                                         listed = f.ListView1.Items.Count
-                                                         f.ListView1.Items(n).Selected = True
-                                                         f.ButtonMoveUp.PerformClick()
-                                                         f.ListView1.SelectedItems.Clear()
-                                                         f.ListView1.Items(n - 1).Selected = True
-                                                         f.Button_AddOrUpdate.PerformClick()
-                                                         f.Save_Button.PerformClick()
-                                                         f.Close_Button.PerformClick()
-                                                     End Sub)
-                host.WhenShown(Of frmICues)(AddressOf OpenPersonalList)
-                host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 1)
-                Assert.Equal(n + 1, listed)
-                Assert.Equal({"Lost", "Lost.PNG", last}, {ini.PrivateProfileString(mine, "Icon Names", "Name" & n.ToString("000")),
-                             ini.PrivateProfileString(mine, "Icon Files", "File" & n.ToString("000")), ini.PrivateProfileString(mine, "Icon Files", "File" & lost)})
+                test(host, pane, mine, CInt(host.Word.System.PrivateProfileString(mine, "Master Controls", "Number")))
             Finally
                 IO.File.WriteAllText(Setup.Native(mine), saved)
             End Try
