@@ -382,6 +382,8 @@ L11:
 
             CurrentTextStyle = wApp.System.PrivateProfileString(ThisAddIn.LGPUserInterface & ThisAddIn.LGPBlockColumn3TextStyle, "Content Blocks", lStr(1))
             CurrentTitleStyle = wApp.System.PrivateProfileString(ThisAddIn.LGPUserInterface & ThisAddIn.LGPBlockColumn3TitleStyle, "Content Blocks", lStr(1))
+            ComboBox2_StyleTitle.SelectedItem = CurrentTitleStyle
+            ComboBox3_StyleText.SelectedItem = CurrentTextStyle
             Button_Update_Col3.Enabled = False
 
             ' Setting Text raises RibbonIconLabel_TextChanged and RibbonIconTip_TextChanged, so
@@ -465,7 +467,7 @@ L11:
         ShowHideChanged = True
     End Sub
     Private Sub ShadeColorButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShadeColorButton.Click
-        ColorDialog1.Color = System.Drawing.Color.FromArgb(ARGBcolor)
+        ColorDialog1.Color = System.Drawing.ColorTranslator.FromOle(ARGBcolor)
         ColorDialog1.ShowDialog()
         ' If applying the picked colour raises any error, the box falls back to white, OLE value
         ' 16777215.
@@ -476,7 +478,7 @@ L11:
             ShadeColumn3.BackColor = System.Drawing.ColorTranslator.FromOle(ARGBcolor)
 
         End If
-        If ShadeColumn3.BackColor.ToArgb = ARGBcolor Then
+        If System.Drawing.ColorTranslator.ToOle(ShadeColumn3.BackColor) = ARGBcolor Then
         Else
             BlockColorChanged = True
             ' Stored as an OLE colour in decimal text with red in the low byte; pure red is saved

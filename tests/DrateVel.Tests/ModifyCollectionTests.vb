@@ -239,6 +239,39 @@ Public Class ModifyCollectionTests
         End Using
     End Sub
 
+    ' In the icon dialog each block shows its own saved styles; a colour dialog closed without a
+    ' new colour leaves the block's shading as it was and flags no change.
+    <Fact>
+    Public Sub IconDialogShowsEachBlocksStylesAndShading()
+        Using host = StartHost()
+            Dim pane = ModifyPane(host)
+            Dim textStyles As String = Setup.Native(ThisAddIn.LGPUserInterface & ThisAddIn.LGPBlockColumn3TextStyle)
+            Dim saved As String = IO.File.ReadAllText(textStyles)
+            Try
+                Dim seen As New List(Of Object)
+                host.WhenShown(Of FrmRibbonIcons3)(Sub(f)
+                                                       f.ComboBox1.SelectedIndex = f.ComboBox1.Items.IndexOf("Objective")
+                                                       f.ButtonCol3Only.Checked = True
+                                                       f.ComboBox3_StyleText.SelectedItem = f.ComboBox3_StyleText.Items.Cast(Of Object)().First(Function(s) CStr(s) <> "LGP Text")
+                                                       Ctl(f, "Button_Update_Col3").PerformClick()
+                                                       f.ComboBox1.SelectedIndex = f.ComboBox1.Items.IndexOf("Key Points")
+                                                       seen.Add(f.ComboBox3_StyleText.SelectedItem)
+                                                       host.WhenShown(Of Form)(Sub(d) d.DialogResult = DialogResult.Cancel)
+                                                       Later(f, Sub()
+                                                                    f.ShadeColorButton.PerformClick()
+                                                                    seen.Add(f.ShadeColumn3.BackColor.ToArgb())
+                                                                    seen.Add(Ctl(f, "Button_Update_Col3").Enabled)
+                                                                    f.OK_Button.PerformClick()
+                                                                End Sub)
+                                                   End Sub)
+                host.OnUi(Sub() pane.PartsToModify.SelectedIndex = 0)
+                Assert.Equal(New Object() {"LGP Text", Drawing.ColorTranslator.FromOle(14348258).ToArgb(), False}, seen.ToArray())
+            Finally
+                IO.File.WriteAllText(textStyles, saved)
+            End Try
+        End Using
+    End Sub
+
     ' Once the cues dialog is up, opens the personal cue list's dialog from it, then closes it.
     Private Shared Sub OpenPersonalList(f As frmICues)
         Later(f, Sub()
